@@ -1,0 +1,53 @@
+Partial Class PCFCLI
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents mxSeqContrib As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mxFindCode As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mxFindName As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mxDescobre As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mxFindContrib As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mxPrintLista As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mxPrintContacts As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mxPrintFicha As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mxPrintlabels As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mxPrintAddress As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents VScroll1 As Infragistics.Win.UltraWinScrollBar.UltraScrollBar
+    Friend WithEvents mxTrans As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mxPrintFinanceiro As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Toolbar1 As Infragistics.Win.UltraWinToolbars.UltraToolbarsManager
+    Friend WithEvents NicePanel1 As PureComponents.NicePanel.NicePanel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents rbTodos As System.Windows.Forms.RadioButton
+    Friend WithEvents rbCongelados As System.Windows.Forms.RadioButton
+    Friend WithEvents rbActivos As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents rbCod As System.Windows.Forms.RadioButton
+    Friend WithEvents rbSin As System.Windows.Forms.RadioButton
+    Friend WithEvents rbName As System.Windows.Forms.RadioButton
+    Friend WithEvents StatusBar1 As Infragistics.Win.UltraWinStatusBar.UltraStatusBar
+    Friend WithEvents sType As AxPOWERCOMBOLib.AxPowerCombo
+    Friend WithEvents MainMenu01 As Infragistics.Win.UltraWinToolbars.UltraToolbarsManager
+    Friend WithEvents _Panel1_Toolbars_Dock_Area_Left As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _Panel1_Toolbars_Dock_Area_Right As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _Panel1_Toolbars_Dock_Area_Top As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _Panel1_Toolbars_Dock_Area_Bottom As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _PCFCLI_Toolbars_Dock_Area_Left As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _PCFCLI_Toolbars_Dock_Area_Right As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _PCFCLI_Toolbars_Dock_Area_Top As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _PCFCLI_Toolbars_Dock_Area_Bottom As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnLimpa As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents mxNotes As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FichuntilcnicaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PhoneToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents C1SizerLight1 As C1.Win.C1Sizer.C1SizerLight
+End Class

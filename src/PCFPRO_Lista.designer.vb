@@ -1,0 +1,52 @@
+Partial Class PCFPRO_Lista
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents xiPrintPrc As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents xiPrintStk As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents xiPrintStkMin As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents xiFindRef As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents xiFindRefGen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents xiArquivo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents xiFabrico As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents xiSerials As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents xiExplode As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents xiimplode As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents xiUltimos As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents xiPrintLabel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VScroll1 As Infragistics.Win.UltraWinScrollBar.UltraScrollBar
+    Friend WithEvents xiGeneric As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Toolbar1 As Infragistics.Win.UltraWinToolbars.UltraToolbarsManager
+    Friend WithEvents PCFPRO_Lista_Fill_Panel As System.Windows.Forms.Panel
+    Friend WithEvents PCFPRO_Lista_Fill_Panel_Fill_Panel As System.Windows.Forms.Panel
+    Friend WithEvents NicePanel1 As PureComponents.NicePanel.NicePanel
+    Friend WithEvents StatusBar1 As Infragistics.Win.UltraWinStatusBar.UltraStatusBar
+    Friend WithEvents _PCFPRO_Lista_Fill_Panel_Fill_Panel_Toolbars_Dock_Area_Left As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _PCFPRO_Lista_Fill_Panel_Fill_Panel_Toolbars_Dock_Area_Right As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _PCFPRO_Lista_Fill_Panel_Fill_Panel_Toolbars_Dock_Area_Top As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _PCFPRO_Lista_Fill_Panel_Fill_Panel_Toolbars_Dock_Area_Bottom As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents MainMenuPro As Infragistics.Win.UltraWinToolbars.UltraToolbarsManager
+    Friend WithEvents _PCFPRO_Lista_Toolbars_Dock_Area_Left As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _PCFPRO_Lista_Toolbars_Dock_Area_Right As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _PCFPRO_Lista_Toolbars_Dock_Area_Top As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _PCFPRO_Lista_Toolbars_Dock_Area_Bottom As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents rbGen As System.Windows.Forms.RadioButton
+    Friend WithEvents rbCod As System.Windows.Forms.RadioButton
+    Friend WithEvents rbForn As System.Windows.Forms.RadioButton
+    Friend WithEvents rbName As System.Windows.Forms.RadioButton
+    Friend WithEvents sGen As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents rbTodos As System.Windows.Forms.RadioButton
+    Friend WithEvents rbSem As System.Windows.Forms.RadioButton
+    Friend WithEvents rbCom As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnLimpa As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents xiPrintCatalogo As System.Windows.Forms.ToolStripMenuItem
+End Class
