@@ -9,7 +9,6 @@ Imports Microsoft.Vbe.Interop
 Imports Microsoft.Win32
 Imports Microsoft.Win32.RegistryKey
 Imports Microsoft.Win32.Registry
-Imports Interop
 
 
 Partial Public Class PCFGRA_162_Totais_de_Sales

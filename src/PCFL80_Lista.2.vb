@@ -2,7 +2,6 @@ Imports VB = Microsoft.VisualBasic
 Imports RobotNetX = ElteVan.RobotNetX
 Imports RobotNet = ElteVan.RobotNet
 Imports RobotNet2 = ElteVan.RobotNet2
-Imports Apollo = Apollo.ApolloAPI
 Partial Public Class PCFL80_Lista
     Inherits System.Windows.Forms.Form
 
