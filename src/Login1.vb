@@ -600,6 +600,7 @@ Friend Class Login1
                 'get rid of everything after the ".exe"
                 browser = browser.Substring(0, browser.LastIndexOf(".exe") + 4)
             End If
+        Catch ex As NullReferenceException ' no browser registered (no HTTP key, e.g. under Mono)
         Finally
             If key IsNot Nothing Then
                 key.Close()

@@ -25,6 +25,7 @@ Public Class PCFCNF
       sx_CreateField("D_PATH6", "C", 60, 0)
       sx_CreateField("D_PATH7", "C", 60, 0)
       sx_CreateField("D_PATH8", "C", 60, 0)
+      sx_CreateField("D_PATH9", "C", 60, 0)
 
       sx_CreateExec()
       sx_AppendBlank()

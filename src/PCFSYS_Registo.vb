@@ -180,10 +180,6 @@ Public Class PCFSYS_Registo
                 "PCF0M1", "PCF0M2", "PCF0M4", "PCF0M6"}
             sx_PutString("O_" & mField, "S")
         Next
-        ' PCFOPE_Modify and PCFOPE_new keep the same rights without the "O_".
-        For Each mField As String In New String() {"PCF0O4", "PCF061", "PCF062", "PCF064", "PCF067", "PCF0M1", "PCF0M2", "PCF0M4", "PCF0M6"}
-            sx_PutString(mField, "S")
-        Next
         ' Module access: "RW" read and write, "RO" read only, "AD" denied (PCFOPE_new).
         For Each mNum As String In New String() {"01", "02", "03", "04", "05", "07", "09", "15", "20", "21", "23", "27", "28"}
             sx_PutString("O_AUTH" & mNum, "RW")

@@ -39,7 +39,22 @@ Partial Module RobotNet
         xCreatePCFMOV() : xCreatePCFNTF() : xCreatePCFOBR() : xCreatePCFOPE() : xCreatePCFOPP() : xCreatePCFORC()
         xCreatePCFPAG() : xCreatePCFPAY() : xCreatePCFPED() : xCreatePCFPRO() : xCreatePCFREC() : xCreatePCFREG()
         xCreatePCFRPG() : xCreatePCFTAB() : xCreatePCFTCA() : xCreatePCFTER() : xCreatePCFTIP() : xCreatePCFVEN()
-        xCreatePCFXPP() : xCreatePSIBAR()
+        xCreatePCFXPP() : xCreatePSIBAR() : xCreateOperatorTemplates()
+    End Sub
+
+    ''' <summary>
+    ''' The operator's own tables in mPath2 (F0000COL, PHO, AGE, EXT with a tag each, GR1 to GR4):
+    ''' PCFOPE_new copies them for each new operator under his id. Nothing reads them yet, so each
+    ''' holds only its key.
+    ''' </summary>
+    Sub xCreateOperatorTemplates()
+        For Each mName As String In New String() {"COL", "PHO", "AGE", "EXT", "GR1", "GR2", "GR3", "GR4"}
+            If Mid(mName, 1, 2) = "GR" Then
+                xCreateTable(mPath2 & "F0000" & mName, "F_CODE,C,10,0")
+            Else
+                xCreateTable(mPath2 & "F0000" & mName, "F_CODE,C,10,0", mName & "1=F_CODE")
+            End If
+        Next
     End Sub
 
     ''' <summary>
@@ -430,8 +445,7 @@ Partial Module RobotNet
             "O_ML_ADDR,C,60,0;O_ML_PASS,C,20,0;O_ML_SMTP,C,40,0;O_ML_USER,C,40,0;O_OPER_LIM,C,1,0;" & _
             "O_ORC_FMT,C,40,0;O_ORC_TPL,C,40,0;O_ORC_TX1,C,60,0;O_ORC_TX2,C,60,0;O_PASS_ENC,C,8,0;O_PCF061,C,1,0;" & _
             "O_PCF062,C,1,0;O_PCF064,C,1,0;O_PCF067,C,1,0;O_PCF0M1,C,1,0;O_PCF0M2,C,1,0;O_PCF0M4,C,1,0;" & _
-            "O_PCF0M6,C,1,0;O_PCF0O4,C,1,0;PCF061,C,1,0;PCF062,C,1,0;PCF064,C,1,0;PCF067,C,1,0;PCF0M1,C,1,0;" & _
-            "PCF0M2,C,1,0;PCF0M4,C,1,0;PCF0M6,C,1,0;PCF0O4,C,1,0", _
+            "O_PCF0M6,C,1,0;O_PCF0O4,C,1,0", _
             "PCFOPE=O_OPER", "PCFOPE1=O_NAME")
     End Sub
 

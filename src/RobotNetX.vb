@@ -584,9 +584,9 @@ XUSE_ERR:
         mFileHand = d4open(cb, fPCFMEM)
         mTagHandl = d4tag(mFileHand, "PCFMEM1")
         d4tagSelect(mFileHand, mTagHandl)
-        d4seek(mFileHand, Tipo + Chave)
-        ' We want to find only to the end of the PCFNOTI file, so we exit from the eof
-        If Not d4eof(mFileHand) Then
+        rc = d4seek(mFileHand, Tipo + Chave)
+        ' Only a note of this key counts: a failed seek stops on the next key, or at the eof
+        If rc = 0 And Not d4eof(mFileHand) Then
             mNotesRecord = d4recNo(mFileHand)
             Dim mint As Int32
             ' Each pass overwrites mNotesText, so the value kept is that of the last field in the

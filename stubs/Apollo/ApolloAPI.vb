@@ -265,6 +265,15 @@ Namespace Apollo
             Return 1
         End Function
 
+        ' Reverses the order of the current tag (ascending becomes descending and back).
+        Public Function sx_IndexFlip() As Integer
+            If Cur Is Nothing OrElse Cur.Order = 0 Then Return 0
+            Dim t = Cur.T.Tags(Cur.Order - 1)
+            t.Descending = Not t.Descending
+            t.Sorted.Reverse()
+            Return 1
+        End Function
+
         Public Function sx_TagArea(ByVal tagName As String) As Integer
             Return If(Cur Is Nothing, 0, Cur.T.TagNumber(tagName))
         End Function
@@ -349,7 +358,7 @@ Namespace Apollo
             Return id
         End Function
 
-        Public Function sx_CreateField(ByVal name As String, ByVal type As String, ByVal length As Integer, ByVal decimals As Integer) As Integer
+        Public Function sx_CreateField(ByVal name As String, ByVal type As String, ByVal length As Integer, Optional ByVal decimals As Integer = 0) As Integer
             Dim ty = If(String.IsNullOrEmpty(type), "C"c, Char.ToUpperInvariant(type.Trim()(0)))
             NewFields.Add(New DbfField With {.Name = name, .Type = ty, .Len = length, .Dec = decimals})
             Return NewFields.Count

@@ -406,7 +406,10 @@ Namespace ApolloEngine
 
         Public Function FieldIndex(name As Object) As Integer
             Dim i As Integer
-            If name IsNot Nothing AndAlso FieldMap.TryGetValue(name.ToString().Trim(), i) Then Return i
+            If name Is Nothing Then Return -1
+            Dim n = name.ToString().Trim()
+            ' A DBF field name holds 10 characters: a longer name finds the field by its first 10.
+            If FieldMap.TryGetValue(n, i) OrElse (n.Length > 10 AndAlso FieldMap.TryGetValue(n.Substring(0, 10), i)) Then Return i
             Return -1
         End Function
 

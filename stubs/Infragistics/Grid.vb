@@ -1032,7 +1032,10 @@ Namespace Infragistics.Win.UltraWinGrid
             Try
                 MyBase.Rows.Clear()
                 mProps = Nothing
-                If mList Is Nothing Then Return
+                If mList Is Nothing Then
+                    MyBase.Columns.Clear()
+                    Return
+                End If
                 mProps = ListBindingHelper.GetListItemProperties(mList)
                 If newSource OrElse MyBase.Columns.Count <> mProps.Count Then
                     MyBase.Columns.Clear()

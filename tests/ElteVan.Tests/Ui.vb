@@ -1,0 +1,47 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+
+''' <summary>
+''' Drives the program's forms in a test: answers the message boxes and dialogs they open (each
+''' answer is a function that gets the open form and returns True when it has dealt with it), and
+''' calls their private event handlers as a click or a key would.
+''' </summary>
+Public Class Ui
+    Implements IDisposable
+
+    Public Shared ReadOnly Messages As New List(Of String)
+    Private ReadOnly mTimer As New Timer With {.Interval = 100}
+    Private ReadOnly mAnswers As New List(Of Func(Of Form, Boolean))
+
+    Public Sub New(ParamArray answers() As Func(Of Form, Boolean))
+        mAnswers.AddRange(answers)
+        Messages.Clear()
+        AddHandler mTimer.Tick, AddressOf Answer
+        mTimer.Start()
+    End Sub
+
+    Private Sub Answer(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.GetType().Name = "MessageBoxForm" Then
+                Messages.Add(String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & " " & GetType(Form).GetProperty("Text").GetValue(f))
+                ' Yes / OK: the first button of the box
+                Dim b = f.Controls.OfType(Of Button)().OrderBy(Function(x) x.Left).FirstOrDefault()
+                If b IsNot Nothing Then b.PerformClick() Else f.Close()
+            ElseIf f.Visible Then
+                For Each a In mAnswers
+                    If a(f) Then Exit For
+                Next
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Calls a private handler of the form as the event would.</summary>
+    Public Shared Sub Raise(target As Object, handler As String, Optional e As EventArgs = Nothing)
+        target.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(target, New Object() {target, If(e, EventArgs.Empty)})
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        mTimer.Stop()
+        mTimer.Dispose()
+    End Sub
+End Class
