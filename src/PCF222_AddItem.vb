@@ -331,7 +331,7 @@ Public Class PCF222_AddItem
     End Function
     Function xShowProducts()
 
-        Dim xProdLen, WProd, r As DataRow
+        Dim xProdLen, WProd As Object, r As DataRow
 
         ' Clears earlier results so a new search never adds to the last one.
         DT1.Clear()
