@@ -93,4 +93,9 @@ Module PCF200_Compras_Common
         Return CStr(n + 1)
     End Function
 
+    ''' <summary>Seek key of the lines of supplier document mNum of mCod on PCFMOV1 (A_TYPE "1" + A_CLIENT, 8 wide + A_NUMBER).</summary>
+    Friend Function pcMovKey(ByVal mCod As String, ByVal mNum As String) As String
+        Return "1" & Left(Trim(mCod) & Space(8), 8) & Trim(mNum)
+    End Function
+
 End Module

@@ -113,7 +113,7 @@ Public Class PCF211_Novo_Documento
             ' The lines follow the header's date, currency and rate.
             XUSE(fPCFMOV, "RW")
             sx_SetOrder(sx_TagArea("PCFMOV1"))
-            sx_Seek("1" & mCod & mNum)
+            sx_Seek(pcMovKey(mCod, mNum))
             Do While sx_Eof() = 0 AndAlso sx_GetString("A_TYPE") = "1" AndAlso Trim(sx_GetString("A_CLIENT")) = mCod AndAlso Trim(sx_GetString("A_NUMBER")) = mNum
                 sx_Rlock(sx_RecNo())
                 sx_PutDateString("A_DATE", dtpDate.Value.Date)

@@ -24,7 +24,7 @@ Public Class PCF225_Delete
         pcCols(gridLines, "cLin|Line|40", "cPro|Product|100", "cDes|Description|220", "nQty|Quantity|70", "nUni|Unit|80")
         XUSE(fPCFMOV, "SHARE")
         sx_SetOrder(sx_TagArea("PCFMOV1"))
-        sx_Seek("1" & mCod & mNum)
+        sx_Seek(pcMovKey(mCod, mNum))
         Do While sx_Eof() = 0 AndAlso sx_GetString("A_TYPE") = "1" AndAlso Trim(sx_GetString("A_CLIENT")) = mCod AndAlso Trim(sx_GetString("A_NUMBER")) = mNum
             gridLines.Rows.Add(sx_GetString("A_LINHA"), sx_GetString("A_PRODUCT"), Trim(sx_GetString("A_DESC_1")), sx_GetDouble("A_QUANT"), sx_GetDouble("A_UNIT"))
             sx_Skip(1)
@@ -55,7 +55,7 @@ Public Class PCF225_Delete
         Dim mProds As New List(Of String), mRecs As New List(Of Integer)
         XUSE(fPCFMOV, "RW")
         sx_SetOrder(sx_TagArea("PCFMOV1"))
-        sx_Seek("1" & mCod & mNum)
+        sx_Seek(pcMovKey(mCod, mNum))
         Do While sx_Eof() = 0 AndAlso sx_GetString("A_TYPE") = "1" AndAlso Trim(sx_GetString("A_CLIENT")) = mCod AndAlso Trim(sx_GetString("A_NUMBER")) = mNum
             If Not mProds.Contains(Trim(sx_GetString("A_PRODUCT"))) Then mProds.Add(Trim(sx_GetString("A_PRODUCT")))
             mRecs.Add(sx_RecNo())

@@ -20,7 +20,7 @@ Public Class PCF229_Totais
         Dim sv() As Double = {mLiq, mIvaAmt, mGross, mUnitAfterDiscount}
         XUSE(fPCFMOV, "SHARE")
         sx_SetOrder(sx_TagArea("PCFMOV1"))
-        sx_Seek("1" & mForCode & mNumber)
+        sx_Seek(pcMovKey(mForCode, mNumber))
         Do While sx_Eof() = 0 AndAlso sx_GetString("A_TYPE") = "1" AndAlso Trim(sx_GetString("A_CLIENT")) = Trim(mForCode) AndAlso Trim(sx_GetString("A_NUMBER")) = Trim(mNumber)
             Dim t As Double = sx_GetDouble("A_IVA")
             xCalcItem(sx_GetDouble("A_QUANT"), sx_GetDouble("A_UNIT"), sx_GetDouble("A_DESCT"), sx_GetDouble("A_DESCT2"), sx_GetDouble("A_DESCT3"),

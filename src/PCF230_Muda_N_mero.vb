@@ -34,7 +34,7 @@ Public Class PCF230_Muda_Número
         sx_Go(mPointer1) : sx_Rlock(mPointer1)
         sx_PutString("F_NUMBER", mNew)
         sx_Commit() : sx_Close()
-        xRenumera(fPCFMOV, "PCFMOV1", "1" & mCod & mOld, "A_NUMBER", "A_CLIENT", mNew)
+        xRenumera(fPCFMOV, "PCFMOV1", pcMovKey(mCod, mOld), "A_NUMBER", "A_CLIENT", mNew)
         xRenumera(fPCFPAY, "PCFPAY4", mOld, "P_DOCUM", "P_ACCOUNT", mNew)
         xRenumera(fPCFPAG, "", "", "R_FACTNUM", "R_ACCOUNT", mNew)
         mNumber = mNew

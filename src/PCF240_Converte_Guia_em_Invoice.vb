@@ -46,7 +46,7 @@ Public Class PCF240_Converte_Guia_em_Invoice
         Dim mRecs As New List(Of Integer)
         XUSE(fPCFMOV, "RW")
         sx_SetOrder(sx_TagArea("PCFMOV1"))
-        sx_Seek("1" & mCod & mGuia)
+        sx_Seek(pcMovKey(mCod, mGuia))
         Do While sx_Eof() = 0 AndAlso sx_GetString("A_TYPE") = "1" AndAlso Trim(sx_GetString("A_CLIENT")) = mCod AndAlso Trim(sx_GetString("A_NUMBER")) = mGuia
             mRecs.Add(sx_RecNo()) : sx_Skip(1)
         Loop
