@@ -472,7 +472,7 @@ Partial Module RobotNet
     ''' <summary>Payments to suppliers.</summary>
     Sub xCreatePCFPAG()
         xCreateTable(fPCFPAG, _
-            "R_ACCOUNT,C,8,0;R_BANK,C,6,0;R_DESCT,N,14,2;R_DOCUM,C,8,0;R_ENTRY_DT,D,8,0;R_METHOD,C,4,0;" & _
+            "R_ACCOUNT,C,8,0;R_BANK,C,6,0;R_DESCT,N,14,2;R_DOCUM,C,8,0;R_ENTRY_DT,D,8,0;R_FACTNUM,C,8,0;R_METHOD,C,4,0;" & _
             "R_NAME,C,35,0;R_REF,C,15,0;R_TYPE,C,1,0;R_VALUE,N,14,2", _
             "PCFPAG1=R_ACCOUNT+DTOS(R_ENTRY_DT)", "PCFPAG2=R_DOCUM", "PCFPAG3=DTOS(R_ENTRY_DT)", _
             "PCFPAG4=R_TYPE+R_DOCUM", "PCFPAG5=R_TYPE+R_ACCOUNT")

@@ -781,6 +781,10 @@ Namespace C1.Win.C1FlexGrid
         ''' <summary>Prints the visible rows and columns scaled to the page width, with the header and
         ''' footer (tab-separated left, centre, right parts; {0} page, {1} pages), through a preview.</summary>
         Public Function PrintGrid(ByVal docName As String, ByVal flags As PrintGridFlags, ByVal header As String, ByVal footer As String) As Boolean
+            If PrinterSettings.InstalledPrinters.Count = 0 Then
+                MessageBox.Show("No printer is installed.", docName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                Return False
+            End If
             Dim job As New GridPrintJob(Me, header, footer)
             Using doc As New PrintDocument(), dlg As New PrintPreviewDialog()
                 doc.DocumentName = docName
