@@ -15,7 +15,7 @@ Partial Public Class PCFCLI
         mSeqP = 1
         mFilter = ""
         ' The minimum form size is half the size of ContactPanel.
-        Me.MinimumSize = New System.Drawing.Size(ContactPanel.Width / 2, ContactPanel.Height / 2)
+        Me.MinimumSize = New System.Drawing.Size(Me.Width / 2, Me.Height / 2)
         mPointerP1 = 0
         mCallFrom = "C"
         Grid2.Rows.Count = 1

@@ -1,6 +1,5 @@
 Imports VB = Microsoft.VisualBasic
 Imports System.Drawing.Printing
-Imports System.Drawing.Printing.PageSettings
 Imports System.Drawing.Printing.PrinterSettings
 Imports CrystalDecisions.CrystalReports
 Imports CrystalDecisions.Shared
@@ -45,7 +44,7 @@ Partial Public Class PCFCLI
                 Grid2.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Always
                 Grid2.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.Solid
                 Grid2.Styles.Focus.BackColor = Color.DarkSeaGreen
-                mFunction = "Orç"
+                mFunction = "Orc"
                 mGridActive = True
             Case "Scanner"
                 Grid2.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Always

@@ -2,7 +2,6 @@ Imports Microsoft.Office.Interop
 Imports System.IO
 Imports VB = Microsoft.VisualBasic
 Imports System.Math
-Imports System.String
 Imports Apollo.ApolloAPI
 Imports VFP = Apollo.ApolloAPI
 Public Class PCFCLI_CRM_Add_Campaign

@@ -515,7 +515,7 @@ Public Class PCFCLI_CRM_Lista_Activities
                 Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.Solid
                 Grid1.Styles.Focus.BackColor = Color.DarkSeaGreen
 
-                mFunction = "Modify"
+                mAction = "Modify"
                 mGridActive = True
 
 
@@ -524,7 +524,7 @@ Public Class PCFCLI_CRM_Lista_Activities
                 Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.Solid
                 Grid1.Styles.Focus.BackColor = Color.DarkSeaGreen
 
-                mFunction = "Delete"
+                mAction = "Delete"
                 mGridActive = True
 
 

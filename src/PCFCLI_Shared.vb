@@ -111,7 +111,7 @@ Friend Module PCFCLI_Shared
             sx_AppendBlank()
             For Each c As DataColumn In cols
                 If c.DataType Is GetType(Double) Then
-                    sx_PutDouble(c.ColumnName, Val(r(c) & ""))
+                    sx_PutDouble(c.ColumnName, If(IsDBNull(r(c)), 0.0, CDbl(r(c))))
                 Else
                     sx_PutString(c.ColumnName, r(c) & "")
                 End If
@@ -144,6 +144,105 @@ Friend Module PCFCLI_Shared
         sx_Close()
         If r = 0 Then MsgBox(IIf(mDir > 0, "End of File", "Beginning of File"), MsgBoxStyle.Information, mSystemName)
         Return r
+    End Function
+
+
+    ''' <summary>Code and name (zCliCode/zCliName) of the client at record mPointerP2 of PCFCLI.</summary>
+    Function xcCliFromPointer() As Boolean
+        XUSE(fPCFCLI, "SHARE")
+        sx_Go(mPointerP2)
+        Dim ok As Boolean = sx_Eof() = False
+        zCliCode = IIf(ok, sx_GetString("C_CLIENT"), "") : zCliName = IIf(ok, sx_GetString("C_NAME"), "")
+        sx_Close()
+        Return ok
+    End Function
+
+    ''' <summary>Code and name (zFornCode/zFornName) of the supplier at record mPointerP2 of PCFFOR.</summary>
+    Function xcForFromPointer() As Boolean
+        XUSE(fPCFFOR, "SHARE")
+        sx_Go(mPointerP2)
+        Dim ok As Boolean = sx_Eof() = False
+        zFornCode = IIf(ok, sx_GetString("F_SUPPLIER"), "") : zFornName = IIf(ok, sx_GetString("F_NAME"), "")
+        sx_Close()
+        Return ok
+    End Function
+
+    ''' <summary>
+    ''' Document lines and stock movements of one client (mType "2") or supplier ("1") from PCFMOV
+    ''' (PCFMOV7 = A_TYPE + A_CLIENT + DTOS(A_DATE)) between two dates, valued after discounts.
+    ''' </summary>
+    Function xcTrans(ByVal mType As String, ByVal mCode As String, ByVal dFrom As Date, ByVal dTo As Date) As DataTable
+        Dim dt As DataTable = xcTable("DATE;DOC_TP;NUMBER;PRODUCT;DESCRIPT;QUANT:N;UNIT:N;DESCT:N;VALUE:N")
+        XUSE(fPCFMOV, "SHARE")
+        sx_SetOrder(sx_TagArea("PCFMOV7"))
+        sx_SetSoftSeek(True) : sx_Seek(mType & mCode & DTOS(dFrom)) : sx_SetSoftSeek(False)
+        Do While sx_Eof() = False AndAlso sx_GetString("A_TYPE") = mType AndAlso sx_GetString("A_CLIENT") = mCode
+            If sx_GetString("A_DATE") > DTOS(dTo) Then Exit Do
+            Dim q As Double = sx_GetDouble("A_QUANT"), u As Double = sx_GetDouble("A_UNIT"), v As Double = q * u
+            For Each d As String In New String() {"A_DESCT", "A_DESCT2", "A_DESCT3", "A_DESCT4"}
+                v = v * (1 - sx_GetDouble(d) / 100)
+            Next
+            dt.Rows.Add(xcDate("A_DATE"), sx_GetString("A_DOC_TP"), Trim(sx_GetString("A_NUMBER")), Trim(sx_GetString("A_PRODUCT")),
+                        Trim(sx_GetString("A_DESC_1")), q, u, sx_GetDouble("A_DESCT"), Math.Round(v, 2), sx_RecNo())
+            sx_Skip(1)
+        Loop
+        sx_Close()
+        Return dt
+    End Function
+
+    ''' <summary>
+    ''' Documents of a client (PCFFCT) or supplier (PCFENT), key F_CLIENT + DTOS(F_INV_DT) under
+    ''' tag mTag; mTypes lists the document types shown ("" all). Suppliers' documents have no
+    ''' received amount.
+    ''' </summary>
+    Function xcDocs(ByVal mFile As String, ByVal mTag As String, ByVal mCode As String, ByVal mTypes As String) As DataTable
+        Dim dt As DataTable = xcTable("TYPE;NUMBER;DATE;STATUS;DUE;TOTAL:N;VAT:N;RECEIVED:N")
+        Dim xCli As Boolean = mFile = fPCFFCT
+        XUSE(mFile, "SHARE")
+        sx_SetOrder(sx_TagArea(mTag))
+        sx_Seek(mCode)
+        Do While sx_Eof() = False AndAlso sx_GetString("F_CLIENT") = mCode
+            Dim tp As String = sx_GetString("F_TYPE")
+            If mTypes = "" OrElse InStr(mTypes, Trim(tp)) > 0 Then
+                dt.Rows.Add(tp, Trim(sx_GetString("F_NUMBER")), xcDate("F_INV_DT"), sx_GetString("F_STATUS"), xcDate("F_PREV_DT"),
+                            sx_GetDouble("F_TOTLIQ"), sx_GetDouble("F_IVA"), If(xCli, sx_GetDouble("F_RECVD"), 0.0), sx_RecNo())
+            End If
+            sx_Skip(1)
+        Loop
+        sx_Close()
+        Return dt
+    End Function
+
+    ''' <summary>Lines of document mNumber of a client (mType "2") or supplier ("1"), PCFMOV2.</summary>
+    Function xcLines(ByVal mType As String, ByVal mNumber As String) As DataTable
+        Dim dt As DataTable = xcTable("PRODUCT;DESCRIPT;QUANT:N;UNIT:N;DESCT:N;VAT:N")
+        XUSE(fPCFMOV, "SHARE")
+        sx_SetOrder(sx_TagArea("PCFMOV2"))
+        sx_Seek(mType & mNumber)
+        Do While sx_Eof() = False AndAlso sx_GetString("A_TYPE") = mType AndAlso Trim(sx_GetString("A_NUMBER")) = Trim(mNumber)
+            dt.Rows.Add(Trim(sx_GetString("A_PRODUCT")), Trim(sx_GetString("A_DESC_1")), sx_GetDouble("A_QUANT"), sx_GetDouble("A_UNIT"),
+                        sx_GetDouble("A_DESCT"), sx_GetDouble("A_IVA"), sx_RecNo())
+            sx_Skip(1)
+        Loop
+        sx_Close()
+        Return dt
+    End Function
+
+    ''' <summary>The filters of the client and supplier reports: status, type, region, salesperson.</summary>
+    Sub xcFilters(ByVal sStatus As ComboBox, ByVal sType As ComboBox, ByVal sRegion As ComboBox, ByVal sVend As ComboBox)
+        sStatus.Items.AddRange(New Object() {"All", "A - Active", "X - Frozen"}) : sStatus.SelectedIndex = 1
+        xcCombo(sType, fPCFTIP, "T_CODE", "T_NAME")
+        xcCombo(sRegion, fPCFREG, "R_CODE", "R_NAME")
+        If sVend IsNot Nothing Then xcCombo(sVend, fPCFVEN, "A_CODE", "A_NAME")
+    End Sub
+
+    ''' <summary>True when the current record (field prefix "C_" client, "F_" supplier) passes the filters.</summary>
+    Function xcPass(ByVal mPref As String, ByVal sStatus As ComboBox, ByVal sType As ComboBox, ByVal sRegion As ComboBox, ByVal sVend As ComboBox) As Boolean
+        If sStatus.SelectedIndex > 0 AndAlso sx_GetString(mPref & "STATUS") <> xcCode(sStatus) Then Return False
+        If xcCode(sType) <> "" AndAlso Trim(sx_GetString(mPref & "TYPE")) <> Left(xcCode(sType), 1) Then Return False
+        If xcCode(sRegion) <> "" AndAlso Trim(sx_GetString(mPref & "REGION")) <> xcCode(sRegion) Then Return False
+        If sVend IsNot Nothing AndAlso xcCode(sVend) <> "" AndAlso Trim(sx_GetString(mPref & "VEND")) <> xcCode(sVend) Then Return False
+        Return True
     End Function
 
 End Module
