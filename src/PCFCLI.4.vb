@@ -184,7 +184,7 @@ Partial Public Class PCFCLI
                 Dim Form As PCFCLI_Labels
                 Form = New PCFCLI_Labels
                 Call Form.ShowDialog()
-            Case "labels de Endereço / Registo"
+            Case "Address Label"
                 Grid2.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Always
                 Grid2.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.Solid
                 Grid2.Styles.Focus.BackColor = Color.DarkSeaGreen

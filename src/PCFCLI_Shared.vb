@@ -41,10 +41,10 @@ Friend Module PCFCLI_Shared
         Return CInt(Val(g.CurrentRow.Cells("REC").Value & ""))
     End Function
 
-    ''' <summary>A date field of the current record as dd/MM/yyyy, blank when empty.</summary>
+    ''' <summary>A date field of the current record as dd/MM/yyyy, blank when empty or the no-date 1/1/1900.</summary>
     Function xcDate(ByVal mField As String) As String
         Dim s As String = Trim(sx_GetString(mField))
-        If Len(s) <> 8 OrElse Not IsNumeric(s) Then Return ""
+        If Len(s) <> 8 OrElse Not IsNumeric(s) OrElse s <= "19000101" Then Return ""
         Return Mid(s, 7, 2) & "/" & Mid(s, 5, 2) & "/" & Mid(s, 1, 4)
     End Function
 

@@ -762,9 +762,9 @@ Public Class PCFFOR
                 mFunction = "Print"
                 mGridActive = True
             Case "Mailing Labels"
-                Dim aform As New PCFCLI_Labels
+                Dim aform As New PCFFOR_Labels
                 aform.ShowDialog()
-            Case "labels de Endereço / Registo"
+            Case "Address Label"
                 Grid2.HighLight = HighLightEnum.WithFocus
                 Grid2.FocusRect = FocusRectEnum.Solid
                 Grid2.Styles.Focus.BackColor = Color.DarkSeaGreen
