@@ -126,7 +126,7 @@ Partial Module RobotNet
         xCreateTable(fPCFCAM, _
             "C_AFTER,D,8,0;C_CAMPAIGN,C,8,0;C_CAMP_NM,C,35,0;C_COMPRAS,N,14,2;C_DATE,D,8,0;C_DESCR,C,60,0;" & _
             "C_FAMILIAS,C,60,0;C_FOLLOW,C,1,0;C_ITEMS,N,5,0;C_LIMIT,D,8,0;C_OPER,C,4,0;C_REGION,C,4,0;" & _
-            "C_STATUS,C,1,0;C_TIPO_ACT,C,2,0;C_TIPO_CLI,C,2,0;C_VEND,C,4,0", _
+            "C_STATUS,C,1,0;C_TIPO_ACT,C,3,0;C_TIPO_CLI,C,2,0;C_VEND,C,4,0", _
             "PCFCAM1=C_CAMPAIGN")
     End Sub
 
@@ -377,8 +377,9 @@ Partial Module RobotNet
 
     ''' <summary>Notes of any record, keyed by type and key (xGetNotes / xSaveNotes).</summary>
     Sub xCreatePCFMEM()
+        ' xGetNotes reads the last field of the record as the note, so the memo stands last.
         xCreateTable(fPCFMEM, _
-            "A_CHAVE,C,12,0;A_MEMO,M,10,0;A_TYPE,C,1,0", _
+            "A_TYPE,C,1,0;A_CHAVE,C,12,0;A_MEMO,M,10,0", _
             "PCFMEM1=A_TYPE+A_CHAVE")
     End Sub
 
@@ -394,7 +395,7 @@ Partial Module RobotNet
             "K_ASSUNTO,C,60,0;K_ASSUNTO1,C,60,0;K_CAMPAIGN,C,8,0;K_CAMP_NM,C,35,0;K_CLIENT,C,8,0;" & _
             "K_CONTACT,C,35,0;K_DATE,D,8,0;K_EMAIL,C,60,0;K_ENTRY_DT,D,8,0;K_FIM,C,5,0;K_FLUP_IND,C,1,0;" & _
             "K_FOLLOW,D,8,0;K_INICIO,C,5,0;K_LIMITE,D,8,0;K_NAME,C,35,0;K_NUMBER,C,8,0;K_OPER,C,4,0;" & _
-            "K_PEDE_DT,D,8,0;K_PHONE,C,20,0;K_STATUS,C,1,0;K_STAT_DT,D,8,0;K_TYPE_ACT,C,2,0;K_VEND,C,4,0", _
+            "K_PEDE_DT,D,8,0;K_PHONE,C,20,0;K_STATUS,C,1,0;K_STAT_DT,D,8,0;K_TYPE_ACT,C,3,0;K_VEND,C,4,0", _
             "PCFMKT1=K_NUMBER")
     End Sub
 

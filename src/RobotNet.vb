@@ -563,6 +563,28 @@ Partial Module RobotNet
                 Else
                     xNotDefined(mKey)
                 End If
+            Case "Calc"
+                Dim f As New PCFCAL
+                f.ShowDialog()
+            Case "Calend"
+                Dim f As New PCFCLD
+                f.ShowDialog()
+            Case "Email"
+                If mOutlookInstalled = "0" Then
+                    MsgBox("This option requires MS Outlook to be installed on your PC", MsgBoxStyle.Critical)
+                Else
+                    Dim f As New PCFEML
+                    f.ShowDialog()
+                End If
+            Case "Internet Speed Test"
+                Dim f As New PCFSYS_InternetSpeed
+                f.ShowDialog()
+            Case "miAddNewCli"
+                Dim f As New PCFCLI_New
+                f.ShowDialog()
+            Case "miAddNewForn", "Add a Supplier"
+                Dim f As New PCFFOR_Novo
+                f.ShowDialog()
             Case "Client Orders"
                 If TypeOf mForm Is PCFFOR Or TypeOf mForm Is PCFPRO_Lista Then xArmGrid(xForm, "Grid2", "Orders") Else xNotDefined(mKey)
             Case "Ficha"
