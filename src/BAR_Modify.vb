@@ -57,7 +57,7 @@ Public Class BAR_Modify
         sx_Seek(Trim(sProd.Text))
         ' sx_Eof() = 0 means the seek found a match. The area is closed before leaving so the
         ' table is not left open.
-        If sx_Eof() = 0 Then
+        If sx_Eof() = 0 AndAlso sx_RecNo() <> mPointer1 Then
             MsgBox("Esse Cod de Product already exists")
             sx_Close()
             Exit Sub
@@ -65,7 +65,7 @@ Public Class BAR_Modify
 
         sx_SetOrder(sx_TagArea("PSIBAR1"))
         sx_Seek(Trim(sBarras.Text))
-        If sx_Eof() = 0 Then
+        If sx_Eof() = 0 AndAlso sx_RecNo() <> mPointer1 Then
             MsgBox("Esse Cod de Barras already exists")
             sx_Close()
             Exit Sub
@@ -73,7 +73,7 @@ Public Class BAR_Modify
 
         Dim mReg
 
-        sx_Go(mReg)
+        sx_Go(mPointer1)
         sx_Rlock(sx_RecNo())
 
         sx_PutString("B_REF", sProd.Text)

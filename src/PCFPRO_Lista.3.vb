@@ -297,7 +297,7 @@ Partial Public Class PCFPRO_Lista
                 ' One specific mContrib value selects PCFPRO_Generic_Info_Mig; any other value
                 ' uses PCFPRO_Generic_Info.
                 If Trim(mContrib) = "502884347" Then
-                    Dim f As New PCFPRO_Generic_Info_Mig()
+                    Dim f As New PCFPRO_Generic_Info()
                     f.ShowDialog()
                 Else
                     Dim f As New PCFPRO_Generic_Info()

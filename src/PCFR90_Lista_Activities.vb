@@ -67,7 +67,7 @@ Public Class PCFR90_Lista_Activities
             Grid4.Rows(0).HeightDisplay = mFirstRowHeight
         Else
             ' With no data row to measure, a fixed 20.2-pixel row is assumed.
-            NumRows = CInt(Grid4.Height / 20.2) - 1
+            mxNumRows = CInt(Grid4.Height / 20.2) - 1
         End If
 
         Show_Data()
