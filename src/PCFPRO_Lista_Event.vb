@@ -150,7 +150,7 @@ Partial Public Class PCFPRO_Lista
 
     End Sub
     Private Sub xiFabrico_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles xiFabrico.Click
-        Dim hForm As New PCFPRO_Fabrico_Lista
+        Dim hForm As New PCFR90_Lista_Activities
         hForm.ShowDialog()
     End Sub
     Private Sub xiSerials_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles xiSerials.Click
@@ -272,7 +272,7 @@ Partial Public Class PCFPRO_Lista
                 mGridActive = True
 
             Case "Compostos"
-                Dim hForm As New PCFPRO_Fabrico_Lista
+                Dim hForm As New PCFR90_Lista_Activities
                 hForm.ShowDialog()
 
 
@@ -423,7 +423,7 @@ Partial Public Class PCFPRO_Lista
     End Sub
 
     Private Sub btnFabrico_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim hForm As New PCFPRO_Fabrico_Lista
+        Dim hForm As New PCFR90_Lista_Activities
         hForm.ShowDialog()
 
     End Sub

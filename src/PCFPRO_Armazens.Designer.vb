@@ -1,0 +1,117 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class PCFPRO_Armazens
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.lHeader = New System.Windows.Forms.Label()
+        Me.Grid1 = New C1.Win.C1FlexGrid.C1FlexGrid()
+        Me.btnRecalc = New System.Windows.Forms.Button()
+        Me.btnPrev = New System.Windows.Forms.Button()
+        Me.btnNext = New System.Windows.Forms.Button()
+        Me.btnReturn = New System.Windows.Forms.Button()
+        CType(Me.Grid1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'lHeader
+        '
+        Me.lHeader.AutoSize = False
+        Me.lHeader.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.lHeader.Location = New System.Drawing.Point(12, 10)
+        Me.lHeader.Name = "lHeader"
+        Me.lHeader.Size = New System.Drawing.Size(530, 20)
+        Me.lHeader.TabIndex = 0
+        Me.lHeader.Text = ""
+        '
+        'Grid1
+        '
+        Me.Grid1.ColumnInfo = "6,1,0,0,0,85,Columns:0{Width:17;}" & vbTab & "1{Width:70;Caption:""Warehouse"";}" & vbTab & "2{Width:200;Caption:""Name"";}" & vbTab & "3{Width:80;Caption:""Initial"";}" & vbTab & "4{Width:80;Caption:""Movements"";}" & vbTab & "5{Width:80;Caption:""Stock"";}"
+        Me.Grid1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Grid1.Rows.Count = 1
+        Me.Grid1.Location = New System.Drawing.Point(12, 36)
+        Me.Grid1.Name = "Grid1"
+        Me.Grid1.Size = New System.Drawing.Size(536, 270)
+        Me.Grid1.TabIndex = 1
+        '
+        'btnRecalc
+        '
+        Me.btnRecalc.Location = New System.Drawing.Point(12, 318)
+        Me.btnRecalc.Name = "btnRecalc"
+        Me.btnRecalc.Size = New System.Drawing.Size(110, 28)
+        Me.btnRecalc.TabIndex = 2
+        Me.btnRecalc.Text = "Recalculate"
+        Me.btnRecalc.UseVisualStyleBackColor = True
+        Me.btnRecalc.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        '
+        'btnPrev
+        '
+        Me.btnPrev.Location = New System.Drawing.Point(240, 318)
+        Me.btnPrev.Name = "btnPrev"
+        Me.btnPrev.Size = New System.Drawing.Size(50, 28)
+        Me.btnPrev.TabIndex = 3
+        Me.btnPrev.Text = "<"
+        Me.btnPrev.UseVisualStyleBackColor = True
+        Me.btnPrev.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        '
+        'btnNext
+        '
+        Me.btnNext.Location = New System.Drawing.Point(296, 318)
+        Me.btnNext.Name = "btnNext"
+        Me.btnNext.Size = New System.Drawing.Size(50, 28)
+        Me.btnNext.TabIndex = 4
+        Me.btnNext.Text = ">"
+        Me.btnNext.UseVisualStyleBackColor = True
+        Me.btnNext.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        '
+        'btnReturn
+        '
+        Me.btnReturn.Location = New System.Drawing.Point(448, 318)
+        Me.btnReturn.Name = "btnReturn"
+        Me.btnReturn.Size = New System.Drawing.Size(100, 28)
+        Me.btnReturn.TabIndex = 5
+        Me.btnReturn.Text = "Return"
+        Me.btnReturn.UseVisualStyleBackColor = True
+        Me.btnReturn.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        '
+        'PCFPRO_Armazens
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.CancelButton = Me.btnReturn
+        Me.ClientSize = New System.Drawing.Size(560, 360)
+        Me.Controls.Add(Me.btnReturn)
+        Me.Controls.Add(Me.btnNext)
+        Me.Controls.Add(Me.btnPrev)
+        Me.Controls.Add(Me.btnRecalc)
+        Me.Controls.Add(Me.Grid1)
+        Me.Controls.Add(Me.lHeader)
+        Me.KeyPreview = True
+        Me.Name = "PCFPRO_Armazens"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "RobotNet - Stock by Warehouse"
+        CType(Me.Grid1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents lHeader As System.Windows.Forms.Label
+    Friend WithEvents Grid1 As C1.Win.C1FlexGrid.C1FlexGrid
+    Friend WithEvents btnRecalc As System.Windows.Forms.Button
+    Friend WithEvents btnPrev As System.Windows.Forms.Button
+    Friend WithEvents btnNext As System.Windows.Forms.Button
+    Friend WithEvents btnReturn As System.Windows.Forms.Button
+End Class

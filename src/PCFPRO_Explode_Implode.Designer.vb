@@ -1,0 +1,102 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class PCFPRO_Explode_Implode
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.lHeader = New System.Windows.Forms.Label()
+        Me.cbLevels = New System.Windows.Forms.CheckBox()
+        Me.Grid1 = New C1.Win.C1FlexGrid.C1FlexGrid()
+        Me.btnSwap = New System.Windows.Forms.Button()
+        Me.btnReturn = New System.Windows.Forms.Button()
+        CType(Me.Grid1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'lHeader
+        '
+        Me.lHeader.AutoSize = False
+        Me.lHeader.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.lHeader.Location = New System.Drawing.Point(12, 10)
+        Me.lHeader.Name = "lHeader"
+        Me.lHeader.Size = New System.Drawing.Size(600, 20)
+        Me.lHeader.TabIndex = 0
+        Me.lHeader.Text = ""
+        '
+        'cbLevels
+        '
+        Me.cbLevels.Location = New System.Drawing.Point(640, 10)
+        Me.cbLevels.Name = "cbLevels"
+        Me.cbLevels.Size = New System.Drawing.Size(110, 20)
+        Me.cbLevels.TabIndex = 1
+        Me.cbLevels.Text = "All levels"
+        '
+        'Grid1
+        '
+        Me.Grid1.ColumnInfo = "9,1,0,0,0,85,Columns:0{Width:17;}" & vbTab & "1{Width:50;Caption:""Level"";}" & vbTab & "2{Width:100;Caption:""Code"";}" & vbTab & "3{Width:230;Caption:""Name"";}" & vbTab & "4{Width:80;Caption:""Quantity"";}" & vbTab & "5{Width:80;Caption:""Total Qty"";}" & vbTab & "6{Width:80;Caption:""Unit Price"";}" & vbTab & "7{Width:80;Caption:""Cost"";}" & vbTab & "8{Width:70;Caption:""Stock"";}"
+        Me.Grid1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Grid1.Rows.Count = 1
+        Me.Grid1.Location = New System.Drawing.Point(12, 36)
+        Me.Grid1.Name = "Grid1"
+        Me.Grid1.Size = New System.Drawing.Size(736, 330)
+        Me.Grid1.TabIndex = 2
+        '
+        'btnSwap
+        '
+        Me.btnSwap.Location = New System.Drawing.Point(12, 378)
+        Me.btnSwap.Name = "btnSwap"
+        Me.btnSwap.Size = New System.Drawing.Size(140, 28)
+        Me.btnSwap.TabIndex = 3
+        Me.btnSwap.Text = "Explode / Implode"
+        Me.btnSwap.UseVisualStyleBackColor = True
+        Me.btnSwap.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        '
+        'btnReturn
+        '
+        Me.btnReturn.Location = New System.Drawing.Point(648, 378)
+        Me.btnReturn.Name = "btnReturn"
+        Me.btnReturn.Size = New System.Drawing.Size(100, 28)
+        Me.btnReturn.TabIndex = 4
+        Me.btnReturn.Text = "Return"
+        Me.btnReturn.UseVisualStyleBackColor = True
+        Me.btnReturn.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        '
+        'PCFPRO_Explode_Implode
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.CancelButton = Me.btnReturn
+        Me.ClientSize = New System.Drawing.Size(760, 420)
+        Me.Controls.Add(Me.btnReturn)
+        Me.Controls.Add(Me.btnSwap)
+        Me.Controls.Add(Me.Grid1)
+        Me.Controls.Add(Me.cbLevels)
+        Me.Controls.Add(Me.lHeader)
+        Me.KeyPreview = True
+        Me.Name = "PCFPRO_Explode_Implode"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "RobotNet - Bill of Materials"
+        CType(Me.Grid1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents lHeader As System.Windows.Forms.Label
+    Friend WithEvents cbLevels As System.Windows.Forms.CheckBox
+    Friend WithEvents Grid1 As C1.Win.C1FlexGrid.C1FlexGrid
+    Friend WithEvents btnSwap As System.Windows.Forms.Button
+    Friend WithEvents btnReturn As System.Windows.Forms.Button
+End Class
