@@ -37,7 +37,7 @@ Public Class PCFPRO_Capacities
             sx_SetOrder(sx_TagArea(IIf(k = 0, "PCFICL8", "PCFEIT8")))
             sx_Seek("A" & mProduct)
             Do While sx_Eof() = 0 AndAlso sx_GetString("I_STATUS") = "A" AndAlso Trim(sx_GetString("I_PRODUCT")) = mProduct
-                xPack(mPacks, sx_GetString("I_PACK"))(2 + k) += sx_GetDouble("I_QUANT") - sx_GetDouble("I_DELIVERED")
+                xPack(mPacks, sx_GetString("I_PACK"))(2 + k) += sx_GetDouble("I_QUANT") - sx_GetDouble("I_DELIVERE")
                 sx_Skip(1)
             Loop
             sx_Close()

@@ -69,7 +69,7 @@ Friend Module PCFPRO_Nav
         sx_SetOrder(sx_TagArea(mTag))
         sx_Seek("A" & mProd)
         Do While sx_Eof() = 0 AndAlso sx_GetString("I_STATUS") = "A" AndAlso Trim(sx_GetString("I_PRODUCT")) = mProd
-            v += sx_GetDouble("I_QUANT") - sx_GetDouble("I_DELIVERED")
+            v += sx_GetDouble("I_QUANT") - sx_GetDouble("I_DELIVERE")
             sx_Skip(1)
         Loop
         sx_Close()

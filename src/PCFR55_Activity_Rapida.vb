@@ -65,6 +65,12 @@ Public Class PCFR55_Activity_Rapida
             mLines.Add(New Object() {sx_GetString("I_PROD1"), sx_GetString("I_MO"), sx_GetDouble("I_QUANT") * f, sx_GetDouble("I_UNIT"), sx_GetDouble("I_CUSTO")})
             sx_Skip(1)
         Loop
+        ' A bill cannot contain the product it makes.
+        If mLines.Exists(Function(x) Trim(x(0)) = mNew) Then
+            sx_CloseAll()
+            MsgBox(xLang("Uma estrutura não se pode conter a si própria", "A bill of materials cannot contain itself", "Una estructura no puede contenerse a sí misma", "???"), MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
         Dim mSale, mCost As Double
         For Each l As Object() In mLines
             sx_Select(aP)
