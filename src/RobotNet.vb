@@ -585,6 +585,12 @@ Partial Module RobotNet
             Case "miAddNewForn", "Add a Supplier"
                 Dim f As New PCFFOR_Novo
                 f.ShowDialog()
+            Case "miAddNewProd"
+                Dim f As New PCFPRO_Novo
+                f.ShowDialog()
+            Case "miBarras"
+                Dim f As New PCFTAB_Codigos_de_Barra
+                f.ShowDialog()
             Case "Client Orders"
                 If TypeOf mForm Is PCFFOR Or TypeOf mForm Is PCFPRO_Lista Then xArmGrid(xForm, "Grid2", "Orders") Else xNotDefined(mKey)
             Case "Ficha"
