@@ -252,7 +252,7 @@ Partial Public Class PCFPRO_Lista
             Case "Serie"
                 ' mMovRec is reset to 0 each time before the serial-number dialog opens.
                 mMovRec = 0
-                Dim hForm As New CALVALIX123_Serial_Numbers
+                Dim hForm As New PCF123_Serial_Numbers
                 hForm.ShowDialog()
 
 
