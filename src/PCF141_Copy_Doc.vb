@@ -116,7 +116,7 @@ Public Class PCF141_Copy_Doc
         Dim t As Long = d4open(o, mTempFolder & "TMPFCT")
         Dim EndRec, Loop1 As Integer, Ptr, Field As Long
         Dim FldName As String
-        Recno = d4recNo(p)
+        Recno = mInvRec
         Dim Tmp As Short = d4go(p, Recno)
         d4appendStart(t, 0)
         EndRec = d4numFields(p)
@@ -138,7 +138,7 @@ Public Class PCF141_Copy_Doc
             ' The due date is the new invoice date plus the client's C_DAYS_PP days, so 30 days
             ' gives a due date 30 days after the new date. If the client is not found, mDiasPP
             ' stays unset.
-            sx_PutDateString("F_PREV_DT", DateAdd(DateInterval.Day, mDiasPP, sNewInvoiceDate.Text))
+            sx_PutDateString("F_PREV_DT", DateAdd(DateInterval.Day, mDiasPP, CDate(sNewInvoiceDate.Text)))
 
             sx_PutDouble("F_CAMBIO", mCambio)
 
@@ -160,12 +160,11 @@ Public Class PCF141_Copy_Doc
             sx_PutString("F_STAT_HR", Now.ToLongTimeString)
             sx_PutString("F_STAT_OP", mOper)
 
-            sx_Select(FF) : sx_Append()
-            sx_Select(TF) : sx_Skip(1)
+            sx_Skip(1)
         Loop
         sx_Close()
 
-        Call XUSE(fPCFFCT, "SHARE")
+        Call XUSE(fPCFFCT, "RW")
         ' Rows are edited in the temp table first and only then appended to the shared file.
         sx_AppendFrom(mTempFolder & "TMPFCT.dbf", SDEFOX, 0)
         sx_Close()
@@ -232,12 +231,11 @@ Public Class PCF141_Copy_Doc
             sx_PutString("A_UTIME", Now.ToShortTimeString)
             sx_PutString("A_UPROG", "W/141")
 
-            sx_Select(FF) : sx_Append()
-            sx_Select(TF) : sx_Skip(1)
+            sx_Skip(1)
         Loop
         sx_Close()
 
-        FF = XUSE(fPCFMOV, "SHARE")
+        FF = XUSE(fPCFMOV, "RW")
         sx_AppendFrom(mTempFolder & "TMPMOV.dbf", SDEFOX, 0)
         sx_Close()
 
