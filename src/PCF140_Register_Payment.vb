@@ -68,7 +68,7 @@ Public Class PCF140_Register_Payment
         Dim MaxRcb As Object
 
         ' CInt throws if characters 4 to 8 of the stored number are empty or not numeric.
-        MaxRcb = CInt(Mid(ReceiptNumber, 4, 5))
+        MaxRcb = CInt(Val(Mid(ReceiptNumber, 4, 5)))
 
         ' Adding 100001 and dropping the first digit gives the next number padded to five digits,
         ' so "ABC00041" becomes "ABC00042". A counter of 99999 rolls over to 00000.
@@ -222,7 +222,6 @@ Public Class PCF140_Register_Payment
 
 
 
-        mDiff = mInvAmtGBP - InvNum
 
         xUse(fPCFREC, "RW")
         sx_AppendBlank()
@@ -345,10 +344,10 @@ Public Class PCF140_Register_Payment
 
         sx_Select(MovOrder)
 
-        sx_Seek("2" & InvNum)
+        sx_Seek("2" & mInvNum)
         ' Marks every type "2" movement for this number as "C". After the seek, the PCFMOV2 order
         ' keeps them next to each other, and Eof ends the run at the end of the file.
-        Do While sx_GetString("A_TYPE") = "2" And sx_GetString("A_NUMBER") = InvNum And (Not sx_Eof())
+        Do While sx_GetString("A_TYPE") = "2" And sx_GetString("A_NUMBER") = mInvNum And (Not sx_Eof())
 
             sx_Rlock(sx_RecNo)
             sx_PutString("A_STATUS", "C")

@@ -124,6 +124,7 @@ Partial Public Class PCF180_Lista
         Dim mTipo
         Dim mString As String
         Dim mStatus
+        Dim xTotShown As Double = 0, xShown As Integer = 0
 
 
         ' Cleared so that setting Grid1.Height below does not re-enter SizeChanged and call
@@ -320,6 +321,7 @@ Partial Public Class PCF180_Lista
                 aux = aux & sx_GetString("F_MOEDA") & vbTab
                 aux = aux & Trim(Format(sx_GetDouble("F_CAMBIO"), "#0.00000")) & vbTab
                 aux = aux & Format(mTotLiq, "##,###,##0.00") & vbTab
+                xTotShown += IIf(sx_GetString("F_TYPE") = "C", -mTotLiq, mTotLiq) : xShown += 1
                 aux = aux & sx_GetString("F_REF") & vbTab
                 ' The record number goes in the last column so a grid row can be traced back to
                 ' its record.
@@ -340,6 +342,7 @@ Partial Public Class PCF180_Lista
 
         ' All work areas are closed after each display, so each paging call must reopen the table
         ' and set order and filter again.
+        StatusBar1.Panels("SysName").Text = xShown & " documents shown, total " & Format(xTotShown, "##,###,##0.00")
         ApolloAPI.sx_CloseAll()
         Grid1.Focus()
 
@@ -369,9 +372,9 @@ Partial Public Class PCF180_Lista
             mQuery = "F_TYPE $ '$'"
         ElseIf mInvFilter = "GR" Then
             mQuery = "F_TYPE $ 'G'"
-        ElseIf mInvFilter = "Cred" Then
+        ElseIf mInvFilter = "NC" Then
             mQuery = "F_TYPE $ 'C'"
-        ElseIf mInvFilter = "Deb" Then
+        ElseIf mInvFilter = "ND" Then
             mQuery = "F_TYPE $ 'D'"
         ElseIf mInvFilter = "FP" Then
             mQuery = "F_TYPE $ 'P'"
@@ -425,9 +428,9 @@ Partial Public Class PCF180_Lista
             mQuery = "F_TYPE $ '$'"
         ElseIf mInvFilter = "GR" Then
             mQuery = "F_TYPE $ 'G'"
-        ElseIf mInvFilter = "Cred" Then
+        ElseIf mInvFilter = "NC" Then
             mQuery = "F_TYPE $ 'C'"
-        ElseIf mInvFilter = "Deb" Then
+        ElseIf mInvFilter = "ND" Then
             mQuery = "F_TYPE $ 'D'"
         ElseIf mInvFilter = "FP" Then
             mQuery = "F_TYPE $ 'P'"

@@ -44,7 +44,7 @@ Partial Public Class pcf110
                 Dim mTempNum = sx_GetString("R_TEMPNUM")    'picks up current seq number
                 sx_Rlock(sx_RecNo())
                 If Len(Trim(CStr(mTempNum))) = 0 Then
-                    sx_PutString("R_TEMPNUM", "ZZ000000")
+                    sx_PutString("R_TEMPNUM", "ZZ000000") : mTempNum = "ZZ000000"
                 End If
                 ' R_TEMPNUM holds a three-character prefix and a five-digit counter.
                 mTempNumSufix = CInt(Mid(CStr(mTempNum), 4, 5))   'extracts number
