@@ -291,7 +291,7 @@ Partial Module RobotNet
     ''' <summary>Client documents (invoices, credit notes, shipping documents...), header.</summary>
     Sub xCreatePCFFCT()
         xCreateTable(fPCFFCT, _
-            "F_TYPE,C,1,0;F_NUMBER,C,8,0;F_CLIENT,C,8,0;F_NAME,C,35,0;F_INV_DT,D,8,0;F_ADDR_1,C,35,0;" & _
+            "F_TYPE,C,1,0;F_NUMBER,C,8,0;F_CLIENT,C,8,0;F_COMP_REG,C,14,0;F_NAME,C,35,0;F_INV_DT,D,8,0;F_ADDR_1,C,35,0;" & _
             "F_ADDR_2,C,35,0;F_AGRUPA,C,8,0;F_CAMBIO,N,12,6;F_CAMBIOX,N,12,6;F_CARG,C,30,0;F_CARG_DT,D,8,0;" & _
             "F_CARG_HR,C,11,0;F_CASH,N,14,2;F_CC_NUM,C,20,0;F_CITY,C,25,0;F_CLASS,C,2,0;F_COMM_1,C,60,0;" & _
             "F_COMM_2,C,60,0;F_COMM_3,C,60,0;F_CONDIT,C,4,0;F_COND_NM,C,30,0;F_CONTACT,C,35,0;F_COUNTRY,C,20,0;" & _

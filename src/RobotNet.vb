@@ -342,7 +342,7 @@ Partial Module RobotNet
     End Sub
 
     ''' <summary>
-    ''' Closes an open client document: totals recalculated, status "C" on the document and its
+    ''' Closes an open client document: totals recalculated, status "B" (closed, to be paid) on the document and its
     ''' lines, digital signature from 2011 on. False when it is missing or not open.
     ''' </summary>
     Public Function xFecha(ByVal mDocNum As Object) As Boolean
@@ -361,9 +361,9 @@ Partial Module RobotNet
         End If
         Dim xCli As String = sx_GetString("F_CLIENT")
         Dim xDate As Object = xx_GetDateString("F_INV_DT")
-        xDocStatus(xRec, xNum, "C")
+        xDocStatus(xRec, xNum, "B")
         If Year(xDate) > 2010 Then xSignDoc(xRec)
-        mStatus = "C"
+        mStatus = "B"
         xLog("CLOSED", "CLIENT DOCUMENT", xNum, xCli, "", "", "")
         Return True
     End Function
@@ -591,6 +591,8 @@ Partial Module RobotNet
             Case "miBarras"
                 Dim f As New PCFTAB_Codigos_de_Barra
                 f.ShowDialog()
+            Case "Scanner"
+                If TypeOf mForm Is PCF180_Lista Then xArmGrid(xForm, "Grid1", "Scanner") Else xNotDefined(mKey)
             Case "Client Orders"
                 If TypeOf mForm Is PCFFOR Or TypeOf mForm Is PCFPRO_Lista Then xArmGrid(xForm, "Grid2", "Orders") Else xNotDefined(mKey)
             Case "Ficha"
