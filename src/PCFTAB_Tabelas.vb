@@ -9,6 +9,7 @@ Public Class PCFTAB_Tabelas
     Dim mTblRec As Double = 0
     Dim mGridActive As Boolean = True
     Dim mFunction = "Modify"
+    Dim x As Object
     Private Sub PCFTAB_Tipos_Obra_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Call xSetTooltips()
         Get_Table_Items()
