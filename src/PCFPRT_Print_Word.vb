@@ -373,6 +373,7 @@ Partial Public Class PCFPRT_Print_Word
         w_file = mTempFolder & "T0000WRD"
         xCriaTempFile(w_file)
         xExtraiDados(mFunction)
+        xWordDocument(mPrintInd, mStdPa, i, sMyName, mCabec, mData, mAtPTP)
         ' The form is disposed after one run, whether or not any lines were found.
         Me.Dispose()
 
@@ -545,6 +546,53 @@ Partial Public Class PCFPRT_Print_Word
         ' Closes the temp table and the item file together.
         sx_CloseAll()
 
+    End Function
+
+    ''' <summary>
+    ''' The letter in Word (its stand-in, found by name at run time): on the template, the client's
+    ''' address block, the document number and date, the header text, a table of the lines gathered
+    ''' in the temp table with the table format chosen (its row in the list + 1 is Word's
+    ''' WdTableFormat), the total, the footer text and the salesperson. "Print" prints and closes it,
+    ''' the Word button shows it; with "Save document automatically" it is saved in the operator's
+    ''' folder as ORC/ECL and the number, .docx.
+    ''' </summary>
+    Function xWordDocument(ByVal mPrintInd, ByVal mStdPa, ByVal mFmt, ByVal sMyName, ByVal mCabec, ByVal mData, ByVal mAtPTP) As Object
+        Dim tWord As Type = Type.GetType("Microsoft.Office.Interop.Word.ApplicationClass, Office")
+        If tWord Is Nothing Then
+            MsgBox("This option requires MS Word installed on your computer", MsgBoxStyle.Critical)
+            Exit Function
+        End If
+        Dim mRows As New List(Of String())
+        sx_Use(w_file, "Temp", OPEN_READONLY, SDEFOX)
+        sx_GoTop()
+        Do While sx_Eof() = 0
+            mRows.Add(New String() {Trim(sx_GetString("PRODUTO")), Trim(sx_GetString("NOME")) & IIf(Trim(sx_GetString("OBS")) = "", "", " " & Trim(sx_GetString("OBS"))), _
+                Trim(sx_GetString("QUANT")), Trim(sx_GetString("UNIT")), Trim(sx_GetString("VALOR"))})
+            sx_Skip(1)
+        Loop
+        sx_Close()
+        Dim oWord As Object = Activator.CreateInstance(tWord)
+        Dim oDoc As Object = oWord.Documents.Add(mStdPa)
+        Dim oSel As Object = oWord.Selection
+        oSel.TypeText(sMyName & vbCrLf & vbCrLf & mCabec & vbCrLf & mData & vbCrLf & vbCrLf & mStdText1)
+        Dim oTable As Object = oDoc.Tables.Add(oSel.Range, mRows.Count + 1, 5)
+        mRows.Insert(0, New String() {"Product", "Description", "Quantity", "Unit Price", "Value"})
+        For r = 0 To mRows.Count - 1
+            For c = 0 To 4
+                oTable.Cell(r + 1, c + 1).Range.Text = mRows(r)(c)
+            Next
+        Next
+        oTable.AutoFormat(mFmt + 1)
+        oSel.EndKey(6)      ' wdStory: after the table
+        oSel.TypeText(vbCrLf & "Total: " & Format(mTotLiq, "##,###,##0.00") & vbCrLf & vbCrLf & mStdText2 & vbCrLf & mAtPTP)
+        If sAutoSave.Checked Then oDoc.SaveAs(mPath2 & mFunction & Trim(mNumber) & ".docx")
+        If mPrintInd = "Print" Then
+            oDoc.PrintOut()
+            oDoc.Close(False)
+            oWord.Quit()
+        Else
+            oWord.Visible = True
+        End If
     End Function
 
     Private Sub btnCancel_Click(sender As System.Object, e As System.EventArgs) Handles btnCancel.Click
