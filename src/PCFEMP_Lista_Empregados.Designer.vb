@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class PCFEMP_Lista_Empregados
-    Inherits System.Windows.Forms.Form
+    Inherits PCFTAB_Base
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -28,7 +28,7 @@ Partial Class PCFEMP_Lista_Empregados
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(684, 378)
+        Me.ClientSize = New System.Drawing.Size(478, 590)
         Me.Name = "PCFEMP_Lista_Empregados"
         Me.Text = "PCFEMP_Lista_Empregados"
         Me.ResumeLayout(False)

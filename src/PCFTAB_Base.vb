@@ -159,7 +159,7 @@ Public Class PCFTAB_Base
         End If
         mFilter = ""
         mSubRep = ""
-        mChangeSeq = True
+        mChangeSeq = False     ' one sort and no group: CRPrint hides its sort box
         mRepName = mTitle
         mPrtFilter = IIf(mTabId = "", "", "{PCFTAB.T_TABELA} = '" & mTabId & "'")
         Dim frm As New CRPrint
