@@ -28,7 +28,7 @@ Public Class PCFUTL_Report_Gen1
         sFile.MaxVisible = 20
         Dim d As New DirectoryInfo(mPath1)
         Dim Files() As IO.FileInfo
-        Files = d.GetFiles("p*.dbf")
+        Files = Array.FindAll(d.GetFiles(), Function(fi) LCase(fi.Name) Like "p*.dbf")
 
         Dim mCod As Object
         XUSE(fPCFDCT, "SHARE")
