@@ -557,11 +557,6 @@ Partial Public Class PCFPRT_Print_Word
     ''' folder as ORC/ECL and the number, .docx.
     ''' </summary>
     Function xWordDocument(ByVal mPrintInd, ByVal mStdPa, ByVal mFmt, ByVal sMyName, ByVal mCabec, ByVal mData, ByVal mAtPTP) As Object
-        Dim tWord As Type = Type.GetType("Microsoft.Office.Interop.Word.ApplicationClass, Office")
-        If tWord Is Nothing Then
-            MsgBox("This option requires MS Word installed on your computer", MsgBoxStyle.Critical)
-            Exit Function
-        End If
         Dim mRows As New List(Of String())
         sx_Use(w_file, "Temp", OPEN_READONLY, SDEFOX)
         sx_GoTop()
@@ -571,7 +566,7 @@ Partial Public Class PCFPRT_Print_Word
             sx_Skip(1)
         Loop
         sx_Close()
-        Dim oWord As Object = Activator.CreateInstance(tWord)
+        Dim oWord As Object = New Microsoft.Office.Interop.Word.ApplicationClass
         Dim oDoc As Object = oWord.Documents.Add(mStdPa)
         Dim oSel As Object = oWord.Selection
         oSel.TypeText(sMyName & vbCrLf & vbCrLf & mCabec & vbCrLf & mData & vbCrLf & vbCrLf & mStdText1)

@@ -4,7 +4,7 @@
 ' .Parent.Windows(1).Visible. Open really reads the file into sheets of cells: .xlsx (zip of
 ' SpreadsheetML), Excel 2003 XML Spreadsheet, an HTML table, or delimited text (tab, ; or ,).
 ' Visible = True shows the open workbooks in a window (one tab per sheet), as Excel would.
-' Word, Outlook and Microsoft.Vbe.Interop are only imported by the program, never called: not made.
+' Word is in Word.vb; Outlook and Microsoft.Vbe.Interop are only imported by the program, never called: not made.
 Imports System.IO
 Imports System.IO.Compression
 Imports System.Text.RegularExpressions

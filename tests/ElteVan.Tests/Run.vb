@@ -21,6 +21,10 @@ Public Module Run
         Dim dir = Path.Combine(Path.GetTempPath(), "ev-" & Guid.NewGuid().ToString("N").Substring(0, 8))
         Directory.CreateDirectory(Path.Combine(dir, "\JalvoTro"))
         File.Copy(RepoFile("run/PCFENG.DBF"), Path.Combine(dir, "\JalvoTro\PCFENG.DBF"))
+        Directory.CreateDirectory(Path.Combine(dir, "Reports"))
+        For Each f In Directory.GetFiles(Path.GetDirectoryName(RepoFile("reports/CR_PCFCLI1.rpt")))
+            File.Copy(f, Path.Combine(dir, "Reports", Path.GetFileName(f)))
+        Next
         Directory.SetCurrentDirectory(dir)
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
         Return dir
@@ -37,7 +41,7 @@ Public Module Run
         r.txPath1.Text = Path.Combine(Environment.CurrentDirectory, "db", "DATA")
         r.txPath2.Text = Path.Combine(Environment.CurrentDirectory, "db", "USER")
         r.txPath3.Text = Path.Combine(Environment.CurrentDirectory, "db", "SYST")
-        r.txPath8.Text = Path.GetDirectoryName(RepoFile("reports/CR_PCFCLI1.rpt"))
+        r.txPath8.Text = Path.Combine(Environment.CurrentDirectory, "Reports")
         r.sCompany.Text = "Test Company Ltd"
         r.sContrib.Text = "123456789"
         r.sOper.Text = Oper
