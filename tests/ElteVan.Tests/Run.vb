@@ -5,7 +5,7 @@ Imports System.Windows.Forms
 ''' "\JalvoTro\PCFENG.DBF" with blank paths), made the working folder; and the first start of the
 ''' program in it, which creates the database through PCFLOG_Database_Question and PCFSYS_Registo.
 ''' </summary>
-Public Module Run
+Friend Module Run
     Public Const Oper As String = "ADM"
     Public Const Pass As String = "PW"
 

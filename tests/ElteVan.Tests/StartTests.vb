@@ -30,9 +30,13 @@ Public Class StartTests
     Public Sub AnUnknownOperatorIsRefused()
         Dim f = FirstStart()
         Using New Ui()
-            LogIn(f, "NOBODY", Pass)
+            f.sOper.Text = "NOBO"
+            Ui.Raise(f, "sPass_Enter")
+            Assert.Equal("Operator code invalid", mMsg)
+            f.sPass.Text = Pass
+            Ui.Raise(f, "sPass_KeyPress", New Windows.Forms.KeyPressEventArgs(ChrW(13)))
         End Using
-        Assert.Equal("Operator code invalid", mMsg)
+        Assert.Null(F180)
         f.Dispose()
     End Sub
 End Class

@@ -12,6 +12,7 @@ Public Class Ui
     Public Shared ReadOnly Messages As New List(Of String)
     Private ReadOnly mTimer As New Timer With {.Interval = 100}
     Private ReadOnly mAnswers As New List(Of Func(Of Form, Boolean))
+    Private ReadOnly mAnswered As New HashSet(Of Form)
 
     Public Sub New(ParamArray answers() As Func(Of Form, Boolean))
         mAnswers.AddRange(answers)
@@ -27,10 +28,14 @@ Public Class Ui
                 ' Yes / OK: the first button of the box
                 Dim b = f.Controls.OfType(Of Button)().OrderBy(Function(x) x.Left).FirstOrDefault()
                 If b IsNot Nothing Then b.PerformClick() Else f.Close()
-            ElseIf f.Visible Then
-                For Each a In mAnswers
-                    If a(f) Then Exit For
-                Next
+            ElseIf f.Visible AndAlso mAnswered.Add(f) Then
+                ' posted, so that a dialog the answer opens runs its own loop after this tick
+                Dim target = f
+                f.BeginInvoke(New Action(Sub()
+                                             For Each a In mAnswers
+                                                 If a(target) Then Exit For
+                                             Next
+                                         End Sub))
             End If
         Next
     End Sub
