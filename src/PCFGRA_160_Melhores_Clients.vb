@@ -475,6 +475,7 @@ Public Class PCFGRA_160_Melhores_Clients
             End If
 
             mDDDay = Format(CDate(xx_GetDateString("A_DATE")), "yyyyMMdd")
+            If mDDDay > w_Date2 Then Exit While
             RobotNet.mDocTp = sx_GetString("A_DOC_TP")
             RobotNet.mStatus = sx_GetString("A_STATUS")
 
@@ -489,7 +490,7 @@ Public Class PCFGRA_160_Melhores_Clients
                 mOK = False
             ElseIf InStr(mTFocc, RobotNet.mDocTp) <= 0 Then
                 mOK = False
-            ElseIf InStr(mSSt, RobotNet.mStatus) < 0 Then
+            ElseIf InStr(mSSt, RobotNet.mStatus) <= 0 Then
                 mOK = False
             ElseIf sFam.Text <> "" Then
                 If mxFam <> sFam.Text Then mOK = False
@@ -755,12 +756,12 @@ Public Class PCFGRA_160_Melhores_Clients
             mReport = mPath8 & "CR_PCFBSTV.rpt"
             mRepName = "Melhores Clients (Sales)"
             mPrtFilter = "{T0000BST.SEQ1} < 11"
-            mSelectedSort = "Value"
+            mSelectedSort = "VALOR"
         Else
             mReport = mPath8 & "CR_PCFBSTL.rpt"
             mRepName = "Melhores Clients (Lucro)"
             mPrtFilter = "{T0000BST.SEQ2} < 11"
-            mSelectedSort = "Profit"
+            mSelectedSort = "LUCRO"
         End If
         mSubRep = ""
         mChangeSeq = False

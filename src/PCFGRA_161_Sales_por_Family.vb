@@ -401,6 +401,7 @@ Public Class PCFGRA_161_Sales_por_Family
             End If
             xDtDoc = RobotNetX.xx_GetDateString("A_DATE")
             xDtSt = Format(xDtDoc, "yyyyMMdd")
+            If xDtSt > xDataAte Then Exit Do
             RobotNet.mDocTp = sx_GetString("A_DOC_TP")
             RobotNet.mStatus = sx_GetString("A_STATUS")
             xA = sx_GetString("A_CLIENT")

@@ -23,6 +23,15 @@ Partial Public Class PCFGRA_162_Totais_de_Sales
         sx_Close()
 
         xDefineTables()
+        ' The years are set before the first draw and the map type before the first
+        ' calculation (with no type checked xCalcInvoices would sum the profit).
+        mAnoA = Date.Today.Year.ToString
+        ' Evaluated as the current year minus one, then stored as a string. For year Y the three
+        ' fields hold Y, Y-1 and Y-2.
+        mAnoB = Date.Today.Year - 1.ToString
+        mAnoC = Date.Today.Year - 2.ToString
+        xInitializeGraph()
+        sMapType.CheckedIndex = 0
 
         ' RobotNet.mFunction is shared with the caller. "All" opens the form in all-clients mode
         ' with navigation disabled, and the flag is then cleared to "".
@@ -35,17 +44,7 @@ Partial Public Class PCFGRA_162_Totais_de_Sales
             xLoadClientData(BoolCli)
             xCalcInvoices()
         End If
-        xInitializeGraph()
         xShowGraph()
-        sMapType.CheckedIndex = 0
-
-        ' These are assigned after the first xCalcInvoices and xShowGraph calls above, so those
-        ' calls run before the year fields are set here.
-        mAnoA = Date.Today.Year.ToString
-        ' Evaluated as the current year minus one, then stored as a string. For year Y the three
-        ' fields hold Y, Y-1 and Y-2.
-        mAnoB = Date.Today.Year - 1.ToString
-        mAnoC = Date.Today.Year - 2.ToString
 
         If RobotNet.mSmallScreen = True Then
             Me.WindowState = FormWindowState.Maximized

@@ -174,7 +174,7 @@ Public Class PCFMAP_190_Sales_Produto
         mSubRep = ""
         mPrtFilter = ""
         mChangeSeq = True
-        mSelectedSort = "Name"
+        mSelectedSort = "NOME"
         ' mSummary is only ever set to True here and never cleared by this form.
         If sSumario.Checked Then
             mSummary = True
