@@ -311,7 +311,7 @@ Public Class PCFMAP_195_Sales_Salesperson_Familia
             w_date = sx_GetString("A_DATE")
             If Mid(w_date, 1, 1) = Space(1) Then xDate = xNodate Else xDate = xx_GetDateString("A_DATE")
             w_date = Format(xDate, "yyyyMMdd")
-            If w_date > w_dateto Then Exit While
+            If w_date > w_dateTo Then Exit While
             mDocTp = sx_GetString("A_DOC_TP")
             mStatus = sx_GetString("A_STATUS")
             mVend = sx_GetString("A_VEND")
