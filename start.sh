@@ -10,7 +10,9 @@ dotnet build "$here/src/ElteVan.vbproj" -c Release -nologo -v q
 mkdir -p "$run/\\JalvoTro" "$run/C:\\L2000Temp\\"
 cp "$here"/src/bin/Release/net48/*.dll "$here"/src/bin/Release/net48/ElteVan.exe "$run"/
 [ -f "$run/\\JalvoTro\\PCFENG.DBF" ] || cp "$here/run/PCFENG.DBF" "$run/\\JalvoTro\\PCFENG.DBF"
-mkdir -p "$run/Reports" && cp "$here"/reports/* "$run/Reports/"
+# the reports folder is "$run/Reports": the program names a report "<folder>\<name>.rpt"
+mkdir -p "$run/Reports"
+for f in "$here"/reports/*.rpt; do cp "$f" "$run/Reports\\$(basename "$f")"; done
 cd "$run"
 export LANG=en_GB.UTF-8   # dates are typed and stored day first (dd/mm/yyyy)
 if [ -n "$DISPLAY" ]; then exec mono ElteVan.exe; else exec xvfb-run -a mono ElteVan.exe; fi

@@ -295,9 +295,6 @@ Namespace CrystalDecisions.CrystalReports.Engine
 
         ''' <summary>Reads a report file (format at the top of this file).</summary>
         Public Sub Load(ByVal filename As String)
-            ' The reports folder is an ordinary folder: where the program's "folder\name" is not a
-            ' file of that name (Mono), the backslash is taken as the folder separator.
-            If Not File.Exists(filename) AndAlso File.Exists(filename.Replace("\", "/")) Then filename = filename.Replace("\", "/")
             If Not File.Exists(filename) Then Throw New IOException("Load report failed: " & filename & " not found.")
             mFile = filename
             Dim cur = Me

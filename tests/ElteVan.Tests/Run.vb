@@ -23,7 +23,7 @@ Friend Module Run
         File.Copy(RepoFile("run/PCFENG.DBF"), Path.Combine(dir, "\JalvoTro\PCFENG.DBF"))
         Directory.CreateDirectory(Path.Combine(dir, "Reports"))
         For Each f In Directory.GetFiles(Path.GetDirectoryName(RepoFile("reports/CR_PCFCLI1.rpt")))
-            File.Copy(f, Path.Combine(dir, "Reports", Path.GetFileName(f)))
+            File.Copy(f, Path.Combine(dir, "Reports\" & Path.GetFileName(f))) ' the program's "folder\name"
         Next
         Directory.SetCurrentDirectory(dir)
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
