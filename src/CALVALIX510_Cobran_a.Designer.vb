@@ -117,6 +117,7 @@ Partial Class CALVALIX510_Cobrança
         Dim ValueListItem2 As Infragistics.Win.ValueListItem = New Infragistics.Win.ValueListItem()
         Dim ValueListItem3 As Infragistics.Win.ValueListItem = New Infragistics.Win.ValueListItem()
         Dim ValueListItem4 As Infragistics.Win.ValueListItem = New Infragistics.Win.ValueListItem()
+        Dim ValueListItem8 As Infragistics.Win.ValueListItem = New Infragistics.Win.ValueListItem()
         Dim ContainerImage1 As PureComponents.NicePanel.ContainerImage = New PureComponents.NicePanel.ContainerImage()
         Dim HeaderImage7 As PureComponents.NicePanel.HeaderImage = New PureComponents.NicePanel.HeaderImage()
         Dim HeaderImage8 As PureComponents.NicePanel.HeaderImage = New PureComponents.NicePanel.HeaderImage()
@@ -669,16 +670,18 @@ Partial Class CALVALIX510_Cobrança
         ValueListItem1.DisplayText = "Cheque"
         ValueListItem2.DataValue = "Predatado"
         ValueListItem2.DisplayText = "Postdated Cheque"
+        ValueListItem8.DataValue = "Letra"
+        ValueListItem8.DisplayText = "Bill of Exchange"
         ValueListItem3.DataValue = "Cash"
         ValueListItem3.DisplayText = "Cash"
         ValueListItem4.DataValue = "NC"
         ValueListItem4.DisplayText = "Credit Note"
-        Me.sTipoCob.Items.AddRange(New Infragistics.Win.ValueListItem() {ValueListItem1, ValueListItem2, ValueListItem3, ValueListItem4})
+        Me.sTipoCob.Items.AddRange(New Infragistics.Win.ValueListItem() {ValueListItem1, ValueListItem2, ValueListItem8, ValueListItem3, ValueListItem4})
         Me.sTipoCob.ItemSpacingHorizontal = 30
         Me.sTipoCob.ItemSpacingVertical = 6
         Me.sTipoCob.Location = New System.Drawing.Point(376, 148)
         Me.sTipoCob.Name = "sTipoCob"
-        Me.sTipoCob.Size = New System.Drawing.Size(120, 86)
+        Me.sTipoCob.Size = New System.Drawing.Size(120, 104)
         Me.sTipoCob.TabIndex = 12
         '
         'sBank

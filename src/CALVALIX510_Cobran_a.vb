@@ -394,6 +394,9 @@ Err_Renamed:
             Label8.Visible = True
             sDeposito.Visible = True
             sTipoDeposito.Visible = False
+        ElseIf sTipoCob.CheckedIndex() = 2 Then 'Letra
+            Label2.Text = "Bill number" : Label6.Text = "Issue date" : Label7.Text = "Bill Amount" : Label8.Text = "Due date"
+            Label8.Visible = True : sDeposito.Visible = True : sTipoDeposito.Visible = False
         ElseIf sTipoCob.CheckedIndex() = 3 Then 'C_CASH
             Label2.Text = "Payment Number"
             sBank.Enabled = True
@@ -1213,6 +1216,8 @@ Err_Renamed:
     ''' field. Nothing here catches a network or parse error.
     ''' </summary>
     Function getExchangeRate() As String
+        ' With no rate service reachable the rate stays as typed in sCambio.
+        On Error GoTo xNoRate
         Dim moeda As Object = sMoeda.EditText
         Dim link As Object = "http://download.finance.yahoo.com/d/quotes.csv?s=GBP" & moeda & "=X&f=sl1d1t1c1ohgv&e=.csv"
 
@@ -1250,7 +1255,7 @@ Err_Renamed:
         sCambio.NumberDecimalSymbol = "."
         sCambio.NumberOfDecimalDigits = 4
         sCambio.Text = mValor
-
+xNoRate:
     End Function
 
 End Class

@@ -490,12 +490,12 @@ Public Class PCF574_Print_CC_Clientes
 
 
                             sx_PutDouble("VALOR", 0)
-                            sx_PutDouble("RECEIVED", 0)
+                            sx_PutDouble("RECEBIDO", 0)
                             sx_PutDouble("BALANCO", mBalInicial - mTota)
                             ' Every row here is written as GBP with rate 1. Amounts are taken as
                             ' stored and not converted.
                             sx_PutString("MODO", "GBP")
-                            sx_PutDouble("RATE", 1)
+                            sx_PutDouble("CAMBIO", 1)
                             sx_PutString("REF", "-")
 
                             sx_Commit()
@@ -560,10 +560,10 @@ Public Class PCF574_Print_CC_Clientes
                         sx_PutString("MES", mMes)
 
                         sx_PutDouble("VALOR", mTotLiq)
-                        sx_PutDouble("Received", mVal)
+                        sx_PutDouble("RECEBIDO", mVal)
                         sx_PutDouble("BALANCO", mTotLiq - mVal)
                         sx_PutString("MODO", "GBP")
-                        sx_PutDouble("Exchange Rate", 1)
+                        sx_PutDouble("CAMBIO", 1)
                         sx_PutString("REF", "")
                         sx_Commit()
                     End If
@@ -628,10 +628,10 @@ Public Class PCF574_Print_CC_Clientes
                     sx_PutString("MES", mMes)
 
                     sx_PutDouble("VALOR", 0)
-                    sx_PutDouble("RECEIVED", 0)
+                    sx_PutDouble("RECEBIDO", 0)
                     sx_PutDouble("BALANCO", mBalInicial - mTota)
                     sx_PutString("MODO", "GBP")
-                    sx_PutDouble("RATE", 1)
+                    sx_PutDouble("CAMBIO", 1)
                     sx_PutString("REF", "-")
 
                     sx_Commit()
@@ -938,12 +938,12 @@ Public Class PCF574_Print_CC_Clientes
                 sx_PutString("MODO", mMoeda)
                 sx_PutDouble("CAMBIO", mCambio)
                 sx_PutString("REF", mRef)
-                sx_PutDouble("Invoices", mTotDoc)
+                sx_PutDouble("FACTURAS", mTotDoc)
                 ' A zero balance is marked "C", the same as a negative one.
                 If mBalance > 0 Then
-                    sx_PutString("Stat", "B")
+                    sx_PutString("SIT", "B")
                 Else
-                    sx_PutString("Stat", "C")
+                    sx_PutString("SIT", "C")
                 End If
                 sx_Select(mCliCur)
             End If
@@ -1050,7 +1050,7 @@ Public Class PCF574_Print_CC_Clientes
                             sx_Select(mArTmp)
                             sx_AppendBlank()
 
-                            sx_PutString("Account", mAccount)
+                            sx_PutString("CONTA", mAccount)
                             sx_PutString("NOME", mCliName)
                             sx_PutString("TIPO", "B")
                             sx_PutDouble("DEB", mBalInicial)
@@ -1070,7 +1070,7 @@ Public Class PCF574_Print_CC_Clientes
 
                         sx_Select(mArTmp)
                         sx_AppendBlank()
-                        sx_PutString("Account", mAccount)
+                        sx_PutString("CONTA", mAccount)
                         sx_PutString("NOME", mCliName)
                         sx_PutString("TIPO", mType)
                         ' Debit types go to DEB and credit types go to CRE. BALANCO holds the
@@ -1227,7 +1227,7 @@ Public Class PCF574_Print_CC_Clientes
                 sx_Select(mArTmp)
                 sx_AppendBlank()
 
-                sx_PutString("Account", mAccount)
+                sx_PutString("CONTA", mAccount)
                 sx_PutString("NOME", mCliName)
                 sx_PutString("TIPO", "B")
                 sx_PutDouble("DEB", mBalInicial)

@@ -35,6 +35,8 @@ Partial Public Class PCF580_Lista
 
 
         xDefineAcessos()
+        ' The return note handler has no menu entry of its own in the designer.
+        Context580X.Items.Add("Return Note", Nothing, AddressOf miNotaDev_Click)
 
         eBar.Width = 188
         ' Group 3 is selected before the removals, so the index counts the full list.

@@ -252,6 +252,11 @@ Partial Public Class PCF580_Lista
         ElseIf e.Tool.Key = "miHelpReadme" Then
             MsgBox("Read Me here")
 
+        ElseIf e.Tool.Key = "Letras" Then
+            ' Arms the grid for the bills account of the selected row's client.
+            JalvoTro.mFunction = "CLet"
+            JalvoTro.mGridActive = True
+
         Else
             ' An unmatched key is reported instead of being ignored, so a new menu item without a
             ' branch shows up at once.

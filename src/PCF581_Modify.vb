@@ -244,7 +244,7 @@ Public Class PCF581_Modify
         Else
             sx_PutString("R_TRANSF", Space(1))
         End If
-        sx_PutString("R_DOCNUM", sPagNum.Text)
+        sx_PutString("R_DOCUM", sPagNum.Text)
         sx_PutString("R_DESCR", sCheque.Text)
         sx_PutDateString("R_ENTRY_DT", sDateRec.Text)
 
@@ -255,7 +255,7 @@ Public Class PCF581_Modify
         sx_PutString("R_COMM_3", Mid(sObs.Text, 61, 30))
 
         sx_PutDouble("R_VALUE", CDbl(sValue.Text))
-        sx_PutDouble("R_DESCT", CDbl(sDesct.Text))
+        sx_PutDouble("R_DESC", CDbl(sDesct.Text))
 
         sx_Commit()
         sx_Close()

@@ -46,6 +46,9 @@ Partial Public Class PCF590_Lista
 
         '== Find Permissions ==
         xDefineAcessos()
+        ' These two handlers have no menu entry of their own in the designer.
+        Context590X.Items.Add("Provisional Receipt", Nothing, AddressOf miRecProv_Click)
+        Context590X.Items.Add("Payment Request", Nothing, AddressOf miPedePag_Click)
 
         eBar.Width = 188
         ' Group index 4 is selected before the other groups are removed, so it counts the full
@@ -177,7 +180,7 @@ Partial Public Class PCF590_Lista
                     ' before it is locked and written.
                     Call sx_Select(CShort(i))
                     Call sx_Rlock(sx_RecNo())
-                    Call sx_PutString("R_NAME", mCliName)
+                    Call sx_PutString("NAME", mCliName)
                 End If
 
                 ' The leading tab leaves column 0 empty, so the data starts in column 1.
@@ -360,7 +363,7 @@ Partial Public Class PCF590_Lista
         ' ------ set Hint with data from ordering field
         Select Case mSeq
             Case 1
-                i = xx_GetDateString("CLIENTE")
+                i = sx_GetString("CLIENT")
             Case 2
                 i = sx_GetString("Number")
             Case 3

@@ -343,6 +343,10 @@ Partial Public Class PCF590_Lista
             f20.ShowDialog()
             Exit Sub
         End If
+        If e.Tool.Key = "miPedePag" Then
+            miPedePag_Click(sender, e)
+            Exit Sub
+        End If
         If e.Tool.Key = "miHelpReadme" Then
             MsgBox("Read Me here", vbOKOnly)
             Exit Sub

@@ -75,7 +75,7 @@ Partial Public Class PCF590_Lista
         ElseIf mFunction = "Recon" Then
 
             mPointer1 = 0
-            Dim nxPCF510_Cobrança As New PCF510_Cobrança
+            Dim nxPCF510_Cobrança As New CALVALIX510_Cobrança
             nxPCF510_Cobrança.ShowDialog()
 
             ' After the payment form closes, the temp file is recreated and refilled. The list is
@@ -136,7 +136,7 @@ Partial Public Class PCF590_Lista
         End If
 
         ' This count must equal the number of sx_CreateField calls below.
-        Dim xNumberOfFields = 13
+        Dim xNumberOfFields = 14
         Dim xFileAlreadyExist = sx_CreateNew(xFile, "Tmp", SDEFOX, xNumberOfFields)
 
         sx_CreateField("CLIENT", "C", 8, 0)
@@ -152,6 +152,7 @@ Partial Public Class PCF590_Lista
         sx_CreateField("RATE", "N", 5, 3)
         sx_CreateField("RECVD", "N", 12, 2)
         sx_CreateField("REC_NUM", "C", 17, 0)
+        sx_CreateField("RECVD_DT", "D", 8, 0)
 
         sx_CreateExec()
         sx_Close()
@@ -261,6 +262,7 @@ Partial Public Class PCF590_Lista
                     sx_PutDouble("RATE", mCambio)
                     sx_PutDouble("RECVD", xRecvd)
                     sx_PutString("REC_NUM", xRecNu)
+                    sx_PutDateString("RECVD_DT", xRecvdDt)
                     sx_Commit()
 
                     ' This switches back so that sx_Skip below advances PCFFCT and not the temp
