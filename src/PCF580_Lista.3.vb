@@ -78,7 +78,7 @@ Partial Public Class PCF580_Lista
         ElseIf e.Tool.Key = "miHelpManual" Then
             Help.ShowHelp(Me, JalvoTro.mHelpFile, HelpNavigator.Index)
         ElseIf e.Tool.Key = "miWebPage" Then
-            Process.Start("IExplore.exe", "www.software-vendor.example")
+            System.Diagnostics.Process.Start("IExplore.exe", "www.software-vendor.example")
 
         ElseIf e.Tool.Key = "miHelpReadMe" Then
             MsgBox("Read me")
