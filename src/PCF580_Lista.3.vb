@@ -78,7 +78,7 @@ Partial Public Class PCF580_Lista
         ElseIf e.Tool.Key = "miHelpManual" Then
             Help.ShowHelp(Me, JalvoTro.mHelpFile, HelpNavigator.Index)
         ElseIf e.Tool.Key = "miWebPage" Then
-            Process.Start("IExplore.exe", "www.software-vendor.example")
+            System.Diagnostics.Process.Start("IExplore.exe", "www.software-vendor.example")
 
         ElseIf e.Tool.Key = "miHelpReadMe" Then
             MsgBox("Read me")
@@ -251,6 +251,11 @@ Partial Public Class PCF580_Lista
 
         ElseIf e.Tool.Key = "miHelpReadme" Then
             MsgBox("Read Me here")
+
+        ElseIf e.Tool.Key = "Letras" Then
+            ' Arms the grid for the bills account of the selected row's client.
+            JalvoTro.mFunction = "CLet"
+            JalvoTro.mGridActive = True
 
         Else
             ' An unmatched key is reported instead of being ignored, so a new menu item without a
