@@ -68,7 +68,7 @@ Public Class PCF140_Register_Payment
         Dim MaxRcb As Object
 
         ' CInt throws if characters 4 to 8 of the stored number are empty or not numeric.
-        MaxRcb = CInt(Val(Mid(ReceiptNumber, 4, 5)))
+        MaxRcb = CInt(Mid(ReceiptNumber, 4, 5))
 
         ' Adding 100001 and dropping the first digit gives the next number padded to five digits,
         ' so "ABC00041" becomes "ABC00042". A counter of 99999 rolls over to 00000.

@@ -65,10 +65,12 @@ Public Class PCF710_Registo_de_Pagamento
             If dxNum(r.Cells("nPay").Value) <> 0 Or dxNum(r.Cells("nDes").Value) <> 0 Then mRows.Add(r)
         Next
         If mRows.Count = 0 Then MsgBox(xLang("Nada a pagar", "Enter the amount paid on at least one document", "Nada a pagar", "???"), MsgBoxStyle.Exclamation) : Exit Sub
-        ' The payment number: next R_PAGNUM of the company record.
+        ' The payment number: next R_PAGNUM of the company record, three letters and five digits
+        ' ("PAG00041" gives "PAG00042") as the receipts screens number it.
         XUSE(fPCFCNF, "RW")
         sx_GoTop()
-        Dim mPag As String = CStr(Val(sx_GetString("R_PAGNUM")) + 1)
+        Dim mLet As String = sx_GetString("R_PAGNUM")
+        Dim mPag As String = Mid(mLet, 1, 3) & Mid(CStr(100001 + CInt(Mid(mLet, 4, 5))), 2, 5)
         sx_Rlock(sx_RecNo()) : sx_PutString("R_PAGNUM", mPag) : sx_Commit()
         sx_Close()
         Dim aP = XUSE(fPCFPAY, "RW")
