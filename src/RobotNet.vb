@@ -592,7 +592,15 @@ Partial Module RobotNet
                 Dim f As New PCFTAB_Codigos_de_Barra
                 f.ShowDialog()
             Case "Scanner"
-                If TypeOf mForm Is PCF180_Lista Then xArmGrid(xForm, "Grid1", "Scanner") Else xNotDefined(mKey)
+                If TypeOf mForm Is PCF180_Lista Then
+                    xArmGrid(xForm, "Grid1", "Scanner")
+                ElseIf TypeOf mForm Is PCF580_Lista Or TypeOf mForm Is PCF590_Lista Then
+                    mCallFrom = "C"
+                    Dim f As New PCFSYS_List_Documents
+                    f.ShowDialog()
+                Else
+                    xNotDefined(mKey)
+                End If
             Case "Client Orders"
                 If TypeOf mForm Is PCFFOR Or TypeOf mForm Is PCFPRO_Lista Then xArmGrid(xForm, "Grid2", "Orders") Else xNotDefined(mKey)
             Case "Ficha"
