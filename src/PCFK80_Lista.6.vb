@@ -195,13 +195,13 @@ Partial Public Class PCFK80_Lista
                 mOrcFilter = "All"
             Case "Open"
                 mOrcFilter = "A"
-            Case "Enviados"
+            Case "Enviados", "Sent"
                 mOrcFilter = "B"
-            Case "Aceites Total"
+            Case "Aceites Total", "Accepted (All Items)"
                 mOrcFilter = "C"
-            Case "Aceites Parcial"
+            Case "Aceites Parcial", "Accepted (Partial)"
                 mOrcFilter = "D"
-            Case "Declinados"
+            Case "Declinados", "Not Accepted"
                 mOrcFilter = "X"
 
         End Select
