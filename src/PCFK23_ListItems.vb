@@ -91,7 +91,7 @@ Public Class PCFK23_ListItems
         sx_Go(mRecLine)
         eProduct.Text = Trim(sx_GetString("I_LINHA")) & " " & Trim(sx_GetString("I_PRODUCT"))
         For i As Integer = 0 To b.Length - 1 Step 2
-            b(i).Text = IIf(i < 8, Trim(sx_GetString(b(i + 1))), sx_GetDouble(b(i + 1)))
+            If i < 8 Then b(i).Text = Trim(sx_GetString(b(i + 1))) Else b(i).Text = sx_GetDouble(b(i + 1))
         Next
         sx_Close()
     End Sub

@@ -104,7 +104,7 @@ Friend Module PCFK_Status
         sx_CreateNew(w_file & ".DBF", "TmpK", SDEFOX, f.Length)
         For Each x As String In f
             Dim p() As String = x.Split(","c)
-            sx_CreateField(p(0), p(1), CInt(p(2)), IIf(p.Length > 3, CInt(p(3)), 0))
+            sx_CreateField(p(0), p(1), CInt(p(2)), If(p.Length > 3, CInt(p(3)), 0))
         Next
         sx_CreateExec()
         sx_Close()

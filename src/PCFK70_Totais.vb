@@ -56,7 +56,7 @@ Public Class PCFK70_Totais
         For j As Integer = 0 To 5
             Dim mSt As String = IIf(j < 5, Mid(mOrcStatus, j + 1, 1) & " " & xOrcStatusName(Mid(mOrcStatus, j + 1, 1)), "Total")
             DT.Rows.Add(mSt, n(j), Math.Round(liq(j), 2), Math.Round(iva(j), 2), Math.Round(liq(j) + iva(j), 2), Math.Round(cus(j), 2),
-                IIf(liq(j) <> 0, Math.Round((liq(j) - cus(j)) * 100 / liq(j), 1), 0))
+                If(liq(j) <> 0, Math.Round((liq(j) - cus(j)) * 100 / liq(j), 1), 0))
         Next
         Grid1.DataSource = DT
         For Each c As String In New String() {"Net", "VAT", "Total", "Cost"}
