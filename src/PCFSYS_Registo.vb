@@ -172,6 +172,8 @@ Public Class PCFSYS_Registo
         sx_PutString("O_OPER_ID", "0001")
         sx_PutString("O_NAME", Trim(sOperName.Text))
         sx_PutString("O_PASS", w_password)
+        ' His password is also his key for what needs a supervisor (PCFSYS_Pede_Password).
+        sx_PutString("O_PASS_ENC", w_password)
         sx_PutString("O_MASTER", "XX")
         sx_PutString("O_OPER_LIM", "N")
         sx_PutDateString("O_INICIO", Today.ToShortDateString)

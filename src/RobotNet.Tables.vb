@@ -357,7 +357,7 @@ Partial Module RobotNet
             "I_OBS,C,60,0;I_OBS_EXT,C,120,0;I_ORCAM,C,8,0;I_PACK,C,20,0;I_PRAZOENT,N,5,0;I_PRODUCT,C,12,0;" & _
             "I_QUANT,N,12,3;I_ROUND,N,5,0;I_STATUS,C,1,0;I_TAXA,C,3,0;I_TYPE,C,1,0;I_UN,C,3,0;I_UNIT,N,15,5;" & _
             "I_VEND,C,4,0", _
-            "PCFITE1=I_ORCAM+I_LINHA", "PCFITE2=I_PRODUCT+DTOS(I_DATE)", "PCFITE3=I_CLIENT+I_PRODUCT")
+            "PCFITE1=I_ORCAM+I_LINHA+I_PRODUCT", "PCFITE2=I_PRODUCT+DTOS(I_DATE)", "PCFITE3=I_CLIENT+I_PRODUCT")
     End Sub
 
     ''' <summary>Clients' bills of exchange.</summary>
@@ -460,7 +460,7 @@ Partial Module RobotNet
     ''' <summary>Quotations, header.</summary>
     Sub xCreatePCFORC()
         xCreateTable(fPCFORC, _
-            "K_AUTORIZA,C,4,0;K_CAMBIO,N,12,6;K_CLIENT,C,8,0;K_COMM_1,C,60,0;K_COMM_2,C,60,0;K_COMM_3,C,60,0;" & _
+            "K_ASSUNTO,C,60,0;K_ASSUNTO1,C,60,0;K_AUTORIZA,C,4,0;K_CAMBIO,N,12,6;K_CLIENT,C,8,0;K_COMM_1,C,60,0;K_COMM_2,C,60,0;K_COMM_3,C,60,0;" & _
             "K_CONTACT,C,35,0;K_DEPT,C,2,0;K_EMAIL,C,60,0;K_FAX,C,20,0;K_IVA,N,6,2;K_ML_DATE,D,8,0;" & _
             "K_ML_HOUR,C,11,0;K_ML_MAIL,C,60,0;K_ML_OPER,C,4,0;K_ML_ST,C,1,0;K_MOEDA,C,3,0;K_NAME,C,35,0;" & _
             "K_ORCAM,C,8,0;K_ORC_DT,D,8,0;K_PEDE_DT,D,8,0;K_PHONE,C,20,0;K_PRAZOENT,N,5,0;K_REF,C,15,0;" & _

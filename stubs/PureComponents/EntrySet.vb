@@ -61,7 +61,12 @@ Namespace PureComponents.EntrySet.Controls
 
     Public Class Label
         Inherits System.Windows.Forms.Label
+        Implements System.ComponentModel.ISupportInitialize
         Private mStyle As New LabelStyle
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
         Public Property Style As LabelStyle
             Get
                 Return mStyle
