@@ -380,7 +380,7 @@ Partial Public Class PCFL80_Lista
         RobotNet.mCallFrom = "Create"
         RobotNet.mFunction = "ORC"
 
-        Dim _CALVALIX132_Copy As New CALVALIX132_Copy_Orçamento
+        Dim _CALVALIX132_Copy As New PCF132_Copy_Orçamento
         _CALVALIX132_Copy.ShowDialog()
 
         Show_Data()

@@ -177,7 +177,7 @@ Partial Public Class PCFL80_Lista
                 t.ShowDialog()
 
             Case "Teste 4 Print VB Refs"
-                Dim t As New Teste4
+                Dim t As New PCFGRA_162_Totais_de_Sales
                 t.ShowDialog()
 
             Case "Teste 5 Word"
@@ -185,7 +185,7 @@ Partial Public Class PCFL80_Lista
                 t.ShowDialog()
 
             Case "Teste 6 Velocidade"
-                Dim t As New Teste_06_Velocidade
+                Dim t As New PCFSYS_InternetSpeed
                 t.ShowDialog()
 
             Case "Teste 7 Open SSL"
