@@ -49,13 +49,13 @@ Public Class PCFL22
         mCliName = sx_GetString("E_NAME")
         mStatus = sx_GetString("E_STATUS")
         sNumber.Text = mNumber
-        sDate.Text = Format(xx_GetDateString("E_DATE"), "dd/MM/yyyy")
+        sDate.Text = Format(xx_GetDateString("E_DATE"), "d")
         sClient.Text = Trim(mCliCode)
         sName.Text = Trim(mCliName)
         sContact.Text = Trim(sx_GetString("E_CONTACT"))
         sRef.Text = Trim(sx_GetString("E_ENCNUM"))
         sVend.Text = Trim(sx_GetString("E_VEND"))
-        sPrev.Text = Format(xx_GetDateString("E_PREVISTA"), "dd/MM/yyyy")
+        sPrev.Text = Format(xx_GetDateString("E_PREVISTA"), "d")
         sPrazo.Text = sx_GetDouble("E_PRAZO")
         sMoeda.Text = Trim(sx_GetString("E_MOEDA"))
         sCambio.Text = sx_GetDouble("E_CAMBIO")
@@ -91,8 +91,8 @@ Public Class PCFL22
         lblTitle.Text = IIf(mOrc, "New Quotation", "New Order")
         sNumber.Text = xNextNumber()
         sNumber.ReadOnly = True
-        sDate.Text = Format(Today, "dd/MM/yyyy")
-        sPrev.Text = IIf(mOrc, sDate.Text, Format(Today.AddDays(8), "dd/MM/yyyy"))
+        sDate.Text = Format(Today, "d")
+        sPrev.Text = IIf(mOrc, sDate.Text, Format(Today.AddDays(8), "d"))
         sPrazo.Text = IIf(mOrc, "30", "8")
         sMoeda.Text = "EUR" : sCambio.Text = "1"
         sLocal.Text = IIf(Trim(mArmazemDefeito) = "", "", Trim(mArmazemDefeito))

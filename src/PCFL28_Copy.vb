@@ -61,9 +61,9 @@ Partial Public Class PCFL28_Copy
         If MsgBox("Copy " & xDoc & sFromNum.Text & " para a " & RobotNet.mDocName & RobotNet.mNumber & "?", MsgBoxStyle.YesNo) <> MsgBoxResult.No Then
 
             If RobotNet.mFunction = "Enc" Then
-                xCopyEnc()
+                y = xCopyEnc()
             ElseIf RobotNet.mFunction = "Orç" Then
-                xCopyOrc()
+                y = xCopyOrc()
             End If
 
             MsgBox(y & "items de " & xDoc & sFromNum.Text & " foram Copydos para o Documento " & RobotNet.mNumber)
@@ -73,11 +73,11 @@ Partial Public Class PCFL28_Copy
     End Sub
 
     Function xCopyEnc()
-        MsgBox("Copy encomenda aqui")
+        Return xCopyItems(fPCFICL, "PCFICL1", "I_NUMBER")
     End Function
 
     Function xCopyOrc()
-        MsgBox("Copy orçamento aqui")
+        Return xCopyItems(fPCFITE, "PCFITE1", "I_ORCAM")
     End Function
 
 
