@@ -422,7 +422,7 @@ Public Class PCFL83_Requests_ao_Armazém
             sx_PutString("CLINAME", mCliName)
             sx_PutString("PRODUTO", mproduct)
             sx_PutString("DESC", w_desc)
-            sx_PutString("Pack", w_pack)
+            sx_PutString("EMBALA", w_pack)
             ' DESC2 and DESC3 carry the suggested roll and suggested location.
             sx_PutString("DESC2", w_bob_suge)
             sx_PutString("DESC3", w_loc_suge)
