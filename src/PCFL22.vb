@@ -186,18 +186,20 @@ Public Class PCFL22
             sx_Close()
             xCalcEncCli(mNumber)
         End If
-        Me.Dispose()
         ' A new order goes on to its items.
         If mNew And Not mOrc Then
+            Me.Hide()
             Dim f As New PCFL23
             f.ShowDialog()
         End If
+        Me.Dispose()
     End Sub
 
     Private Sub btnItems_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnItems.Click
-        Me.Dispose()
+        Me.Hide()
         Dim f As New PCFL23
         f.ShowDialog()
+        Me.Dispose()
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click

@@ -63,6 +63,11 @@ Partial Public Class PCFL24
         xAt(p, Label25, 8, 362, 90, "Prices 1-6") : xAt(p, P1, 100, 362, 58) : xAt(p, P2, 160, 362, 58) : xAt(p, P3, 220, 362, 58)
         xAt(p, P4, 280, 362, 58) : xAt(p, P5, 340, 362, 58) : xAt(p, P6, 400, 362, 58)
         xAt(p, xxx, 0, 0, 10) : Me.xxx.Visible = False
+        ' The numeric editors start as numbers, as the code computes with them before any input.
+        Me.sQuant.Text = "1"
+        For Each c As Control In New Control() {sUnit, sCusto, sDesct1, sDesct2, sDesct3, sDesct4, P1, P2, P3, P4, P5, P6, sComDesc, sSemDesc, sDesconto, sLucro, sUnitCom}
+            c.Text = "0"
+        Next
         ' Totals of the item
         p = Me.NicePanel4
         Me.NicePanel4.Location = New Point(4, 478) : Me.NicePanel4.Size = New Size(470, 150) : Me.NicePanel4.HeaderText = "Item totals"

@@ -30,14 +30,14 @@ Partial Public Class PCFL28_Copy
         sx_Close()
         XUSE(fPCFICL, "RW")
         sx_SetOrder(sx_TagArea("PCFICL1"))
-        Dim mLinha As Integer = 1
+        Dim mLinha As Integer = 0
         sx_Seek(mTo)
         Do While sx_Eof() = 0 AndAlso Trim(sx_GetString("I_NUMBER")) = mTo
             If sx_GetString("I_LINHA") <> "999" Then mLinha = Math.Max(mLinha, CInt(Val(sx_GetString("I_LINHA"))))
             sx_Skip(1)
         Loop
         For Each d In mLines
-            mLinha += 1
+            mLinha += 2
             sx_AppendBlank()
             sx_Rlock(sx_RecNo())
             For Each f As String In xTextFields : sx_PutString(f, d(f)) : Next
@@ -49,7 +49,7 @@ Partial Public Class PCFL28_Copy
             sx_PutString("I_LOCAL", mLoc)
             sx_PutString("I_STATUS", "A")
             sx_PutString("I_FLAG", "C")
-            sx_PutDouble("I_Delivered", 0)
+            sx_PutDouble("I_DELIVERE", 0)
             sx_PutDateString("I_DATE", dEnc)
             sx_PutDateString("I_PREVISTA", dPrev)
             sx_Commit()

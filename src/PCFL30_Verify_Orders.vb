@@ -37,7 +37,7 @@ Public Class PCFL30_Verify_Orders
             Dim k As String = Trim(sx_GetString("I_NUMBER"))
             If Not nItems.ContainsKey(k) Then nItems(k) = 0 : nPend(k) = 0 : mCliOf(k) = sx_GetString("I_CLIENT")
             nItems(k) += 1
-            If sx_GetString("I_STATUS") <> "C" AndAlso sx_GetDouble("I_Delivered") < sx_GetDouble("I_QUANT") Then nPend(k) += 1
+            If sx_GetString("I_STATUS") <> "C" AndAlso sx_GetDouble("I_DELIVERE") < sx_GetDouble("I_QUANT") Then nPend(k) += 1
             sx_Skip(1)
         Loop
         sx_Close()

@@ -27,6 +27,7 @@ Public Class PCFL81_Podem_Ser_Delivered
 
     Private Sub btnAction_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAction.Click
         Grid1.EndEdit()
+        Me.BindingContext(mData).EndCurrentEdit()
         Dim mSel() As DataRow = mData.Select("Sel = True")
         If mSel.Length = 0 Then MsgBox("Tick the lines to request", MsgBoxStyle.Exclamation) : Exit Sub
         XUSE(fPCFPED, "RW")
@@ -55,6 +56,11 @@ Public Class PCFL81_Podem_Ser_Delivered
         End If
         For Each r As DataRow In mSel : r.Delete() : Next
         mData.AcceptChanges()
+    End Sub
+
+    ' A tick is written to the row at once.
+    Private Sub Grid1_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Grid1.CurrentCellDirtyStateChanged
+        If Grid1.IsCurrentCellDirty Then Grid1.CommitEdit(DataGridViewDataErrorContexts.Commit)
     End Sub
 
     Private Sub btnReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReturn.Click

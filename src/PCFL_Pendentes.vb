@@ -25,7 +25,7 @@ Friend NotInheritable Class PCFL_Pendentes
         sx_Select(aI)
         sx_GoTop()
         Do While sx_Eof() = 0
-            Dim mMissing As Double = sx_GetDouble("I_QUANT") - sx_GetDouble("I_Delivered")
+            Dim mMissing As Double = sx_GetDouble("I_QUANT") - sx_GetDouble("I_DELIVERE")
             If sx_GetString("I_STATUS") = "A" AndAlso mMissing > 0 AndAlso (mPack = "" OrElse Trim(sx_GetString("I_PACK")) = mPack) Then
                 Dim r As DataRow = t.NewRow
                 r("Order") = Trim(sx_GetString("I_NUMBER")) : r("Line") = sx_GetString("I_LINHA")
@@ -33,7 +33,7 @@ Friend NotInheritable Class PCFL_Pendentes
                 r("Description") = Trim(sx_GetString("I_DESC_1")) : r("Pack") = Trim(sx_GetString("I_PACK"))
                 r("Expected") = xx_GetDateString("I_PREVISTA") : r("Local") = sx_GetString("I_LOCAL")
                 r("ClientRef") = Trim(sx_GetString("I_ENCCLI"))
-                r("Quant") = sx_GetDouble("I_QUANT") : r("Delivered") = sx_GetDouble("I_Delivered") : r("Missing") = mMissing
+                r("Quant") = sx_GetDouble("I_QUANT") : r("Delivered") = sx_GetDouble("I_DELIVERE") : r("Missing") = mMissing
                 r("Recno") = sx_RecNo()
                 Dim mProd As String = sx_GetString("I_PRODUCT"), mNum As String = sx_GetString("I_NUMBER")
                 sx_Select(aP)

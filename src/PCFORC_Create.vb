@@ -71,9 +71,9 @@ Public Class PCFORC_Create
         Loop
         sx_Close()
         XUSE(fPCFICL, "RW")
-        Dim mLinha As Integer = 1
+        Dim mLinha As Integer = 0
         For Each v As Object() In mLines
-            mLinha += 1
+            mLinha += 2
             sx_AppendBlank()
             sx_Rlock(sx_RecNo())
             For i As Integer = 0 To s.Length - 1 : sx_PutString(s(i), v(i)) : Next
@@ -82,7 +82,7 @@ Public Class PCFORC_Create
             sx_PutString("I_VEND", xVend) : sx_PutString("I_MOEDA", xMoeda) : sx_PutDouble("I_CAMBIO", xCambio)
             sx_PutString("I_TAXA", "C") : sx_PutDouble("I_ROUND", IIf(mDec = 0, 2, mDec)) : sx_PutString("I_STATUS", "A")
             sx_PutString("I_FLAG", "C") : sx_PutString("I_ENCCLI", sRef.Text) : sx_PutString("I_LOCAL", mArmazemDefeito)
-            sx_PutDateString("I_DATE", Today) : sx_PutDateString("I_PREVISTA", dPrev) : sx_PutDouble("I_Delivered", 0)
+            sx_PutDateString("I_DATE", Today) : sx_PutDateString("I_PREVISTA", dPrev) : sx_PutDouble("I_DELIVERE", 0)
             sx_Commit()
             sx_Unlock(sx_RecNo())
         Next
