@@ -25,6 +25,7 @@ Partial Class PCFORC_Create
         Me.sTotal = New System.Windows.Forms.TextBox()
         Me.rbInvoice = New System.Windows.Forms.RadioButton()
         Me.rbGuia = New System.Windows.Forms.RadioButton()
+        Me.rbOrder = New System.Windows.Forms.RadioButton()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.sDocDate = New System.Windows.Forms.TextBox()
         Me.btnSave = New System.Windows.Forms.Button()
@@ -88,6 +89,11 @@ Partial Class PCFORC_Create
         Me.rbGuia.Size = New System.Drawing.Size(160, 22)
         Me.rbGuia.TabIndex = 9
         Me.rbGuia.Text = "Shipping Document"
+        Me.rbOrder.Location = New System.Drawing.Point(308, 340)
+        Me.rbOrder.Name = "rbOrder"
+        Me.rbOrder.Size = New System.Drawing.Size(120, 22)
+        Me.rbOrder.TabIndex = 10
+        Me.rbOrder.Text = "Client Order"
         Me.Label4.Location = New System.Drawing.Point(12, 371)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(70, 20)
@@ -112,7 +118,7 @@ Partial Class PCFORC_Create
         '
         Me.CancelButton = Me.btnReturn
         Me.ClientSize = New System.Drawing.Size(784, 440)
-        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.lTitle, Me.Label1, Me.sClient, Me.Label2, Me.sStatus, Me.Grid1, Me.Label3, Me.sTotal, Me.rbInvoice, Me.rbGuia, Me.Label4, Me.sDocDate, Me.btnSave, Me.btnReturn})
+        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.lTitle, Me.Label1, Me.sClient, Me.Label2, Me.sStatus, Me.Grid1, Me.Label3, Me.sTotal, Me.rbInvoice, Me.rbGuia, Me.rbOrder, Me.Label4, Me.sDocDate, Me.btnSave, Me.btnReturn})
         Me.KeyPreview = True
         Me.Name = "PCFORC_Create"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
@@ -132,6 +138,7 @@ Partial Class PCFORC_Create
     Friend WithEvents sTotal As System.Windows.Forms.TextBox
     Friend WithEvents rbInvoice As System.Windows.Forms.RadioButton
     Friend WithEvents rbGuia As System.Windows.Forms.RadioButton
+    Friend WithEvents rbOrder As System.Windows.Forms.RadioButton
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents sDocDate As System.Windows.Forms.TextBox
     Friend WithEvents btnSave As System.Windows.Forms.Button

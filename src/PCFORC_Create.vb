@@ -6,7 +6,8 @@ Imports Apollo.ApolloAPI
 ''' PCFCNF2.R_TEMPNUM (as pcf110 draws it), the quotation's client, reference, salesperson,
 ''' currency and remarks, and its lines (alternatives left out) with A_ORCAM pointing back. Stock
 ''' moves for the products, the totals are calculated (xCalcDocCli) and the quotation becomes
-''' accepted (C). The document is then closed from the invoices list like any other.
+''' accepted (C). The document is then closed from the invoices list like any other. Opened from the
+''' orders list (mModulo "PCFL80") it makes a client order instead (xCreateOrder).
 ''' </summary>
 Public Class PCFORC_Create
     Dim mRecOrc As Integer
@@ -25,6 +26,7 @@ Public Class PCFORC_Create
         lTitle.Text = xLang("Criar Documento a partir do Orçamento ", "Create a document from quotation ", "Crear documento de la oferta ", "Document du devis ") & mOrcam
         sDocDate.Text = Today.ToShortDateString
         rbInvoice.Checked = True
+        rbOrder.Checked = (mModulo = "PCFL80")
         Dim DT As New DataTable("Items")
         For Each c As String In New String() {"Line", "Product", "Description"}
             DT.Columns.Add(c)
@@ -76,6 +78,10 @@ Public Class PCFORC_Create
         End If
         If Trim(mContrib) = "502021535" And (k("AUTORIZA") = "?" Or k("AUTORIZA") = "x") Then
             MsgBox("Orçamento não foi autorizado", MsgBoxStyle.Critical, mSystemName)
+            Exit Sub
+        End If
+        If rbOrder.Checked Then
+            xCreateOrder(mDocDt, k("REF"))
             Exit Sub
         End If
         ' A document may not be dated before the last one.
@@ -224,6 +230,81 @@ Public Class PCFORC_Create
     End Function
 
     Private Sub btnReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReturn.Click
+        Me.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' A client order from the quotation: a PCFECL header with the quotation's client, currency and
+    ''' salesperson, delivery on dPrev, one PCFICL line per PCFITE line, totals by xCalcEncCli; the
+    ''' quotation becomes "C" (accepted). The new order is left in mPointer1/mNumber.
+    ''' </summary>
+    Private Sub xCreateOrder(ByVal dPrev As Date, ByVal xRef As String)
+        ' Quotation header
+        XUSE(fPCFORC, "SHARE")
+        sx_Go(mRecOrc)
+        Dim mCli As String = sx_GetString("K_CLIENT"), mName As String = sx_GetString("K_NAME"), mCont As String = sx_GetString("K_CONTACT")
+        Dim xVend As String = sx_GetString("K_VEND"), xMoeda As String = sx_GetString("K_MOEDA"), xCambio As Double = sx_GetDouble("K_CAMBIO")
+        sx_Close()
+        If xCambio <= 0 Then xCambio = 1
+        ' Next order number
+        XUSE(fPCFECL, "RW")
+        Dim mLast As Double = 0
+        sx_GoTop()
+        Do While sx_Eof() = 0
+            mLast = Math.Max(mLast, Val(sx_GetString("E_NUMBER"))) : sx_Skip(1)
+        Loop
+        mNumber = Format(mLast + 1, "00000000")
+        sx_AppendBlank()
+        sx_Rlock(sx_RecNo())
+        sx_PutString("E_NUMBER", mNumber) : sx_PutString("E_CLIENT", mCli) : sx_PutString("E_NAME", mName)
+        sx_PutString("E_CONTACT", mCont) : sx_PutString("E_VEND", xVend) : sx_PutString("E_MOEDA", xMoeda)
+        sx_PutDouble("E_CAMBIO", xCambio) : sx_PutString("E_ENCNUM", xRef) : sx_PutString("E_STATUS", "A")
+        sx_PutString("E_TAXA", "C") : sx_PutDouble("E_ROUND", IIf(mDec = 0, 2, mDec)) : sx_PutString("E_LOCAL", mArmazemDefeito)
+        sx_PutDateString("E_DATE", Today) : sx_PutDateString("E_PREVISTA", dPrev)
+        sx_PutDouble("E_PRAZO", (dPrev - Today).Days)
+        sx_Commit()
+        mPointer1 = sx_RecNo()
+        sx_Unlock(mPointer1)
+        sx_Close()
+        ' Lines: read the quotation's, then write the order's.
+        Dim s() As String = {"I_PRODUCT", "I_DESC_1", "I_DESC_2", "I_DESC_3", "I_DESC_4", "I_IVA_TP", "I_KM", "I_OBS", "I_PACK", "I_UN"}
+        Dim n() As String = {"I_QUANT", "I_UNIT", "I_DESCT", "I_DESCT2", "I_DESCT3", "I_DESCT4", "I_IVA", "I_CUSTO", "I_ECOVALOR", "I_PRAZOENT"}
+        Dim mLines As New List(Of Object())
+        XUSE(fPCFITE, "SHARE")
+        sx_SetOrder(sx_TagArea("PCFITE1"))
+        sx_Seek(Trim(mOrcam))
+        Do While sx_Eof() = 0 AndAlso Trim(sx_GetString("I_ORCAM")) = Trim(mOrcam)
+            Dim v(s.Length + n.Length - 1) As Object
+            For i As Integer = 0 To s.Length - 1 : v(i) = sx_GetString(s(i)) : Next
+            For i As Integer = 0 To n.Length - 1 : v(s.Length + i) = sx_GetDouble(n(i)) : Next
+            mLines.Add(v)
+            sx_Skip(1)
+        Loop
+        sx_Close()
+        XUSE(fPCFICL, "RW")
+        Dim mLinha As Integer = 0
+        For Each v As Object() In mLines
+            mLinha += 2
+            sx_AppendBlank()
+            sx_Rlock(sx_RecNo())
+            For i As Integer = 0 To s.Length - 1 : sx_PutString(s(i), v(i)) : Next
+            For i As Integer = 0 To n.Length - 1 : sx_PutDouble(n(i), v(s.Length + i)) : Next
+            sx_PutString("I_NUMBER", mNumber) : sx_PutString("I_LINHA", Format(mLinha, "000")) : sx_PutString("I_CLIENT", mCli)
+            sx_PutString("I_VEND", xVend) : sx_PutString("I_MOEDA", xMoeda) : sx_PutDouble("I_CAMBIO", xCambio)
+            sx_PutString("I_TAXA", "C") : sx_PutDouble("I_ROUND", IIf(mDec = 0, 2, mDec)) : sx_PutString("I_STATUS", "A")
+            sx_PutString("I_FLAG", "C") : sx_PutString("I_ENCCLI", xRef) : sx_PutString("I_LOCAL", mArmazemDefeito)
+            sx_PutDateString("I_DATE", Today) : sx_PutDateString("I_PREVISTA", dPrev) : sx_PutDouble("I_DELIVERE", 0)
+            sx_Commit()
+            sx_Unlock(sx_RecNo())
+        Next
+        sx_Close()
+        xCalcEncCli(mNumber)
+        ' The quotation is accepted.
+        XUSE(fPCFORC, "RW")
+        sx_Go(mRecOrc) : sx_Rlock(mRecOrc) : sx_PutString("K_STATUS", "C") : sx_Commit() : sx_Unlock(mRecOrc)
+        sx_Close()
+        mCliCode = mCli : mCliName = mName
+        MsgBox("Order " & mNumber & " created from quotation " & Trim(mOrcam) & " (" & mLines.Count & " items)", MsgBoxStyle.Information, mSystemName)
         Me.Dispose()
     End Sub
 End Class
