@@ -594,7 +594,7 @@ Partial Module RobotNet
             Case "Scanner"
                 If TypeOf mForm Is PCF180_Lista Then
                     xArmGrid(xForm, "Grid1", "Scanner")
-                ElseIf TypeOf mForm Is PCFK80_Lista Then
+                ElseIf TypeOf mForm Is PCFK80_Lista Or TypeOf mForm Is PCFL80_Lista Then
                     xArmGrid(xForm, "Grid1", "Docs")
                 ElseIf TypeOf mForm Is PCF580_Lista Or TypeOf mForm Is PCF590_Lista Then
                     mCallFrom = "C"
