@@ -45,6 +45,7 @@ Partial Public Class PCFK80_Lista
         WindowState = FormWindowState.Maximized
         StatusBar1.BringToFront()
         Refresh()
+        PCFXXX_Not_Implemented_Yet.Show()
         mPointer = 0
         mLast = "K80"
         mInvFilter = "All"
@@ -243,7 +244,10 @@ Partial Public Class PCFK80_Lista
 
         Dim mDone = True
         Grid1.Focus()
+        MsgBox("Sorry. This section is not implemented yet." & vbCrLf & "Options available are show on the following menu", MsgBoxStyle.Exclamation, mSystemName)
+        ContextK80.Show(Me, New Point(300, 300))
         ' The same values as in Load are set again after the menu is shown.
+        mPointer = 0
         mLast = "K80"
         mInvFilter = "All"
         m_next_prg = "PCF180"
