@@ -1,49 +1,138 @@
 Imports System.Reflection
 Imports System.Windows.Forms
 Imports ElteVan
+Imports Infragistics.Win.UltraWinToolbars
 
-''' <summary>Quotations (issue 12): PCFK80_Lista and the screens it opens.</summary>
+''' <summary>
+''' Quotations (issue 12): the list PCFK80_Lista and the screens its pop-up menu and toolbar open,
+''' on a database made by the first start, a client made by PCFCLI_New, two products made by
+''' PCFPRO_Novo and quotations made by PCFL11 from the list. The list keeps the original's
+''' notice (PCFXXX_Not_Implemented_Yet, "not implemented yet" message) and shows its pop-up menu
+''' after every refresh: the tests close the notice and dismiss the menu as the user does, then
+''' choose the menu's items.
+''' </summary>
 <Collection("program")>
 Public Class QuotationTests
 
-    ''' <summary>A database in a new run folder with a client, two products, a salesperson, a
-    ''' supervisor (SUP / SUPPASS) and open quotation Q0000001 (record 1).</summary>
-    Private Shared Sub NewDatabase()
-        Dim dir = NewRunFolder()
-        ' The program's paths end in a backslash, an ordinary character of a file name here.
-        mPath1 = dir & "/DATA\" : mPath2 = dir & "/USER\" : mPath3 = dir & "/SYST\" : mTempFolder = dir & "/TMP\"
-        mPath8 = Path.GetDirectoryName(RepoFile("reports/CR_PCFK70.rpt")) & "/"
-        xSetPath()
+    ''' <summary>First start, login of the first operator (his password is also his supervisor key),
+    ''' client C0000001 and products P0000001 (sale 10, cost 6) and P0000002 (sale 50, cost 30).</summary>
+    Private Shared Sub Start()
+        Dim f = FirstStart()
         Using New Ui()
-            xCreateAllTables()
-        mOper = "ADM" : mDec = 2 : mTab3 = "RW" : mLang = "e" : mContrib = "123456789" : mProdlen = 8
-        Put(fPCFCLI, "C_CLIENT", "C0000001", "C_NAME", "ACME LDA", "C_CLASS", "01", "C_SIN", "500000000", "C_DAYS_PP", 30)
-        Put(fPCFPRO, "P_PRODUCT", "P0000001", "P_NAME", "CABLE 3X2.5", "P_VEN1E", 10, "P_EPMC", 6, "P_IVA", 23, "P_STATUS", "A")
-        Put(fPCFPRO, "P_PRODUCT", "P0000002", "P_NAME", "SWITCH", "P_VEN1E", 50, "P_EPMC", 30, "P_IVA", 23, "P_STATUS", "A")
-        Put(fPCFVEN, "A_CODE", "V1", "A_NAME", "SALES ONE")
-        xPass(Mid("SUPPASS" & Space(8), 1, 8))
-        Put(fPCFOPE, "O_OPER", "SUP", "O_NAME", "SUPERVISOR", "O_AUTH_ENC", "S", "O_PASS_ENC", w_password)
-        Put(fPCFORC, "K_ORCAM", "Q0000001", "K_CLIENT", "C0000001", "K_NAME", "ACME LDA", "K_ORC_DT", Today, "K_STATUS", "A",
-            "K_VALID", 30, "K_MOEDA", "EUR", "K_CAMBIO", 1, "K_VEND", "V1")
+            LogIn(f, Oper, Pass)
+            F180.Dispose() : F180 = Nothing
+            f.Dispose()
+            Dim c As New PCFCLI_New
+            c.Show()
+            c.sCliCode.Text = "C0000001" : c.sCliNm.Text = "ACME LDA" : c.sSin.Text = "500000000"
+            Ui.Raise(c, "btnSave_Click")
+            For Each p In {({"P0000001", "CABLE 3X2.5", "10", "6"}), ({"P0000002", "SWITCH", "50", "30"})}
+                Dim n As New PCFPRO_Novo
+                n.Show()
+                n.sProduct.Text = p(0) : n.sName.Text = p(1) : n.sIVA.Text = "23" : n.sVen1E.Text = p(2) : n.sCusto.Text = p(3)
+                Ui.Raise(n, "btnSave_Click")
+            Next
         End Using
-        mPointer1 = 1 : mNumber = "Q0000001" : mCliCode = "C0000001"
     End Sub
 
-    Private Shared Sub Put(ByVal file As String, ParamArray v() As Object)
-        XUSE(file, "RW")
-        sx_AppendBlank()
-        For i = 0 To v.Length - 1 Step 2
-            If TypeOf v(i + 1) Is Date Then
-                sx_PutDateString(v(i), v(i + 1))
-            ElseIf TypeOf v(i + 1) Is Integer Then
-                sx_PutDouble(v(i), CDbl(v(i + 1)))
-            Else
-                sx_PutString(v(i), v(i + 1))
-            End If
-        Next
-        sx_Commit()
-        sx_Close()
+    ''' <summary>The quotations list as Login1 opens it; its notice is closed and its pop-up menu
+    ''' dismissed each time it shows (Escape).</summary>
+    Private Shared Function List() As PCFK80_Lista
+        Dim l As New PCFK80_Lista
+        AddHandler l.ContextK80.Popup, Sub() l.BeginInvoke(New Action(Sub() Dismiss(l, l.ContextK80)))
+        Using New Ui(Answer(Of Form)(Sub(x) If x.GetType().Name = "PCFXXX_Not_Implemented_Yet" Then x.Close()))
+            l.Show()
+            Dim t = Now.AddSeconds(3)
+            Do While Now < t AndAlso Application.OpenForms.Cast(Of Form)().Any(Function(x) x.GetType().Name = "PCFXXX_Not_Implemented_Yet" AndAlso x.Visible)
+                Application.DoEvents()
+            Loop
+        End Using
+        FK80 = l
+        Return l
+    End Function
+
+    ''' <summary>Closes the pop-up menu as Escape does (Mono's menu tracker), once it is up.</summary>
+    Private Shared Sub Dismiss(ByVal l As Form, ByVal m As Menu)
+        If GetType(Menu).GetField("Wnd", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(m) Is Nothing Then
+            l.BeginInvoke(New Action(Sub() Dismiss(l, m))) : Return
+        End If
+        Dim t = GetType(Menu).GetField("tracker", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(m)
+        t.GetType().GetMethod("Deactivate", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(t, Nothing)
     End Sub
+
+    ''' <summary>An answer for the dialog of type T: what the user does in it.</summary>
+    Private Shared Function Answer(Of T As Form)(ByVal act As Action(Of T)) As Func(Of Form, Boolean)
+        Return Function(f)
+                   If Not TypeOf f Is T Then Return False
+                   act(DirectCast(f, T))
+                   Return True
+               End Function
+    End Function
+
+    ''' <summary>The supervisor's password screen answered with the first operator and a password.</summary>
+    Private Shared Function Supervisor(ByVal pass As String) As Func(Of Form, Boolean)
+        Return Answer(Of PCFSYS_Pede_Password)(Sub(p)
+                                                  p.sOperId.Text = Oper : p.sPass.Text = pass
+                                                  Ui.Raise(p, "btnOK_Click")
+                                                  If p.Visible Then Ui.Raise(p, "btnCancel_Click")
+                                              End Sub)
+    End Function
+
+    ''' <summary>PCFK24_AddItem answered with the next line of q: product, quantity, unit price, discount.</summary>
+    Private Shared Function Lines(ByVal q As Queue(Of String())) As Func(Of Form, Boolean)
+        Return Answer(Of PCFK24_AddItem)(Sub(f)
+                                            Dim v = q.Dequeue()
+                                            f.sProduct.Text = v(0)
+                                            GetType(PCFK24_AddItem).GetMethod("sProduct_KeyDownEvent", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f,
+                                                New Object() {f.sProduct, New AxPOWEREDITLib._DPowerEditEvents_KeyDownEvent(13)})
+                                            f.sQuant.Text = v(1)
+                                            If v(2) <> "" Then f.sUnit.Text = v(2)
+                                            If v(3) <> "" Then f.sDesct1.Text = v(3)
+                                            Ui.Raise(f, "btnSave_Click")
+                                            If f.Visible Then Ui.Raise(f, "btnCancel_Click")
+                                        End Sub)
+    End Function
+
+    ''' <summary>"Add a New Quotation" from the menu: PCFL11 with the client and a reference.</summary>
+    Private Shared Sub NewQuotation(ByVal l As PCFK80_Lista, ByVal ref As String)
+        Using New Ui(Answer(Of PCFL11)(Sub(h)
+                                          h.sClient.Text = "C0000001" : h.sRef.Text = ref
+                                          h.btnSave.PerformClick()   ' PCFL22's handler
+                                      End Sub))
+            l.miAdd.PerformClick()
+        End Using
+    End Sub
+
+    ''' <summary>Arms a menu item and double-clicks the row of quotation num, with these answers.</summary>
+    Private Shared Sub Act(ByVal l As PCFK80_Lista, ByVal item As MenuItem, ByVal num As String, ByVal ParamArray answers() As Func(Of Form, Boolean))
+        item.PerformClick()
+        l.Grid1.Row = RowOf(l, num)
+        Using New Ui(answers)
+            Ui.Raise(l, "Grid1_DoubleClick")
+        End Using
+    End Sub
+
+    Private Shared Function RowOf(ByVal l As PCFK80_Lista, ByVal num As String) As Integer
+        For r = 1 To l.Grid1.Rows.Count - 1
+            If Trim(l.Grid1.GetData(r, 3)) = num Then Return r
+        Next
+        Return -1
+    End Function
+
+    ''' <summary>A new quotation 00000001 with two lines through View Items: 2 x P0000001 and
+    ''' 1 x P0000002 at 10% discount.</summary>
+    Private Shared Function QuotationWithTwoLines() As PCFK80_Lista
+        Start()
+        Dim l = List()
+        NewQuotation(l, "OBRA 12")
+        Dim q As New Queue(Of String())({({"P0000001", "2", "", ""}), ({"P0000002", "1", "", "10"})})
+        Act(l, l.miDetails, "00000001", Lines(q), Answer(Of PCFK23_ListItems)(Sub(i)
+                                                                               Ui.Raise(i, "btnAdd_Click")
+                                                                               Ui.Raise(i, "btnAdd_Click")
+                                                                               Ui.Raise(i, "btnReturn_Click")
+                                                                           End Sub))
+        Return l
+    End Function
 
     Private Shared Function Field(ByVal file As String, ByVal rec As Integer, ByVal name As String) As Object
         XUSE(file, "SHARE")
@@ -62,228 +151,239 @@ Public Class QuotationTests
         Return n
     End Function
 
-    ''' <summary>Answers the supervisor's password screen with SUP and the given password (blank: cancel).</summary>
-    Private Shared Function Supervisor(ByVal pass As String) As Func(Of Form, Boolean)
-        Return Function(f)
-                   Dim p = TryCast(f, PCFSYS_Pede_Password)
-                   If p Is Nothing Then Return False
-                   If pass = "" Then Ui.Raise(p, "btnCancel_Click") : Return True
-                   p.sOperId.Text = "SUP" : p.sPass.Text = pass
-                   Ui.Raise(p, "btnOK_Click")
-                   Return True
-               End Function
-    End Function
+    Private Shared Sub Tool(ByVal l As PCFK80_Lista, ByVal key As String, ByVal ParamArray answers() As Func(Of Form, Boolean))
+        Using New Ui(answers)
+            Ui.Raise(l, "UltraToolbarsManager1_ToolClick", New ToolClickEventArgs(l.MainMenu0K.Tools(key), Nothing))
+        End Using
+    End Sub
 
-    ''' <summary>Closes any report viewer the code opens.</summary>
+    ''' <summary>A click on a status node of the list's navigator.</summary>
+    Private Shared Sub Node(ByVal l As PCFK80_Lista, ByVal text As String)
+        Using New Ui()
+            GetType(PCFK80_Lista).GetMethod("eBar_NodeMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(l,
+                New Object() {EventArgs.Empty, New PureComponents.Navigator.Node With {.Text = text}})
+        End Using
+    End Sub
+
     Private Shared Function CloseReport(ByVal f As Form) As Boolean
-        If TypeOf f Is CRPrint Then f.Close() : Return True
-        Return False
-    End Function
-
-    Private Shared Sub AddItem(ByVal prod As String, ByVal qty As String, Optional ByVal unit As String = "", Optional ByVal disc As String = "")
-        Dim f As New PCFK24_AddItem
-        f.Show()
-        f.sProduct.Text = prod
-        GetType(PCFK24_AddItem).GetMethod("sProduct_KeyDownEvent", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f,
-            New Object() {f.sProduct, New AxPOWEREDITLib._DPowerEditEvents_KeyDownEvent(13)})
-        f.sQuant.Text = qty
-        If unit <> "" Then f.sUnit.Text = unit
-        If disc <> "" Then f.sDesct1.Text = disc
-        Ui.Raise(f, "btnSave_Click")
-        f.Dispose()
-    End Sub
-
-    <Fact>
-    Public Sub QuotationWithItemsHeaderStatusAuthorizationAndTotals()
-        NewDatabase()
-        Using New Ui(Supervisor("SUPPASS"))
-            AddItem("P0000001", "2")
-            AddItem("P0000002", "1", disc:="10")
-        End Using
-        Assert.Equal(2, Count(fPCFITE))
-        ' 2 x 10 + 50 - 10% = 65 without VAT, 23% VAT
-        Assert.Equal(79.95, CDbl(Field(fPCFORC, 1, "#K_TOTLIQ")), 2)
-        Assert.Equal(14.95, CDbl(Field(fPCFORC, 1, "#K_IVA")), 2)
-        ' below cost: without the supervisor nothing is saved, with him the line is
-        Using New Ui(Supervisor(""))
-            AddItem("P0000002", "1", unit:="20")
-        End Using
-        Assert.Equal(2, Count(fPCFITE))
-        Using New Ui(Supervisor("SUPPASS"))
-            AddItem("P0000002", "1", unit:="20")
-        End Using
-        Assert.Equal(3, Count(fPCFITE))
-        Assert.Equal("006", Field(fPCFITE, 3, "I_LINHA"))   ' lines go 002, 004, 006
-
-        ' items: line 1 to 3 units, line 3 deleted: 30 + 45 = 75
-        Using New Ui(Supervisor("SUPPASS"))
-            Dim l As New PCFK23_ListItems
-            l.Show()
-            Assert.Equal(3, l.Grid1.Rows.Count)
-            l.Grid1.CurrentCell = l.Grid1.Rows(0).Cells(1)
-            l.eQuant.Text = "3"
-            Ui.Raise(l, "btnSaveLine_Click")
-            l.Grid1.CurrentCell = l.Grid1.Rows(2).Cells(1)
-            Ui.Raise(l, "btnDelete_Click")
-            Assert.Equal(2, l.Grid1.Rows.Count)
-            Assert.Contains("Net 75.00", l.sTotals.Text)
-            l.Dispose()
-        End Using
-        Assert.Equal(92.25, CDbl(Field(fPCFORC, 1, "#K_TOTLIQ")), 2)
-
-        ' header
-        Using New Ui()
-            Dim h As New PCFK22_OrcHdr_Mod
-            h.Show()
-            Assert.Equal("Q0000001", h.sOrcam.Text)
-            h.sRef.Text = "OBRA 12" : h.sContact.Text = "MR SMITH"
-            Ui.Raise(h, "btnSave_Click")
-        End Using
-        Assert.Equal("OBRA 12", Field(fPCFORC, 1, "K_REF"))
-        Assert.Equal("MR SMITH", Field(fPCFORC, 1, "K_CONTACT"))
-
-        ' authorization: requested, then granted by the supervisor
-        XUSE(fPCFORC, "RW") : sx_Go(1) : sx_PutString("K_AUTORIZA", "?") : sx_Commit() : sx_Close()
-        Using New Ui(Supervisor("SUPPASS"))
-            Dim a As New PCFK32_Autoriza
-            a.Show()
-            Assert.Equal("Requested", a.sAut.Text)
-            Ui.Raise(a, "btnAutoriza_Click")
-        End Using
-        Assert.Equal("S", Field(fPCFORC, 1, "K_AUTORIZA"))
-
-        ' status: sent
-        Using New Ui()
-            mCallFrom = "B"
-            Dim s As New PCFK29_Muda_Situação
-            s.Show()
-            s.sMail.Text = "buyer@acme.test"
-            Ui.Raise(s, "btnOK_Click")
-        End Using
-        Assert.Equal("B", Field(fPCFORC, 1, "K_STATUS"))
-        Assert.Equal("buyer@acme.test", Field(fPCFORC, 1, "K_ML_MAIL"))
-        Assert.Equal("B", Field(fPCFITE, 1, "I_STATUS"))
-
-        ' totals per status
-        Dim t As New PCFK70_Totais
-        t.Show()
-        Assert.Equal(1, CInt(t.Grid1.Rows(1).Cells("Quotations").Value))
-        Assert.Equal(75.0, CDbl(t.Grid1.Rows(5).Cells("Net").Value), 2)
-        t.Dispose()
-    End Sub
-
-    <Fact>
-    Public Sub SpreadsheetExcelFollowUpsReportsAndInvoiceFromQuotation()
-        NewDatabase()
-        Using New Ui(Supervisor("SUPPASS"))
-            AddItem("P0000001", "2")
-            AddItem("P0000002", "1", disc:="10")
-        End Using
-        Using New Ui(AddressOf CloseReport)
-            ' spreadsheet view and the quotation to Excel
-            Dim s As New PCFK30_Spreadsheet
-            s.Show()
-            Assert.Equal("P0000001", Trim(s.FpSpread1.Sheets(0).Cells(0, 1).Value))
-            s.FpSpread1.Sheets(0).Cells(0, 4).Value = 5.0
-            Ui.Raise(s, "btnSave_Click")
-            Assert.Equal(5.0, CDbl(Field(fPCFITE, 1, "#I_QUANT")))
-            Ui.Raise(s, "btnExport_Click")
-            Assert.True(File.Exists("c:\Orçamento.xls"))
-            s.Dispose()
-            Dim x As New PCFK31_Orçamento_Excel
-            x.Show()
-            Ui.Raise(x, "btnExport_Click")
-            Assert.True(File.Exists("c:\Q0000001.xls"))
-            x.Dispose()
-
-            ' follow-ups
-            Dim l As New PCFK40_Lista_FollowUps
-            Using New Ui(Function(f)
-                             Dim a = TryCast(f, PCFK41_Add_FollowUp)
-                             If a Is Nothing Then Return False
-                             a.sObs.Text = "CALLED, WILL DECIDE NEXT WEEK"
-                             Ui.Raise(a, "btnSave_Click")
-                             Return True
-                         End Function)
-                l.Show()
-                Ui.Raise(l, "btnAdd_Click")
-            End Using
-            Assert.Equal(1, l.Grid1.Rows.Count)
-            Assert.Equal("CALLED, WILL DECIDE NEXT WEEK", l.Grid1.Rows(0).Cells("Remarks").Value)
-            l.Dispose()
-
-            ' reports: items and status
-            Dim r33 As New PCFMAP_K33_Itens_Orçamentos
-            r33.Show()
-            Ui.Raise(r33, "btnPrint_Click")
-            Assert.Equal(mPath8 & "CR_PCFK33.rpt", mReport)
-            sx_Use(mTempFolder & "T0000K33", "T33", OPEN_READONLY, SDEFOX)
-            Assert.Equal(2, sx_RecCount())
-            sx_Close()
-            Dim r34 As New PCFMAP_K34_Status_Orçamentos
-            r34.Show()
-            Ui.Raise(r34, "btnPrint_Click")
-            sx_Use(mTempFolder & "T0000K34", "T34", OPEN_READONLY, SDEFOX)
-            Assert.Equal(1, sx_RecCount())
-            sx_Close()
-
-            ' invoice from the quotation: the invoices list offers it through PCF132_Copy_Orçamento
-            mCallFrom = "Create" : mOrcam = ""
-            Dim q As New PCF132_Copy_Orçamento
-            Using New Ui(Function(f) TypeOf f Is PCFORC_Create AndAlso Close(f))
-                q.Show()
-                Ui.Raise(q, "btnSave_Click")
-            End Using
-            Assert.Equal("Q0000001", mOrcam)
-            q.Dispose()
-            Dim c As New PCFORC_Create
-            c.Show()
-            Ui.Raise(c, "btnSave_Click")
-        End Using
-        Assert.Equal("ZZ000001", mNumber)
-        Assert.Equal("F", Field(fPCFFCT, 1, "F_TYPE"))
-        Assert.Equal(116.85, CDbl(Field(fPCFFCT, 1, "#F_TOTLIQ")), 2)   ' 5 x 10 + 45, VAT 23%
-        Assert.Equal(2, Count(fPCFMOV))
-        Assert.Equal("Q0000001", Field(fPCFMOV, 2, "A_ORCAM"))
-        Assert.Equal("C", Field(fPCFORC, 1, "K_STATUS"))
-    End Sub
-    <Fact>
-    Public Sub ListFiltersPrintsAndRecalculatesQuotations()
-        NewDatabase()
-        Using New Ui(Supervisor("SUPPASS"))
-            AddItem("P0000001", "2")
-        End Using
-        Put(fPCFORC, "K_ORCAM", "Q0000002", "K_CLIENT", "C0000001", "K_NAME", "ACME LDA", "K_ORC_DT", Today, "K_STATUS", "X")
-        Using New Ui(AddressOf CloseReport, Function(f) f.GetType().Name = "PCFXXX_Not_Implemented_Yet" AndAlso f.Visible AndAlso Close(f))
-            Dim l As New PCFK80_Lista
-            l.Show()
-            Assert.Equal(3, l.Grid1.Rows.Count)
-            ' the navigator's status nodes filter the list
-            Dim n As New PureComponents.Navigator.Node With {.Text = "Not Accepted"}
-            GetType(PCFK80_Lista).GetMethod("eBar_NodeMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(l, New Object() {EventArgs.Empty, n})
-            Assert.Equal("X", mOrcFilter)
-            Assert.Equal(2, l.Grid1.Rows.Count)
-            Assert.Equal("Q0000002", Trim(l.Grid1.GetData(1, 3)))
-            n.Text = "All"
-            GetType(PCFK80_Lista).GetMethod("eBar_NodeMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(l, New Object() {EventArgs.Empty, n})
-            Assert.Equal(3, l.Grid1.Rows.Count)
-            ' print the first quotation (form without discounts), then recalculate it
-            Dim r = If(Trim(l.Grid1.GetData(1, 3)) = "Q0000001", 1, 2)
-            l.Grid1.Row = r
-            mGridActive = True : mFunction = "Print Orc 2"
-            Ui.Raise(l, "Grid1_DoubleClick")
-            Assert.Equal(mPath8 & "CR_PCFK71_Por.rpt", mReport)
-            Assert.True(File.Exists(mTempFolder & "F0000ORC.DBF"))
-            l.Grid1.Row = r
-            mGridActive = True : mFunction = "Recalc"
-            Ui.Raise(l, "Grid1_DoubleClick")
-            Assert.Equal(24.6, CDbl(mTotComIva), 2)
-            l.Dispose()
-        End Using
-    End Sub
-
-    Private Shared Function Close(ByVal f As Form) As Boolean
+        If Not TypeOf f Is CRPrint Then Return False
         f.Close()
         Return True
     End Function
+
+    <Fact>
+    Public Sub ListAndFilterQuotations()
+        Start()
+        Dim l = List()
+        NewQuotation(l, "OBRA 12")
+        NewQuotation(l, "OBRA 13")
+        Assert.Equal(3, l.Grid1.Rows.Count)
+        Assert.Equal("OBRA 13", Field(fPCFORC, 2, "K_REF"))
+        Act(l, l.miStatX, "00000002", Answer(Of PCFK29_Muda_Situação)(Sub(s) Ui.Raise(s, "btnOK_Click")))
+        ' the navigator's status nodes filter the list
+        Node(l, "Not Accepted")
+        Assert.Equal("X", mOrcFilter)
+        Assert.Equal(2, l.Grid1.Rows.Count)
+        Assert.Equal("00000002", Trim(l.Grid1.GetData(1, 3)))
+        Node(l, "Open")
+        Assert.Equal("00000001", Trim(l.Grid1.GetData(1, 3)))
+        Node(l, "All")
+        Assert.Equal(3, l.Grid1.Rows.Count)
+        ' by number
+        Using New Ui()
+            l.miSeqNum.PerformClick()
+        End Using
+        Assert.Equal("00000001", Trim(l.Grid1.GetData(1, 3)))
+        Assert.Equal("00000002", Trim(l.Grid1.GetData(2, 3)))
+        l.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub NewQuotationItemsHeaderStatusAuthorizationAndTotals()
+        Dim l = QuotationWithTwoLines()
+        Assert.Equal(2, Count(fPCFITE))
+        ' items: line 1 to 3 units: 3 x 10 + 45 = 75 without VAT
+        Dim mTotals = ""
+        Act(l, l.miDetails, "00000001", Answer(Of PCFK23_ListItems)(Sub(i)
+                                                                     i.Grid1.CurrentCell = i.Grid1.Rows(0).Cells(1)
+                                                                     i.eQuant.Text = "3"
+                                                                     Ui.Raise(i, "btnSaveLine_Click")
+                                                                     mTotals = i.sTotals.Text
+                                                                     Ui.Raise(i, "btnReturn_Click")
+                                                                 End Sub))
+        Assert.Contains("Net 75.00", mTotals)
+        Assert.Equal(92.25, CDbl(Field(fPCFORC, 1, "#K_TOTLIQ")), 2)
+        ' header
+        Act(l, l.miHeader, "00000001", Answer(Of PCFK22_OrcHdr_Mod)(Sub(h)
+                                                                     h.sContact.Text = "MR SMITH"
+                                                                     Ui.Raise(h, "btnSave_Click")
+                                                                 End Sub))
+        Assert.Equal("MR SMITH", Field(fPCFORC, 1, "K_CONTACT"))
+        Assert.Equal("OBRA 12", Field(fPCFORC, 1, "K_REF"))
+        ' authorization: requested, then granted with the supervisor's key
+        Act(l, l.miPedeAuto, "00000001")
+        Assert.Equal("?", Field(fPCFORC, 1, "K_AUTORIZA"))
+        Dim mAut = ""
+        Act(l, l.miProcAuto, "00000001", Supervisor(Pass), Answer(Of PCFK32_Autoriza)(Sub(a)
+                                                                                        mAut = a.sAut.Text
+                                                                                        Ui.Raise(a, "btnAutoriza_Click")
+                                                                                    End Sub))
+        Assert.Equal("Requested", mAut)
+        Assert.Equal("S", Field(fPCFORC, 1, "K_AUTORIZA"))
+        ' status: sent
+        Act(l, l.miStatB, "00000001", Answer(Of PCFK29_Muda_Situação)(Sub(s)
+                                                                       s.sMail.Text = "buyer@acme.test"
+                                                                       Ui.Raise(s, "btnOK_Click")
+                                                                   End Sub))
+        Assert.Equal("B", Field(fPCFORC, 1, "K_STATUS"))
+        Assert.Equal("buyer@acme.test", Field(fPCFORC, 1, "K_ML_MAIL"))
+        Assert.Equal("B", Field(fPCFITE, 1, "I_STATUS"))
+        ' totals per status (row 1: B, row 5: all)
+        Dim n = 0, net = 0.0
+        Using New Ui(Answer(Of PCFK70_Totais)(Sub(t)
+                                                 n = CInt(t.Grid1.Rows(1).Cells("Quotations").Value)
+                                                 net = CDbl(t.Grid1.Rows(5).Cells("Net").Value)
+                                                 Ui.Raise(t, "btnReturn_Click")
+                                             End Sub))
+            l.miTotais.PerformClick()
+        End Using
+        Assert.Equal(1, n)
+        Assert.Equal(75.0, net, 2)
+        l.Dispose()
+    End Sub
+
+    ''' <summary>Totals: quantity x price less the discount, VAT on the net, cost; a line below cost
+    ''' needs the supervisor's key, and once he gave it on the items screen it stays in force there.</summary>
+    <Fact>
+    Public Sub QuotationTotalsRules()
+        Dim l = QuotationWithTwoLines()
+        ' 2 x 10 + 50 less 10% = 65 without VAT, VAT 23% 14.95, cost 2 x 6 + 30
+        Assert.Equal(79.95, CDbl(Field(fPCFORC, 1, "#K_TOTLIQ")), 2)
+        Assert.Equal(14.95, CDbl(Field(fPCFORC, 1, "#K_IVA")), 2)
+        Assert.Equal(42.0, CDbl(Field(fPCFORC, 1, "#K_TOTCUSTO")), 2)
+        Dim q As New Queue(Of String())({({"P0000002", "1", "20", ""}), ({"P0000002", "1", "20", ""})})
+        Dim keys As New Queue(Of String)({"WRONG", Pass})
+        Dim asked = 0, nRefused = 0, mTotals = ""
+        Act(l, l.miDetails, "00000001", Lines(q),
+            Answer(Of PCFSYS_Pede_Password)(Sub(p)
+                                               asked += 1
+                                               p.sOperId.Text = Oper : p.sPass.Text = If(keys.Count > 0, keys.Dequeue(), "")
+                                               Ui.Raise(p, "btnOK_Click")
+                                               If p.Visible Then Ui.Raise(p, "btnCancel_Click")
+                                           End Sub),
+            Answer(Of PCFK23_ListItems)(Sub(i)
+                                           Ui.Raise(i, "btnAdd_Click")          ' 20 below the cost 30, wrong key: not saved
+                                           nRefused = i.Grid1.Rows.Count
+                                           Ui.Raise(i, "btnAdd_Click")          ' the supervisor's key: saved
+                                           i.Grid1.CurrentCell = i.Grid1.Rows(0).Cells(1)
+                                           i.eUnit.Text = "5"                   ' below the cost 6: his key still in force
+                                           Ui.Raise(i, "btnSaveLine_Click")
+                                           mTotals = i.sTotals.Text
+                                           Ui.Raise(i, "btnReturn_Click")
+                                       End Sub))
+        Assert.Equal(2, nRefused)
+        Assert.Equal(2, asked)
+        Assert.Equal(3, Count(fPCFITE))
+        Assert.Equal("006", Field(fPCFITE, 3, "I_LINHA"))      ' lines go 002, 004, 006
+        Assert.Equal(5.0, CDbl(Field(fPCFITE, 1, "#I_UNIT")))
+        ' 2 x 5 + 45 + 20 = 75 without VAT, cost 12 + 30 + 30
+        Assert.Contains("Net 75.00", mTotals)
+        Assert.Contains("Cost 72.00", mTotals)
+        ' Recalculate from the list gives the same
+        Using New Ui()
+            l.miRecalc.PerformClick()
+            l.Grid1.Row = RowOf(l, "00000001")
+            Ui.Raise(l, "Grid1_DoubleClick")
+        End Using
+        Assert.Equal(92.25, CDbl(mTotComIva), 2)
+        l.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub SpreadsheetExcelAndClientHistory()
+        Dim l = QuotationWithTwoLines()
+        Dim mProd = ""
+        Act(l, l.miAjusta, "00000001", Answer(Of PCFK30_Spreadsheet)(Sub(s)
+                                                                      mProd = Trim(s.FpSpread1.Sheets(0).Cells(0, 1).Value)
+                                                                      s.FpSpread1.Sheets(0).Cells(0, 4).Value = 5.0
+                                                                      Ui.Raise(s, "btnSave_Click")
+                                                                      Ui.Raise(s, "btnExport_Click")
+                                                                      Ui.Raise(s, "btnReturn_Click")
+                                                                  End Sub))
+        Assert.Equal("P0000001", mProd)
+        Assert.Equal(5.0, CDbl(Field(fPCFITE, 1, "#I_QUANT")))
+        Assert.True(File.Exists("c:\Orçamento.xls"))
+        Act(l, l.miExcelCabos, "00000001", Answer(Of PCFK31_Orçamento_Excel)(Sub(x)
+                                                                              Ui.Raise(x, "btnExport_Click")
+                                                                              Ui.Raise(x, "btnReturn_Click")
+                                                                          End Sub))
+        Assert.True(File.Exists("c:\00000001.xls"))
+        ' the client's quotations (Reports, Quotations)
+        Tool(l, "miPrtOrc", AddressOf CloseReport, Answer(Of PCFMAP_K32_Orçamentos)(Sub(r)
+                                                                                       r.sCliCode.Text = "C0000001"
+                                                                                       Ui.Raise(r, "btnPrint_Click")
+                                                                                   End Sub))
+        Assert.Equal(mPath8 & "CR_PCFK32.rpt", mReport)
+        sx_Use(mTempFolder & "T0000K32", "T32", OPEN_READONLY, SDEFOX)
+        Assert.Equal(1, sx_RecCount())
+        sx_Close()
+        l.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub FollowUpsAddedAndListed()
+        Start()
+        Dim l = List()
+        NewQuotation(l, "OBRA 12")
+        Dim rows = 0, mRemark = ""
+        Act(l, l.miFollowUp, "00000001",
+            Answer(Of PCFK41_Add_FollowUp)(Sub(a)
+                                              a.sObs.Text = "CALLED, WILL DECIDE NEXT WEEK"
+                                              Ui.Raise(a, "btnSave_Click")
+                                          End Sub),
+            Answer(Of PCFK40_Lista_FollowUps)(Sub(f)
+                                                 Ui.Raise(f, "btnAdd_Click")
+                                                 rows = f.Grid1.Rows.Count
+                                                 If rows > 0 Then mRemark = f.Grid1.Rows(0).Cells("Remarks").Value
+                                                 Ui.Raise(f, "btnReturn_Click")
+                                             End Sub))
+        Assert.Equal(1, rows)
+        Assert.Equal("CALLED, WILL DECIDE NEXT WEEK", mRemark)
+        Assert.Equal("00000001", Field(fPCFFLU, 1, "F_ORCAM"))
+        l.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub ItemAndStatusReportsAndInvoiceFromQuotation()
+        Dim l = QuotationWithTwoLines()
+        Tool(l, "miPrtItemsOrc", AddressOf CloseReport, Answer(Of PCFMAP_K33_Itens_Orçamentos)(Sub(r) Ui.Raise(r, "btnPrint_Click")))
+        Assert.Equal(mPath8 & "CR_PCFK33.rpt", mReport)
+        sx_Use(mTempFolder & "T0000K33", "T33", OPEN_READONLY, SDEFOX)
+        Assert.Equal(2, sx_RecCount())
+        sx_Close()
+        Tool(l, "miPrtStatusOrc", AddressOf CloseReport, Answer(Of PCFMAP_K34_Status_Orçamentos)(Sub(r) Ui.Raise(r, "btnPrint_Click")))
+        Assert.Equal(mPath8 & "CR_PCFK34.rpt", mReport)
+        sx_Use(mTempFolder & "T0000K34", "T34", OPEN_READONLY, SDEFOX)
+        Assert.Equal(1, sx_RecCount())
+        sx_Close()
+        l.Dispose()
+        ' the invoices list offers an invoice from a quotation (PCF132_Copy_Orçamento, PCFORC_Create)
+        Using New Ui(Answer(Of PCFORC_Create)(Sub(c) Ui.Raise(c, "btnSave_Click")),
+                     Answer(Of PCF132_Copy_Orçamento)(Sub(q)
+                                                          Ui.Raise(q, "btnSave_Click")
+                                                          Ui.Raise(q, "btnReturn_Click")
+                                                      End Sub))
+            F180 = New PCF180_Lista
+            F180.Show()
+            Ui.Raise(F180, "mxAddFromOrc_Click")
+        End Using
+        F180.Dispose() : F180 = Nothing
+        Assert.Equal("00000001", Trim(mOrcam))
+        Assert.Equal(1, Count(fPCFFCT))
+        Assert.Equal("F", Field(fPCFFCT, 1, "F_TYPE"))
+        Assert.Equal(79.95, CDbl(Field(fPCFFCT, 1, "#F_TOTLIQ")), 2)
+        Assert.Equal(2, Count(fPCFMOV))
+        Assert.Equal("00000001", Field(fPCFMOV, 2, "A_ORCAM"))
+        Assert.Equal("C", Field(fPCFORC, 1, "K_STATUS"))
+    End Sub
 End Class
