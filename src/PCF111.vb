@@ -144,7 +144,7 @@ Public Class PCF111
 
         mCliCode = mCliCode
         mCliName = mName
-        Me.Dispose()
+        Me.Hide()
 
         mPointer1 = 0
         Dim pcf110Frm As New pcf110()

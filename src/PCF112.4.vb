@@ -292,7 +292,7 @@ Partial Public Class PCF112
 
     Private Sub btnItems_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnItems.Click
         ' This form is disposed before PCF120 opens, so closing PCF120 does not return here.
-        Me.Dispose()
+        Me.Hide()
 
         Dim oForm As New PCF120
         oForm.ShowDialog()

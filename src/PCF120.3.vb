@@ -7,7 +7,7 @@ Partial Public Class PCF120
     Private Sub btnHeader_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHeader.Click
         ' This screen is disposed before the header dialog opens, so closing PCF112 does not
         ' return to this list.
-        Me.Dispose()
+        Me.Hide()
         Dim F_PCFCNF0 As New PCF112
         F_PCFCNF0.ShowDialog()
 

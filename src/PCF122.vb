@@ -248,6 +248,8 @@ Public Class PCF122
 
         ' Regional detection is off so these fields use mDecSym, mDecSep and mDec rather than the
         ' machine's settings.
+        ' The numeric edits start at zero (their numeric mode was kept in the ActiveX state).
+        For Each xc As Control In New Control() {sQuant, sUnit, sCusto, sDesct1, sDesct2, sDesct3, sDesct4} : xc.Text = "0" : Next
         sUnit.NumberDetectRegionalOptions = False
         sUnit.NumberDigitGroupingSymbol = "~"
         sUnit.NumberDecimalSymbol = mDecSym
