@@ -1,0 +1,306 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports ElteVan
+Imports CrystalDecisions.Shared
+
+''' <summary>Invoicing (issue 10): the PCF180 list and the document screens it opens.</summary>
+<Collection("program")>
+Public Class InvoiceTests
+    Private Const Flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
+
+    ''' <summary>A new database, ADM logged in (the list PCF180 open), two clients made with
+    ''' PCFCLI_New and two products with PCFPRO_Novo (CABLE 10.00, cost 6; SWITCH 50.00, cost 30; VAT 23%).</summary>
+    Private Shared Function Start() As PCF180_Lista
+        Dim f = FirstStart()
+        Using New Ui()
+            LogIn(f, Oper, Pass)
+            For Each c In {({"C0001", "ACME TRADING LTD", "500100200"}), ({"C0002", "BETA STORES PLC", "500300400"})}
+                Dim n As New PCFCLI_New
+                n.Show() : n.sCliCode.Text = c(0) : n.sCliNm.Text = c(1) : n.sSin.Text = c(2)
+                Ui.Raise(n, "btnSave_Click")
+            Next
+            For Each p In {({"P0000001", "CABLE 3X2.5", "10", "6"}), ({"P0000002", "SWITCH", "50", "30"})}
+                Dim n As New PCFPRO_Novo
+                n.Show() : n.sProduct.Text = p(0) : n.sName.Text = p(1) : n.sVen1E.Text = p(2) : n.sCusto.Text = p(3) : n.sIVA.Text = "23"
+                Ui.Raise(n, "btnSave_Click")
+            Next
+        End Using
+        Return F180
+    End Function
+
+    ''' <summary>The header screen pcf110 of a new document of type tp for a client; Proceed opens
+    ''' the items screen, which is left at once. Returns the header's record number.</summary>
+    Private Shared Function NewDoc(tp As String, cli As String) As Integer
+        mDocTp = tp : mStockTp = "N" : mPointer1 = 0 : mCliCode = cli
+        Dim h As New pcf110
+        Using New Ui(AddressOf Quit)
+            h.Show()
+            Ui.Raise(h, "btnSave_Click")
+        End Using
+        h.Dispose()
+        Return CInt(mPointer1)
+    End Function
+
+    Private Shared Function Quit(x As Form) As Boolean
+        If TypeOf x IsNot PCF120 Then Return False
+        x.Dispose()
+        Return True
+    End Function
+
+    ''' <summary>Answers the unlock key the credit limit asks for with the first operator.</summary>
+    Private Shared Function Key(x As Form) As Boolean
+        Dim p = TryCast(x, PCFSYS_Pede_Password)
+        If p Is Nothing Then Return False
+        p.sOperId.Text = Oper : p.sPass.Text = Pass
+        Ui.Raise(p, "btnOK_Click")
+        Return True
+    End Function
+
+    ''' <summary>PCF122: product code and Enter, quantity, first discount, Save.</summary>
+    Private Shared Sub AddItem(rec As Integer, prod As String, qty As String, Optional disc As String = "", Optional vat As String = "")
+        mPointer1 = rec
+        Dim f As New PCF122
+        f.Show()
+        f.sProduct.Text = prod
+        GetType(PCF122).GetMethod("sProduct_KeyDownEvent", Flags).Invoke(f, New Object() {f.sProduct, New AxPOWEREDITLib._DPowerEditEvents_KeyDownEvent(13)})
+        f.sQuant.Text = qty
+        If disc <> "" Then f.sDesct1.Text = disc
+        If vat <> "" Then f.sTaxaIva.EditText = vat
+        Using New Ui(AddressOf Key)
+            Ui.Raise(f, "btnSave_Click")
+        End Using
+        f.Dispose()
+    End Sub
+
+    Private Shared Function Grid(l As PCF180_Lista) As C1.Win.C1FlexGrid.C1FlexGrid
+        Return GetType(PCF180_Lista).GetProperty("Grid1", Flags).GetValue(l)
+    End Function
+
+    ''' <summary>Runs a list action (mFunction) on the row showing document num, as the menu and Enter do.</summary>
+    Private Shared Sub ListDo(l As PCF180_Lista, func As String, num As String, ParamArray answers() As Func(Of Form, Boolean))
+        Dim g = Grid(l)
+        Dim r = Enumerable.Range(1, g.Rows.Count - 1).First(Function(i) Trim(g.GetData(i, 4)) = num)
+        g.Row = r
+        mFunction = func : mGridActive = True
+        Using New Ui(answers)
+            GetType(PCF180_Lista).GetMethod("xDecideWhatToDo", Flags).Invoke(l, Nothing)
+        End Using
+    End Sub
+
+    Private Shared Sub Refresh(l As PCF180_Lista, Optional node As String = "All")
+        GetType(PCF180_Lista).GetMethod("eBar_NodeMouseClick", Flags).Invoke(l, New Object() {EventArgs.Empty, New PureComponents.Navigator.Node With {.Text = node}})
+    End Sub
+
+    Private Shared Function Status(l As PCF180_Lista) As String
+        Return l.StatusBar1.Panels("SysName").Text
+    End Function
+
+    Private Shared Function Field(rec As Integer, name As String) As Object
+        XUSE(fPCFFCT, "SHARE")
+        sx_Go(rec)
+        Dim v As Object = If(name.StartsWith("#"), CObj(sx_GetDouble(name.Substring(1))), Trim(sx_GetString(name)))
+        sx_Close()
+        Return v
+    End Function
+
+    Private Shared Function Lines(num As String) As Integer
+        XUSE(fPCFMOV, "SHARE")
+        sx_SetOrder(sx_TagArea("PCFMOVB"))
+        sx_Seek("2" & num)
+        Dim n = 0
+        Do While sx_Eof() = 0 AndAlso Trim(sx_GetString("A_NUMBER")) = num AndAlso sx_GetString("A_TYPE") = "2"
+            n += 1 : sx_Skip(1)
+        Loop
+        sx_Close()
+        Return n
+    End Function
+
+    ''' <summary>The invoice of ACME: 2 cables at 10.00 and a switch at 50.00 less 10%, closed from the
+    ''' items screen (Save, Yes), which gives it its permanent number.</summary>
+    Private Shared Function AcmeInvoice(l As PCF180_Lista) As Integer
+        Dim rec = NewDoc("F", "C0001")
+        AddItem(rec, "P0000001", "2")
+        AddItem(rec, "P0000002", "1", "10")
+        Refresh(l)
+        ListDo(l, "View Items", Field(rec, "F_NUMBER"), Function(x)
+                                                          If TypeOf x IsNot PCF120 Then Return False
+                                                          Ui.Raise(x, "btnSave_Click") : x.Dispose()
+                                                          Return True
+                                                      End Function)
+        Refresh(l)
+        Return rec
+    End Function
+
+    <Fact>
+    Public Sub NewInvoiceWithTwoItemsIsTotalledTaxedClosedAndListed()
+        Dim l = Start()
+        Dim rec = AcmeInvoice(l)
+        ' 2 x 10 + 50 - 10% = 65.00 without VAT, 23% VAT 14.95, 79.95 with it
+        Assert.Equal(79.95, CDbl(Field(rec, "#F_TOTLIQ")), 2)
+        Assert.Equal(14.95, CDbl(Field(rec, "#F_IVA")), 2)
+        Assert.Equal("B", Field(rec, "F_STATUS"))
+        Dim num As String = Field(rec, "F_NUMBER")
+        Assert.StartsWith("F", num)
+        Assert.Equal(2, Lines(num))
+        Assert.Equal("1 documents shown, total 79.95", Status(l))
+        Assert.Equal(num, Trim(Grid(l).GetData(1, 4)))
+
+        ' an item with no product: Enter says so; with VAT zero and no reason it is refused
+        Dim r2 = NewDoc("F", "C0001")
+        mPointer1 = r2
+        Dim f As New PCF122
+        f.Show()
+        Using New Ui()
+            GetType(PCF122).GetMethod("sProduct_KeyDownEvent", Flags).Invoke(f, New Object() {f.sProduct, New AxPOWEREDITLib._DPowerEditEvents_KeyDownEvent(13)})
+            Assert.False(f.sProduct.Enabled)    ' "Item without Product Code.": a free line is opened
+            Assert.True(f.sDesc1.Enabled)
+            f.sTaxaIva.EditText = "0"
+            Ui.Raise(f, "btnSave_Click")
+            Assert.True(f.btnSave.Enabled)      ' "VAT rete zero - Indicate reason, please.": not saved
+        End Using
+        f.Dispose()
+        Assert.Equal(0, Lines(Field(r2, "F_NUMBER")))
+    End Sub
+
+    <Fact>
+    Public Sub ListFiltersByTypeClientAndDateWithTotalsInTheStatusBar()
+        Dim l = Start()
+        AcmeInvoice(l)
+        Dim g = NewDoc("G", "C0002")
+        AddItem(g, "P0000001", "1")
+        Refresh(l)
+        Assert.Equal("2 documents shown, total 92.25", Status(l))   ' 79.95 + 12.30
+        Refresh(l, "Invoices")
+        Assert.Equal("1 documents shown, total 79.95", Status(l))
+        Refresh(l, "Shipping Documents")
+        Assert.Equal("1 documents shown, total 12.30", Status(l))
+        Assert.Equal("G", Trim(Grid(l).GetData(1, 1)))
+        Refresh(l)
+        ' by client: the search puts the list in client order from that client's first document
+        Using New Ui(Function(x)
+                         Dim s = TryCast(x, PCFL85_Pesquisa_Cliente)
+                         If s Is Nothing Then Return False
+                         s.tbCode.Text = "C0002" : Ui.Raise(s, "btnOK_Click")
+                         Return True
+                     End Function)
+            Ui.Raise(l, "mxFindCli_Click")
+        End Using
+        Assert.Equal("C0002", Trim(Grid(l).GetData(1, 2)))
+        Assert.Equal("1 documents shown, total 12.30", Status(l))
+        ' by date: date order again, newest last
+        Ui.Raise(l, "mxSeqDate_Click")
+        Assert.Equal("2 documents shown, total 92.25", Status(l))
+        Assert.Equal(Today.ToString("dd/MM/yyyy"), Trim(Grid(l).GetData(1, 3)))
+    End Sub
+
+    <Fact>
+    Public Sub PaymentOfTheInvoiceClearsTheClientBalance()
+        Dim l = Start()
+        Dim rec = AcmeInvoice(l)
+        Assert.Equal(79.95, CDbl(xBalance("C0001")), 2)
+        ListDo(l, "Payment", Field(rec, "F_NUMBER"), Function(x)
+                                                        If TypeOf x IsNot PCF140_Register_Payment Then Return False
+                                                        Ui.Raise(x, "btnSave_Click")
+                                                        Return True
+                                                    End Function)
+        Assert.Equal(0, CDbl(xBalance("C0001")), 2)
+    End Sub
+
+    <Fact>
+    Public Sub InvoicePrintsAloneAndInASeriesAndTheTotalsGraphCountsIt()
+        Dim l = Start()
+        Dim rec = AcmeInvoice(l)
+        Dim num As String = Field(rec, "F_NUMBER")
+        Dim out As New List(Of String)
+        Dim viewer = Function(x As Form)
+                         If TypeOf x IsNot CRPrint Then Return False
+                         Dim csv = Path.Combine(Path.GetTempPath(), "inv-" & Guid.NewGuid().ToString("N") & ".csv")
+                         DirectCast(x, CRPrint).oRpt.ExportToDisk(ExportFormatType.CharacterSeparatedValues, csv)
+                         out.AddRange(File.ReadAllLines(csv))
+                         x.Close()
+                         Return True
+                     End Function
+        File.WriteAllBytes(mPath1 & "Logo.jpg", {})   ' the company logo the viewer asks for
+        ListDo(l, "Print Fact", num)
+        Using New Ui(viewer)
+            Ui.Raise(l, "btnPrint_Click")
+        End Using
+        Assert.Contains(out, Function(s) s.StartsWith("Invoice," & num) AndAlso s.Contains("ACME TRADING LTD"))
+        Assert.Equal(2, out.Where(Function(s) s.StartsWith(num & ",")).Count())
+        out.Clear()
+        Dim p As New PCF129_Imprime_Serie_Invoices
+        p.Show()
+        p.sFrom.Text = num : p.sTo.Text = num : p.sCopys.Text = "1"
+        Using New Ui(viewer)
+            Ui.Raise(p, "btnPrint_Click")
+        End Using
+        p.Dispose()
+        Assert.Contains(out, Function(s) s.Contains(num))
+        ' the totals graph: this year's sales are the invoice's 65.00 without VAT
+        Dim gr As New PCFGRA_182_Total_Invoices
+        gr.Show()
+        Ui.Raise(gr, "btnCalcula_Click")
+        Assert.Contains(65.0, GraphValues(gr))
+        gr.Dispose()
+    End Sub
+
+    Private Shared Function GraphValues(f As Form) As List(Of Double)
+        Dim v As New List(Of Double)
+        For Each c In f.Controls.Find("Chart1", True)
+            For Each s In CType(c, Object).Series
+                For Each pt In s.Points
+                    v.Add(Math.Round(CDbl(pt.YValues(0)), 2))
+                Next
+            Next
+        Next
+        Return v
+    End Function
+
+    <Fact>
+    Public Sub CancelledDocumentIsMarkedAndACopyGetsItsItems()
+        Dim l = Start()
+        Dim rec = AcmeInvoice(l)
+        Dim num As String = Field(rec, "F_NUMBER")
+        ' copy: a new open document of the same client with the same lines
+        ListDo(l, "Copy", num, Function(x)
+                                   If TypeOf x IsNot PCF141_Copy_Doc Then Return False
+                                   DirectCast(x, PCF141_Copy_Doc).sNewNumber.Text = "F2699999"
+                                   DirectCast(x, PCF141_Copy_Doc).sNewInvoiceDate.Text = Today.ToString("dd/MM/yyyy")
+                                   Ui.Raise(x, "btnSave_Click")
+                                   Return True
+                               End Function)
+        Refresh(l)
+        Assert.StartsWith("2 documents shown", Status(l))
+        Dim copy = "F2699999"
+        Assert.Equal(2, Lines(copy))
+        ' cancel the original
+        ListDo(l, "Anula", num, Function(x)
+                                    If TypeOf x IsNot PCF113_Cancel_Document Then Return False
+                                    DirectCast(x, PCF113_Cancel_Document).sMotivo.Text = "WRONG CLIENT"
+                                    Ui.Raise(x, "btnOK_Click")
+                                    Return True
+                                End Function, AddressOf Key)
+        Assert.Equal("D", Field(rec, "F_STATUS"))
+    End Sub
+
+    <Fact>
+    Public Sub ItemRulesDiscountsCompoundTaxIsAddedOrIncludedAndRounded()
+        mDec = 2
+        ' 3 x 12.50 less 10% then 5%: 32.06 net, 7.37 VAT at 23%
+        Assert.Equal(32.06, CDbl(xCalcItem(3, 12.5, 10, 5, 0, 0, "+", 23, "GBP", 1)), 2)
+        Assert.Equal(37.5, CDbl(mGross), 2)
+        Assert.Equal(5.44, CDbl(mDesctAmt), 2)
+        Assert.Equal(7.37, CDbl(mIvaAmt), 2)
+        Assert.Equal(10.69, CDbl(mUnitAfterDiscount), 2)
+        ' tax included: 123.00 with 23% VAT is 100.00 + 23.00
+        Assert.Equal(100.0, CDbl(xCalcItem(1, 123, 0, 0, 0, 0, "-", 23, "GBP", 1)), 2)
+        Assert.Equal(23.0, CDbl(mIvaAmt), 2)
+        Assert.Equal(123.0, CDbl(mValComIva), 2)
+        ' no quantity, no value; five decimals for unit prices when the company uses them
+        Assert.Equal(0.0, CDbl(xCalcItem(0, 10, 0, 0, 0, 0, "+", 23, "GBP", 1)), 2)
+        mDec = 5
+        xCalcItem(1, 1.23456, 50, 0, 0, 0, "+", 0, "GBP", 1)
+        Assert.Equal(0.61728, CDbl(mUnitAfterDiscount), 5)
+        mDec = 2
+    End Sub
+End Class
