@@ -6,12 +6,15 @@ Imports CrystalDecisions.Shared
 ''' <summary>Invoicing (issue 10): the PCF180 list and the document screens it opens.</summary>
 <Collection("program")>
 Public Class InvoiceTests
+    Implements IDisposable
+    Private mLogin As Login1
     Private Const Flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
 
     ''' <summary>A new database, ADM logged in (the list PCF180 open), two clients made with
     ''' PCFCLI_New and two products with PCFPRO_Novo (CABLE 10.00, cost 6; SWITCH 50.00, cost 30; VAT 23%).</summary>
-    Private Shared Function Start() As PCF180_Lista
+    Private Function Start() As PCF180_Lista
         Dim f = FirstStart()
+        mLogin = f
         Using New Ui()
             LogIn(f, Oper, Pass)
             For Each c In {({"C0001", "ACME TRADING LTD", "500100200"}), ({"C0002", "BETA STORES PLC", "500300400"})}
@@ -130,6 +133,12 @@ Public Class InvoiceTests
         Refresh(l)
         Return rec
     End Function
+
+    ''' <summary>The list and the login screen go with the test (the next one starts the program anew).</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If F180 IsNot Nothing Then F180.Dispose() : F180 = Nothing
+        If mLogin IsNot Nothing Then mLogin.Dispose()
+    End Sub
 
     <Fact>
     Public Sub NewInvoiceWithTwoItemsIsTotalledTaxedClosedAndListed()
