@@ -51,8 +51,7 @@ Namespace AxPOWEREDITLib
 
         Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
             MyBase.OnKeyDown(e)
-            ' Mono gives keys with no Windows key code values past a Short: they have no code to pass on.
-            If e.KeyValue <= Short.MaxValue Then RaiseEvent KeyDownEvent(Me, New _DPowerEditEvents_KeyDownEvent(CShort(e.KeyValue)))
+            RaiseEvent KeyDownEvent(Me, New _DPowerEditEvents_KeyDownEvent(CShort(e.KeyValue)))
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
