@@ -57,7 +57,7 @@ Public Class PCFPRO_Capacities
         For Each kv In mPacks
             Dim v() As Double = kv.Value
             For j As Integer = 0 To 3 : mTot(j) += v(j) : Next
-            Grid1.AddItem(vbTab & kv.Key & vbTab & IIf(mNames.ContainsKey(kv.Key), mNames(kv.Key), "") & vbTab & xLine(v))
+            Grid1.AddItem(vbTab & kv.Key & vbTab & If(mNames.ContainsKey(kv.Key), mNames(kv.Key), "") & vbTab & xLine(v))
         Next
         Grid1.AddItem(vbTab & "Total" & vbTab & "" & vbTab & xLine(mTot))
     End Sub

@@ -36,7 +36,7 @@ Public Class PCFPRO_Leon
             Dim p() As String = mLine.Split(New Char() {";"c, ","c, ControlChars.Tab}, 2)
             If p.Length < 2 OrElse Trim(p(0)) = "" OrElse Not IsNumeric(Trim(p(1))) Then Continue For
             Dim c As String = UCase(Trim(p(0)).Trim(""""c))
-            mFab(c) = IIf(mFab.ContainsKey(c), mFab(c), 0) + xNumP(Trim(p(1)))
+            mFab(c) = If(mFab.ContainsKey(c), mFab(c), 0) + xNumP(Trim(p(1)))
         Next
         Grid1.Rows.Count = 1
         Dim mSeen As New HashSet(Of String)
@@ -46,7 +46,7 @@ Public Class PCFPRO_Leon
         Do While sx_Eof() = 0
             Dim c As String = Trim(sx_GetString("P_PRODUCT"))
             Dim mOur As Double = sx_GetDouble("P_STK_INI") + sx_GetDouble("P_STK_QUA")
-            Dim mF As Double = IIf(mFab.ContainsKey(c), mFab(c), 0)
+            Dim mF As Double = If(mFab.ContainsKey(c), mFab(c), 0)
             mSeen.Add(c)
             If (mOur <> 0 Or mF <> 0) AndAlso Not (cbDiff.Checked AndAlso mOur = mF) Then xRow(c, sx_GetString("P_NAME"), mOur, mF)
             sx_Skip(1)

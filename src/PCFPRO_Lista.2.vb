@@ -103,6 +103,7 @@ Partial Public Class PCFPRO_Lista
             sx_Close()
         End If
         Me.WindowState = FormWindowState.Maximized
+        Show_Data() ' Mono resizes before Load (no SizeChanged after it), so the first page is read here
     End Sub
 
     Private Sub Grid2_SizeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Grid2.SizeChanged

@@ -1,0 +1,208 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports ElteVan
+Imports CrystalDecisions.Shared
+
+''' <summary>Products (issue 17): PCFPRO_Lista and the screens it opens, bar codes, bills of
+''' materials (PCFR90..PCFR93, PCFR55) and the product reports.</summary>
+<Collection("program")>
+Public Class ProductTests
+
+    ''' <summary>A new database, logged in; the logo the report viewer copies.</summary>
+    Private Shared Sub NewDatabase()
+        Dim f = FirstStart()
+        Using New Ui() : LogIn(f, Oper, Pass) : End Using
+        If F180 IsNot Nothing Then F180.Dispose() : F180 = Nothing
+        f.Dispose()
+        Using b As New Drawing.Bitmap(35, 15) : b.Save(mPath1 & "Logo.jpg", Drawing.Imaging.ImageFormat.Jpeg) : End Using
+    End Sub
+
+    ''' <summary>A product through PCFPRO_Novo, as the list's "New Product" opens it.</summary>
+    Private Shared Sub NewProduct(code As String, name As String, price As String, cost As String, Optional min As String = "0")
+        Dim f As New PCFPRO_Novo
+        f.Show()
+        f.sProduct.Text = code : f.sName.Text = name : f.sVen1E.Text = price : f.sCusto.Text = cost : f.sStkMin.Text = min
+        Using New Ui() : Ui.Raise(f, "btnSave_Click") : End Using
+        f.Dispose()
+    End Sub
+
+    ''' <summary>A client, the header of invoice 00000001 (record 1, stock moved) and its lines
+    ''' through PCF122, the invoice's item screen: pairs of product and quantity.</summary>
+    Private Shared Sub Invoice(ParamArray lines() As String)
+        Put(fPCFCLI, "C_CLIENT", "00000001", "C_NAME", "ALPHA LTD", "C_SIN", "500000000", "C_PLAFOND", 100000.0)
+        Put(fPCFFCT, "F_TYPE", "F", "F_NUMBER", "00000001", "F_CLIENT", "00000001", "F_NAME", "ALPHA LTD", "F_INV_DT", Today,
+            "F_STATUS", "A", "F_MOEDA", "GBP", "F_CAMBIO", 1.0, "F_STOCK_TP", "S")
+        mPointer1 = 1
+        For k As Integer = 0 To lines.Length - 1 Step 2
+            Dim f As New PCF122
+            f.Show()
+            f.sProduct.Text = lines(k) : f.sQuant.Text = lines(k + 1)
+            GetType(PCF122).GetMethod("sProduct_KeyDownEvent", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f,
+                New Object() {f.sProduct, New AxPOWEREDITLib._DPowerEditEvents_KeyDownEvent(13)})
+            f.sQuant.Text = lines(k + 1)
+            Using New Ui() : Ui.Raise(f, "btnSave_Click") : End Using
+            f.Dispose()
+        Next
+    End Sub
+
+    Private Shared Sub Put(ByVal file As String, ParamArray v() As Object)
+        XUSE(file, "RW")
+        sx_AppendBlank()
+        For i As Integer = 0 To v.Length - 1 Step 2
+            If TypeOf v(i + 1) Is Date Then
+                sx_PutDateString(v(i), v(i + 1))
+            ElseIf TypeOf v(i + 1) Is String Then
+                sx_PutString(v(i), v(i + 1))
+            Else
+                sx_PutDouble(v(i), CDbl(v(i + 1)))
+            End If
+        Next
+        sx_Commit()
+        sx_Close()
+    End Sub
+
+    Private Shared Function Field(ByVal file As String, ByVal rec As Integer, ByVal name As String) As Object
+        XUSE(file, "SHARE")
+        sx_Go(rec)
+        Dim v As Object = If(name.StartsWith("#"), CObj(sx_GetDouble(name.Substring(1))), Trim(sx_GetString(name)))
+        sx_Close()
+        Return v
+    End Function
+
+    Private Shared Function Count(ByVal file As String) As Integer
+        XUSE(file, "SHARE")
+        Dim n = sx_RecCount()
+        sx_Close()
+        Return n
+    End Function
+
+    ''' <summary>The rows of a grid (C1FlexGrid stand-in), cells from column 1 joined by "|".</summary>
+    Private Shared Function Lines(g As Object) As List(Of String)
+        Dim r As New List(Of String)
+        If TypeOf g.DataSource Is Data.DataTable Then   ' an UltraGrid: the rows of its table
+            For Each row As Data.DataRow In DirectCast(g.DataSource, Data.DataTable).Rows
+                r.Add(String.Join("|", row.ItemArray.Select(Function(c) Trim(CStr(If(IsDBNull(c), "", c))))))
+            Next
+            Return r
+        End If
+        For i As Integer = 1 To g.Rows.Count - 1
+            Dim c As New List(Of String)
+            For j As Integer = 1 To g.Cols.Count - 1
+                c.Add(Trim(CStr(If(g.GetData(i, j), ""))))
+            Next
+            r.Add(String.Join("|", c))
+        Next
+        Return r
+    End Function
+
+    ''' <summary>Answers the screen of type T: runs act on it, keeps the rows of its grid, closes it.</summary>
+    Private Shared Function Grab(Of T As Form)(out As List(Of String), Optional grid As String = "Grid1", Optional act As Action(Of T) = Nothing) As Func(Of Form, Boolean)
+        Return Function(f)
+                   If TypeOf f IsNot T Then Return False
+                   Try
+                       If act IsNot Nothing Then act(DirectCast(f, T))
+                       If Not f.IsDisposed Then out.AddRange(Lines(f.GetType().GetProperty(grid, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(f)))
+                   Catch ex As Exception
+                       out.Add("ERROR " & ex.ToString())
+                   End Try
+                   If Not f.IsDisposed Then f.Dispose()
+                   Return True
+               End Function
+    End Function
+
+    ''' <summary>Arms a function of the list with its menu item and double-clicks the product's row.</summary>
+    Private Shared Function Open(l As PCFPRO_Lista, item As String, code As String, answer As Func(Of Form, Boolean)) As Boolean
+        For r As Integer = 1 To l.Grid2.Rows.Count - 1
+            If Trim(l.Grid2.GetData(r, 1)) = code Then l.Grid2.Row = r
+        Next
+        Ui.Raise(l, item)
+        Using New Ui(answer) : Ui.Raise(l, "Grid2_DoubleClick") : End Using
+        Return True
+    End Function
+
+    ''' <summary>The report the code opens, as the viewer lists it (CSV lines).</summary>
+    Private Shared Function Report(act As Action) As List(Of String)
+        Dim out As New List(Of String)
+        Using New Ui(Function(x As Form)
+                         If TypeOf x IsNot CRPrint Then Return False
+                         Dim csv = Path.Combine(Path.GetTempPath(), "rep-" & Guid.NewGuid().ToString("N") & ".csv")
+                         DirectCast(x, CRPrint).oRpt.ExportToDisk(ExportFormatType.CharacterSeparatedValues, csv)
+                         out.AddRange(File.ReadAllLines(csv))
+                         x.Close()
+                         Return True
+                     End Function)
+            act()
+        End Using
+        Return out
+    End Function
+
+    <Fact>
+    Public Sub NewProductIsListedFoundOpenedAndSavedFromItsCard()
+        NewDatabase()
+        NewProduct("A0000001", "WIDGET", "50", "20")
+        NewProduct("B0000001", "GADGET", "30", "10")
+        NewProduct("A0000001", "OTHER", "1", "1")    ' code in use: refused
+        NewProduct("A01", "SHORT", "1", "1")         ' not mProdlen characters: refused
+        Assert.Equal(2, Count(fPCFPRO))
+        Assert.Equal(20.0, CDbl(Field(fPCFPRO, 1, "#P_EPMC")))
+        Dim l As New PCFPRO_Lista
+        l.Show()
+        Assert.Equal({"A0000001", "B0000001"}, Lines(l.Grid2).Select(Function(x) x.Split("|"c)(0)).Where(Function(x) x <> "").ToArray())
+        ' find by name: the list starts at the product found
+        mFindInd = "Nom"
+        Using New Ui(Function(f)
+                         If TypeOf f IsNot PCFPRO_Pesquisa Then Return False
+                         DirectCast(f, PCFPRO_Pesquisa).sKey.Text = "GAD"
+                         Ui.Raise(f, "btnFind_Click")
+                         Return True
+                     End Function)
+            Ui.Raise(l, "xiFindName_Click")
+        End Using
+        Assert.StartsWith("B0000001|GADGET", Lines(l.Grid2)(0))
+        ' the card: a new name and a second price saved
+        Dim card As New List(Of String)
+        Using New Ui()
+            Open(l, "xiView_Click", "B0000001", Function(f)
+                                                   If TypeOf f IsNot PCFPRO_Ficha_Produto Then Return False
+                                                   Dim c = DirectCast(f, PCFPRO_Ficha_Produto)
+                                                   card.Add(Trim(c.sProduct.Text))
+                                                   c.sName.Text = "GADGET XL" : c.sVen2E.Text = "28"
+                                                   Ui.Raise(c, "btnSave_Click")
+                                                   c.Dispose()
+                                                   Return True
+                                               End Function)
+        End Using
+        Assert.Equal("B0000001", card.Single())
+        Assert.Equal("GADGET XL", Field(fPCFPRO, 2, "P_NAME"))
+        Assert.Equal(28.0, CDbl(Field(fPCFPRO, 2, "#P_VEN2E")))
+        l.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub ProductScreensShowItsStockSalesAndCodes()
+        NewDatabase()
+        NewProduct("A0000001", "WIDGET", "50", "20")
+        Invoice("A0000001", "3", "A0000001", "2")
+        Assert.Equal(-5.0, CDbl(Field(fPCFPRO, 1, "#P_STK_QUA")))
+        Dim l As New PCFPRO_Lista
+        l.Show()
+        Dim wh As New List(Of String), tr As New List(Of String), last As New List(Of String), cap As New List(Of String), codes As New List(Of String)
+        Open(l, "xiArm_Click", "A0000001", Grab(Of PCFPRO_Armazens)(wh))
+        Assert.Contains(wh, Function(x) x.StartsWith("|Product total|0|-5|-5"))
+        Open(l, "xiUltimos_Click", "A0000001", Grab(Of PCFPRO_Ultimos_Preços)(last))
+        Assert.Equal(2, last.Count)
+        Assert.Contains("|00000001|ALPHA LTD|2|50", last(0))
+        Open(l, "xiCapacities_Click", "A0000001", Grab(Of PCFPRO_Capacities)(cap))
+        Assert.StartsWith("Total||0|5|-5", cap.Last())
+        Open(l, "xiTrans_Click", "A0000001", Grab(Of PCFPRO_Transacções)(tr, "UltraGrid1"))
+        Assert.Equal(2, tr.Where(Function(x) x.Contains("00000001")).Count())
+        ' the last code of each family and the next free one
+        Using New Ui(Grab(Of PCFPRO_Last)(codes)) : Ui.Raise(l, "xiLast_Click") : End Using
+        Assert.StartsWith("*|All products|1|A0000001|A0000002", codes.Last())
+        ' recalculation: the product's stock summed again, the year's sales by month
+        Dim rc As New List(Of String)
+        Using New Ui(Grab(Of PCFPRO_Recalc)(rc, act:=Sub(f) Ui.Raise(f, "btnRecalc_Click"))) : Ui.Raise(l, "xiRecalc_Click") : End Using
+        Assert.StartsWith("Total|5|250", rc.Last())
+        l.Dispose()
+    End Sub
+End Class
