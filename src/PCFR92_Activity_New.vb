@@ -174,7 +174,7 @@ Public Class PCFR92_Activity_New
         sx_Seek(mCode)
         Do While sx_Eof() = 0 AndAlso Trim(sx_GetString("I_ESTRUCT")) = mCode
             sx_Delete()
-            sx_Seek(mCode)
+            sx_Skip(1)
         Loop
         sx_Pack()
         For Each l As Object() In mLines

@@ -205,4 +205,152 @@ Public Class ProductTests
         Assert.StartsWith("Total|5|250", rc.Last())
         l.Dispose()
     End Sub
+
+    ''' <summary>A bill of materials on PCFR92 through the list's Add: product, then lines of product and quantity.</summary>
+    Private Shared Function NewBill(code As String, ParamArray lines() As String) As Func(Of Form, Boolean)
+        Return Function(f)
+                   If TypeOf f IsNot PCFR92_Activity_New OrElse TypeOf f Is PCFR93_Activity_Mod Then Return False
+                   Dim b = DirectCast(f, PCFR92_Activity_New)
+                   b.sEstruct.Text = code
+                   For k As Integer = 0 To lines.Length - 1 Step 2
+                       b.sLinProd.Text = lines(k) : b.sLinQty.Text = lines(k + 1)
+                       Ui.Raise(b, "btnAddLine_Click")
+                   Next
+                   Ui.Raise(b, "btnSave_Click")
+                   Return True
+               End Function
+    End Function
+
+    <Fact>
+    Public Sub BillsOfMaterialsAreMadeChangedCopiedAndExplodedAtTheRulesPrices()
+        NewDatabase()
+        NewProduct("K0000001", "KIT", "100", "40")
+        NewProduct("K0000002", "DOUBLE KIT", "200", "80")
+        NewProduct("A0000001", "PART A", "10", "4")
+        NewProduct("B0000001", "PART B", "5", "2")
+        Dim l As New PCFR90_Lista_Activities
+        l.Show()
+        ' a line of the bill itself is refused; sale 2 x 10 + 3 x 5, cost 2 x 4 + 3 x 2
+        Using New Ui(NewBill("K0000001", "A0000001", "2", "K0000001", "1", "B0000001", "3")) : Ui.Raise(l, "miAdd_Click") : End Using
+        Assert.Equal(1, Count(fPCFEDP))
+        Assert.Equal({35.0, 14.0}, {CDbl(Field(fPCFEDP, 1, "#E_TABELA")), CDbl(Field(fPCFEDP, 1, "#E_CUSTO"))})
+        Assert.Equal(2, Count(fPCFEDI))
+        Assert.Contains(Lines(l.Grid4), Function(x) x.Contains("K0000001"))
+        ' modify: the first line (part A) removed
+        Ui.Raise(l, "miModify_Click")
+        l.Grid4.Row = 1
+        Using New Ui(Function(f)
+                         If TypeOf f IsNot PCFR93_Activity_Mod Then Return False
+                         Dim b = DirectCast(f, PCFR93_Activity_Mod)
+                         b.Grid1.Row = 1
+                         ' the handlers are PCFR92's, the screen it inherits
+                         For Each h In {"btnDelLine_Click", "btnSave_Click"}
+                             GetType(PCFR92_Activity_New).GetMethod(h, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, {b, EventArgs.Empty})
+                         Next
+                         Return True
+                     End Function)
+            Ui.Raise(l, "Grid4_DoubleClick")
+        End Using
+        Assert.Equal(15.0, CDbl(Field(fPCFEDP, 1, "#E_TABELA")))
+        ' quick bill: K0000001 copied to K0000002 with twice the quantities
+        Using New Ui(Function(f)
+                         If TypeOf f IsNot PCFR55_Activity_Rapida Then Return False
+                         Dim q = DirectCast(f, PCFR55_Activity_Rapida)
+                         q.sEstruct.Text = "K0000002" : q.sFactor.Text = "2"
+                         Ui.Raise(q, "btnSave_Click")
+                         Return True
+                     End Function)
+            Ui.Raise(l, "miActRapida_Click")
+        End Using
+        Assert.Equal(2, Count(fPCFEDP))
+        Assert.Equal({"K0000002", "30"}, {Field(fPCFEDP, 2, "E_ESTRUCT"), CStr(Field(fPCFEDP, 2, "#E_TABELA"))})
+        l.Dispose()
+        ' exploded from the product list: K0000002 is made of 6 of part B
+        Dim p As New PCFPRO_Lista, ex As New List(Of String), im As New List(Of String)
+        p.Show()
+        Open(p, "xiExplode_Click", "K0000002", Grab(Of PCFPRO_Explode_Implode)(ex))
+        Assert.Equal("1|B0000001|PART B|6|6|5.00|2.00|0", ex.Single())
+        Open(p, "xiimplode_Click", "B0000001", Grab(Of PCFPRO_Explode_Implode)(im))
+        Assert.Equal({"K0000001", "K0000002"}, im.Select(Function(x) x.Split("|"c)(1)).ToArray())
+        p.Dispose()
+        ' the structures report lists both bills
+        Dim r = Report(Sub()
+                           Dim m As New PCFMAP_Lista_de_Estruturas
+                           m.Show()
+                           Ui.Raise(m, "btnPrint_Click")
+                       End Sub)
+        Assert.Contains(r, Function(x) x.StartsWith("K0000002"))
+        Assert.Contains(r, Function(x) x.StartsWith("K0000001"))
+    End Sub
+
+    <Fact>
+    Public Sub ThePriceRuleTakesTheCompanysSaleAndCostBases()
+        NewDatabase()
+        NewProduct("A0000001", "PART A", "10", "4")
+        XUSE(fPCFPRO, "RW")
+        sx_Go(1)
+        sx_PutDouble("P_VEN2E", 9) : sx_PutDouble("P_VEN6E", 6) : sx_PutDouble("P_EPMC", 4.5) : sx_PutDouble("P_LAST_PRC", 3.5)
+        sx_Commit()
+        ' no base set: price 1 and the average cost
+        Assert.Equal({10.0, 4.5}, {CDbl(xDecidePreco("", "")), CDbl(mCusto)})
+        xDecidePreco("2", "C") : Assert.Equal({9.0, 4.0}, {CDbl(mUnit), CDbl(mCusto)})
+        xDecidePreco("6", "U") : Assert.Equal({6.0, 3.5}, {CDbl(mUnit), CDbl(mCusto)})
+        xDecidePreco("1", "P") : Assert.Equal({10.0, 4.5}, {CDbl(mUnit), CDbl(mCusto)})
+        sx_Close()
+    End Sub
+
+    <Fact>
+    Public Sub BarCodesAreAddedOnceAndChanged()
+        NewDatabase()
+        Dim t As New PCFTAB_Codigos_de_Barra
+        t.Show()
+        For Each c In {"5601234567890", "5601234567890"}   ' the second time: bar code in use, refused
+            Using New Ui(Function(f)
+                             If TypeOf f IsNot BAR_Nova Then Return False
+                             Dim b = DirectCast(f, BAR_Nova)
+                             b.sProd.Text = "A0000001" : b.sNome.Text = "PART A" : b.sBarras.Text = c
+                             Ui.Raise(b, "btnConfirma_Click")
+                             If Not b.IsDisposed Then b.Dispose()
+                             Return True
+                         End Function)
+                Ui.Raise(t, "btnNew_Click")
+            End Using
+        Next
+        Assert.Equal({"5601234567890|A0000001|PART A|||1"}, Lines(t.Grid1).ToArray())
+        t.Grid1.Row = 1
+        Using New Ui(Function(f)
+                         If TypeOf f IsNot BAR_Modify Then Return False
+                         Dim b = DirectCast(f, BAR_Modify)
+                         b.sNome.Text = "PART A BLUE" : b.sCor.Text = "BLUE"
+                         Ui.Raise(b, "btnConfirma_Click")
+                         Return True
+                     End Function)
+            Ui.Raise(t, "btnModify_Click")
+        End Using
+        Assert.Equal({"5601234567890|A0000001|PART A BLUE|BLUE||1"}, Lines(t.Grid1).ToArray())
+        t.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub MinimumStocksReportListsWhatIsToOrder()
+        NewDatabase()
+        NewProduct("A0000001", "PART A", "10", "4", "5")
+        NewProduct("B0000001", "PART B", "5", "2", "0")
+        Dim r = Report(Sub()
+                           Dim m As New PCFMAP_PRO_Minimos
+                           m.Show()
+                           m.cbBelow.Checked = True
+                           Ui.Raise(m, "btnPrint_Click")
+                       End Sub)
+        Assert.Contains(r, Function(x) x.StartsWith("A0000001,PART A,,0,0,0,0,5,5"))
+        Assert.DoesNotContain(r, Function(x) x.StartsWith("B0000001"))
+        ' a range that holds no product: nothing listed
+        r = Report(Sub()
+                       Dim m As New PCFMAP_PRO_Minimos
+                       m.Show()
+                       m.sFrom.Text = "X" : m.sTo.Text = "Y"
+                       Ui.Raise(m, "btnPrint_Click")
+                   End Sub)
+        Assert.DoesNotContain(r, Function(x) x.StartsWith("A0000001") Or x.StartsWith("B0000001"))
+    End Sub
 End Class
