@@ -614,7 +614,7 @@ Namespace C1.Win.C1FlexGrid
         Public ReadOnly Property TopRow As Integer
             Get
                 Dim i = FirstDisplayedScrollingRowIndex
-                Return If(i < 0, -1, i + 1)
+                Return If(i < 0 OrElse i >= MyBase.Rows.Count, -1, i + 1)
             End Get
         End Property
 
