@@ -128,7 +128,7 @@ Public Class PCF222_AddItem
         ' List height equals the warehouse count so every warehouse shows.
         sArm.MaxVisible = sx_RecCount()
 
-        Dim mCount = 0
+        Dim mCount As Object = 0
         sx_GoTop()
         While sx_Eof() = 0
             sArm.AddRow()
