@@ -24,7 +24,7 @@ Public Class PCF281_Total_Compras
         Dim mTipos As String = "FGCD", n(3) As Integer, liq(3), iva(3) As Double
         XUSE(fPCFENT, "SHARE")
         sx_SetOrder(sx_TagArea("PCFENT3"))
-        sx_Seek(DTOS(dtpFrom.Value.Date))
+        sx_SetSoftSeek(-1) : sx_Seek(DTOS(dtpFrom.Value.Date)) : sx_SetSoftSeek(0)
         Do While sx_Eof() = 0 AndAlso sx_GetString("F_INV_DT") <= DTOS(dtpTo.Value.Date)
             Dim k As Integer = InStr(mTipos, sx_GetString("F_TYPE")) - 1
             If k >= 0 AndAlso Trim(sx_GetString("F_TYPE")) <> "" AndAlso (mCod = "" OrElse Trim(sx_GetString("F_CLIENT")) = mCod) Then

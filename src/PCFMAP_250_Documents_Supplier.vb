@@ -23,7 +23,7 @@ Public Class PCFMAP_250_Documents_Supplier
         Dim aT = sx_Use(w_file, "T0000250", OPEN_EXCLUSIVE, SDEFOX)
         Dim aF = XUSE(fPCFENT, "SHARE")
         sx_SetOrder(sx_TagArea("PCFENT3"))
-        sx_Seek(DTOS(dtpFrom.Value.Date))
+        sx_SetSoftSeek(-1) : sx_Seek(DTOS(dtpFrom.Value.Date)) : sx_SetSoftSeek(0)
         Dim n As Integer = 0
         Do While sx_Eof() = 0 AndAlso sx_GetString("F_INV_DT") <= DTOS(dtpTo.Value.Date)
             If (mCod = "" OrElse Trim(sx_GetString("F_CLIENT")) = mCod) AndAlso (mTp = "" OrElse sx_GetString("F_TYPE") = mTp) Then

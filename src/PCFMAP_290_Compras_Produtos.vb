@@ -29,7 +29,7 @@ Public Class PCFMAP_290_Compras_Produtos
         Dim aT = sx_Use(w_file, "T0000290", OPEN_EXCLUSIVE, SDEFOX)
         Dim aM = XUSE(fPCFMOV, "SHARE")
         sx_SetOrder(sx_TagArea("PCFMOV3"))
-        sx_Seek(p1)
+        sx_SetSoftSeek(-1) : sx_Seek(p1) : sx_SetSoftSeek(0)
         Dim n As Integer = 0, sv() As Double = {mLiq, mIvaAmt, mGross, mUnitAfterDiscount}
         Do While sx_Eof() = 0 AndAlso (p2 = "" OrElse Trim(sx_GetString("A_PRODUCT")) <= p2)
             Dim d As String = sx_GetString("A_DATE"), c As String = Trim(sx_GetString("A_CLIENT"))

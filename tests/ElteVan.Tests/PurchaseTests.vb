@@ -1,0 +1,251 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports ElteVan
+
+''' <summary>Purchases, supplier orders, payables and payments (issue 14): PCF280_Lista, PCFF80_Lista,
+''' PCF780_Lista, PCF770_Lista, PCF700_Lista_CP and the screens they open.</summary>
+<Collection("program")>
+Public Class PurchaseTests
+
+    ''' <summary>A new database made by the first start, the operator logged in, supplier F001 made
+    ''' with PCFFOR_Novo and two products with PCFPRO_Novo (10.00 and 50.00, VAT 23%).</summary>
+    Private Shared P1, P2 As String
+
+    Private Shared Sub NewCompany()
+        Dim f = FirstStart()
+        Using New Ui()
+            LogIn(f, Oper, Pass)
+        End Using
+        F180.Dispose() : F180 = Nothing
+        f.Dispose()
+        P1 = Left("P1" & New String("0"c, 20), mProdlen - 1) & "1"
+        P2 = Left("P2" & New String("0"c, 20), mProdlen - 1) & "2"
+        Using New Ui()
+            Dim s As New PCFFOR_Novo
+            s.Show()
+            s.sForCode.Text = "F001" : s.sForNm.Text = "STEEL SUPPLIES LTD"
+            Ui.Raise(s, "btnSave_Click")
+            Product(P1, "CABLE 3X2.5", "10")
+            Product(P2, "SWITCH", "50")
+        End Using
+    End Sub
+
+    Private Shared Sub Product(ByVal code As String, ByVal name As String, ByVal cost As String)
+        Dim p As New PCFPRO_Novo
+        p.Show()
+        p.sProduct.Text = code : p.sName.Text = name : p.sCusto.Text = cost : p.sVen1E.Text = CStr(2 * CDbl(cost)) : p.sIVA.Text = "23"
+        Ui.Raise(p, "btnSave_Click")
+    End Sub
+
+    ''' <summary>An answer for the first form of type T that shows: runs act on it.</summary>
+    Private Shared Function Answer(Of T As Form)(ByVal act As Action(Of T)) As Func(Of Form, Boolean)
+        Return Function(f)
+                   If Not TypeOf f Is T Then Return False
+                   act(CType(f, T))
+                   Return True
+               End Function
+    End Function
+
+    Private Shared Function Field(ByVal file As String, ByVal rec As Integer, ByVal name As String) As Object
+        XUSE(file, "SHARE")
+        sx_Go(rec)
+        Dim v As Object = If(name.StartsWith("#"), CObj(sx_GetDouble(name.Substring(1))), Trim(sx_GetString(name)))
+        sx_Close()
+        Return v
+    End Function
+
+    Private Shared Function Count(ByVal file As String) As Integer
+        XUSE(file, "SHARE")
+        Dim n = 0
+        sx_GoTop()
+        Do While sx_Eof() = 0 : n += 1 : sx_Skip(1) : Loop
+        sx_Close()
+        Return n
+    End Function
+
+    ''' <summary>PCF222_AddItem: product by code (family search), quantity and price, saved.</summary>
+    Private Shared Sub AddLine(ByVal a As PCF222_AddItem, ByVal prod As String, ByVal qty As String, ByVal unit As String)
+        a.sProduct.Text = prod
+        Ui.Raise(a, "btnFam_Click")
+        Ui.Raise(a, "Grid1_DoubleClick")
+        a.sQuant.Text = qty : a.sUnit.Text = unit : a.sTaxaIva.EditText = "23"
+        Ui.Raise(a, "btnSave_Click")
+    End Sub
+
+    Private Shared Sub Menu(ByVal l As Form, ByVal handler As String)
+        Ui.Raise(l, handler)
+    End Sub
+
+    <Fact>
+    Public Sub PurchaseDocumentWithItemsHeaderDeleteRenumberConvertTotalsAndReports()
+        NewCompany()
+        Dim lines = 0
+        Dim l As New PCF280_Lista
+        l.Show()
+        ' new invoice FT1 of F001: header, then its items: 2 x 10 + 1 x 50 = 70 + VAT 23%
+        Using New Ui(Answer(Of PCF211_Novo_Documento)(Sub(h)
+                                                          h.cboSupplier.Text = "F001" : h.txtNumber.Text = "FT1"
+                                                          Ui.Raise(h, "btnOK_Click")
+                                                      End Sub),
+                     Answer(Of PCF220_ListItens)(Sub(i)
+                                                     Ui.Raise(i, "btnAdd_Click")
+                                                     Ui.Raise(i, "btnAdd_Click")
+                                                     lines = i.Grid1.Rows.Count - 1
+                                                     Ui.Raise(i, "btnReturn_Click")
+                                                 End Sub),
+                     Answer(Of PCF222_AddItem)(Sub(a) AddLine(a, If(Count(fPCFMOV) = 0, P1, P2), If(Count(fPCFMOV) = 0, "2", "1"), If(Count(fPCFMOV) = 0, "10", "50"))))
+            Menu(l, "InvoiceToolStripMenuItem1_Click")
+        End Using
+        Assert.Equal(2, lines)
+        Assert.Equal(2, Count(fPCFMOV))
+        Assert.Equal("FT1", Field(fPCFENT, 1, "F_NUMBER"))
+        Assert.Equal(86.1, CDbl(Field(fPCFENT, 1, "#F_TOTLIQ")), 2)
+        Assert.Equal(16.1, CDbl(Field(fPCFENT, 1, "#F_IVA")), 2)
+        Assert.Equal(2.0, CDbl(Field(fPCFPRO, 1, "#P_STK_QUA")), 2)
+        Assert.Equal("FT1", Trim(l.Grid1.GetData(1, 5)))
+
+        ' header: delivery note reference and expenses of 7.00 spread over the lines' costs
+        Using New Ui(Answer(Of PCF212_FctHdr_Mod)(Sub(h)
+                                                      Assert.False(h.cboSupplier.Enabled)
+                                                      h.txtGuia.Text = "GR77" : h.txtDiv.Text = "7"
+                                                      GetType(PCF211_Novo_Documento).GetMethod("btnOK_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(h, New Object() {h, EventArgs.Empty})
+                                                  End Sub))
+            Row(l, "FT1", "View Header")
+        End Using
+        Assert.Equal("GR77", Field(fPCFENT, 1, "F_GUIA"))
+        Assert.Equal(11.0, CDbl(Field(fPCFMOV, 1, "#A_CUSTOS")), 2)   ' 20 + 7 x 20/70 over 2 units
+
+        ' items: the first line to 3 units, then the document's totals: 80 + 18.40 VAT
+        Dim tot As String = ""
+        Using New Ui(Answer(Of PCF220_ListItens)(Sub(i)
+                                                     i.Grid1.Row = 1
+                                                     i.sQuant.Text = "3"
+                                                     Ui.Raise(i, "btnConfirm_Click")
+                                                     Ui.Raise(i, "miTot_Click")
+                                                     Ui.Raise(i, "btnReturn_Click")
+                                                 End Sub),
+                     Answer(Of PCF229_Totais)(Sub(t)
+                                                  tot = t.txtTotal.Text
+                                                  t.Close()
+                                              End Sub))
+            Row(l, "FT1", "View Items")
+        End Using
+        Assert.Equal(3.0, CDbl(Field(fPCFMOV, 1, "#A_QUANT")), 2)
+        Assert.Equal("98.40", tot)
+        Assert.Equal(98.4, CDbl(Field(fPCFENT, 1, "#F_TOTLIQ")), 2)
+        Assert.Equal(98.4, Payable("FT1"), 2)
+
+        ' a delivery note GR1 with one line, turned into invoice FT2
+        Using New Ui(Answer(Of PCF211_Novo_Documento)(Sub(h)
+                                                          h.cboSupplier.Text = "F001" : h.txtNumber.Text = "GR1"
+                                                          Ui.Raise(h, "btnOK_Click")
+                                                      End Sub),
+                     Answer(Of PCF220_ListItens)(Sub(i)
+                                                     Ui.Raise(i, "btnAdd_Click")
+                                                     Ui.Raise(i, "btnReturn_Click")
+                                                 End Sub),
+                     Answer(Of PCF222_AddItem)(Sub(a) AddLine(a, P2, "2", "50")))
+            Menu(l, "GuiaDeRemessaToolStripMenuItem1_Click")
+        End Using
+        Assert.Equal("G", Field(fPCFENT, 2, "F_TYPE"))
+        Assert.Equal(0.0, Payable("GR1"), 2)
+        Using New Ui(Answer(Of PCF240_Converte_Guia_em_Invoice)(Sub(c)
+                                                                    c.txtNumber.Text = "FT2"
+                                                                    Ui.Raise(c, "btnOK_Click")
+                                                                End Sub))
+            Row(l, "GR1", "Convert")
+        End Using
+        Assert.Equal("F", Field(fPCFENT, 2, "F_TYPE"))
+        Assert.Equal("FT2", Field(fPCFENT, 2, "F_NUMBER"))
+        Assert.Equal("GR1", Field(fPCFENT, 2, "F_GUIA"))
+        Assert.Equal("FT2", Field(fPCFMOV, 3, "A_NUMBER"))
+        Assert.Equal(123.0, Payable("FT2"), 2)
+
+        ' change number FT1 to FT1A: lines and payable follow
+        Using New Ui(Answer(Of PCF230_Muda_Número)(Sub(c)
+                                                       c.txtNew.Text = "FT1A"
+                                                       Ui.Raise(c, "btnOK_Click")
+                                                   End Sub))
+            Row(l, "FT1", "Change Num")
+        End Using
+        Assert.Equal("FT1A", Field(fPCFENT, 1, "F_NUMBER"))
+        Assert.Equal("FT1A", Field(fPCFMOV, 2, "A_NUMBER"))
+        Assert.Equal(98.4, Payable("FT1A"), 2)
+
+        ' purchase totals: two invoices, 80 + 100 net
+        Dim tc As New PCF281_Total_Compras
+        tc.Show()
+        Assert.Equal(2, CInt(tc.gridTot.Rows(0).Cells(1).Value))
+        Assert.Equal("180.00", tc.gridTot.Rows(4).Cells(2).Value)
+        Assert.Equal("221.40", tc.gridTot.Rows(4).Cells(4).Value)
+        tc.Dispose()
+
+        ' reports by supplier and by product
+        Using New Ui(AddressOf CloseReport)
+            Menu2(l, "miPrtDocs", Answer(Of PCFMAP_250_Documents_Supplier)(Sub(r) PrintClose(r)))
+            Assert.Equal(mPath8 & "CR_PCF250.rpt", mReport)
+            Assert.Equal(2, Rows(mTempFolder & "T0000250"))
+            Menu2(l, "miPrtCompras1", Answer(Of PCFMAP_290_Compras_Produtos)(Sub(r) PrintClose(r)))
+            Assert.Equal(mPath8 & "CR_PCF290.rpt", mReport)
+            Assert.Equal(3, Rows(mTempFolder & "T0000290"))
+        End Using
+
+        ' delete FT1A: header, lines and payable go, the stock of the first product too
+        Using New Ui(Answer(Of PCF225_Delete)(Sub(d) Ui.Raise(d, "btnDelete_Click")))
+            Row(l, "FT1A", "Delete")
+        End Using
+        Assert.Equal(1, Count(fPCFENT))
+        Assert.Equal(1, Count(fPCFMOV))
+        Assert.Equal(0.0, Payable("FT1A"), 2)
+        Assert.Equal(0.0, CDbl(Field(fPCFPRO, 1, "#P_STK_QUA")), 2)
+        l.Dispose()
+    End Sub
+
+    ''' <summary>Runs a row action of the purchases list on the row of document mNum.</summary>
+    Private Shared Sub Row(ByVal l As PCF280_Lista, ByVal num As String, ByVal func As String)
+        Ui.Raise(l, "NúmeroToolStripMenuItem1_Click")   ' number order: the list shows every document
+        For r = 1 To l.Grid1.Rows.Count - 1
+            If Trim(l.Grid1.GetData(r, 5)) = num Then l.Grid1.Row = r
+        Next
+        Assert.Equal(num, Trim(l.Grid1.GetData(l.Grid1.Row, 5)))
+        mGridActive = True : mFunction = func
+        Ui.Raise(l, "Grid1_DoubleClick")
+    End Sub
+
+    ''' <summary>A menu key of the list's main menu, with the answer for the screen it opens.</summary>
+    Private Shared Sub Menu2(ByVal l As PCF280_Lista, ByVal key As String, ByVal a As Func(Of Form, Boolean))
+        Using New Ui(a, AddressOf CloseReport)
+            Ui.Raise(l, "UltraToolbarsManager1_ToolClick", New Infragistics.Win.UltraWinToolbars.ToolClickEventArgs(New Infragistics.Win.UltraWinToolbars.ButtonTool(key), Nothing))
+        End Using
+    End Sub
+
+    Private Shared Sub PrintClose(ByVal f As Form)
+        Ui.Raise(f, "btnPrint_Click")
+        f.Close()
+    End Sub
+
+    Private Shared Function CloseReport(ByVal f As Form) As Boolean
+        If TypeOf f Is CRPrint Then f.Close() : Return True
+        Return False
+    End Function
+
+    Private Shared Function Rows(ByVal file As String) As Integer
+        sx_Use(file, "TMP", OPEN_READONLY, SDEFOX)
+        Dim n = sx_RecCount()
+        sx_Close()
+        Return n
+    End Function
+
+    ''' <summary>Open amount (P_TOTAL) of the payable of supplier document mNum of F001, 0 when none.</summary>
+    Private Shared Function Payable(ByVal num As String) As Double
+        XUSE(fPCFPAY, "SHARE")
+        Dim v As Double = 0
+        sx_GoTop()
+        Do While sx_Eof() = 0
+            If Trim(sx_GetString("P_DOCUM")) = num AndAlso sx_GetString("P_TYPE") = "F" Then v = sx_GetDouble("P_TOTAL")
+            sx_Skip(1)
+        Loop
+        sx_Close()
+        Return v
+    End Function
+End Class
