@@ -273,7 +273,7 @@ Partial Module RobotNet
     ''' <summary>Supplier documents, header.</summary>
     Sub xCreatePCFENT()
         xCreateTable(fPCFENT, _
-            "F_CAMBIO,N,12,6;F_CLASS,C,2,0;F_CLIENT,C,8,0;F_CONTA,C,8,0;F_DIV,N,14,2;F_DOWN,N,14,2;F_GUIA,C,8,0;" & _
+            "F_CAMBIO,N,12,6;F_CLASS,C,2,0;F_CLIENT,C,8,0;F_CONTA,C,8,0;F_DESCT_PP,N,6,2;F_DIV,N,14,2;F_DOWN,N,14,2;F_DOWN_TP,C,1,0;F_GUIA,C,8,0;" & _
             "F_HASH,C,172,0;F_INSUR,N,14,2;F_INV_DT,D,8,0;F_IVA,N,14,2;F_MOEDA,C,3,0;F_NAME,C,35,0;" & _
             "F_NUMBER,C,8,0;F_PREV_DT,D,8,0;F_ROUND,N,4,0;F_STATUS,C,1,0;F_STOCK_TP,C,1,0;F_TOTAL,N,14,2;" & _
             "F_TOTLIQ,N,14,2;F_TYPE,C,1,0;F_VEND,C,4,0", _
