@@ -38,6 +38,8 @@ Public Class PCFF24_AddItem
         sCusto.NumberDecimalSymbol = mDecSym
         sCusto.NumberDigitGroupingSymbol = mDecSep
         sCusto.NumberOfDecimalDigits = mDec
+        ' The quantity editor starts as a number (its numeric state was in the lost OcxState): the product pick multiplies by it.
+        sQuant.Text = "0"
         XUSE(fPCFENC, "SHARE")
 
         ' The order header sits at record mPointer1. Its fields are copied to variables because

@@ -37,7 +37,7 @@ Public Class PCFF50_Gera_Encomenda
         sx_GoTop()
         Do While sx_Eof() = 0
             Dim p As String = Trim(sx_GetString("P_PRODUCT")), mMin As Double = sx_GetDouble("P_STK_MIN")
-            Dim mStk As Double = sx_GetDouble("P_STK_INI") + sx_GetDouble("P_STK_QUA"), e1 As Double = IIf(mEnc.ContainsKey(p), mEnc(p), 0)
+            Dim mStk As Double = sx_GetDouble("P_STK_INI") + sx_GetDouble("P_STK_QUA"), e1 As Double = If(mEnc.ContainsKey(p), mEnc(p), 0)
             If mMin > 0 AndAlso mStk + e1 < mMin Then
                 Dim mDesc As String = Trim(sx_GetString("P_NAME")), mPrc As Double = sx_GetDouble("P_LAST_PRC")
                 If mPrc = 0 Then mPrc = sx_GetDouble("P_CUSTO")

@@ -48,13 +48,13 @@ Public Class PCFF81_Enc_Bobines
             sx_Select(aP)
             sx_Seek(kv.Key)
             Dim mMin As Double = IIf(sx_Eof() = 0 AndAlso Trim(sx_GetString("P_PRODUCT")) = kv.Key, sx_GetDouble("P_STK_MIN"), 0)
-            gridBob.Rows.Add(kv.Key, kv.Value(0), kv.Value(1), e1, mMin, IIf(mFor.ContainsKey(kv.Key), mFor(kv.Key), ""))
+            gridBob.Rows.Add(kv.Key, kv.Value(0), kv.Value(1), e1, mMin, If(mFor.ContainsKey(kv.Key), mFor(kv.Key), ""))
         Next
         sx_CloseAll()
     End Sub
 
     Private Sub btnOrder_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOrder.Click
-        mForCode = IIf(gridBob.CurrentRow Is Nothing, "", CStr(gridBob.CurrentRow.Cells("cFor").Value))
+        mForCode = If(gridBob.CurrentRow Is Nothing, "", CStr(gridBob.CurrentRow.Cells("cFor").Value))
         mCallFrom = "BOB"
         Dim f As New PCFF11_Nova_Encomenda
         f.ShowDialog()

@@ -42,7 +42,7 @@ Public Class PCFMAP_290_Compras_Produtos
                 sx_Select(aT)
                 sx_AppendBlank()
                 sx_PutString("PRODUCT", v(0)) : sx_PutString("DESC", v(1)) : sx_PutString("SUPPLIER", v(2))
-                sx_PutString("NAME", IIf(mNames.ContainsKey(c), mNames(c), "")) : sx_PutString("NUMBER", v(3)) : sx_PutString("TIPO", v(4))
+                sx_PutString("NAME", If(mNames.ContainsKey(c), mNames(c), "")) : sx_PutString("NUMBER", v(3)) : sx_PutString("TIPO", v(4))
                 sx_PutDateString("DATA", v(5)) : sx_PutDouble("QUANT", v(6)) : sx_PutDouble("UNIT", v(7)) : sx_PutDouble("VALOR", v(8))
                 sx_Commit()
                 n += 1

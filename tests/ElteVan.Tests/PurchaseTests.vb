@@ -11,7 +11,20 @@ Public Class PurchaseTests
     ''' with PCFFOR_Novo and two products with PCFPRO_Novo (10.00 and 50.00, VAT 23%).</summary>
     Private Shared P1, P2 As String
 
+    ''' <summary>The lists end Show_Data with a pop-up menu (ContextMenu.Show waits until it is
+    ''' dismissed, and no timer ticks meanwhile; the idle event does): the menus of the lists a
+    ''' test opens are dismissed from the idle event, as Esc would.</summary>
+    Private Shared ReadOnly Menus As New List(Of Menu)
+
+    Private Shared Sub CloseMenus(ByVal sender As Object, ByVal e As EventArgs)
+        For Each m In Menus
+            Dim w As Control = GetType(Menu).GetField("Wnd", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(m)
+            If w IsNot Nothing AndAlso w.Visible Then w.Visible = False
+        Next
+    End Sub
+
     Private Shared Sub NewCompany()
+        If Menus.Count = 0 Then AddHandler Application.Idle, AddressOf CloseMenus
         Dim f = FirstStart()
         Using New Ui()
             LogIn(f, Oper, Pass)
@@ -41,7 +54,12 @@ Public Class PurchaseTests
     Private Shared Function Answer(Of T As Form)(ByVal act As Action(Of T)) As Func(Of Form, Boolean)
         Return Function(f)
                    If Not TypeOf f Is T Then Return False
-                   act(CType(f, T))
+                   Try
+                       act(CType(f, T))
+                   Catch ex As Exception
+                       Console.WriteLine("answer to " & f.Name & " failed: " & ex.ToString())   ' the dialog then stays open
+                       Throw
+                   End Try
                    Return True
                End Function
     End Function
@@ -198,6 +216,168 @@ Public Class PurchaseTests
         Assert.Equal(1, Count(fPCFMOV))
         Assert.Equal(0.0, Payable("FT1A"), 2)
         Assert.Equal(0.0, CDbl(Field(fPCFPRO, 1, "#P_STK_QUA")), 2)
+        l.Dispose()
+    End Sub
+
+    ''' <summary>PCFF24_AddItem: product by its full code (Enter), quantity and price, saved.</summary>
+    Private Shared Sub AddOrderLine(ByVal a As PCFF24_AddItem, ByVal prod As String, ByVal qty As String, ByVal unit As String)
+        a.sProduct.Text = prod
+        GetType(PCFF24_AddItem).GetMethod("sProduct_KeyDownEvent", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(a,
+            New Object() {a.sProduct, New AxPOWEREDITLib._DPowerEditEvents_KeyDownEvent(13)})
+        a.sQuant.Text = qty : a.sUnit.Text = unit
+        Ui.Raise(a, "btnSave_Click")
+    End Sub
+
+    ''' <summary>Runs a row action of the supplier orders list on the row of order num.</summary>
+    Private Shared Sub OrderRow(ByVal l As PCFF80_Lista, ByVal num As String, ByVal func As String)
+        Ui.Raise(l, "miSeqNum_Click")
+        For r = 1 To l.Grid1.Rows.Count - 1
+            If Trim(l.Grid1.GetData(r, 3)) = num Then l.Grid1.Row = r
+        Next
+        Assert.Equal(num, Trim(l.Grid1.GetData(l.Grid1.Row, 3)))
+        mGridActive = True : mFunction = func
+        Ui.Raise(l, "Grid1_DoubleClick")
+    End Sub
+
+    <Fact>
+    Public Sub SupplierOrderWithItemsModifyChangeSupplierDeleteGenerateControlAndReels()
+        NewCompany()
+        Using New Ui()
+            Dim s As New PCFFOR_Novo
+            s.Show()
+            s.sForCode.Text = "F002" : s.sForNm.Text = "CABLES OF THE NORTH"
+            Ui.Raise(s, "btnSave_Click")
+        End Using
+        Dim l As New PCFF80_Lista
+        Menus.Add(l.ContextF80)
+        l.Show()
+        ' order 1 of F001: 2 x 10 + 1 x 50 = 70 + 23% VAT
+        Using New Ui(Answer(Of PCFF11_Nova_Encomenda)(Sub(h)
+                                                          h.cboSupplier.Text = "F001"
+                                                          Ui.Raise(h, "btnOK_Click")
+                                                      End Sub),
+                     Answer(Of PCFF23_ListItems)(Sub(i)
+                                                     Ui.Raise(i, "btnAdd_Click")
+                                                     Ui.Raise(i, "btnAdd_Click")
+                                                     Ui.Raise(i, "btnClose_Click")
+                                                 End Sub),
+                     Answer(Of PCFF24_AddItem)(Sub(a)
+                                                   If Count(fPCFEIT) = 0 Then AddOrderLine(a, P1, "2", "10") Else AddOrderLine(a, P2, "1", "50")
+                                               End Sub))
+            Ui.Raise(l, "miAdd_Click")
+        End Using
+        Assert.Equal("1", Field(fPCFENC, 1, "E_NUMBER"))
+        Assert.Equal(2, Count(fPCFEIT))
+        Assert.Equal(86.1, CDbl(Field(fPCFENC, 1, "#E_TOTAL")), 2)
+        Assert.Equal("A", Field(fPCFENC, 1, "E_STATUS"))
+
+        ' header: remarks; items: the first line to 5 units, the second deleted: 50 + VAT
+        Using New Ui(Answer(Of PCFF22_EncHdr_Mod)(Sub(h)
+                                                      h.txtObs.Text = "URGENT"
+                                                      GetType(PCFF11_Nova_Encomenda).GetMethod("btnOK_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(h, New Object() {h, EventArgs.Empty})
+                                                  End Sub))
+            OrderRow(l, "1", "View Header")
+        End Using
+        Assert.Equal("URGENT", Field(fPCFENC, 1, "E_OBS_1"))
+        Using New Ui(Answer(Of PCFF23_ListItems)(Sub(i)
+                                                     i.gridItems.Rows(0).Cells("nQty").Value = "5"
+                                                     Ui.Raise(i, "btnSave_Click")
+                                                     i.gridItems.CurrentCell = i.gridItems.Rows(1).Cells(1)
+                                                     Ui.Raise(i, "btnDelete_Click")
+                                                     Ui.Raise(i, "btnClose_Click")
+                                                 End Sub))
+            OrderRow(l, "1", "View Items")
+        End Using
+        Assert.Equal(1, Count(fPCFEIT))
+        Assert.Equal(5.0, CDbl(Field(fPCFEIT, 1, "#I_QUANT")), 2)
+        Assert.Equal(61.5, CDbl(Field(fPCFENC, 1, "#E_TOTAL")), 2)
+
+        ' change supplier: the order and its lines go to F002
+        Using New Ui(Answer(Of PCFF26_Muda_Supplier)(Sub(c)
+                                                         c.cboSupplier.Text = "F002"
+                                                         Ui.Raise(c, "btnOK_Click")
+                                                     End Sub))
+            OrderRow(l, "1", "Change Supplier")
+        End Using
+        Assert.Equal("F002", Field(fPCFENC, 1, "E_SUPPLIER"))
+        Assert.Equal("CABLES OF THE NORTH", Field(fPCFENC, 1, "E_NAME"))
+        Assert.Equal("F002", Field(fPCFEIT, 1, "I_SUPPLIER"))
+
+        ' order control: the pending line of F002, then closed, which closes the order
+        Dim c79 As New PCFF79_Controlo_de_Encomendas
+        c79.Show()
+        Assert.Equal(1, c79.gridLines.Rows.Count)
+        Assert.Equal(5.0, CDbl(c79.gridLines.Rows(0).Cells("nPen").Value), 2)
+        Using New Ui()
+            c79.gridLines.CurrentCell = c79.gridLines.Rows(0).Cells(1)
+            Ui.Raise(c79, "btnCloseLine_Click")
+        End Using
+        Assert.Equal("C", Field(fPCFENC, 1, "E_STATUS"))
+        c79.Dispose()
+
+        ' generate: the second product is below its minimum of 4 and was last bought from F001
+        XUSE(fPCFPRO, "RW") : sx_Go(2) : sx_PutDouble("P_STK_MIN", 4) : sx_Commit() : sx_Close()
+        Using New Ui(Answer(Of PCF211_Novo_Documento)(Sub(h)
+                                                          h.cboSupplier.Text = "F001" : h.txtNumber.Text = "FT9"
+                                                          Ui.Raise(h, "btnOK_Click")
+                                                      End Sub),
+                     Answer(Of PCF220_ListItens)(Sub(i)
+                                                     Ui.Raise(i, "btnAdd_Click")
+                                                     Ui.Raise(i, "btnReturn_Click")
+                                                 End Sub),
+                     Answer(Of PCF222_AddItem)(Sub(a) AddLine(a, P2, "1", "50")))
+            Dim f280 As New PCF280_Lista
+            f280.Show()
+            Ui.Raise(f280, "InvoiceToolStripMenuItem1_Click")
+            f280.Context280.Close()
+            f280.Dispose()
+        End Using
+        mContrib = "502884347"
+        Using New Ui(Answer(Of PCFF50_Gera_Encomenda)(Sub(g)
+                                                          Ui.Raise(g, "btnCalc_Click")
+                                                          Assert.Equal(1, g.gridSug.Rows.Count)
+                                                          Ui.Raise(g, "btnGera_Click")
+                                                          g.Close()
+                                                      End Sub))
+            Ui.Raise(l, "miGera_Click")
+        End Using
+        Assert.Equal(2, Count(fPCFENC))
+        Assert.Equal("F001", Field(fPCFENC, 2, "E_SUPPLIER"))
+        Assert.Equal(P2, Field(fPCFEIT, 3, "I_PRODUCT"))   ' record 2 is the deleted line
+        Assert.Equal(3.0, CDbl(Field(fPCFEIT, 3, "#I_QUANT")), 2)
+
+        ' delete order 2
+        Using New Ui(Answer(Of PCFF27_Elimina_Encomenda)(Sub(d) Ui.Raise(d, "btnDelete_Click")))
+            OrderRow(l, "2", "Delete")
+        End Using
+        Assert.Equal(1, Count(fPCFENC))
+        Assert.Equal(1, Count(fPCFEIT))
+
+        ' reels: a reel of the first product from F002, and a new order for that supplier from there
+        mProduct = P1
+        Using New Ui()
+            Dim b As New PCFPRO_Bobines
+            b.Show()
+            b.sBobine.Text = "BOB/1" : b.sForn.Text = "F002" : b.sQtyIni.Text = "100" : b.sStatus.Text = "A"
+            Ui.Raise(b, "btnSave_Click")
+            b.Dispose()
+        End Using
+        Using New Ui(Answer(Of PCFF81_Enc_Bobines)(Sub(r)
+                                                       Assert.Equal(1, r.gridBob.Rows.Count)
+                                                       Assert.Equal(100.0, CDbl(r.gridBob.Rows(0).Cells("nQty").Value), 2)
+                                                       r.gridBob.CurrentCell = r.gridBob.Rows(0).Cells(0)
+                                                       Ui.Raise(r, "btnOrder_Click")
+                                                       r.Close()
+                                                   End Sub),
+                     Answer(Of PCFF11_Nova_Encomenda)(Sub(h)
+                                                          Assert.Equal("F002", pcCode(h.cboSupplier.Text))
+                                                          Ui.Raise(h, "btnOK_Click")
+                                                      End Sub),
+                     Answer(Of PCFF23_ListItems)(Sub(i) Ui.Raise(i, "btnClose_Click")))
+            Ui.Raise(l, "UltraToolbarsManager1_ToolClick", New Infragistics.Win.UltraWinToolbars.ToolClickEventArgs(New Infragistics.Win.UltraWinToolbars.ButtonTool("miEncBob"), Nothing))
+        End Using
+        Assert.Equal(2, Count(fPCFENC))
+        Assert.Equal("F002", Field(fPCFENC, 3, "E_SUPPLIER"))
         l.Dispose()
     End Sub
 
