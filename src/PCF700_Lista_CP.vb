@@ -134,6 +134,7 @@ Public Class PCF700_Lista_CP
         ' fPCFPAY =================================================================
         Dim w_area_pay = XUSE(fPCFPAY, "SHARE")
         sx_SetOrder(sx_TagArea("PCFPAY3"))
+        sx_GoTop()
         Dim w_param_date = Format(sDate.Value, "yyyyMMdd")
         Dim w_total As Object = sx_RecCount()
 

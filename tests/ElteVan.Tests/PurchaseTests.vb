@@ -50,10 +50,22 @@ Public Class PurchaseTests
         Ui.Raise(p, "btnSave_Click")
     End Sub
 
+    ''' <summary>The screens the answers dealt with, disposed at the end of each test (Mono's
+    ''' finalizer of a form left undisposed fails and delays the end of the run).</summary>
+    Private Shared ReadOnly Answered As New List(Of Form)
+
+    Private Shared Sub DisposeAnswered()
+        For Each f In Answered
+            If Not f.IsDisposed Then f.Dispose()
+        Next
+        Answered.Clear()
+    End Sub
+
     ''' <summary>An answer for the first form of type T that shows: runs act on it.</summary>
     Private Shared Function Answer(Of T As Form)(ByVal act As Action(Of T)) As Func(Of Form, Boolean)
         Return Function(f)
                    If Not TypeOf f Is T Then Return False
+                   Answered.Add(f)
                    Try
                        act(CType(f, T))
                    Catch ex As Exception
@@ -217,6 +229,7 @@ Public Class PurchaseTests
         Assert.Equal(0.0, Payable("FT1A"), 2)
         Assert.Equal(0.0, CDbl(Field(fPCFPRO, 1, "#P_STK_QUA")), 2)
         l.Dispose()
+        DisposeAnswered()
     End Sub
 
     ''' <summary>PCFF24_AddItem: product by its full code (Enter), quantity and price, saved.</summary>
@@ -379,6 +392,235 @@ Public Class PurchaseTests
         Assert.Equal(2, Count(fPCFENC))
         Assert.Equal("F002", Field(fPCFENC, 3, "E_SUPPLIER"))
         l.Dispose()
+        DisposeAnswered()
+    End Sub
+
+    ''' <summary>Purchase invoice num of F001 through the purchases list, one line of qty x unit (VAT 23%).</summary>
+    Private Shared Sub Invoice(ByVal num As String, ByVal qty As String, ByVal unit As String, Optional ByVal handler As String = "InvoiceToolStripMenuItem1_Click")
+        Using New Ui(Answer(Of PCF211_Novo_Documento)(Sub(h)
+                                                          h.cboSupplier.Text = "F001" : h.txtNumber.Text = num
+                                                          Ui.Raise(h, "btnOK_Click")
+                                                      End Sub),
+                     Answer(Of PCF220_ListItens)(Sub(i)
+                                                     Ui.Raise(i, "btnAdd_Click")
+                                                     Ui.Raise(i, "btnReturn_Click")
+                                                 End Sub),
+                     Answer(Of PCF222_AddItem)(Sub(a) AddLine(a, P1, qty, unit)))
+            Dim f280 As New PCF280_Lista
+            f280.Show()
+            Ui.Raise(f280, handler)
+            f280.Context280.Close()
+            f280.Dispose()
+        End Using
+    End Sub
+
+    ''' <summary>Runs a row action (mFunction) of a payables/payments list on the row whose column col holds val.</summary>
+    Private Shared Sub ListRow(ByVal l As Form, ByVal col As Integer, ByVal val As String, ByVal func As String)
+        Dim g As C1.Win.C1FlexGrid.C1FlexGrid = l.Controls.Find("Grid1", True)(0)
+        Ui.Raise(l, "miSeqNum_Click")
+        For r = 1 To g.Rows.Count - 1
+            If Trim(g.GetData(r, col)) = val Then g.Row = r
+        Next
+        Assert.Equal(val, Trim(g.GetData(g.Row, col)))
+        mGridActive = True : mFunction = func
+        Ui.Raise(l, "Grid1_DoubleClick")
+    End Sub
+
+    ''' <summary>Payable of document num: total, paid and discount (P_TOTAL, P_PAID, P_DISCOUNT).</summary>
+    Private Shared Function Pay(ByVal num As String) As Double()
+        XUSE(fPCFPAY, "SHARE")
+        Dim v() As Double = Nothing
+        sx_GoTop()
+        Do While sx_Eof() = 0
+            If Trim(sx_GetString("P_DOCUM")) = num Then v = {sx_GetDouble("P_TOTAL"), sx_GetDouble("P_PAID"), sx_GetDouble("P_DISCOUNT")}
+            sx_Skip(1)
+        Loop
+        sx_Close()
+        Return v
+    End Function
+
+    <Fact>
+    Public Sub PayablesAndPaymentsRegisterViewModifyDeleteAndTheListPrints()
+        NewCompany()
+        Invoice("FT1", "2", "10")                       ' payable of 24.60
+        Dim l As New PCF770_Lista
+        Menus.Add(l.Context770)
+        l.Show()
+        ' two sundry payables by hand: rent 100.00 and a wrong one
+        For Each d In {"RENT1", "WRONG"}
+            Using New Ui(Answer(Of PCF720_Add_Item)(Sub(a)
+                                                        a.cboSupplier.Text = "F001" : a.txtDocum.Text = d : a.txtTotal.Text = "100"
+                                                        Ui.Raise(a, "btnOK_Click")
+                                                    End Sub))
+                Ui.Raise(l, "MenuItem2_Click")
+            End Using
+        Next
+        Assert.Equal("D", Field(fPCFPAY, 2, "P_TYPE"))
+        Assert.Equal(100.0, Pay("RENT1")(0), 2)
+        ' view, modify (rent to 120.00) and delete a payable
+        Dim seen As String = ""
+        Using New Ui(Answer(Of PCF721_View_Item)(Sub(v)
+                                                     seen = v.txtTotal.Text & " " & v.btnOK.Visible
+                                                     v.Close()
+                                                 End Sub))
+            ListRow(l, 5, "RENT1", "View")
+        End Using
+        Assert.Equal("100 False", seen)
+        Using New Ui(Answer(Of PCF722_Mod_Item)(Sub(m)
+                                                    m.txtTotal.Text = "120"
+                                                    GetType(PCF720_Add_Item).GetMethod("btnOK_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(m, New Object() {m, EventArgs.Empty})
+                                                End Sub))
+            ListRow(l, 5, "RENT1", "Modify")
+        End Using
+        Assert.Equal(120.0, Pay("RENT1")(0), 2)
+        Using New Ui(Answer(Of PCF723_Del_Item)(Sub(m) RaiseIn(GetType(PCF720_Add_Item), m, "btnOK_Click")))
+            ListRow(l, 5, "WRONG", "Delete")
+        End Using
+        Assert.Null(Pay("WRONG"))
+
+        ' a payment to F001: the invoice in full, 50.00 of the rent with 5.00 discount
+        Using New Ui(Answer(Of PCF710_Registo_de_Pagamento)(Sub(p)
+                                                                p.cboSupplier.Text = "F001"
+                                                                Ui.Raise(p, "cboSupplier_Changed")
+                                                                Assert.Equal(2, p.gridOpen.Rows.Count)
+                                                                For Each r As DataGridViewRow In p.gridOpen.Rows
+                                                                    If r.Cells("cDoc").Value = "FT1" Then r.Cells("nPay").Value = 24.6 Else r.Cells("nPay").Value = 50 : r.Cells("nDes").Value = 5
+                                                                Next
+                                                                Ui.Raise(p, "btnSave_Click")
+                                                            End Sub))
+            Ui.Raise(l, "Grid1_KeyPress", New KeyPressEventArgs("R"c))
+        End Using
+        Assert.Equal({24.6, 24.6, 0.0}, Pay("FT1"))
+        Assert.Equal({120.0, 50.0, 5.0}, Pay("RENT1"))
+        Assert.Equal(2, Count(fPCFPAG))
+        Assert.Equal("PAG00001", Field(fPCFPAG, 1, "R_DOCUM"))
+        ' the list of payables prints (report CR_PCF700)
+        Using New Ui(AddressOf CloseReport, Answer(Of PCF700_Lista_CP)(Sub(r) Ui.Raise(r, "btnPrint_Click")))
+            Ui.Raise(l, "UltraToolbarsManager1_ToolClick", New Infragistics.Win.UltraWinToolbars.ToolClickEventArgs(New Infragistics.Win.UltraWinToolbars.ButtonTool("miPrtPagar"), Nothing))
+        End Using
+        Assert.Equal(mPath8 & "CR_PCF700.rpt", mReport)
+        Assert.Equal(1, Rows(mTempFolder & "T0000700"))   ' only the rent is still open
+        l.Dispose()
+
+        ' the payments list: view, modify (rent payment to 60.00), delete (the invoice's)
+        Dim p780 As New PCF780_Lista
+        Menus.Add(p780.Context780)
+        p780.Show()
+        Dim rent = If(Field(fPCFPAG, 1, "R_FACTNUM") = "RENT1", 1, 2)
+        Using New Ui(Answer(Of PCF781_View_Pagamento)(Sub(v)
+                                                          seen = v.txtFact.Text & " " & v.btnOK.Visible
+                                                          v.Close()
+                                                      End Sub))
+            mPointer1 = rent
+            ListRowRec(p780, rent, "View")
+        End Using
+        Assert.Equal("RENT1 False", seen)
+        Using New Ui(Answer(Of PCF782_Mod_Pagamento)(Sub(m)
+                                                         m.txtValue.Text = "60"
+                                                         Ui.Raise(m, "btnOK_Click")
+                                                     End Sub))
+            ListRowRec(p780, rent, "Modify")
+        End Using
+        Assert.Equal(60.0, CDbl(Field(fPCFPAG, rent, "#R_VALUE")), 2)
+        Assert.Equal({120.0, 60.0, 5.0}, Pay("RENT1"))
+        Using New Ui(Answer(Of PCF783_Delete_Pagamento)(Sub(m) RaiseIn(GetType(PCF782_Mod_Pagamento), m, "btnOK_Click")))
+            ListRowRec(p780, 3 - rent, "Delete")
+        End Using
+        Assert.Equal(1, Count(fPCFPAG))
+        Assert.Equal({24.6, 0.0, 0.0}, Pay("FT1"))
+        p780.Dispose()
+        DisposeAnswered()
+    End Sub
+
+    ''' <summary>Calls handler of the base screen t (a private handler Ui.Raise does not see on the
+    ''' derived screen), then closes the screen when it is still open and close is asked.</summary>
+    Private Shared Sub RaiseIn(ByVal t As Type, ByVal f As Form, ByVal handler As String, Optional ByVal close As Boolean = False)
+        t.GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {f, EventArgs.Empty})
+        If close AndAlso Not f.IsDisposed Then f.Close()
+    End Sub
+
+    ''' <summary>Runs a row action of the payments list on the row of PCFPAG record rec (last column).</summary>
+    Private Shared Sub ListRowRec(ByVal l As PCF780_Lista, ByVal rec As Integer, ByVal func As String)
+        Ui.Raise(l, "miSeqNum_Click")
+        For r = 1 To l.Grid1.Rows.Count - 1
+            If CInt(l.Grid1.GetData(r, l.Grid1.Cols.Count - 1)) = rec Then l.Grid1.Row = r
+        Next
+        Assert.Equal(rec, CInt(l.Grid1.GetData(l.Grid1.Row, l.Grid1.Cols.Count - 1)))
+        mGridActive = True : mFunction = func
+        Ui.Raise(l, "Grid1_DoubleClick")
+    End Sub
+
+    <Fact>
+    Public Sub SupplierTotalsAndPaymentBalanceRules()
+        NewCompany()
+        ' a header discount of 10% (type 2) and 10.00 of expenses: lines 2 x 10 + 1 x 50 = 70
+        Invoice("FT1", "2", "10")
+        XUSE(fPCFENT, "RW") : sx_Go(1) : sx_PutString("F_DOWN_TP", "2") : sx_PutDouble("F_DOWN", 10) : sx_Commit() : sx_Close()
+        mForCode = "F001"
+        XcalcDocForn("FT1")
+        xLançaInvoiceSupplier("F001", "FT1")   ' as the header and items screens post it after the totals
+        Assert.Equal(22.14, CDbl(Field(fPCFENT, 1, "#F_TOTLIQ")), 2)   ' 20 - 10% = 18 + 23% VAT
+        Assert.Equal(4.14, CDbl(Field(fPCFENT, 1, "#F_IVA")), 2)
+        ' a credit note posts a negative payable and reduces the purchase totals; a delivery note
+        ' counts in neither
+        Invoice("NC1", "1", "10", "DevoluçãoDeMaterialToolStripMenuItem_Click")
+        Invoice("GR1", "5", "10", "GuiaDeRemessaToolStripMenuItem1_Click")
+        Assert.Equal(-12.3, Pay("NC1")(0), 2)
+        Assert.Null(Pay("GR1"))
+        Dim tc As New PCF281_Total_Compras
+        tc.Show()
+        Assert.Equal("18.00", tc.gridTot.Rows(0).Cells(2).Value)        ' invoices: net
+        Assert.Equal("50.00", tc.gridTot.Rows(1).Cells(2).Value)        ' delivery notes, shown apart
+        Assert.Equal("8.00", tc.gridTot.Rows(4).Cells(2).Value)         ' total: 18 - 10
+        tc.Dispose()
+        ' stock: 2 in, 1 returned, 5 delivered
+        Assert.Equal(6.0, CDbl(Field(fPCFPRO, 1, "#P_STK_QUA")), 2)
+
+        ' balances: a partly paid payable stays open with the rest, a paid one is no longer offered,
+        ' and neither it nor its document can be deleted while it has payments
+        Using New Ui(Answer(Of PCF710_Registo_de_Pagamento)(Sub(p)
+                                                                p.cboSupplier.Text = "F001"
+                                                                Ui.Raise(p, "cboSupplier_Changed")
+                                                                Ui.Raise(p, "btnAll_Click")
+                                                                Assert.Equal("9.84", p.txtTotal.Text)   ' 22.14 - 12.30
+                                                                p.gridOpen.Rows(0).Cells("nPay").Value = 10
+                                                                Ui.Raise(p, "btnSave_Click")
+                                                            End Sub))
+            Dim f As New PCF710_Registo_de_Pagamento
+            f.ShowDialog()
+            f.Dispose()
+        End Using
+        Assert.Equal({22.14, 10.0, 0.0}, Pay("FT1"))
+        Assert.Equal({-12.3, -12.3, 0.0}, Pay("NC1"))
+        Dim open As Integer = -1
+        Using New Ui(Answer(Of PCF710_Registo_de_Pagamento)(Sub(p)
+                                                                p.cboSupplier.Text = "F001"
+                                                                Ui.Raise(p, "cboSupplier_Changed")
+                                                                open = p.gridOpen.Rows.Count
+                                                                p.Close()
+                                                            End Sub))
+            Dim f As New PCF710_Registo_de_Pagamento
+            f.ShowDialog()
+            f.Dispose()
+        End Using
+        Assert.Equal(1, open)
+        Using New Ui(Answer(Of PCF723_Del_Item)(Sub(m) RaiseIn(GetType(PCF720_Add_Item), m, "btnOK_Click", True)))
+            XUSE(fPCFPAY, "SHARE") : sx_GoTop() : mPointer1 = sx_RecNo() : sx_Close()
+            Dim d As New PCF723_Del_Item
+            d.ShowDialog()
+            d.Dispose()
+        End Using
+        Assert.Single(Ui.Messages)   ' the refusal
+        Assert.Equal({22.14, 10.0, 0.0}, Pay("FT1"))
+        Using New Ui(Answer(Of PCF225_Delete)(Sub(d) RaiseIn(GetType(PCF225_Delete), d, "btnDelete_Click", True)))
+            mPointer1 = 1
+            Dim d As New PCF225_Delete
+            d.ShowDialog()
+            d.Dispose()
+        End Using
+        Assert.Single(Ui.Messages)   ' the refusal, before any question
+        Assert.Equal("FT1", Field(fPCFENT, 1, "F_NUMBER"))
+        DisposeAnswered()
     End Sub
 
     ''' <summary>Runs a row action of the purchases list on the row of document mNum.</summary>
@@ -405,7 +647,7 @@ Public Class PurchaseTests
     End Sub
 
     Private Shared Function CloseReport(ByVal f As Form) As Boolean
-        If TypeOf f Is CRPrint Then f.Close() : Return True
+        If TypeOf f Is CRPrint Then Answered.Add(f) : f.Close() : Return True
         Return False
     End Function
 
