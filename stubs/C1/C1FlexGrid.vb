@@ -406,7 +406,7 @@ Namespace C1.Win.C1FlexGrid
                 ElseIf fixedCol Then
                     c.AutoSizeMode = DataGridViewAutoSizeColumnMode.None : c.Width = 17
                 Else
-                    c.AutoSizeMode = If(AutoFit, DataGridViewAutoSizeColumnMode.DisplayedCells, DataGridViewAutoSizeColumnMode.None)
+                    c.AutoSizeMode = If(AutoFit, DataGridViewAutoSizeColumnMode.AllCells, DataGridViewAutoSizeColumnMode.None)
                 End If
             Next
         End Sub
