@@ -15,6 +15,7 @@ Public Class Ui
     Private ReadOnly mAnswered As New HashSet(Of Form)
 
     Public Sub New(ParamArray answers() As Func(Of Form, Boolean))
+        If Not mMenusWatched Then AddHandler Application.Idle, AddressOf CloseMenus : mMenusWatched = True
         mAnswers.AddRange(answers)
         Messages.Clear()
         AddHandler mTimer.Tick, AddressOf Answer
@@ -37,6 +38,26 @@ Public Class Ui
                                              Next
                                          End Sub))
             End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' A ContextMenu shown by the code (ContextMenu.Show) keeps the thread in its own loop, where no
+    ''' timer ticks, until it is dismissed; the idle event still comes, and dismisses the menus of the
+    ''' open forms as Esc would.
+    ''' </summary>
+    Private Shared mMenusWatched As Boolean
+    Private Shared ReadOnly mWnd As FieldInfo = GetType(Menu).GetField("Wnd", BindingFlags.NonPublic Or BindingFlags.Instance)
+
+    Private Shared Sub CloseMenus(sender As Object, e As EventArgs)
+        If mWnd Is Nothing Then Return
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            For Each fi In f.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)
+                If Not GetType(ContextMenu).IsAssignableFrom(fi.FieldType) Then Continue For
+                Dim m = TryCast(fi.GetValue(f), ContextMenu)
+                Dim w = If(m Is Nothing, Nothing, TryCast(mWnd.GetValue(m), Control))
+                If w IsNot Nothing AndAlso w.Visible Then w.Visible = False
+            Next
         Next
     End Sub
 
