@@ -11,20 +11,7 @@ Public Class PurchaseTests
     ''' with PCFFOR_Novo and two products with PCFPRO_Novo (10.00 and 50.00, VAT 23%).</summary>
     Private Shared P1, P2 As String
 
-    ''' <summary>The lists end Show_Data with a pop-up menu (ContextMenu.Show waits until it is
-    ''' dismissed, and no timer ticks meanwhile; the idle event does): the menus of the lists a
-    ''' test opens are dismissed from the idle event, as Esc would.</summary>
-    Private Shared ReadOnly Menus As New List(Of Menu)
-
-    Private Shared Sub CloseMenus(ByVal sender As Object, ByVal e As EventArgs)
-        For Each m In Menus
-            Dim w As Control = GetType(Menu).GetField("Wnd", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(m)
-            If w IsNot Nothing AndAlso w.Visible Then w.Visible = False
-        Next
-    End Sub
-
     Private Shared Sub NewCompany()
-        If Menus.Count = 0 Then AddHandler Application.Idle, AddressOf CloseMenus
         Dim f = FirstStart()
         Using New Ui()
             LogIn(f, Oper, Pass)
@@ -262,7 +249,6 @@ Public Class PurchaseTests
             Ui.Raise(s, "btnSave_Click")
         End Using
         Dim l As New PCFF80_Lista
-        Menus.Add(l.ContextF80)
         l.Show()
         ' order 1 of F001: 2 x 10 + 1 x 50 = 70 + 23% VAT
         Using New Ui(Answer(Of PCFF11_Nova_Encomenda)(Sub(h)
@@ -444,7 +430,6 @@ Public Class PurchaseTests
         NewCompany()
         Invoice("FT1", "2", "10")                       ' payable of 24.60
         Dim l As New PCF770_Lista
-        Menus.Add(l.Context770)
         l.Show()
         ' two sundry payables by hand: rent 100.00 and a wrong one
         For Each d In {"RENT1", "WRONG"}
@@ -504,7 +489,6 @@ Public Class PurchaseTests
 
         ' the payments list: view, modify (rent payment to 60.00), delete (the invoice's)
         Dim p780 As New PCF780_Lista
-        Menus.Add(p780.Context780)
         p780.Show()
         Dim rent = If(Field(fPCFPAG, 1, "R_FACTNUM") = "RENT1", 1, 2)
         Using New Ui(Answer(Of PCF781_View_Pagamento)(Sub(v)
