@@ -406,7 +406,7 @@ Namespace C1.Win.C1FlexGrid
                 ElseIf fixedCol Then
                     c.AutoSizeMode = DataGridViewAutoSizeColumnMode.None : c.Width = 17
                 Else
-                    c.AutoSizeMode = If(AutoFit, DataGridViewAutoSizeColumnMode.DisplayedCells, DataGridViewAutoSizeColumnMode.None)
+                    c.AutoSizeMode = If(AutoFit, DataGridViewAutoSizeColumnMode.AllCells, DataGridViewAutoSizeColumnMode.None)
                 End If
             Next
         End Sub
@@ -614,7 +614,7 @@ Namespace C1.Win.C1FlexGrid
         Public ReadOnly Property TopRow As Integer
             Get
                 Dim i = FirstDisplayedScrollingRowIndex
-                Return If(i < 0, -1, i + 1)
+                Return If(i < 0 OrElse i >= MyBase.Rows.Count, -1, i + 1)
             End Get
         End Property
 
