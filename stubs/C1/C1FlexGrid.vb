@@ -658,21 +658,6 @@ Namespace C1.Win.C1FlexGrid
             For c = 0 To Math.Min(n, Columns.Count) - 1
                 SetCell(MyBase.Rows(r).Cells(c), parts(c))
             Next
-            FitColumns()
-        End Sub
-
-        ' Mono sizes DisplayedCells columns only when they are made, before any row is in them: size
-        ' them after rows are added and when the grid is shown.
-        Private Sub FitColumns()
-            If Not AutoFit Then Return
-            For Each c As DataGridViewColumn In Columns
-                If c.AutoSizeMode = DataGridViewAutoSizeColumnMode.DisplayedCells Then AutoResizeColumn(c.Index, DataGridViewAutoSizeColumnMode.DisplayedCells)
-            Next
-        End Sub
-
-        Protected Overrides Sub OnVisibleChanged(ByVal e As EventArgs)
-            MyBase.OnVisibleChanged(e)
-            If Visible Then FitColumns()
         End Sub
 
         Private Shared Sub SetCell(ByVal cell As DataGridViewCell, ByVal v As Object)
