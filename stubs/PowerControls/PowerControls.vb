@@ -51,7 +51,8 @@ Namespace AxPOWEREDITLib
 
         Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
             MyBase.OnKeyDown(e)
-            RaiseEvent KeyDownEvent(Me, New _DPowerEditEvents_KeyDownEvent(CShort(e.KeyValue)))
+            ' the key code alone: Mono's KeyValue carries the modifiers (Shift+P is &H10050)
+            RaiseEvent KeyDownEvent(Me, New _DPowerEditEvents_KeyDownEvent(CShort(CInt(e.KeyCode))))
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
