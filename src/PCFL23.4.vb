@@ -21,7 +21,7 @@ Partial Public Class PCFL23
         mRound = sx_GetInteger("I_ROUND")
         mMoeda = sx_GetString("I_MOEDA")
         mCambio = sx_GetDouble("I_CAMBIO")
-        Dim mCusto As Double = sx_GetDouble("I_CUSTOS")
+        Dim mCusto As Double = sx_GetDouble("I_CUSTO")
         ' The discounted unit price, net value, VAT amount and total shown below are read from
         ' mUnitAfterDiscount, mLiq, mIvaAmt and mValComIva after this call.
         xCalcItem(mQuant, mUnit, RobotNet.mDesct1, RobotNet.mDesct2, RobotNet.mDesct3, RobotNet.mDesct4, xIVA_TP, mTaxaIva, mMoeda, mCambio)
