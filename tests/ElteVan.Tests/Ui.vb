@@ -22,7 +22,11 @@ Public Class Ui
     End Sub
 
     Private Sub Answer(sender As Object, e As EventArgs)
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+        Dim forms = Application.OpenForms.Cast(Of Form)().ToList()
+        ' a message box alone: the form whose load it holds up is answered on a later tick
+        Dim box = forms.LastOrDefault(Function(x) x.GetType().Name = "MessageBoxForm")
+        If box IsNot Nothing Then forms = New List(Of Form) From {box}
+        For Each f As Form In forms
             If f.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & " " & GetType(Form).GetProperty("Text").GetValue(f))
                 ' Yes / OK: the first button of the box
