@@ -382,22 +382,12 @@ Public Class OrderTests
 
         ' selected items report: the pending lines of client C0001
         Dim lines As New List(Of String)
-        Dim export As Action(Of CRPrint) = Sub(x)
-                                               ' once the viewer's load (held up by its logo notice) has loaded the report
-                                               Dim t As New Timer With {.Interval = 50}
-                                               AddHandler t.Tick, Sub()
-                                                                      If x.oRpt.Database.Tables.Count = 0 Then Return
-                                                                      t.Dispose()
-                                                                      Dim csv = Path.Combine(Path.GetTempPath(), "l33-" & Guid.NewGuid().ToString("N") & ".csv")
-                                                                      x.oRpt.ExportToDisk(CrystalDecisions.Shared.ExportFormatType.CharacterSeparatedValues, csv)
-                                                                      lines.AddRange(File.ReadAllLines(csv))
-                                                                      x.Close()
-                                                                  End Sub
-                                               t.Start()
-                                           End Sub
         Using New Ui(Function(x As Form)
                          If TypeOf x IsNot CRPrint Then Return False
-                         export(CType(x, CRPrint))
+                         Dim csv = Path.Combine(Path.GetTempPath(), "l33-" & Guid.NewGuid().ToString("N") & ".csv")
+                         DirectCast(x, CRPrint).oRpt.ExportToDisk(CrystalDecisions.Shared.ExportFormatType.CharacterSeparatedValues, csv)
+                         lines.AddRange(File.ReadAllLines(csv))
+                         x.Close()
                          Return True
                      End Function)
             mFunction = "Pending"
