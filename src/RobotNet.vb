@@ -637,19 +637,4 @@ Partial Module RobotNet
     End Sub
 #End Region
 
-    ''' <summary>
-    ''' Application.Idle (hooked in Login1.Main): under Mono a dialog that ends its ShowDialog with
-    ''' Me.Dispose() leaves the forms under it disabled; the topmost open dialog, or every form
-    ''' when none is open, is enabled again as on Windows.
-    ''' </summary>
-    Public Sub xEnableAfterModal(ByVal sender As Object, ByVal e As EventArgs)
-        Dim xTop As Form = Nothing
-        For Each f As Form In Application.OpenForms
-            If f.Modal AndAlso f.Visible Then xTop = f
-        Next
-        For Each f As Form In Application.OpenForms
-            If Not f.Enabled AndAlso (xTop Is Nothing OrElse f Is xTop) Then f.Enabled = True
-        Next
-    End Sub
-
 End Module
