@@ -658,12 +658,6 @@ Namespace C1.Win.C1FlexGrid
             For c = 0 To Math.Min(n, Columns.Count) - 1
                 SetCell(MyBase.Rows(r).Cells(c), parts(c))
             Next
-            ' Mono sizes DisplayedCells columns only when they are made, before any row is in them
-            If AutoFit Then
-                For Each c As DataGridViewColumn In Columns
-                    If c.AutoSizeMode = DataGridViewAutoSizeColumnMode.DisplayedCells Then AutoResizeColumn(c.Index, DataGridViewAutoSizeColumnMode.DisplayedCells)
-                Next
-            End If
         End Sub
 
         Private Shared Sub SetCell(ByVal cell As DataGridViewCell, ByVal v As Object)
