@@ -4,7 +4,6 @@ Imports Apollo.ApolloAPI
 Friend Class Login1
     <STAThread()> _
     Public Shared Sub Main()
-        AddHandler System.Windows.Forms.Application.Idle, AddressOf xModalMend
         System.Windows.Forms.Application.Run(My.Forms.Login1)
     End Sub
 

@@ -635,21 +635,6 @@ Partial Module RobotNet
         xGrid.Styles.Focus.BackColor = Color.DarkSeaGreen
         xGrid.Focus()
     End Sub
-
-    ''' <summary>
-    ''' Mono re-enables the forms a dialog disabled only when the dialog closes; the screens end their
-    ''' dialogs with Me.Dispose() or Me.Hide(), which leaves the form under it disabled. On idle the top
-    ''' visible dialog (or, with none, every visible form) is enabled again.
-    ''' </summary>
-    Public Sub xModalMend(ByVal sender As Object, ByVal e As EventArgs)
-        Dim xTop As Form = Nothing
-        For Each f As Form In Application.OpenForms
-            If f.Visible AndAlso f.Modal Then xTop = f
-        Next
-        For Each f As Form In Application.OpenForms
-            If f.Visible AndAlso Not f.Enabled AndAlso (xTop Is Nothing OrElse f Is xTop) Then f.Enabled = True
-        Next
-    End Sub
 #End Region
 
 End Module
