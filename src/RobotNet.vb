@@ -637,4 +637,38 @@ Partial Module RobotNet
     End Sub
 #End Region
 
+#Region " Modal dialogs that dispose themselves (Mono) "
+    ''' <summary>
+    ''' Mono's ShowDialog disables the other open forms and enables them again only when the dialog
+    ''' closes (OnFormClosed). Many screens end with Me.Dispose(), which skips that, and the screen
+    ''' that opened them would stay disabled. Each modal dialog is watched from the idle loop and,
+    ''' when disposed, enables the forms it disabled, as closing it would.
+    ''' </summary>
+    Sub New()
+        AddHandler Application.Idle, AddressOf xWatchModals
+    End Sub
+
+    Private ReadOnly mModals As New List(Of Form)
+
+    Private Sub xWatchModals(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms
+            If f.Modal AndAlso Not mModals.Contains(f) Then
+                mModals.Add(f)
+                AddHandler f.Disposed, AddressOf xModalDisposed
+            End If
+        Next
+    End Sub
+
+    Private Sub xModalDisposed(ByVal sender As Object, ByVal e As EventArgs)
+        mModals.Remove(sender)
+        Dim fi = GetType(Form).GetField("disabled_by_showdialog", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim l As ArrayList = If(fi Is Nothing, Nothing, fi.GetValue(sender))
+        If l Is Nothing Then Exit Sub
+        For Each f As Form In l
+            If Not f.IsDisposed Then f.Enabled = True
+        Next
+        l.Clear()
+    End Sub
+#End Region
+
 End Module
