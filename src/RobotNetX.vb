@@ -172,6 +172,9 @@ Module RobotNetX
             mOutlookInstalled = "1"
             regKey.Close()
         End If
+        ' Under Mono there is no Windows registry of Office; the lists' e-mail (PCFEML) sends
+        ' through the operator's SMTP account, which needs no Outlook.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then mOutlookInstalled = "1"
         regKey = Registry.ClassesRoot.OpenSubKey("excel.application")
         If Not (regKey Is Nothing) Then
             mExcelInstalled = "1"
