@@ -21,13 +21,14 @@ Public Class PCFDCT_Dicionario_de_Dados
     ''' <summary>
     ''' The DBF files of a folder path as the program builds it ("...\SYST\"). Under Linux that
     ''' string is not a folder: the tables are the files of the parent folder whose names start
-    ''' with its last part ("SYST\"), so those are taken instead.
+    ''' with its last part ("SYST\"), so those are taken instead; also when a folder of that
+    ''' name exists but holds no table (database creation makes both).
     ''' </summary>
     Private Function xDbfFiles(ByVal p As String) As List(Of String)
         Dim r As New List(Of String)
         If Trim(p & "") = "" Then Return r
         Dim xDir As String = p, xPre As String = ""
-        If Not Directory.Exists(p) Then
+        If Not Directory.Exists(p) OrElse Not Array.Exists(Directory.GetFiles(p), Function(x) x.ToUpper.EndsWith(".DBF")) Then
             xDir = Path.GetDirectoryName(p)
             xPre = Path.GetFileName(p)
             If xDir = "" Or Not Directory.Exists(xDir) Then Return r
