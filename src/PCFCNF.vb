@@ -198,7 +198,7 @@ Public Class PCFCNF
 
     ' fPCFCNF points at the table in the newly chosen data folder, so xLoadCompanyData reads the
     ' company for that location.
-    fPCFCNF = mPath1 & "\PCFCNF"
+    fPCFCNF = mPath1 & "PCFCNF"
     xLoadCompanyData()
     ' The invoice format is picked from the loaded mContrib value; any other value gets format 1.
     If Trim(mContrib) = "502884347" Then

@@ -176,6 +176,7 @@ Public Class PCFOPE_New
             sx_Rlock(sx_RecNo())
 
             sx_PutString("O_OPER", sOper.Text)
+            sx_PutString("O_OPER_ID", vNewNum)
             w_password = ""
             ' The password is padded or cut to eight characters before xPass. The value stored is
             ' whatever xPass leaves in w_password, which is cleared before each call.

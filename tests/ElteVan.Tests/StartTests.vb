@@ -7,6 +7,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub FirstStartCreatesTheDatabaseAndTheFirstOperatorLogsIn()
+        CloseLists()
         Dim f = FirstStart()
         Assert.True(File.Exists(fPCFOPE & ".DBF"))
         Assert.Equal("Test Company Ltd", mCompany)
@@ -38,5 +39,239 @@ Public Class StartTests
         End Using
         Assert.Null(F180)
         f.Dispose()
+    End Sub
+    ''' <summary>Answers the first-start question with Locate and points PCFCNF, permanently, at the
+    ''' database of run folder db.</summary>
+    Private Shared Function Locate(ByVal db As String) As Func(Of Form, Boolean)
+        Return Function(f)
+                   If TypeOf f Is PCFLOG_Database_Question Then Ui.Raise(f, "btnLocalizar_Click") : Return True
+                   Dim c = TryCast(f, PCFCNF)
+                   If c Is Nothing Then Return False
+                   c.txPath1.Text = Path.Combine(db, "db", "DATA") : c.txPath2.Text = Path.Combine(db, "db", "USER")
+                   c.txPath3.Text = Path.Combine(db, "db", "SYST") : c.txPath8.Text = Path.Combine(db, "Reports")
+                   c.txPath9.Text = db
+                   c.Check1.Checked = True
+                   Ui.Raise(c, "btnPerm_Click")
+                   Return True
+               End Function
+    End Function
+
+    Private Shared Function ExitProgram(ByVal f As Form) As Boolean
+        If Not TypeOf f Is PCFLOG_Database_Question Then Return False
+        Ui.Raise(f, "btnSair_Click")
+        Return True
+    End Function
+
+    <Fact>
+    Public Sub LocatePointsAtAnExistingDatabaseAndExitEnds()
+        FirstStart().Dispose()
+        Dim db = Environment.CurrentDirectory
+        ' another run folder, blank PCFENG: Exit leaves without a database
+        NewRunFolder()
+        Using New Ui(AddressOf ExitProgram)
+            Dim f As New Login1
+            f.Show()
+            Assert.Equal("SAIR", mStatus)
+            f.Dispose()
+        End Using
+        ' Locate: the first database is found, kept in PCFENG, and its operator logs in
+        Dim l As Login1
+        Using New Ui(Locate(db))
+            l = New Login1
+            l.Show()
+        End Using
+        Assert.Equal("Test Company Ltd", mCompany)
+        Assert.Equal(Path.Combine(db, "db", "DATA") & "\", mPath1)
+        sx_Use(fPCFDIR & ".DBF", "PCFENG", OPEN_READONLY, SDEFOX)
+        Assert.Equal(Path.Combine(db, "db", "DATA"), Trim(sx_GetString("D_PATH1")))
+        sx_Close()
+        Using New Ui()
+            LogIn(l, Oper, Pass)
+        End Using
+        Assert.NotNull(F180)
+        CloseLists()
+        l.Dispose()
+    End Sub
+
+    ''' <summary>Adds operator LIM through PCFOPE_New: read-only everywhere, receipts denied.</summary>
+    Private Shared Sub AddLimitedOperator()
+        mOperType = "S"
+        Using New Ui()
+            Dim n As New PCFOPE_New
+            n.Show()
+            n.sOper.Text = "LIM" : n.sName.Text = "Limited One" : n.sPass.Text = "LP" : n.sPassEnc.Text = "LP"
+            n.sAuth5.CheckedIndex = 2
+            n.xSaveOpe()
+            n.Dispose()
+            ' a code already there is refused
+            Dim n2 As New PCFOPE_New
+            n2.Show()
+            n2.sOper.Text = "LIM" : n2.sName.Text = "Again"
+            n2.xSaveOpe()
+            Assert.Contains(Ui.Messages, Function(m) m.Contains("already exists"))
+            n2.Dispose()
+        End Using
+    End Sub
+
+    Private Shared Sub CloseLists()
+        For Each f As Form In New Form() {F180, FL80, F580}
+            If f IsNot Nothing Then f.Dispose()
+        Next
+        F180 = Nothing : FL80 = Nothing : F580 = Nothing
+    End Sub
+
+    <Fact>
+    Public Sub OperatorsAddedModifiedAndProfiledShowTheirChangesAtTheNextLogin()
+        Dim l = FirstStart()
+        AddLimitedOperator()
+        Using New Ui()
+            LogIn(l, "LIM", "LP")
+        End Using
+        Assert.Equal("RO", mTab1)
+        Assert.Equal("AD", mTab5)
+        Assert.NotNull(F180)
+        CloseLists()
+        ' his profile: start in receipts, which he may not open
+        Using New Ui()
+            Dim p As New PCFOPE_Profile
+            p.Show()
+            p.sStart.SelectedIndex = 3
+            Ui.Raise(p, "btnSave_Click")
+            LogIn(l, "LIM", "LP")
+            Assert.Contains(Ui.Messages, Function(m) m.Contains("Limited access"))
+        End Using
+        Assert.Equal("Limitado", mOperType)
+        Assert.NotNull(F180)
+        CloseLists()
+        ' the supervisor gives him receipts (PCFOPE_Modify on his record)
+        XUSE(fPCFOPE, "SHARE")
+        sx_SetOrder(sx_TagArea("PCFOPE"))
+        sx_Seek("LIM ")
+        mPointer1 = sx_RecNo()
+        sx_Close()
+        Using New Ui()
+            Dim m As New PCFOPE_Modify
+            m.Show()
+            Assert.Equal(2, m.sAuth5.CheckedIndex)
+            m.sAuth5.CheckedIndex = 0
+            Ui.Raise(m, "btnSave_Click")
+            m.Dispose()
+            ' the list he was in became his start module (xProfileUpd): receipts again
+            Dim p As New PCFOPE_Profile
+            p.Show()
+            p.sStart.SelectedIndex = 3
+            Ui.Raise(p, "btnSave_Click")
+            Ui.Messages.Clear()
+            LogIn(l, "LIM", "LP")
+            Assert.DoesNotContain(Ui.Messages, Function(x) x.Contains("Limited access"))
+        End Using
+        Assert.Equal("RW", mTab5)
+        Assert.NotNull(F580)
+        CloseLists()
+        l.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub CompanyProfileIsSavedAndShownInTheListsStatusBar()
+        FirstStart().Dispose()
+        Dim c As New PCFSYS_Company_Profile
+        c.Show()
+        Assert.Equal("Test Company Ltd", Trim(c.sCompanyName.Text))
+        c.sCompanyName.Text = "Renamed Company plc"
+        Ui.Raise(c, "btnPerm_Click")
+        c.Dispose()
+        xLoadCompanyData()
+        Assert.Equal("Renamed Company plc", Trim(mCompany))
+        F180 = New PCF180_Lista
+        F180.Show()
+        Assert.Equal("Licensed to:Renamed Company plc", F180.StatusBar1.Panels("Licence").Text)
+        CloseLists()
+    End Sub
+
+    <Fact>
+    Public Sub SupervisorPasswordRefusesWrongKeysAndLetsTheRightOneThrough()
+        FirstStart().Dispose()
+        mOperType = "S"
+        Using New Ui()
+            Dim n As New PCFOPE_New
+            n.Show()
+            n.sOper.Text = "CLK" : n.sName.Text = "Clerk" : n.sPass.Text = "CP" : n.sPassEnc.Text = "CP"
+            n.xSaveOpe()
+            n.Dispose()
+            For Each t In {New String() {"ADM", "WRONG", "Invalid Key"}, New String() {"CLK", "CP", "Operator Level is not enough"},
+                           New String() {"NOB", "PW", "Operator code invalid"}, New String() {"ADM", Pass, ""}}
+                mAutorizado = False : Ui.Messages.Clear()
+                Dim p As New PCFSYS_Pede_Password
+                p.Show()
+                p.sOperId.Text = t(0) : p.sPass.Text = t(1)
+                Ui.Raise(p, "btnOK_Click")
+                If t(2) = "" Then
+                    Assert.True(mAutorizado)
+                    Assert.True(p.IsDisposed)
+                Else
+                    Assert.False(mAutorizado)
+                    Assert.Contains(Ui.Messages, Function(m) m.Contains(t(2)))
+                    p.Dispose()
+                End If
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SystemScreensDoWhatTheirNamesSay()
+        FirstStart().Dispose()
+        mOper = "ADM " : mOperName = "Administrator"
+        ' version: the licensee
+        Dim v As New PCFVER
+        v.Show()
+        Assert.Equal("Test Company Ltd", Trim(v.lCompany.Text))
+        v.Dispose()
+        ' data dictionary: the tables of the database and the fields of the one chosen
+        Dim d As New PCFDCT_Dicionario_de_Dados
+        d.Show()
+        Dim ope = d.lvTables.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "PCFOPE")
+        ope.Selected = True
+        Assert.Contains(d.lvFields.Items.Cast(Of ListViewItem)(), Function(i) i.SubItems(1).Text = "O_OPER_ID")
+        d.Dispose()
+        ' messages: one written to oneself arrives unread and is read once opened
+        Using New Ui()
+            Dim m As New PCFSYS_Nova_Mensagem
+            m.Show()
+            m.sTo.SelectedIndex = 0
+            m.sSubject.Text = "Stock count" : m.sText.Text = "Count the warehouse on Friday"
+            Ui.Raise(m, "btnSend_Click")
+            Assert.Equal(1, m.lvMsgs.Items.Count)
+            Assert.Equal("No", m.lvMsgs.Items(0).SubItems(3).Text)
+            m.lvMsgs.Items(0).Selected = True
+            Assert.Equal("Count the warehouse on Friday", m.sRead.Text)
+            Assert.Equal("Yes", m.lvMsgs.Items(0).SubItems(3).Text)
+            m.Dispose()
+        End Using
+        ' documents: the general folder under the documents folder lists its files
+        mCallFrom = ""
+        Directory.CreateDirectory(mPath7 & "GEN")
+        File.WriteAllText(Path.Combine(mPath7 & "GEN", "letter.txt"), "x")
+        Dim ld As New PCFSYS_List_Documents
+        ld.Show()
+        Assert.Equal("letter.txt", ld.lvDocs.Items(0).Text)
+        ld.Dispose()
+        ' calculator
+        Dim c As New PCFCAL
+        c.Show()
+        For Each k In "12*3.5="
+            Ui.Raise(c, "PCFCAL_KeyPress", New KeyPressEventArgs(k))
+        Next
+        Assert.Equal("42", c.sDisplay.Text)
+        c.Dispose()
+        ' e-mail without an SMTP server in the profile is refused, not sent
+        mOperSMTPServer = "" : mOperEmailAddr = ""
+        Using New Ui()
+            Dim e As New PCFEML
+            e.Show()
+            e.sTo.Text = "someone@example.com"
+            Ui.Raise(e, "btnSend_Click")
+            Assert.Contains(Ui.Messages, Function(x) x.Contains("no e-mail address or SMTP server"))
+            e.Dispose()
+        End Using
     End Sub
 End Class
