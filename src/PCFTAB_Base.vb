@@ -32,6 +32,7 @@ Public Class PCFTAB_Base
         Grid1.Cols(1).Caption = Label1.Text
         Grid1.Cols(2).Caption = Label2.Text
         Grid1.Cols(1).Width = Math.Max(60, 10 * mCodeLen)
+        Grid1.Cols(2).Width = Math.Max(150, Grid1.ClientSize.Width - Grid1.Cols(1).Width - 25)
         Grid1.Columns(3).Visible = False    ' record number
         Call xLoad()
     End Sub
