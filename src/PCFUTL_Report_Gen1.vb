@@ -29,6 +29,8 @@ Public Class PCFUTL_Report_Gen1
         Dim d As New DirectoryInfo(mPath1)
         Dim Files() As IO.FileInfo
         Files = Array.FindAll(d.GetFiles(), Function(fi) LCase(fi.Name) Like "p*.dbf")
+        ' Under Linux "<folder>\" is a name: the tables are the files "<folder>\PCFxxx.DBF" beside it.
+        If Files.Length = 0 Then Files = Array.FindAll(d.Parent.GetFiles(), Function(fi) fi.Name.StartsWith(d.Name) AndAlso LCase(Mid(fi.Name, Len(d.Name) + 1)) Like "p*.dbf")
 
         Dim mCod As Object
         XUSE(fPCFDCT, "SHARE")
@@ -36,7 +38,7 @@ Public Class PCFUTL_Report_Gen1
 
         'SETUP list of Files PCF to run from
         For Each foundFile As IO.FileInfo In Files
-            mCod = foundFile.Name.ToUpper.Replace(".DBF", "")
+            mCod = Path.GetFileName(foundFile.Name.ToUpper.Replace(".DBF", "").Replace("\", "/"))
             ' Dictionary key is "1", the file code padded to 8, then 10 spaces for an empty field
             ' name. Field entries use the same layout with "2" (see xLoadGrid).
             sx_Seek("1" & Mid(mCod + Space(8), 1, 8) + Space(10))
