@@ -51,7 +51,7 @@ Namespace AxPOWEREDITLib
 
         Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
             MyBase.OnKeyDown(e)
-            RaiseEvent KeyDownEvent(Me, New _DPowerEditEvents_KeyDownEvent(CShort(e.KeyValue And &H7FFF)))  ' Mono gives some typed keys values past a Short
+            RaiseEvent KeyDownEvent(Me, New _DPowerEditEvents_KeyDownEvent(CShort(e.KeyValue)))
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
