@@ -1,33 +1,10 @@
-﻿Imports System.IO
+Imports System.IO
 Imports Apollo.ApolloAPI
 
 Friend Class Login1
     <STAThread()> _
     Public Shared Sub Main()
-        AddHandler System.Windows.Forms.Application.Idle, AddressOf xEnableAfterModal
         System.Windows.Forms.Application.Run(My.Forms.Login1)
-    End Sub
-
-    ''' <summary>
-    ''' Under Mono a modal form that ends by Dispose (as this program's dialogs do) never raises
-    ''' FormClosed, where Mono enables again the forms its ShowDialog disabled, so the form that
-    ''' opened it stays disabled. Done here when the program is idle, as Mono's OnFormClosed does it
-    ''' (its own fields; nothing happens where they are not).
-    ''' </summary>
-    Private Shared Sub xEnableAfterModal(ByVal sender As Object, ByVal e As EventArgs)
-        Dim fl = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static Or Reflection.BindingFlags.Instance
-        Dim fModals = GetType(Form).GetField("modal_dialogs", fl), fDisabled = GetType(Form).GetField("disabled_by_showdialog", fl)
-        If fModals Is Nothing Or fDisabled Is Nothing Then Exit Sub
-        Dim mModals As ArrayList = fModals.GetValue(Nothing)
-        For Each f As Form In mModals.ToArray()
-            If f.IsDisposed Then
-                For Each d As Form In CType(fDisabled.GetValue(f), ArrayList)
-                    If Not d.IsDisposed Then d.Enabled = True
-                Next
-                CType(fDisabled.GetValue(f), ArrayList).Clear()
-                mModals.Remove(f)
-            End If
-        Next
     End Sub
 
     Dim mPass As String
