@@ -53,6 +53,10 @@ Friend Module Run
 
     ''' <summary>First start in a new run folder: Login1 opens, the database is created.</summary>
     Public Function FirstStart() As Login1
+        ' what an earlier test left open goes first (the program starts with no form)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
         NewRunFolder()
         Using New Ui(AddressOf CreateDatabase)
             Dim f As New Login1
