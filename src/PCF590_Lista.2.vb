@@ -75,6 +75,7 @@ Partial Public Class PCF590_Lista
 
         xCriaFich()
         xExtraiDados()
+        Grid1_SizeChanged(Grid1, EventArgs.Empty) ' under Mono the grid was sized before mLoaded
 
     End Sub
 
