@@ -60,6 +60,7 @@ Partial Public Class PCF580_Lista
         ' Set last: SizeChanged loads no data for any resize before this point, including
         ' maximizing.
         mLoaded = True
+        Grid1_SizeChanged(Grid1, EventArgs.Empty) ' under Mono the grid was sized before mLoaded
     End Sub
 
     Private Sub Grid1_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Grid1.SizeChanged

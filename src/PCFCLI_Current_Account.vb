@@ -497,13 +497,13 @@ Public Class PCFCLI_Current_Account
         Apollo.ApolloAPI.sx_CreateField("TIPO", "C", 1, 0)
         Apollo.ApolloAPI.sx_CreateField("DESCR", "C", 20, 0)
         Apollo.ApolloAPI.sx_CreateField("DOCUM", "C", 12, 0)
-        Apollo.ApolloAPI.sx_CreateField("DATE", "D", 8, 0)
+        Apollo.ApolloAPI.sx_CreateField("DATA", "D", 8, 0)
         Apollo.ApolloAPI.sx_CreateField("MODO", "C", 3, 0)
         ' CAMBIO keeps 6 decimals, while the screen shows 3.
         Apollo.ApolloAPI.sx_CreateField("CAMBIO", "N", 15, 6)
         Apollo.ApolloAPI.sx_CreateField("DEB", "N", 18, 2)
         Apollo.ApolloAPI.sx_CreateField("CRE", "N", 18, 2)
-        Apollo.ApolloAPI.sx_CreateField("BALANCE", "N", 18, 3)
+        Apollo.ApolloAPI.sx_CreateField("BALANCO", "N", 18, 3)
         Apollo.ApolloAPI.sx_CreateField("REF", "C", 35, 0)
 
         Apollo.ApolloAPI.sx_CreateExec()
@@ -570,35 +570,35 @@ Public Class PCFCLI_Current_Account
 
                     w_tipo_doc = "Invoice"
                     Apollo.ApolloAPI.sx_PutDouble("DEB", w_Value)
-                    Apollo.ApolloAPI.sx_PutDouble("BALANCE", (w_saldo + w_Value))
+                    Apollo.ApolloAPI.sx_PutDouble("BALANCO", (w_saldo + w_Value))
                     w_saldo = w_saldo + w_Value
 
                 Case "D"        'Debit - Debit
 
                     w_tipo_doc = "Debit"
                     Apollo.ApolloAPI.sx_PutDouble("DEB", w_Value)
-                    Apollo.ApolloAPI.sx_PutDouble("BALANCE", (w_saldo + w_Value))
+                    Apollo.ApolloAPI.sx_PutDouble("BALANCO", (w_saldo + w_Value))
                     w_saldo = w_saldo + w_Value
 
                 Case "X"        'Ajustamento + Debito
 
                     w_tipo_doc = "Adjustment"
                     Apollo.ApolloAPI.sx_PutDouble("DEB", w_Value)
-                    Apollo.ApolloAPI.sx_PutDouble("BALANCE", (w_saldo + w_Value))
+                    Apollo.ApolloAPI.sx_PutDouble("BALANCO", (w_saldo + w_Value))
                     w_saldo = w_saldo + w_Value
 
                 Case "V"    'Verba sur factures - Debit
 
                     w_tipo_doc = "???"
                     Apollo.ApolloAPI.sx_PutDouble("DEB", w_Value)
-                    Apollo.ApolloAPI.sx_PutDouble("BALANCE", (w_saldo + w_Value))
+                    Apollo.ApolloAPI.sx_PutDouble("BALANCO", (w_saldo + w_Value))
                     w_saldo = w_saldo + w_Value
 
                 Case "B"     'Initial balance - Debit
 
                     w_tipo_doc = "Initial"
                     Apollo.ApolloAPI.sx_PutDouble("DEB", w_Value)
-                    Apollo.ApolloAPI.sx_PutDouble("BALANCE", (w_saldo + w_Value))
+                    Apollo.ApolloAPI.sx_PutDouble("BALANCO", (w_saldo + w_Value))
                     w_saldo = w_saldo + w_Value
 
 
@@ -606,21 +606,21 @@ Public Class PCFCLI_Current_Account
 
                     w_tipo_doc = "???"
                     Apollo.ApolloAPI.sx_PutDouble("DEB", w_Value)
-                    Apollo.ApolloAPI.sx_PutDouble("BALANCE", (w_saldo + w_Value))
+                    Apollo.ApolloAPI.sx_PutDouble("BALANCO", (w_saldo + w_Value))
                     w_saldo = w_saldo + w_Value
 
                 Case "P"    'Post Dated Cheques Payments - Credit
 
                     w_tipo_doc = "Post Dated"
                     Apollo.ApolloAPI.sx_PutDouble("CRE", w_Value)
-                    Apollo.ApolloAPI.sx_PutDouble("BALANCE", (w_saldo - w_Value))
+                    Apollo.ApolloAPI.sx_PutDouble("BALANCO", (w_saldo - w_Value))
                     w_saldo = w_saldo - w_Value
 
                 Case "R"        'Receipt - Credit
 
                     w_tipo_doc = "Payment"
                     Apollo.ApolloAPI.sx_PutDouble("CRE", w_Value)
-                    Apollo.ApolloAPI.sx_PutDouble("BALANCE", (w_saldo - w_Value))
+                    Apollo.ApolloAPI.sx_PutDouble("BALANCO", (w_saldo - w_Value))
                     w_saldo = w_saldo - w_Value
 
 
@@ -628,14 +628,14 @@ Public Class PCFCLI_Current_Account
 
                     w_tipo_doc = "Credit"
                     Apollo.ApolloAPI.sx_PutDouble("CRE", w_Value)
-                    Apollo.ApolloAPI.sx_PutDouble("BALANCE", (w_saldo - w_Value))
+                    Apollo.ApolloAPI.sx_PutDouble("BALANCO", (w_saldo - w_Value))
                     w_saldo = w_saldo - w_Value
 
                 Case "Y"        'Ajustamento + Credit
 
                     w_tipo_doc = "Adjustment"
                     Apollo.ApolloAPI.sx_PutDouble("CRE", w_Value)
-                    Apollo.ApolloAPI.sx_PutDouble("BALANCE", (w_saldo - w_Value))
+                    Apollo.ApolloAPI.sx_PutDouble("BALANCO", (w_saldo - w_Value))
                     w_saldo = w_saldo - w_Value
 
 
@@ -643,14 +643,14 @@ Public Class PCFCLI_Current_Account
 
                     w_tipo_doc = "Promisory"
                     Apollo.ApolloAPI.sx_PutDouble("CRE", w_Value)
-                    Apollo.ApolloAPI.sx_PutDouble("BALANCE", (w_saldo - w_Value))
+                    Apollo.ApolloAPI.sx_PutDouble("BALANCO", (w_saldo - w_Value))
                     w_saldo = w_saldo - w_Value
 
                 Case "N"
 
                     w_tipo_doc = "???"
                     Apollo.ApolloAPI.sx_PutDouble("CRE", w_Value)
-                    Apollo.ApolloAPI.sx_PutDouble("BALANCE", (w_saldo - w_Value))
+                    Apollo.ApolloAPI.sx_PutDouble("BALANCO", (w_saldo - w_Value))
                     w_saldo = w_saldo - w_Value
 
                 ' Unknown types get neither DEB nor CRE, so the printed balance carries on

@@ -114,7 +114,12 @@ Public Class ReceivableTests
         If c Is Nothing Then Return False
         c.sTipoCob.CheckedIndex = mKind
         c.sBank.EditText = "B1" : c.sCheque.Text = "CH" & mKind
-        If mKind > 0 Then c.sDeposito.Text = DateAdd(DateInterval.Day, 60, Today).ToShortDateString()
+        ' the screen compares the two dates as text: a deposit date that sorts after today
+        Dim k = 1
+        Do While mKind > 0 AndAlso Today.AddDays(k).ToShortDateString() <= Today.ToShortDateString()
+            k += 1
+        Loop
+        If mKind > 0 Then c.sDeposito.Text = Today.AddDays(k).ToShortDateString()
         c.sValor.Text = CStr(mPay)
         For Each d In mDocs
             For Each r In c.Grid2.Rows
@@ -160,6 +165,252 @@ Public Class ReceivableTests
         Assert.Equal(54.0, CDbl(Field(fPCFFCT, 2, "#F_RECVD")), 2)
         Assert.Equal(1, l.Grid1.Rows.Count - 1)
         Assert.Equal(69.0, CDbl(l.Grid1.GetData(1, 13)), 2)
+        l.Dispose()
+    End Sub
+
+    ''' <summary>Rows of a table (deleted ones left out), as the program reads them.</summary>
+    Private Shared Function Count(ByVal file As String) As Integer
+        XUSE(file, "SHARE")
+        Dim n = 0
+        sx_GoTop()
+        Do While sx_Eof() = 0 : n += 1 : sx_Skip(1) : Loop
+        sx_Close()
+        Return n
+    End Function
+
+    ''' <summary>Opens a print dialog of the receipts lists for client C0000001 from the first of
+    ''' last month to today and prints it; returns the rows of its work table.</summary>
+    Private Shared Function PrintList(ByVal f As PCF500_Lista_Recebimentos, ByVal table As String) As Integer
+        Using New Ui(AddressOf CloseReport)
+            f.Show()
+            f.cboClient.SelectedIndex = 1
+            f.dtpFrom.Value = Today.AddMonths(-1)
+            GetType(PCF500_Lista_Recebimentos).GetMethod("btnPrint_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {f, EventArgs.Empty})
+        End Using
+        f.Dispose()
+        Return Count(mTempFolder & table)
+    End Function
+
+    ''' <summary>Job 1: receivables by client and date with their balance, the totals to receive,
+    ''' the received payments list and the list of collections of one client and period.</summary>
+    <Fact>
+    Public Sub ListReceivablesAndReceivedPaymentsByClientAndDateWithTotals()
+        NewDatabase()
+        Dim n1 = CStr(Field(fPCFFCT, 1, "F_NUMBER"))
+        Dim l = Receivables()
+        Assert.Equal(2, l.Grid1.Rows.Count - 1)
+        Ui.Raise(l, "cbSeqDate_Click")
+        Assert.Equal("C0000001", Trim(l.Grid1.GetData(1, 1)))
+        Assert.Equal(246.0, CDbl(l.Grid1.GetData(RowOf(l.Grid1, 3, n1), 13)), 2)
+        Pay(l, 100, 0, n1)
+        Assert.Equal(146.0, CDbl(l.Grid1.GetData(RowOf(l.Grid1, 3, n1), 13)), 2)
+        ' totals of the client: 146 + 123 to receive
+        Dim t As New PCFTOT_Contas_a_Receber
+        t.Show()
+        t.cboClient.SelectedIndex = 1
+        Ui.Raise(t, "btnCalc_Click")
+        Dim tot = t.gridTot.Rows.Cast(Of DataGridViewRow).First(Function(x) CStr(x.Cells(0).Value) = "Total receivable")
+        Assert.Equal("269.00", CStr(tot.Cells(5).Value))
+        t.Dispose()
+        l.Dispose()
+        ' the received payments list shows the cheque
+        Dim r As New PCF580_Lista
+        r.Show()
+        Assert.Equal(1, r.Grid1.Rows.Count - 1)
+        Assert.Equal("C0000001", Trim(r.Grid1.GetData(1, 2)))
+        Assert.Equal(100.0, CDbl(r.Grid1.GetData(1, 9)), 2)
+        r.Dispose()
+        ' list of collections and of receipts of the client in the period
+        Assert.Equal(1, PrintList(New PCF572_Lista_de_Cobranças, "T0000572"))
+        Assert.True(PrintList(New PCF573_Lista_de_Recibos, "T0000573") >= 1)
+    End Sub
+
+    ''' <summary>Job 2, beyond the cheque: a bill of exchange pays the second invoice (bill
+    ''' account), a provisional receipt is registered.</summary>
+    <Fact>
+    Public Sub BillOfExchangeAndProvisionalReceipt()
+        NewDatabase()
+        Dim n2 = CStr(Field(fPCFFCT, 2, "F_NUMBER"))
+        Dim l = Receivables()
+        Pay(l, 123, 2, n2)
+        l.Dispose()
+        Assert.Equal("C", Field(fPCFFCT, 2, "F_STATUS"))
+        Assert.Equal("L", Field(fPCFREC, 1, "R_TYPE"))
+        Assert.Equal(1, Count(fPCFLCL))
+        mCliCode = "C0000001"
+        Dim b As New PCF550_Conta_Letras
+        b.Show()
+        Assert.Equal(1, b.gridLet.Rows.Count)
+        b.Dispose()
+        Using New Ui(AddressOf CloseReport)
+            Dim p As New PCF530_Recibo_Provisório
+            p.Show()
+            p.txtValue.Text = "50"
+            Ui.Raise(p, "btnSave_Click")
+            p.Dispose()
+        End Using
+        Assert.Equal("+", Field(fPCFREC, 2, "R_TYPE"))
+        Assert.Equal(50.0, CDbl(Field(fPCFREC, 2, "#R_VALUE")), 2)
+    End Sub
+
+    ''' <summary>Answers PCF583 (Delete, yes) and PCF582 (reason, OK, yes).</summary>
+    Private Shared Function Undo(ByVal f As Form) As Boolean
+        If TypeOf f Is PCF583_Delete_Received_Payment Then Ui.Raise(f, "btnDelete_Click") : Return True
+        Dim n = TryCast(f, PCF582_Nota_Devolução)
+        If n Is Nothing Then Return False
+        n.txtReason.Text = "NO FUNDS"
+        Ui.Raise(n, "btnOK_Click")
+        Return True
+    End Function
+
+    Private Shared Sub OnPayment(ByVal r As PCF580_Lista, ByVal handler As String, ByVal row As Integer)
+        r.Grid1.Row = row
+        Using New Ui(AddressOf Undo, AddressOf CloseReport, Function(f)
+                                                                 If TypeOf f Is PCF581_Modify Or TypeOf f Is PCF592_View_Item_Recebido Then f.Close() : Return True
+                                                                 Return False
+                                                             End Function)
+            Ui.Raise(r, handler)
+            Ui.Raise(r, "Grid1_DoubleClick")
+        End Using
+    End Sub
+
+    ''' <summary>Job 3: a received payment viewed, modified, returned (return note) and deleted
+    ''' from the received payments list.</summary>
+    <Fact>
+    Public Sub ViewModifyReturnAndDeleteAReceivedPayment()
+        NewDatabase()
+        Dim n1 = CStr(Field(fPCFFCT, 1, "F_NUMBER")), n2 = CStr(Field(fPCFFCT, 2, "F_NUMBER"))
+        Dim l = Receivables()
+        Pay(l, 246, 0, n1)
+        Pay(l, 123, 0, n2)
+        l.Dispose()
+        Dim rec1 = CStr(Field(fPCFREC, 1, "R_RECNUM"))
+        ' view and modify
+        mPointer1 = 1
+        Dim v As New PCF592_View_Item_Recebido
+        v.Show()
+        Assert.Equal(rec1, Trim(v.sRecibo.Text))
+        v.Dispose()
+        Dim m As New PCF581_Modify
+        m.Show()
+        m.sObs.Text = "PAID AT THE COUNTER"
+        Ui.Raise(m, "btnSave_Click")
+        m.Dispose()
+        Assert.Equal("PAID AT THE COUNTER", Field(fPCFREC, 1, "R_COMM_1"))
+        ' return note of the first payment: its invoice open again, debited to the account
+        mNumber = rec1
+        Using New Ui(AddressOf Undo)
+            Dim d As New PCF582_Nota_Devolução
+            d.ShowDialog()
+        End Using
+        Assert.Equal("D", Field(fPCFREC, 1, "R_STATUS"))
+        Assert.Equal("B", Field(fPCFFCT, 1, "F_STATUS"))
+        Assert.Equal(0.0, CDbl(Field(fPCFFCT, 1, "#F_RECVD")), 2)
+        XUSE(fPCFCUR, "SHARE") : sx_GoBottom()
+        Assert.Equal("X", sx_GetString("C_TYPE")) : sx_Close()
+        ' delete the second payment from the list
+        Dim r As New PCF580_Lista
+        r.Show()
+        Assert.Equal(2, r.Grid1.Rows.Count - 1)
+        OnPayment(r, "miDel_Click_1", RowOf(r.Grid1, 4, CStr(Field(fPCFREC, 2, "R_RECNUM"))))
+        Assert.Equal(1, r.Grid1.Rows.Count - 1)
+        r.Dispose()
+        Assert.Equal("B", Field(fPCFFCT, 2, "F_STATUS"))
+        Assert.Equal(1, Count(fPCFREC))
+    End Sub
+
+    ''' <summary>Job 4: balances to receive, the client's current account print (both screens
+    ''' that print it), the prints of collections totals, forecast and post-dated cheques, the
+    ''' payment request.</summary>
+    <Fact>
+    Public Sub BalancesCurrentAccountPrintsAndPaymentRequest()
+        NewDatabase()
+        Dim n1 = CStr(Field(fPCFFCT, 1, "F_NUMBER")), n2 = CStr(Field(fPCFFCT, 2, "F_NUMBER"))
+        Dim l = Receivables()
+        Pay(l, 100, 1, n1)
+        Using New Ui(AddressOf CloseReport)
+            Dim s As New PCF570_Saldos_a_Receber
+            s.Show()
+            Ui.Raise(s, "btnPrint_Click")
+            s.Dispose()
+            mSubFunction = "Corrente"
+            Dim c As New PCF574_Print_CC_Clientes
+            c.Show()
+            c.sCliCode.Text = "C0000001"
+            Ui.Raise(c, "btnPrint_Click")
+            c.Dispose()
+        End Using
+        Assert.True(Count(mTempFolder & "T0000CCF") > 0)
+        XUSE(mTempFolder & "T0000CCF", "SHARE") : sx_GoBottom()
+        Assert.True(Trim(sx_GetString("DATA")) <> "")
+        sx_Close()
+        Assert.Equal(1, PrintList(New PCF575_Print_Total_de_Cobranças, "T0000575"))
+        Assert.True(PrintList(New PCF576_Print_Previsão_de_Cobranças, "T0000576") >= 1)
+        Assert.Equal(1, PrintList(New PCF577_Lista_de_Predatados, "T0000577"))
+        ' the client's current account print from the account screen: the same report fields
+        l.Grid1.Row = RowOf(l.Grid1, 3, n2)
+        Using New Ui(AddressOf CloseReport, Function(f)
+                                               If TypeOf f IsNot PCFCLI_Current_Account Then Return False
+                                               DirectCast(f, PCFCLI_Current_Account).xPrintContaCorrenteCli()
+                                               f.Close()
+                                               Return True
+                                           End Function)
+            Ui.Raise(l, "cbAccount_Click")
+            Ui.Raise(l, "Grid1_DoubleClick")
+        End Using
+        XUSE(mTempFolder & "T0000CCF", "SHARE") : sx_GoBottom()
+        ' the account holds what the code posts there: the post-dated cheque (a credit)
+        Assert.Equal(-100.0, sx_GetDouble("BALANCO"), 2)
+        Assert.True(Trim(sx_GetString("DATA")) <> "")
+        sx_Close()
+        ' payment request of the client's open documents
+        Dim nReq = 0
+        l.Grid1.Row = RowOf(l.Grid1, 3, n2)
+        Using New Ui(AddressOf CloseReport, Function(f)
+                                               Dim p = TryCast(f, PCF593_Pede_Pagamento)
+                                               If p Is Nothing Then Return False
+                                               p.chkDue.Checked = False ' not due yet: all open documents
+                                               nReq = p.gridDocs.Rows.Count
+                                               Ui.Raise(p, "btnPrint_Click")
+                                               p.Close()
+                                               Return True
+                                           End Function)
+            Ui.Raise(l, "miPedePag_Click")
+            Ui.Raise(l, "Grid1_DoubleClick")
+        End Using
+        l.Dispose()
+        Assert.Equal(2, nReq)
+        Assert.Equal(2, Count(mTempFolder & "T0000593"))
+    End Sub
+
+    ''' <summary>The balance rules: a partial payment leaves the invoice to receive with what is
+    ''' left, a full one closes it, a deleted payment gives its amount back to the invoice.</summary>
+    <Fact>
+    Public Sub BalanceRulesPartialFullAndDeletedPayment()
+        NewDatabase()
+        Dim n1 = CStr(Field(fPCFFCT, 1, "F_NUMBER"))
+        Dim l = Receivables()
+        Pay(l, 100, 0, n1)
+        Assert.Equal("B", Field(fPCFFCT, 1, "F_STATUS"))
+        Assert.Equal(100.0, CDbl(Field(fPCFFCT, 1, "#F_RECVD")), 2)
+        Assert.Equal(146.0, CDbl(l.Grid1.GetData(RowOf(l.Grid1, 3, n1), 13)), 2)
+        ' more than is due: only the 146.00 left is taken
+        Pay(l, 146, 0, n1)
+        Assert.Equal("C", Field(fPCFFCT, 1, "F_STATUS"))
+        Assert.Equal(246.0, CDbl(Field(fPCFFCT, 1, "#F_RECVD")), 2)
+        Assert.Equal(0, RowOf(l.Grid1, 3, n1))
+        ' the second payment deleted (PCF583 from the received payments list)
+        Dim nCur = Count(fPCFCUR)
+        mPointer1 = 2
+        Using New Ui()
+            Dim d As New PCF583_Delete_Received_Payment
+            d.Show()
+            Ui.Raise(d, "btnDelete_Click")
+        End Using
+        Assert.Equal("B", Field(fPCFFCT, 1, "F_STATUS"))
+        Assert.Equal(100.0, CDbl(Field(fPCFFCT, 1, "#F_RECVD")), 2)
+        Assert.Equal(nCur - 1, Count(fPCFCUR))
+        Assert.Equal(1, Count(fPCFRPG))
         l.Dispose()
     End Sub
 
