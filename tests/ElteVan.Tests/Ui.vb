@@ -24,7 +24,8 @@ Public Class Ui
     Private Sub Answer(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If f.GetType().Name = "MessageBoxForm" Then
-                Messages.Add(String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & " " & GetType(Form).GetProperty("Text").GetValue(f))
+                Messages.Add(String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & " " & GetType(Form).GetProperty("Text").GetValue(f) &
+                             " " & f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)) ' Mono draws the text itself
                 ' Yes / OK: the first button of the box
                 Dim b = f.Controls.OfType(Of Button)().OrderBy(Function(x) x.Left).FirstOrDefault()
                 If b IsNot Nothing Then b.PerformClick() Else f.Close()
