@@ -8,11 +8,13 @@ Imports Apollo.ApolloAPI
 ''' </summary>
 Public Class PCFCLI_Addresses
 
-    ' The form that opened this one is still the active form while the constructor runs.
-    Private mCaller As Form = Form.ActiveForm
+    ' The form that opened this one: the one opened just before it.
+    Private mCaller As Form
     Private xCli As String
 
     Private Sub PCFCLI_Addresses_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim n As Integer = Application.OpenForms.Count
+        If n > 1 Then mCaller = Application.OpenForms(n - 2)
         If TypeOf mCaller Is PCFCLI Then xLoadClientData(mPointerP2)
         xCli = mCliCode
         lHeader.Text = "Addresses of client " & Trim(mCliCode) & " - " & Trim(mCliName)
