@@ -79,6 +79,7 @@ Partial Public Class PCFCLI
         ' SizeChanged and Show_Data, which open the customer file.
         sx_Close()
         Me.WindowState = FormWindowState.Maximized
+        If Grid2.Rows.Count = 1 Then Show_Data() ' no resize followed (no window manager): fill the grid here
 
     End Sub
 

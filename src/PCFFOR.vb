@@ -70,6 +70,7 @@ Public Class PCFFOR
         ' Maximizing resizes Grid2, and its SizeChanged handler sets xNumRows and fills the grid.
         ' Load itself never calls Show_Data, so the page size is known before the first redraw.
         Me.WindowState = FormWindowState.Maximized
+        If Grid2.Rows.Count = 1 Then Show_Data() ' no resize followed (no window manager): fill the grid here
 
     End Sub
 

@@ -49,7 +49,10 @@ Public Class ClientTests
         l.Show()
         AddClient(l, "C001", "ACME TRADING LTD", "London")
         AddClient(l, "C002", "BETA SUPPLIES", "Leeds")
-        Ui.Raise(l, "btnLimpa_Click")
+        ' the list does not refresh after an addition: open it again
+        l.Dispose()
+        l = New PCFCLI
+        l.Show()
         Return l
     End Function
 
