@@ -93,6 +93,111 @@ Public Class ClientTests
         Return {c}.Concat(c.Controls.Cast(Of Control)().SelectMany(Function(x) All(x)))
     End Function
 
+    ''' <summary>Appends one record: pairs of field name and value (dates, numbers, text).</summary>
+    Friend Shared Sub Rec(ByVal file As String, ByVal ParamArray kv() As Object)
+        XUSE(file, "RW")
+        sx_AppendBlank()
+        For i = 0 To kv.Length - 1 Step 2
+            If TypeOf kv(i + 1) Is Date Then
+                sx_PutDateString(kv(i), kv(i + 1))
+            ElseIf TypeOf kv(i + 1) Is String Then
+                sx_PutString(kv(i), kv(i + 1))
+            Else
+                sx_PutDouble(kv(i), CDbl(kv(i + 1)))
+            End If
+        Next
+        sx_Commit()
+        sx_Close()
+    End Sub
+
+    ''' <summary>Every cell of a grid, "|" separated (the row count first).</summary>
+    Friend Shared Function Cells(ByVal g As DataGridView) As String
+        Dim s As New Text.StringBuilder(g.Rows.Count & "|")
+        For Each r As DataGridViewRow In g.Rows
+            For Each c As DataGridViewCell In r.Cells
+                s.Append(Trim(c.FormattedValue & "")).Append("|")
+            Next
+        Next
+        Return s.ToString()
+    End Function
+
+    ''' <summary>The documents of C001 as the invoicing, orders and quotations screens leave them:
+    ''' invoice F0000001 (2 x 50.00 + VAT 23.00) and delivery note G0000001 (3 x 40.00) with their lines,
+    ''' the account entries of the invoice and of a receipt of 23.00, an order line of 10 (4
+    ''' delivered) and a quotation of 5 at 45.00.</summary>
+    Private Shared Sub Documents()
+        Dim d = Today.AddDays(-2)
+        Rec(fPCFPRO, "P_PRODUCT", "P1", "P_NAME", "CABLE", "P_VEN1E", 60.0, "P_EPMC", 30.0)
+        Rec(fPCFFCT, "F_TYPE", "F", "F_NUMBER", "F0000001", "F_CLIENT", "C001", "F_NAME", "ACME TRADING LTD", "F_INV_DT", d, "F_STATUS", "B",
+            "F_MOEDA", "GBP", "F_CAMBIO", 1.0, "F_TOTLIQ", 123.0, "F_IVA", 23.0)
+        Rec(fPCFFCT, "F_TYPE", "G", "F_NUMBER", "G0000001", "F_CLIENT", "C001", "F_NAME", "ACME TRADING LTD", "F_INV_DT", d, "F_STATUS", "A",
+            "F_MOEDA", "GBP", "F_CAMBIO", 1.0, "F_TOTLIQ", 120.0)
+        Rec(fPCFMOV, "A_TYPE", "2", "A_NUMBER", "F0000001", "A_LINHA", "001", "A_CLIENT", "C001", "A_PRODUCT", "P1", "A_DESC_1", "CABLE",
+            "A_DATE", d, "A_DOC_TP", "F", "A_STATUS", "B", "A_MOEDA", "GBP", "A_CAMBIO", 1.0, "A_QUANT", 2.0, "A_UNIT", 50.0, "A_IVA", 23.0)
+        Rec(fPCFMOV, "A_TYPE", "2", "A_NUMBER", "G0000001", "A_LINHA", "001", "A_CLIENT", "C001", "A_PRODUCT", "P1", "A_DESC_1", "CABLE",
+            "A_DATE", d, "A_DOC_TP", "G", "A_STATUS", "A", "A_MOEDA", "GBP", "A_CAMBIO", 1.0, "A_QUANT", 3.0, "A_UNIT", 40.0, "A_IVA", 23.0)
+        Rec(fPCFCUR, "C_CLIENT", "C001", "C_TYPE", "F", "C_DOCUM", "F0000001", "C_ENTRY_DT", d, "C_MODO", "GBP", "C_CAMBIO", 1.0, "C_VALUE", 123.0)
+        Rec(fPCFCUR, "C_CLIENT", "C001", "C_TYPE", "R", "C_DOCUM", "R0000001", "C_ENTRY_DT", Today, "C_MODO", "GBP", "C_CAMBIO", 1.0, "C_VALUE", 23.0)
+        Rec(fPCFICL, "I_NUMBER", "E0000001", "I_LINHA", "001", "I_CLIENT", "C001", "I_STATUS", "A", "I_PRODUCT", "P1", "I_DESC_1", "CABLE",
+            "I_QUANT", 10.0, "I_DELIVERE", 4.0, "I_UNIT", 5.0, "I_DATE", d, "I_PREVISTA", Today.AddDays(8), "I_MOEDA", "GBP", "I_CAMBIO", 1.0)
+        Rec(fPCFORC, "K_ORCAM", "Q0000001", "K_CLIENT", "C001", "K_NAME", "ACME TRADING LTD", "K_ORC_DT", d, "K_STATUS", "A", "K_MOEDA", "GBP", "K_CAMBIO", 1.0)
+        Rec(fPCFITE, "I_ORCAM", "Q0000001", "I_LINHA", "001", "I_CLIENT", "C001", "I_PRODUCT", "P1", "I_DESC_1", "CABLE", "I_QUANT", 5.0,
+            "I_UNIT", 45.0, "I_DATE", d, "I_MOEDA", "GBP", "I_CAMBIO", 1.0)
+    End Sub
+
+    <Fact>
+    Public Sub ClientAccountInvoicesOrdersQuotationsTransactionsPricesInquiry()
+        Dim l = Start()
+        Documents()
+        Dim seen As String = Nothing, bal As String = Nothing
+        OnRow(l, "C001", "Account", Answer(Of PCFCLI_Current_Account)(Sub(c)
+                                                                          seen = Cells(c.UltraGrid1)
+                                                                          bal = c.sTotDeb.Text & "/" & c.sTotCred.Text & "/" & c.sSaldo.Text
+                                                                      End Sub))
+        Assert.StartsWith("2|", seen)
+        Assert.Contains("F0000001", seen)
+        Assert.Equal("123.00/23.00/100.00", bal)
+        OnRow(l, "C001", "Invoices", Answer(Of PCFFCT_Invoices_de_Cliente)(Sub(c)
+                                                                               seen = Cells(c.Grid1)
+                                                                               c.Grid1.CurrentCell = c.Grid1.Rows(0).Cells(0)
+                                                                               bal = Cells(c.Grid2)
+                                                                           End Sub))
+        Assert.Contains("F0000001", seen)
+        Assert.Contains("CABLE", bal)
+        OnRow(l, "C001", "Orders", Answer(Of PCFCLI_Encomendas)(Sub(c)
+                                                                    seen = Cells(c.UltraGrid1)
+                                                                    bal = c.sTotPend.Text
+                                                                End Sub))
+        Assert.StartsWith("1|E0000001", seen)
+        Assert.Contains("|6|", seen)   ' still to deliver
+        Assert.Contains("30.00", bal)  ' 6 x 5.00
+        OnRow(l, "C001", "Orc", Answer(Of PCFCLI_Orçamentos)(Sub(c)
+                                                                  seen = Cells(c.Grid1)
+                                                                  c.Grid1.CurrentCell = c.Grid1.Rows(0).Cells(0)
+                                                                  bal = Cells(c.Grid2)
+                                                              End Sub))
+        Assert.Contains("Q0000001", seen)
+        Assert.Contains("45.00", bal)
+        OnRow(l, "C001", "Trans", Answer(Of PCFCLI_Transacções)(Sub(c)
+                                                                     seen = Cells(c.Grid1)
+                                                                     bal = c.lTotal.Text
+                                                                 End Sub))
+        Assert.StartsWith("2|", seen)
+        Assert.Contains("Lines: 2", bal)
+        OnRow(l, "C001", "Consulta", Answer(Of PCFCLI_Inquiry)(Sub(c) seen = Cells(c.Grid1)))
+        Assert.Contains("P1", seen)
+        ' price analysis from the generic info of the client
+        OnRow(l, "C001", "Generic", Answer(Of PCFCLI_Generic_Info)(Sub(g)
+                                                                       Click(g, "btnPrecos_Click", Answer(Of PCFCLI_Análise_de_Preços)(Sub(p)
+                                                                                                                                          p.sCli2.SelectedIndex = 0 : p.sNumero.Text = "3"
+                                                                                                                                          Ui.Raise(p, "btnCalc_Click")
+                                                                                                                                          seen = Cells(p.Grid2)
+                                                                                                                                      End Sub))
+                                                                   End Sub))
+        Assert.Contains("P1", seen)
+        l.Dispose()
+    End Sub
+
     <Fact>
     Public Sub ClientListNewClientFindCardAddressesNotesGenericInfo()
         Dim l = Start()
