@@ -9,7 +9,7 @@ Public Class ClientTests
     Private Shared mFail As Exception
 
     ''' <summary>An answer for a screen of type T: runs act on it, keeps a failure for Click and
-    ''' closes the screen if act left it open.</summary>
+    ''' closes the screen if act left it open (Close, as Mono ends a dialog cleanly only then).</summary>
     Friend Shared Function Answer(Of T As Form)(ByVal act As Action(Of T)) As Func(Of Form, Boolean)
         Return Function(x)
                    If Not TypeOf x Is T Then Return False
@@ -18,7 +18,7 @@ Public Class ClientTests
                    Catch ex As Exception
                        mFail = If(mFail, ex)
                    End Try
-                   If Not x.IsDisposed Then x.Dispose()
+                   If Not x.IsDisposed Then x.Close()
                    Return True
                End Function
     End Function
@@ -45,9 +45,13 @@ Public Class ClientTests
         End Using
         F180.Dispose() : F180 = Nothing : f.Dispose()
         mTab5 = "" : mOperType = ""
+        ' the company logo the reports ask for (else the viewer asks for it while it loads)
+        Using b As New Drawing.Bitmap(350, 150)
+            b.Save(mPath1 & "Logo.jpg")
+        End Using
         Dim l As New PCFCLI
         l.Show()
-        AddClient(l, "C001", "ACME TRADING LTD", "London")
+        AddClient(l, "C001", "ACME TRADING LTD", "London", "1 High Street", "John Smith")
         AddClient(l, "C002", "BETA SUPPLIES", "Leeds")
         ' the list does not refresh after an addition: open it again
         l.Dispose()
@@ -56,9 +60,9 @@ Public Class ClientTests
         Return l
     End Function
 
-    Private Shared Sub AddClient(ByVal l As PCFCLI, ByVal code As String, ByVal name As String, ByVal city As String)
+    Private Shared Sub AddClient(ByVal l As PCFCLI, ByVal code As String, ByVal name As String, ByVal city As String, Optional ByVal addr As String = "", Optional ByVal contact As String = "")
         Click(l, "mxAdd_Click", Answer(Of PCFCLI_New)(Sub(n)
-                                                          n.sCliCode.Text = code : n.sCliNm.Text = name : n.sCity.Text = city
+                                                          n.sCliCode.Text = code : n.sCliNm.Text = name : n.sCity.Text = city : n.sAddr1.Text = addr : n.sContact.Text = contact
                                                           Ui.Raise(n, "btnSave_Click")
                                                       End Sub))
     End Sub
@@ -122,14 +126,14 @@ Public Class ClientTests
     End Function
 
     ''' <summary>The documents of C001 as the invoicing, orders and quotations screens leave them:
-    ''' invoice F0000001 (2 x 50.00 + VAT 23.00) and delivery note G0000001 (3 x 40.00) with their lines,
+    ''' invoice F0000001 (2 x 50.00 + VAT 23.00, 23.00 received) and delivery note G0000001 (3 x 40.00) with their lines,
     ''' the account entries of the invoice and of a receipt of 23.00, an order line of 10 (4
     ''' delivered) and a quotation of 5 at 45.00.</summary>
     Private Shared Sub Documents()
         Dim d = Today.AddDays(-2)
         Rec(fPCFPRO, "P_PRODUCT", "P1", "P_NAME", "CABLE", "P_VEN1E", 60.0, "P_EPMC", 30.0)
         Rec(fPCFFCT, "F_TYPE", "F", "F_NUMBER", "F0000001", "F_CLIENT", "C001", "F_NAME", "ACME TRADING LTD", "F_INV_DT", d, "F_STATUS", "B",
-            "F_MOEDA", "GBP", "F_CAMBIO", 1.0, "F_TOTLIQ", 123.0, "F_IVA", 23.0)
+            "F_MOEDA", "GBP", "F_CAMBIO", 1.0, "F_TOTLIQ", 123.0, "F_IVA", 23.0, "F_RECVD", 23.0)
         Rec(fPCFFCT, "F_TYPE", "G", "F_NUMBER", "G0000001", "F_CLIENT", "C001", "F_NAME", "ACME TRADING LTD", "F_INV_DT", d, "F_STATUS", "A",
             "F_MOEDA", "GBP", "F_CAMBIO", 1.0, "F_TOTLIQ", 120.0)
         Rec(fPCFMOV, "A_TYPE", "2", "A_NUMBER", "F0000001", "A_LINHA", "001", "A_CLIENT", "C001", "A_PRODUCT", "P1", "A_DESC_1", "CABLE",
@@ -195,6 +199,63 @@ Public Class ClientTests
                                                                                                                                       End Sub))
                                                                    End Sub))
         Assert.Contains("P1", seen)
+        l.Dispose()
+    End Sub
+
+    ''' <summary>Answers the report viewer: keeps the rows it shows (exported as CSV) in Printed.</summary>
+    Private Shared Printed As New List(Of String)
+    Friend Shared Function Report() As Func(Of Form, Boolean)
+        Printed.Clear()
+        Return Answer(Of CRPrint)(Sub(p)
+                                      Dim csv = Path.Combine(Path.GetTempPath(), "cli-" & Guid.NewGuid().ToString("N") & ".csv")
+                                      p.oRpt.ExportToDisk(CrystalDecisions.Shared.ExportFormatType.CharacterSeparatedValues, csv)
+                                      Printed.AddRange(File.ReadAllLines(csv))
+                                  End Sub)
+    End Function
+
+    Private Shared Function PrintedText() As String
+        Return String.Join("~", Printed)
+    End Function
+
+    <Fact>
+    Public Sub ClientLabelsAddressLabelListsContactsFinancialInstructions()
+        Dim l = Start()
+        Documents()
+        ' mailing labels: clients with a first address line only (C002 has none)
+        Click(l, "mxPrintlabels_Click", Answer(Of PCFCLI_Labels)(Sub(f) Click(f, "btnPrint_Click", Report())))
+        Assert.Contains("1 High Street", PrintedText())
+        Assert.DoesNotContain("BETA", PrintedText())
+        ' address label of one client, two copies
+        OnRow(l, "C002", "Address", Answer(Of PCFCLI_Address_Label)(Sub(f)
+                                                                        f.sCopies.Text = "2"
+                                                                        Click(f, "btnPrint_Click", Report())
+                                                                    End Sub))
+        Assert.Equal(2, Printed.Where(Function(x) x.Contains("BETA SUPPLIES")).Count())
+        ' list of clients in name order
+        Click(l, "mxPrintLista_Click", Answer(Of PCFCLI_Imprime)(Sub(f)
+                                                                     f.rbName.Checked = True
+                                                                     Click(f, "btnPrint_Click", Report())
+                                                                 End Sub))
+        Dim t = PrintedText()
+        Assert.True(t.IndexOf("ACME") >= 0 AndAlso t.IndexOf("ACME") < t.IndexOf("BETA"), t)
+        ' contacts
+        Click(l, "mxPrintContacts_Click", Answer(Of PCFMAP_CLI_Imprime_Contacts)(Sub(f) Click(f, "btnPrint_Click", Report())))
+        Assert.Contains("John Smith", PrintedText())
+        ' financial control: the balance of C001 is 100.00 (invoice 123.00 less the receipt)
+        Click(l, "mxPrintFinanceiro_Click", Answer(Of PCFMAP_CLI_Print_Financeiro)(Sub(f) Click(f, "btnPrint_Click", Report())))
+        Assert.Contains(",100,", Printed.First(Function(x) x.Contains("C001")))
+        Assert.Contains(",250,", Printed.First(Function(x) x.Contains("C001")))   ' risk: balance, delivery note, order
+        ' client card print
+        OnRow(l, "C001", "Print", Report())
+        Assert.Contains("ACME TRADING LTD", PrintedText())
+        ' instructions: saved in the client's notes of type I and printed one line each
+        OnRow(l, "C001", "Ficha", Answer(Of PCF282_Print_Cli_Instructions)(Sub(f)
+                                                                               f.sNotes.Text = "Deliver before noon" & vbCrLf & "Call on arrival"
+                                                                               Click(f, "btnPrint_Click", Report())
+                                                                           End Sub))
+        Assert.Contains("Call on arrival", PrintedText())
+        xGetNotes("I", "C001")
+        Assert.Contains("Deliver before noon", mNotesText)
         l.Dispose()
     End Sub
 
