@@ -83,7 +83,7 @@ Public Class PCFCLI_CRM_Activity_Tipo1
         If Trim(sAssunto.Text) = "" Then MsgBox("Subject must be entered", MsgBoxStyle.Exclamation, mSystemName) : sAssunto.Focus() : Exit Sub
         Dim xName As String = Trim(Mid(sClient.Text, Len(xCli) + 4))
         If mAdd Then
-            ' Next number from the company record, as the campaign screen does.
+            ' Next number after the last one kept in the company record, as the campaign screen does.
             XUSE(fPCFCNF, "RW")
             sx_GoTop()
             Dim a As String = sx_GetString("R_ACTIVNUM")
@@ -91,7 +91,7 @@ Public Class PCFCLI_CRM_Activity_Tipo1
             Dim n As Integer = CInt(Mid(a, 4, 5))
             sNumber.Text = Mid(a, 1, 3) & Mid(100001 + n, 2, 5)
             sx_Rlock(sx_RecNo())
-            sx_PutString("R_ACTIVNUM", Mid(a, 1, 3) & Mid(100002 + n, 2, 5))
+            sx_PutString("R_ACTIVNUM", sNumber.Text) ' the last number given, as the campaign screen reads it
             sx_Commit() : sx_Unlock(sx_RecNo()) : sx_Close()
             XUSE(fPCFMKT, "RW")
             sx_AppendBlank()

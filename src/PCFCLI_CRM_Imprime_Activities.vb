@@ -232,7 +232,7 @@ Public Class PCFCLI_CRM_Imprime_Activities
             w_contact = sx_GetString("K_CONTACT")
             w_telef = sx_GetString("K_PHONE")
             w_email = sx_GetString("K_EMAIL")
-            w_assunto = sx_GetString("K_ASSUNTO")
+            w_assunto = sx_GetString("K_ASSUNTO1")
             w_select = sx_GetString("K_FLUP_IND")
             w_followdt = xx_GetDateString("K_FOLLOW")
             mStatus = sx_GetString("K_STATUS")

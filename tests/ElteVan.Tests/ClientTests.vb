@@ -18,16 +18,17 @@ Public Class ClientTests
                    Catch ex As Exception
                        mFail = If(mFail, ex)
                    End Try
-                   If Not x.IsDisposed Then x.Close()
+                   ' (Mono leaves a form disabled when a dialog it opened ends by Dispose; a disabled form does not close)
+                   If Not x.IsDisposed Then x.Enabled = True : x.Close()
                    Return True
                End Function
     End Function
 
-    ''' <summary>Calls a handler of the form with these answers, then raises a failure of an answer.</summary>
+    ''' <summary>Calls a handler of the form (no form: a toolbar key of the program) with these answers, then raises a failure of an answer.</summary>
     Friend Shared Sub Click(ByVal target As Object, ByVal handler As String, ByVal ParamArray answers() As Func(Of Form, Boolean))
         mFail = Nothing
         Using New Ui(answers)
-            Ui.Raise(target, handler)
+            If target Is Nothing Then xToolBar1Click(Nothing, handler, Nothing, Nothing) Else Ui.Raise(target, handler)
         End Using
         If mFail IsNot Nothing Then Throw New Exception("in a screen: " & mFail.ToString())
     End Sub
@@ -256,6 +257,59 @@ Public Class ClientTests
         Assert.Contains("Call on arrival", PrintedText())
         xGetNotes("I", "C001")
         Assert.Contains("Deliver before noon", mNotesText)
+        l.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub CrmActivitiesCampaignsPrintAndStatistics()
+        Dim l = Start()
+        Rec(fPCFVEN, "A_CODE", "V1", "A_NAME", "ANN SELLER")
+        ' C001 is V1's client (the campaign below picks the clients of its salesperson)
+        OnRow(l, "C001", "View", Answer(Of PCFCLI_Ficha)(Sub(c)
+                                                             c.sVend.EditText = "V1" : c.sCountry.Text = "United Kingdom"
+                                                             Ui.Raise(c, "btnSave_Click")
+                                                         End Sub))
+        Dim refused As Boolean, rows As String = Nothing, camps As String = Nothing, stats As String = Nothing
+        Click(Nothing, "CRM", Answer(Of PCFCLI_CRM_Lista_Activities)(
+            Sub(c)
+                ' a phone call: the client is required
+                Click(c, "miTelefonema_Click", Answer(Of PCFCLI_CRM_Activity_Tipo1)(Sub(a)
+                                                                                         a.sAssunto.Text = "Price list"
+                                                                                         Ui.Raise(a, "btnSave_Click")
+                                                                                         refused = Said("Client must be entered")
+                                                                                         a.sClient.Text = "C001 - ACME TRADING LTD"
+                                                                                         Ui.Raise(a, "btnSave_Click")
+                                                                                     End Sub))
+                rows = Cells(c.Grid1)
+                ' a campaign of visits to V1's clients
+                Click(c, "miCampaigns_Click", Answer(Of PCFCLI_CRM_Lista_Campaigns)(
+                    Sub(lc)
+                        Click(lc, "btnNew_Click", Answer(Of PCFCLI_CRM_Add_Campaign)(Sub(ac)
+                                                                                         ac.sCampName.Text = "Spring visits" : ac.sVend.EditText = "V1"
+                                                                                         ac.sTypeAct.EditText = "VIS" : ac.sCompras.Text = "0"
+                                                                                         Ui.Raise(ac, "btnExtract_Click")
+                                                                                         Ui.Raise(ac, "btnGera_Click")
+                                                                                     End Sub))
+                        camps = Cells(lc.Grid1)
+                    End Sub))
+                ' print the activities
+                Click(c, "miPrintList_Click", Answer(Of PCFCLI_CRM_Imprime_Activities)(Sub(p) Click(p, "btnPrint_Click", Report())))
+                ' statistics: one open activity (the call), one pending (the campaign visit)
+                Click(c, "miEstatiticas_Click", Answer(Of PCFCLI_CRM_Stats)(Sub(s)
+                                                                                 Dim v = CType(s.GetType().GetField("aValores", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(s), Integer())
+                                                                                 stats = String.Join(",", v)
+                                                                             End Sub))
+            End Sub))
+        Assert.True(refused)
+        Assert.Contains("|C001|", rows)
+        Assert.Contains("|TEL|", rows)
+        Assert.Contains("Price list", rows)
+        Assert.StartsWith("1|CA-00001|Spring visits|", camps)
+        Assert.Contains("|1.00|", camps)   ' one client
+        Assert.Equal("VIS", Field(fPCFMKT, "PCFMKT1", "ACT00002", "K_TYPE_ACT"))   ' numbered on from the call ACT00001
+        Assert.True(PrintedText().Contains("Price list"), PrintedText())
+        Assert.Contains("Spring visits", PrintedText())
+        Assert.StartsWith("1,1,", stats)
         l.Dispose()
     End Sub
 
