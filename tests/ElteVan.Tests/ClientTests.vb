@@ -26,9 +26,13 @@ Public Class ClientTests
 
     ''' <summary>Calls a handler of the form (no form: a toolbar key of the program) with these answers, then raises a failure of an answer.</summary>
     Friend Shared Sub Click(ByVal target As Object, ByVal handler As String, ByVal ParamArray answers() As Func(Of Form, Boolean))
+        Click(target, handler, Nothing, answers)
+    End Sub
+
+    Friend Shared Sub Click(ByVal target As Object, ByVal handler As String, ByVal e As EventArgs, ByVal ParamArray answers() As Func(Of Form, Boolean))
         mFail = Nothing
         Using New Ui(answers)
-            If target Is Nothing Then xToolBar1Click(Nothing, handler, Nothing, Nothing) Else Ui.Raise(target, handler)
+            If target Is Nothing Then xToolBar1Click(Nothing, handler, Nothing, Nothing) Else Ui.Raise(target, handler, e)
         End Using
         If mFail IsNot Nothing Then Throw New Exception("in a screen: " & mFail.ToString())
     End Sub
@@ -40,16 +44,7 @@ Public Class ClientTests
     ''' <summary>First start, login, the client list open (not modal) with C001 and C002 added
     ''' through its "Add" menu.</summary>
     Private Shared Function Start() As PCFCLI
-        Dim f = FirstStart()
-        Using New Ui()
-            LogIn(f, Oper, Pass)
-        End Using
-        F180.Dispose() : F180 = Nothing : f.Dispose()
-        mTab5 = "" : mOperType = ""
-        ' the company logo the reports ask for (else the viewer asks for it while it loads)
-        Using b As New Drawing.Bitmap(350, 150)
-            b.Save(mPath1 & "Logo.jpg")
-        End Using
+        LoggedIn()
         Dim l As New PCFCLI
         l.Show()
         AddClient(l, "C001", "ACME TRADING LTD", "London", "1 High Street", "John Smith")
@@ -60,6 +55,20 @@ Public Class ClientTests
         l.Show()
         Return l
     End Function
+
+    ''' <summary>First start in a new run folder, logged in as the first operator.</summary>
+    Friend Shared Sub LoggedIn()
+        Dim f = FirstStart()
+        Using New Ui()
+            LogIn(f, Oper, Pass)
+        End Using
+        F180.Dispose() : F180 = Nothing : f.Dispose()
+        mTab5 = "" : mOperType = ""
+        ' the company logo the reports ask for (else the viewer asks for it while it loads)
+        Using b As New Drawing.Bitmap(350, 150)
+            b.Save(mPath1 & "Logo.jpg")
+        End Using
+    End Sub
 
     Private Shared Sub AddClient(ByVal l As PCFCLI, ByVal code As String, ByVal name As String, ByVal city As String, Optional ByVal addr As String = "", Optional ByVal contact As String = "")
         Click(l, "mxAdd_Click", Answer(Of PCFCLI_New)(Sub(n)
@@ -79,8 +88,13 @@ Public Class ClientTests
     End Sub
 
     Private Shared Function RowOf(ByVal l As PCFCLI, ByVal code As String) As Integer
-        For r = 1 To l.Grid2.Rows.Count - 1
-            If Trim(CStr(l.Grid2.GetData(r, 3))) = code Then Return r
+        Return RowOf(l.Grid2, code)
+    End Function
+
+    ''' <summary>The row of a client or supplier list whose code (column 3) is this one; 0 if none.</summary>
+    Friend Shared Function RowOf(ByVal g As C1.Win.C1FlexGrid.C1FlexGrid, ByVal code As String) As Integer
+        For r = 1 To g.Rows.Count - 1
+            If Trim(CStr(g.GetData(r, 3))) = code Then Return r
         Next
         Return 0
     End Function
@@ -204,7 +218,7 @@ Public Class ClientTests
     End Sub
 
     ''' <summary>Answers the report viewer: keeps the rows it shows (exported as CSV) in Printed.</summary>
-    Private Shared Printed As New List(Of String)
+    Friend Shared Printed As New List(Of String)
     Friend Shared Function Report() As Func(Of Form, Boolean)
         Printed.Clear()
         Return Answer(Of CRPrint)(Sub(p)
@@ -214,7 +228,7 @@ Public Class ClientTests
                                   End Sub)
     End Function
 
-    Private Shared Function PrintedText() As String
+    Friend Shared Function PrintedText() As String
         Return String.Join("~", Printed)
     End Function
 
