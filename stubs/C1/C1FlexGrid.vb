@@ -689,15 +689,6 @@ Namespace C1.Win.C1FlexGrid
 
         ' ---- events and keys
 
-        ' Mono sizes DisplayedCells columns only for rows added while shown: size those filled before.
-        Protected Overrides Sub OnVisibleChanged(ByVal e As EventArgs)
-            MyBase.OnVisibleChanged(e)
-            If Not Visible OrElse Not AutoFit Then Return
-            For Each c As DataGridViewColumn In Columns
-                If c.AutoSizeMode = DataGridViewAutoSizeColumnMode.DisplayedCells Then AutoResizeColumn(c.Index, DataGridViewAutoSizeColumnMode.DisplayedCells)
-            Next
-        End Sub
-
         Protected Overrides Sub OnCurrentCellChanged(ByVal e As EventArgs)
             MyBase.OnCurrentCellChanged(e)
             If CurrentCell IsNot Nothing Then mOnFixedRow = False
