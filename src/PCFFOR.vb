@@ -70,6 +70,7 @@ Public Class PCFFOR
         ' Maximizing resizes Grid2, and its SizeChanged handler sets xNumRows and fills the grid.
         ' Load itself never calls Show_Data, so the page size is known before the first redraw.
         Me.WindowState = FormWindowState.Maximized
+        If Grid2.Rows.Count = 1 Then Show_Data() ' no resize followed (no window manager): fill the grid here
 
     End Sub
 
@@ -236,7 +237,7 @@ Public Class PCFFOR
 
     End Sub
 
-    Private Sub Toolbar1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs)
+    Private Sub Toolbar1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles Toolbar1.ToolClick
         Select Case e.Tool.Key
             Case "Return"
                 mFilter = ""
