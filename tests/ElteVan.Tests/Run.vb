@@ -73,3 +73,21 @@ Friend Module Run
         Ui.Raise(f, "sPass_KeyPress", New KeyPressEventArgs(ChrW(13)))
     End Sub
 End Module
+
+''' <summary>
+''' The tests share the program's globals, so they run as one collection; when it ends the forms
+''' still open are disposed here, not by finalizers while the test domain unloads.
+''' </summary>
+<CollectionDefinition("program")>
+Public Class ProgramCollection
+    Implements ICollectionFixture(Of ProgramEnd)
+End Class
+
+Public Class ProgramEnd
+    Implements IDisposable
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+    End Sub
+End Class
