@@ -210,6 +210,7 @@ Partial Class PCFOPE_Profile
         Me.sOldPass.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.sOldPass.MaxLength = 8
         Me.sOldPass.Name = "sOldPass"
+        Me.sOldPass.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.sOldPass.TabIndex = 17
         '
         'lblPass
@@ -228,6 +229,7 @@ Partial Class PCFOPE_Profile
         Me.sPass.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.sPass.MaxLength = 8
         Me.sPass.Name = "sPass"
+        Me.sPass.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.sPass.TabIndex = 19
         '
         'lblPass2
@@ -246,6 +248,7 @@ Partial Class PCFOPE_Profile
         Me.sPass2.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.sPass2.MaxLength = 8
         Me.sPass2.Name = "sPass2"
+        Me.sPass2.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.sPass2.TabIndex = 21
         '
         'btnSave

@@ -283,6 +283,7 @@ Partial Class PCFSYS_Registo
         Me.sOper.Location = New System.Drawing.Point(136, 22)
         Me.sOper.MaxLength = 4
         Me.sOper.Name = "sOper"
+        Me.sOper.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.sOper.Size = New System.Drawing.Size(80, 21)
         Me.sOper.TabIndex = 14
         '
@@ -316,6 +317,7 @@ Partial Class PCFSYS_Registo
         Me.sPass.MaxLength = 8
         Me.sPass.PasswordChar = "*"c
         Me.sPass.Name = "sPass"
+        Me.sPass.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.sPass.Size = New System.Drawing.Size(120, 21)
         Me.sPass.TabIndex = 16
         '
@@ -333,6 +335,7 @@ Partial Class PCFSYS_Registo
         Me.sPass2.MaxLength = 8
         Me.sPass2.PasswordChar = "*"c
         Me.sPass2.Name = "sPass2"
+        Me.sPass2.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.sPass2.Size = New System.Drawing.Size(120, 21)
         Me.sPass2.TabIndex = 17
         '
