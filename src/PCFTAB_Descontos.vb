@@ -41,8 +41,10 @@ Public Class PCFTAB_Descontos
         Grid1.SelectionMode = C1.Win.C1FlexGrid.SelectionModeEnum.Row
         Grid1.Cols.Count = 12
         Dim mCap() As String = {"", Label1.Text, "Name", "Class", "Desc.1", "Desc.2", "Desc.3", "Desc.4", "Level", "From", "To", ""}
+        Dim mWid() As Integer = {0, 70, 160, 60, 50, 50, 50, 50, 45, 80, 80, 0}
         For i = 1 To 11
             Grid1.Cols(i).Caption = mCap(i)
+            If mWid(i) > 0 Then Grid1.Cols(i).Width = mWid(i)
         Next
         Grid1.Columns(11).Visible = False   ' record number
         Call xLoad()
