@@ -162,4 +162,127 @@ Public Class CodeTableTests
         Assert.True(File.Exists(mAttachFileName))
         Assert.True(New FileInfo(mAttachFileName).Length > 0)
     End Sub
+
+    ''' <summary>First start, logged in; clients C0001 and C0002 made through PCFCLI_New.</summary>
+    Private Shared Sub TwoClients()
+        Dim f = FirstStart()
+        Using New Ui()
+            LogIn(f, Oper, Pass)
+            F180.Dispose() : F180 = Nothing : f.Dispose()
+            For Each c In {"C0001|ACME TRADING LTD|1 High Street|London|EC1 2AB", "C0002|BETA SUPPLIES||Leeds|"}
+                Dim v = c.Split("|"c), n As New PCFCLI_New
+                n.Show()
+                n.sCliCode.Text = v(0) : n.sCliNm.Text = v(1) : n.sAddr1.Text = v(2) : n.sCity.Text = v(3) : n.sPostal.Text = v(4) : n.sPtlNm.Text = v(3)
+                Ui.Raise(n, "btnSave_Click")
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CapacitiesAddModifyDeleteAndRefuseABlankEntry()
+        FirstStart().Dispose()
+        Using New Ui()
+            Dim t As New PCFTAB_Capacities
+            t.Show()
+            For Each c In {"REEL 500", "REEL 100"}
+                Ui.Raise(t, "miAdd_Click")
+                t.sDescr.Text = c : t.sPack.Text = "R" & c.Substring(5)
+                t.xEditUpdate()
+            Next
+            Assert.Equal({"REEL 100", "REEL 500"}, {Trim(t.Grid1.GetData(1, 1)), Trim(t.Grid1.GetData(2, 1))})
+            Ui.Raise(t, "miAdd_Click")
+            t.sDescr.Text = "REEL 900" : t.sPack.Text = ""
+            t.xEditUpdate()
+            Assert.Contains(Ui.Messages, Function(m) m.Contains("Code and Name must be entered"))
+            t.sDescr.Text = "REEL 500" : t.sPack.Text = "R500"
+            t.xEditUpdate()
+            Assert.Contains(Ui.Messages, Function(m) m.Contains("Entry already exists"))
+            Ui.Raise(t, "miMod_Click")
+            t.Grid1.Row = 1 : t.xDecideWhatToDo()
+            t.sPack.Text = "R100-B"
+            t.xEditUpdate()
+            Assert.Equal("R100-B", Trim(t.Grid1.GetData(1, 2)))
+            Ui.Raise(t, "miDel_Click")
+            t.Grid1.Row = 2 : t.xDecideWhatToDo()
+            Assert.Equal(2, t.Grid1.Rows.Count)
+            t.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClientDiscountsAddModifyDeleteAndPriceTheClientsLines()
+        TwoClients()
+        mCallFrom = "X" : mSubFunction = "C"
+        Using New Ui()
+            Dim d As New PCFTAB_Descontos
+            d.Show()
+            For Each c In {"C0001|10", "C0002|7"}
+                d.sClient.Text = c.Split("|"c)(0) : d.sDesct1.Text = c.Split("|"c)(1) : d.sDesct2.Text = "5"
+                Ui.Raise(d, "btnSave_Click")
+            Next
+            Assert.Equal(3, d.Grid1.Rows.Count)
+            Assert.Equal("ACME TRADING LTD", d.Grid1.GetData(1, 2))
+            ' a blank client, an unknown one, the same client and class again: refused
+            For Each c In {"", "C0009", "C0001"}
+                d.sClient.Text = c : d.sDesct1.Text = "1"
+                Assert.False(d.xEditUpdate())
+            Next
+            Assert.Contains(Ui.Messages, Function(m) m.Contains("Client code must be entered"))
+            Assert.Contains(Ui.Messages, Function(m) m.Contains("C0009 does not exist"))
+            Assert.Contains(Ui.Messages, Function(m) m.Contains("discounts for this client and class already"))
+            ' modify C0001 (a click on its row loads it), delete C0002 (answered Yes)
+            Ui.Raise(d, "ModificaToolStripMenuItem_Click")
+            d.Grid1.Row = 1 : d.xDecideWhatToDo()
+            d.sDesct1.Text = "12"
+            Ui.Raise(d, "btnSave_Click")
+            Ui.Raise(d, "EliminaToolStripMenuItem_Click")
+            d.Grid1.Row = 2 : d.xDecideWhatToDo()
+            Assert.Equal(2, d.Grid1.Rows.Count)
+            Assert.Equal("12", d.Grid1.GetData(1, 4) & "")
+            d.Dispose()
+        End Using
+        ' a document line of C0001 is priced with them, C0002 has none left
+        mDesctCd = ""
+        Assert.True(xDescon("C", "C0001", "P1"))
+        Assert.Equal({12.0, 5.0}, {CDbl(mDesct1), CDbl(mDesct2)})
+        Assert.False(xDescon("C", "C0002", "P1"))
+    End Sub
+
+    <Fact>
+    Public Sub WordLetterOfAnOrderHoldsTheClientsAddress()
+        TwoClients()
+        ' an order of C0001 through PCFL11, as the orders list adds one
+        mModulo = "PCFL80" : mFunction = "Add New" : mPointer1 = 0
+        Using New Ui(Function(x)
+                         If Not TypeOf x Is PCFL23 Then Return False
+                         x.Close() : Return True
+                     End Function)
+            Dim h As New PCFL11
+            h.Show()
+            h.sClient.Text = "C0001" : h.sRef.Text = "LETTER"
+            GetType(PCFL22).GetMethod("btnSave_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(h, {h, EventArgs.Empty})
+        End Using
+        ' the texts the operator keeps: a header, a footer and a template
+        Dim head = mPath2 & "Head.txt", foot = mPath2 & "Foot.txt", tpl = mPath2 & "Letter.dot"
+        File.WriteAllText(head, "Dear Sirs, please find your order below.") : File.WriteAllText(foot, "Yours faithfully") : File.WriteAllText(tpl, "")
+        ' "Print Word" on the order's row: the list sets the client and number, mFunction "ECL"
+        mCliCode = "C0001" : mFunction = "ECL"
+        Dim docx = mPath2 & "ECL" & Trim(mNumber) & ".docx"
+        Using New Ui()
+            Dim w As New PCFPRT_Print_Word
+            w.Show()
+            w.sHeader.Text = head : w.sBottom.Text = foot : w.sTemplate.Text = tpl
+            Ui.Raise(w, "btnWord_Click")
+        End Using
+        Dim xml As String
+        Using z = IO.Compression.ZipFile.OpenRead(docx), r As New StreamReader(z.GetEntry("word/document.xml").Open())
+            xml = r.ReadToEnd()
+        End Using
+        For Each s In {"ACME TRADING LTD", "1 High Street", "EC1 2AB London", "Order Nr.: " & Trim(mNumber), "Dear Sirs", "Yours faithfully"}
+            Assert.Contains(s, xml)
+        Next
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.Text.EndsWith(" - Word") Then f.Dispose()
+        Next
+    End Sub
 End Class
