@@ -505,11 +505,14 @@ Namespace CrystalDecisions.CrystalReports.Engine
         Public Sub ExportToDisk(ByVal formatType As ExportFormatType, ByVal fileName As String)
             ReportWriter.Write(Render(), formatType, fileName)
         End Sub
+        ''' <summary>Set by the viewer's print dialog ("Print to file"): PrintToPrinter writes the printer's output there.</summary>
+        Friend PrintFileName As String = ""
         ''' <summary>Prints the report's lines (pages startPageN..endPageN) on PrintOptions.PrinterName or the default printer.</summary>
         Public Sub PrintToPrinter(ByVal nCopies As Integer, ByVal collated As Boolean, ByVal startPageN As Integer, ByVal endPageN As Integer)
             Dim lines = Render().PlainLines().ToList()
             Using doc As New PrintDocument With {.DocumentName = Path.GetFileNameWithoutExtension(mFile)}
                 If PrintOptions.PrinterName <> "" Then doc.PrinterSettings.PrinterName = PrintOptions.PrinterName
+                If PrintFileName <> "" Then doc.PrinterSettings.PrintToFile = True : doc.PrinterSettings.PrintFileName = PrintFileName
                 doc.PrinterSettings.Copies = CShort(Math.Max(1, nCopies)) : doc.PrinterSettings.Collate = collated
                 doc.DefaultPageSettings.Landscape = PrintOptions.PaperOrientation = PaperOrientation.Landscape
                 Dim pos = 0, page = 1

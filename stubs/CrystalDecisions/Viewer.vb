@@ -161,7 +161,18 @@ Namespace CrystalDecisions.Windows.Forms
                 d.PrinterSettings.FromPage = 1 : d.PrinterSettings.ToPage = 9999
                 If d.ShowDialog() <> DialogResult.OK Then Return
                 Doc.PrintOptions.PrinterName = d.PrinterSettings.PrinterName
-                Doc.PrintToPrinter(d.PrinterSettings.Copies, d.PrinterSettings.Collate, If(d.PrinterSettings.PrintRange = System.Drawing.Printing.PrintRange.SomePages, d.PrinterSettings.FromPage, 1), If(d.PrinterSettings.PrintRange = System.Drawing.Printing.PrintRange.SomePages, d.PrinterSettings.ToPage, 9999))
+                Doc.PrintFileName = ""
+                If d.PrintToFile Then   ' "Print to file": the printer's output goes to a file named here
+                    Using s As New SaveFileDialog With {.Title = "Print to File", .Filter = "PostScript (*.ps)|*.ps|All files (*.*)|*.*"}
+                        If s.ShowDialog() <> DialogResult.OK Then Return
+                        Doc.PrintFileName = s.FileName
+                    End Using
+                End If
+                Try
+                    Doc.PrintToPrinter(d.PrinterSettings.Copies, d.PrinterSettings.Collate, If(d.PrinterSettings.PrintRange = System.Drawing.Printing.PrintRange.SomePages, d.PrinterSettings.FromPage, 1), If(d.PrinterSettings.PrintRange = System.Drawing.Printing.PrintRange.SomePages, d.PrinterSettings.ToPage, 9999))
+                Catch ex As Exception   ' no printer (Mono: InvalidPrinterException), as Crystal reports it
+                    MessageBox.Show("The report was not printed: " & ex.Message, "Print", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                End Try
             End Using
         End Sub
         Public Sub ExportReport()
