@@ -115,20 +115,14 @@ Public Class PCFMAP_PRO_Catalogo
         ' The file name is fixed, so each run replaces the previous file in the temp folder.
         w_file = mTempFolder & "T0000PR4.mdb"
 
-        ' Under Mono System.Data.OleDb is not implemented (every OleDbConnection throws), so the
-        ' Access file cannot be filled: say so instead of ending the program.
-        Try
-            xCriaMDB(w_file)
-            xExtraidados()
-        Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Critical) : mResult = 0
-        End Try
+        xCriaMDB(w_file)
+        xExtraidados()
 
         ' The report is set up only after xExtraidados has run to its end. It sets mResult to 0 at
         ' the start and to "1" only at the end.
         If mResult <> "1" Then
             btnPrint.Enabled = True
-            btnReturn.Enabled = True
+            btnReturn.Enabled = False
             Exit Sub
         End If
 
