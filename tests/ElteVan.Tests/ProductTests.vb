@@ -353,4 +353,166 @@ Public Class ProductTests
                    End Sub)
         Assert.DoesNotContain(r, Function(x) x.StartsWith("A0000001") Or x.StartsWith("B0000001"))
     End Sub
+
+    ''' <summary>Client C0000001 (PCFCLI_New), client order of 4 and quotation of 2 of product p, each by
+    ''' PCFL11 (header, as the orders and quotations lists open it) and its item screen (PCFL24, PCFK24_AddItem).</summary>
+    Private Shared Sub OrderAndQuotation(p As String)
+        Using New Ui(Function(f)
+                         If TypeOf f Is PCFL23 Then f.Close() : Return True
+                         Dim s = TryCast(f, PCFSYS_Pede_Password)
+                         If s Is Nothing Then Return False
+                         s.sOperId.Text = Oper : s.sPass.Text = Pass : Ui.Raise(s, "btnOK_Click")
+                         Return True
+                     End Function)
+            Dim c As New PCFCLI_New
+            c.Show()
+            c.sCliCode.Text = "C0000001" : c.sCliNm.Text = "ACME LDA" : c.sSin.Text = "500000000"
+            Ui.Raise(c, "btnSave_Click")
+            For Each m In {"PCFL80", "PCFK80"}
+                mModulo = m : mFunction = "Add New" : mPointer1 = 0
+                Dim h As New PCFL11
+                h.Show()
+                h.sClient.Text = "C0000001"
+                GetType(PCFL22).GetMethod("btnSave_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(h, {h, EventArgs.Empty})
+                Dim i As Form = If(m = "PCFL80", CType(New PCFL24, Form), New PCFK24_AddItem)
+                i.Show()
+                Dim c_ = Function(n As String) i.GetType().GetProperty(n, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(i)
+                c_("sProduct").Text = p
+                i.GetType().GetMethod("sProduct_KeyDownEvent", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(i,
+                    New Object() {c_("sProduct"), New AxPOWEREDITLib._DPowerEditEvents_KeyDownEvent(13)})
+                c_("sQuant").Text = If(m = "PCFL80", "4", "2")
+                Ui.Raise(i, "btnSave_Click")
+                i.Dispose()
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ProductOrdersShowItsClientOrderAndOpenItsReels()
+        NewDatabase()
+        NewProduct("A0000001", "CABLE", "10", "4")
+        OrderAndQuotation("A0000001")
+        Dim l As New PCFPRO_Lista, enc As New List(Of String), virt As String = "", reels As New List(Of String)
+        l.Show()
+        Open(l, "xiEnc_Click", "A0000001", Grab(Of PCFPRO_Encomendas)(enc, "GridEncCli", Sub(f) virt = f.sVirtual.Text))
+        Assert.Equal("00000001|C0000001|ACME LDA", String.Join("|", enc.Single().Split("|"c).Take(3)))
+        Assert.EndsWith("|4||4", enc.Single())
+        Assert.Equal("-4", virt)
+        ' the orders screen's Reels: a reel of 100 m with 30 cut, listed at 70
+        Open(l, "xiEnc_Click", "A0000001", Function(f)
+                                               If TypeOf f IsNot PCFPRO_Encomendas Then Return False
+                                               Using New Ui(Grab(Of PCFPRO_Bobines)(reels, act:=Sub(b)
+                                                                                                   b.sBobine.Text = "R1" : b.sQtyIni.Text = "100" : b.sCortes.Text = "30"
+                                                                                                   Ui.Raise(b, "btnSave_Click")
+                                                                                               End Sub))
+                                                   Ui.Raise(f, "btnBob_Click")
+                                               End Using
+                                               Return True
+                                           End Function)
+        Assert.StartsWith("R1|", reels.Single())
+        Assert.Contains("|100|30|70|", reels.Single().Replace(".000", "").Replace(".00", ""))
+        l.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub ProductQuotationsAndGenericInfoShowItsDocuments()
+        NewDatabase()
+        NewProduct("A0000001", "CABLE", "10", "4")
+        OrderAndQuotation("A0000001")
+        Dim l As New PCFPRO_Lista, orc As New List(Of String), qi As New List(Of String), oi As New List(Of String)
+        l.Show()
+        Open(l, "xiOrc_Click", "A0000001", Grab(Of PCFPRO_Orçamentos)(orc, "GridEncCli"))
+        Assert.Equal("00000001|C0000001|ACME LDA", String.Join("|", orc.Single().Split("|"c).Take(3)))
+        Assert.Equal({"2", "10.00"}, orc.Single().Split("|"c).Skip(5).Take(2).ToArray())
+        ' generic info: the same quotation and the client order beside the product's data
+        Open(l, "xiGeneric_Click", "A0000001", Grab(Of PCFPRO_Generic_Info)(qi, "GridOrc", Sub(f) oi.AddRange(Lines(f.GridEncCli))))
+        Assert.Equal("00000001|C0000001|ACME LDA", String.Join("|", qi.Single().Split("|"c).Skip(1).Take(3)))
+        Assert.Equal("00000001|C0000001|ACME LDA", String.Join("|", oi.Single().Split("|"c).Skip(1).Take(3)))
+        l.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub BillOfMaterialsOfTheProductListOpensTheManufacturingList()
+        NewDatabase()
+        NewProduct("K0000001", "KIT", "100", "40")
+        NewProduct("A0000001", "PART A", "10", "4")
+        Dim l As New PCFPRO_Lista, bills As New List(Of String)
+        l.Show()
+        Using New Ui(Grab(Of PCFR90_Lista_Activities)(bills, "Grid4", Sub(f)
+                                                                          Using New Ui(NewBill("K0000001", "A0000001", "3")) : Ui.Raise(f, "miAdd_Click") : End Using
+                                                                      End Sub))
+            Ui.Raise(l, "xiFabrico_Click")
+        End Using
+        Assert.Contains(bills, Function(x) x.Contains("K0000001"))
+        l.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub StocksByWarehouseAndEcoValuesReportsListTheirRows()
+        NewDatabase()
+        Dim t As New PCFTAB_Armazens
+        Using New Ui()
+            t.Show()
+            For Each c In {"01", "02"}
+                t.sCode.Text = c : t.sName.Text = "STORE " & c
+                GetType(PCFTAB_Base).GetMethod("btnSave_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(t, {t, EventArgs.Empty})
+            Next
+        End Using
+        t.Dispose()
+        NewProduct("A0000001", "PART A", "10", "4")
+        NewProduct("B0000001", "PART B", "5", "2")
+        ' a purchase of 5 x A0000001 into warehouse 02 (supplier F001, document FT1, PCF280 -> PCF211 -> PCF220 -> PCF222)
+        Dim l As New PCF280_Lista
+        Using New Ui()
+            Dim s As New PCFFOR_Novo
+            s.Show()
+            s.sForCode.Text = "F001" : s.sForNm.Text = "STEEL LTD"
+            Ui.Raise(s, "btnSave_Click")
+            l.Show()
+        End Using
+        Dim answered As New List(Of Form)
+        Using New Ui(Function(f)
+                         answered.Add(f)
+                         If TypeOf f Is PCF211_Novo_Documento Then
+                             Dim h = DirectCast(f, PCF211_Novo_Documento)
+                             h.cboSupplier.Text = "F001" : h.txtNumber.Text = "FT1"
+                             Ui.Raise(h, "btnOK_Click")
+                         ElseIf TypeOf f Is PCF220_ListItens Then
+                             Ui.Raise(f, "btnAdd_Click") : Ui.Raise(f, "btnReturn_Click")
+                         ElseIf TypeOf f Is PCF222_AddItem Then
+                             Dim a = DirectCast(f, PCF222_AddItem)
+                             a.sProduct.Text = "A0000001" : Ui.Raise(a, "btnFam_Click") : Ui.Raise(a, "Grid1_DoubleClick")
+                             a.sQuant.Text = "5" : a.sUnit.Text = "4" : a.sTaxaIva.EditText = "23" : a.sArm.EditText = "02"
+                             Ui.Raise(a, "btnSave_Click")
+                         Else
+                             Return False
+                         End If
+                         Return True
+                     End Function)
+            Ui.Raise(l, "InvoiceToolStripMenuItem1_Click")
+        End Using
+        answered.Add(l)
+        answered.ForEach(Sub(f) If Not f.IsDisposed Then f.Dispose())
+        Dim r = Report(Sub()
+                           Dim m As New PCFMAP_PRO_Stocks_Armazem
+                           m.Show()
+                           m.sArm.SelectedIndex = 2   ' warehouse 02 only
+                           Ui.Raise(m, "btnPrint_Click")
+                       End Sub)
+        Assert.Contains("A0000001,PART A,,0,5,5", r)
+        Assert.DoesNotContain(r, Function(x) x.StartsWith("B0000001"))   ' no stock there: left out
+        Assert.Equal({"Total STORE 02 (1),,,,,5", "Total (1),,,,,5"}, r.Where(Function(x) x.StartsWith("Total")).ToArray())
+        ' eco-values (no screen of the program writes them: put as an import would): B0000001 its own
+        ' 0.25; A0000001 the PCFECO entry in force today, not the one from tomorrow
+        XUSE(fPCFPRO, "RW") : sx_Go(2) : sx_PutDouble("P_ECOVALOR", 0.25) : sx_Commit() : sx_Close()
+        Put(fPCFECO, "E_PRODUCT", "A0000001", "E_FROM", Today.AddDays(-1), "E_ECOVALOR", 0.4)
+        Put(fPCFECO, "E_PRODUCT", "A0000001", "E_FROM", Today.AddDays(1), "E_ECOVALOR", 0.5)
+        r = Report(Sub()
+                       Dim m As New PCFMAP_PRO_Ecovalores
+                       m.Show()
+                       Ui.Raise(m, "btnPrint_Click")
+                   End Sub)
+        Assert.Equal({"A0000001,PART A,," & Today.AddDays(-1).ToString("dd-MM-yyyy") & ",0.4", "B0000001,PART B,,,0.25"},
+                     r.Where(Function(x) x.StartsWith("A0") Or x.StartsWith("B0")).ToArray())
+    End Sub
 End Class
