@@ -611,6 +611,8 @@ Partial Module RobotNet
                 If TypeOf mForm Is PCFPRO_Lista Then xArmGrid(xForm, "Grid2", "Transactions") Else xNotDefined(mKey)
             Case "Quotations"
                 If TypeOf mForm Is PCFPRO_Lista Then xArmGrid(xForm, "Grid2", "Orc") Else xNotDefined(mKey)
+            Case "Serie", "Ultimos", "Armazens", "Compostos", "Componentes", "Reels", "Stocks Fábrica", "Clean"
+                If Not TypeOf mForm Is PCFPRO_Lista Then xNotDefined(mKey) ' the list's own toolbar handler does these
             Case Else
                 xNotDefined(mKey)
         End Select
