@@ -367,7 +367,7 @@ Public Class PCF183_Modify_NonEssential
             XUSE(fPCFMOV, "RW")
             sx_SetOrder(sx_TagArea("PCFMOVJ"))
             sx_Seek(mNumber)
-            Do While sx_Eof() = 0
+            Do While sx_Eof() = 0 And mNumber <> X_NUM   ' unchanged number: the lines invoiced here keep it (the same key was found again for ever)
                 sx_Rlock(sx_RecNo)
                 sx_PutString("A_FACTNUM", X_NUM)
                 sx_Seek(mNumber)
