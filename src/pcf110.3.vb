@@ -219,7 +219,7 @@ Partial Public Class pcf110
         End If
         ' This form is disposed before the line-entry screen opens, so nothing after this line may
         ' use its controls.
-        Me.Hide()
+        Me.Dispose()
         Dim p As New PCF120
         p.ShowDialog()
     End Sub
