@@ -102,6 +102,7 @@ Public Class PCF130_New_From_de
         sx_PutString("F_TYPE", mTp) : sx_PutString("F_NUMBER", n) : sx_PutString("F_CLIENT", mCli)
         For Each kv In c : sx_PutString("F_" & kv.Key, kv.Value) : Next
         If Trim(c("VEND")) = "" Then sx_PutString("F_VEND", mOper)
+        If Trim(c("MOEDA")) = "" Then sx_PutString("F_MOEDA", "GBP")   ' as pcf110 for a client with no currency
         sx_PutDouble("F_CAMBIO", 1) : sx_PutString("F_TAXA", "C") : sx_PutDouble("F_ROUND", 2) : sx_PutString("F_REF", mRef)
         sx_PutDateString("F_INV_DT", Today) : sx_PutDateString("F_DATE", Today) : sx_PutDateString("F_ENTRY_DT", Today)
         sx_PutDouble("F_DAYS_PP", xDias) : sx_PutDateString("F_PREV_DT", Today.AddDays(xDias))
