@@ -149,6 +149,7 @@ Public Class PCF111
         mPointer1 = 0
         Dim pcf110Frm As New pcf110()
         pcf110Frm.ShowDialog()
+        Me.Dispose()   ' hidden while the next screen was open; disposed now, as first written (Mono: a disposed owner breaks that screen's menus)
     End Function
 
     Function xSetTooltips()

@@ -296,6 +296,7 @@ Partial Public Class PCF112
 
         Dim oForm As New PCF120
         oForm.ShowDialog()
+        Me.Dispose()   ' hidden while the next screen was open; disposed now, as first written (Mono: a disposed owner breaks that screen's menus)
     End Sub
 
     Private Sub UltraButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

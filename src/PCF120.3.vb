@@ -10,6 +10,7 @@ Partial Public Class PCF120
         Me.Hide()
         Dim F_PCFCNF0 As New PCF112
         F_PCFCNF0.ShowDialog()
+        Me.Dispose()   ' hidden while the next screen was open; disposed now, as first written (Mono: a disposed owner breaks that screen's menus)
 
     End Sub
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -219,9 +219,10 @@ Partial Public Class pcf110
         End If
         ' This form is disposed before the line-entry screen opens, so nothing after this line may
         ' use its controls.
-        Me.Dispose()
+        Me.Hide()
         Dim p As New PCF120
         p.ShowDialog()
+        Me.Dispose()   ' hidden while the next screen was open; disposed now, as first written (Mono: a disposed owner breaks that screen's menus)
     End Sub
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         Me.Dispose()
