@@ -432,6 +432,7 @@ Partial Module RobotNet
         xRenumber(fPCFCUR, "PCFCUR2", xType & xOld, "C_DOCUM", xNew)
         If xType = "$" Then xRenumber(fPCF999, "PCF9992", xOld, "C_NUMBER", xNew)
         xRenumber(fPCFMEM, "PCFMEM1", "F" & xOld, "A_CHAVE", xNew)
+        xRenumber(PCF123_Serial_Numbers.fPCFSER(), "PCFSER2", "2" & xOld, "S_NUMBER", xNew)
         mNumber = xNew
         If Year(xDate) > 2010 Then xSignDoc(xRec)
         xLog("UPDATE", "CLIENT DOCUMENT", xOld, xCli, "", "", "NUMBER: " & xOld & " -> " & xNew)
