@@ -154,6 +154,6 @@ Public Class PCF123_Serial_Numbers
     End Sub
 
     Private Sub btnReturn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnReturn.Click
-        Me.Close()
+        Me.Dispose()
     End Sub
 End Class

@@ -223,10 +223,10 @@ Public Class PCF128_Copy_Itens
         If n = 0 Then Exit Sub
         xCalcDocCli(mNumber)
         MsgBox(n & " items copied to " & mDocName & " " & Trim(mNumber), MsgBoxStyle.Information, mSystemName)
-        Me.Close()
+        Me.Dispose()
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancel.Click
-        Me.Close()
+        Me.Dispose()
     End Sub
 End Class

@@ -136,10 +136,10 @@ Public Class PCF130_New_From_de
         xCalcDocCli(n)
         mNumber = n : mCliCode = xCli : mDocTp = "F"
         MsgBox("Invoice " & n & " created (open). Check it and close it in the list.", MsgBoxStyle.Information, mSystemName)
-        Me.Close()
+        Me.Dispose()
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancel.Click
-        Me.Close()
+        Me.Dispose()
     End Sub
 End Class
