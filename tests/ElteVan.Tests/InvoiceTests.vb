@@ -292,6 +292,195 @@ Public Class InvoiceTests
         Assert.Equal("D", Field(rec, "F_STATUS"))
     End Sub
 
+    ''' <summary>Opens the items screen of document num from the list (View Items) and runs act on it; the
+    ''' screen is left at once after.</summary>
+    Private Shared Sub Items(l As PCF180_Lista, num As String, act As Action(Of PCF120), ParamArray more() As Func(Of Form, Boolean))
+        Dim answers As New List(Of Func(Of Form, Boolean)) From {Function(x)
+                                                                  If TypeOf x IsNot PCF120 Then Return False
+                                                                  act(x) : x.Dispose()
+                                                                  Return True
+                                                              End Function}
+        answers.AddRange(more)
+        ListDo(l, "View Items", num, answers.ToArray())
+    End Sub
+
+    ''' <summary>An item action of the items screen: its menu entry, then Enter on the first line.</summary>
+    Private Shared Sub Arm(p As PCF120, menu As String)
+        Ui.Raise(p, menu)
+        p.Grid1.Row = 1
+        p.xDecideWhatToDo()
+    End Sub
+
+    Private Shared Function Answer(Of T As Form)(act As Action(Of T)) As Func(Of Form, Boolean)
+        Return Function(x)
+                   If TypeOf x IsNot T Then Return False
+                   act(DirectCast(x, T))
+                   Return True
+               End Function
+    End Function
+
+    ''' <summary>A field of the first line of client document num.</summary>
+    Private Shared Function LineField(num As String, name As String) As String
+        XUSE(fPCFMOV, "SHARE")
+        sx_SetOrder(sx_TagArea("PCFMOVB"))
+        sx_Seek("2" & num)
+        Dim v = Trim(sx_GetString(name))
+        sx_Close()
+        Return v
+    End Function
+
+    Private Shared Function DocRec(num As String) As Integer
+        XUSE(fPCFFCT, "SHARE")
+        sx_SetOrder(sx_TagArea("PCFFCT1"))
+        sx_Seek(num)
+        Dim r = sx_RecNo()
+        sx_Close()
+        Return r
+    End Function
+
+    <Fact>
+    Public Sub NewDocumentFromTheListMenuLeavesTheListUsable()
+        Dim l = Start()
+        Using New Ui(Answer(Of PCF111)(Sub(c)
+                                           c.sCliCode.Text = "C0001" : Ui.Raise(c, "btnOK_Click")
+                                       End Sub),
+                     Answer(Of pcf110)(Sub(h) Ui.Raise(h, "btnSave_Click")), AddressOf Quit)
+            Ui.Raise(l, "mxAddFact_Click")
+        End Using
+        Assert.True(l.Enabled)      ' the header screens hidden on the way are disposed with the items screen
+        Assert.StartsWith("1 documents shown", Status(l))
+    End Sub
+
+    <Fact>
+    Public Sub ModifiedItemChangesTheLineAndTheDocumentTotals()
+        Dim l = Start()
+        Dim rec = NewDoc("F", "C0001")
+        AddItem(rec, "P0000001", "5")
+        Refresh(l)
+        Dim num As String = Field(rec, "F_NUMBER")
+        Items(l, num, Sub(p) Arm(p, "m1Mod_Click"), Answer(Of PCF124_Modify)(Sub(m)
+                                                                                 m.sQuant.Text = "4" : m.sDesct1.Text = "10"
+                                                                                 Ui.Raise(m, "btnSave_Click")
+                                                                             End Sub))
+        Assert.Equal(4.0, Val(LineField(num, "A_QUANT")))
+        Assert.Equal(10.0, Val(LineField(num, "A_DESCT")))
+        Assert.Equal(44.28, CDbl(Field(rec, "#F_TOTLIQ")), 2)  ' 4 x 10 less 10% = 36.00, 23% VAT 8.28
+    End Sub
+
+    <Fact>
+    Public Sub NonEssentialFieldsAreSavedWithoutTouchingTheValues()
+        Dim l = Start()
+        Dim rec = AcmeInvoice(l)
+        Dim num As String = Field(rec, "F_NUMBER")
+        ListDo(l, "Modify", num, Answer(Of PCF183_Modify_NonEssential)(Sub(m)
+                                                                           m.sRef.Text = "PO-778" : m.sObs1.Text = "DELIVER AFTER 2PM"
+                                                                           Ui.Raise(m, "btnSave_Click")
+                                                                       End Sub))
+        Assert.Equal("PO-778", Field(rec, "F_REF"))
+        Assert.Equal("DELIVER AFTER 2PM", Field(rec, "F_COMM_1"))
+        Assert.Equal(num, Field(rec, "F_NUMBER"))
+        Assert.Equal(79.95, CDbl(Field(rec, "#F_TOTLIQ")), 2)
+        Assert.Equal(2, Lines(num))
+    End Sub
+
+    <Fact>
+    Public Sub InvoiceFromAShippingDocumentTakesItsLinesAndMarksThemInvoiced()
+        Dim l = Start()
+        Dim g = NewDoc("G", "C0001")
+        AddItem(g, "P0000001", "4", "10")
+        Dim gnum As String = Field(g, "F_NUMBER")
+        Using New Ui(Answer(Of PCF130_New_From_de)(Sub(n)
+                                                       n.sCliCode.Text = "C0001" : Ui.Raise(n, "btnShow_Click") : Ui.Raise(n, "btnOK_Click")
+                                                   End Sub))
+            Ui.Raise(l, "mxAddFromGR_Click")
+        End Using
+        Dim inv As String = Trim(mNumber)
+        Dim rec = DocRec(inv)
+        Assert.Equal("F", Field(rec, "F_TYPE"))
+        Assert.Equal(gnum, Field(rec, "F_REF"))
+        Assert.Equal("GBP", Field(rec, "F_MOEDA"))
+        Assert.Equal(1, Lines(inv))
+        Assert.Equal(44.28, CDbl(Field(rec, "#F_TOTLIQ")), 2)
+        Assert.Equal(inv, LineField(gnum, "A_FACTNUM"))
+        ' its non-essential fields saved with the number unchanged: the shipping line keeps pointing at it
+        Refresh(l)
+        ListDo(l, "Modify", inv, Answer(Of PCF183_Modify_NonEssential)(Sub(m)
+                                                                           m.sObs1.Text = "CHECKED" : Ui.Raise(m, "btnSave_Click")
+                                                                       End Sub))
+        Assert.Equal("CHECKED", Field(rec, "F_COMM_1"))
+        Assert.Equal(inv, LineField(gnum, "A_FACTNUM"))
+    End Sub
+
+    <Fact>
+    Public Sub ItemsCopiedFromAnotherInvoiceAreAddedAndTotalled()
+        Dim l = Start()
+        Dim num As String = Field(AcmeInvoice(l), "F_NUMBER")
+        Dim r2 = NewDoc("F", "C0002")
+        Refresh(l)
+        Dim n2 As String = Field(r2, "F_NUMBER")
+        Items(l, n2, Sub(p) Ui.Raise(p, "miCopyFact_Click"), Answer(Of PCF128_Copy_Itens)(Sub(c)
+                                                                                             c.sFromNum.Text = num : Ui.Raise(c, "btnShow_Click") : Ui.Raise(c, "btnOK_Click")
+                                                                                         End Sub))
+        Assert.Equal(2, Lines(n2))
+        Assert.Equal(79.95, CDbl(Field(r2, "#F_TOTLIQ")), 2)
+        Assert.Equal("C0002", LineField(n2, "A_CLIENT"))
+    End Sub
+
+    <Fact>
+    Public Sub SerialNumbersOfALineAreAtMostItsQuantityAndFollowTheDocumentWhenClosed()
+        Dim l = Start()
+        Dim rec = NewDoc("F", "C0001")
+        AddItem(rec, "P0000001", "2")
+        Refresh(l)
+        Items(l, Field(rec, "F_NUMBER"), Sub(p)
+                                             Arm(p, "m1Serial_Click")
+                                             Ui.Raise(p, "btnSave_Click")    ' closed: its permanent number
+                                         End Sub, Answer(Of PCF123_Serial_Numbers)(Sub(s)
+                                                                                      For Each n In {"sn-1", "SN-2", "SN-3"}
+                                                                                          s.sSerial.Text = n : Ui.Raise(s, "btnAdd_Click")
+                                                                                      Next
+                                                                                      Ui.Raise(s, "btnReturn_Click")
+                                                                                  End Sub))
+        Assert.Contains(Ui.Messages, Function(m) m.Contains("All the serial numbers of this line are entered"))
+        Dim num As String = Field(rec, "F_NUMBER")
+        Assert.StartsWith("F", num)
+        Dim found As New List(Of String)
+        XUSE(PCF123_Serial_Numbers.fPCFSER(), "SHARE")
+        sx_GoTop()
+        Do While sx_Eof() = 0
+            found.Add(Trim(sx_GetString("S_SERIAL")) & " " & Trim(sx_GetString("S_NUMBER")) & " " & sx_GetString("S_LINHA"))
+            sx_Skip(1)
+        Loop
+        sx_Close()
+        Assert.Equal({"SN-1 " & num & " 002", "SN-2 " & num & " 002"}, found)
+    End Sub
+
+    <Fact>
+    Public Sub ItemOfACableProductKeepsItsReelReference()
+        Dim l = Start()
+        mPointerP2 = 1     ' the cable, marked a cable on its product card
+        Using New Ui()
+            Dim c As New PCFPRO_Ficha_Produto
+            c.Show() : c.sType.CheckedIndex = 1
+            Ui.Raise(c, "btnSave_Click")
+            c.Dispose()
+        End Using
+        Dim rec = NewDoc("F", "C0001")
+        mPointer1 = rec
+        Dim f As New PCF122
+        f.Show()
+        f.sProduct.Text = "P0000001"
+        GetType(PCF122).GetMethod("sProduct_KeyDownEvent", Flags).Invoke(f, New Object() {f.sProduct, New AxPOWEREDITLib._DPowerEditEvents_KeyDownEvent(13)})
+        f.sQuant.Text = "100" : f.sDesc2.Text = "BOB/0001 100M"
+        Using New Ui(AddressOf Key)
+            Ui.Raise(f, "btnSave_Click")
+        End Using
+        f.Dispose()
+        Dim num As String = Field(rec, "F_NUMBER")
+        Assert.Equal("S", LineField(num, "A_CABO"))
+        Assert.Equal("BOB/0001 100M", LineField(num, "A_BOBINE"))
+    End Sub
+
     <Fact>
     Public Sub ItemRulesDiscountsCompoundTaxIsAddedOrIncludedAndRounded()
         mDec = 2
