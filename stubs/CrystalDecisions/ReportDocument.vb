@@ -512,7 +512,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
             Dim lines = Render().PlainLines().ToList()
             Using doc As New PrintDocument With {.DocumentName = Path.GetFileNameWithoutExtension(mFile)}
                 If PrintOptions.PrinterName <> "" Then doc.PrinterSettings.PrinterName = PrintOptions.PrinterName
-                If PrintFileName <> "" Then doc.PrinterSettings.PrintToFile = True : doc.PrinterSettings.PrintFileName = PrintFileName
+                If PrintFileName <> "" Then doc.PrinterSettings.PrintToFile = True : doc.PrinterSettings.PrintFileName = PrintFileName : doc.PrintController = New FileOnlyPrintController
                 doc.PrinterSettings.Copies = CShort(Math.Max(1, nCopies)) : doc.PrinterSettings.Collate = collated
                 doc.DefaultPageSettings.Landscape = PrintOptions.PaperOrientation = PaperOrientation.Landscape
                 Dim pos = 0, page = 1
@@ -533,6 +533,18 @@ Namespace CrystalDecisions.CrystalReports.Engine
                     doc.Print()
                 End Using
             End Using
+        End Sub
+    End Class
+
+    ''' <summary>Print to file under Mono: its CUPS printing writes the PostScript to PrintFileName and then
+    ''' still sends the file to the printer; this ends the document once the file is written, without the job.</summary>
+    Friend Class FileOnlyPrintController
+        Inherits StandardPrintController
+        Public Overrides Sub OnEndPrint(ByVal document As PrintDocument, ByVal e As PrintEventArgs)
+            Dim fl = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance
+            Dim gp = If(Type.GetType("Mono.Runtime") Is Nothing, Nothing, GetType(PrintEventArgs).GetProperty("GraphicsContext", fl)?.GetValue(e))
+            If gp Is Nothing Then MyBase.OnEndPrint(document, e) : Return
+            DirectCast(gp.GetType().GetProperty("Graphics", fl).GetValue(gp), Graphics).Dispose()   ' finishes the PostScript file
         End Sub
     End Class
 

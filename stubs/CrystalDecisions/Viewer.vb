@@ -162,7 +162,7 @@ Namespace CrystalDecisions.Windows.Forms
                 If d.ShowDialog() <> DialogResult.OK Then Return
                 Doc.PrintOptions.PrinterName = d.PrinterSettings.PrinterName
                 Doc.PrintFileName = ""
-                If d.PrintToFile Then   ' "Print to file": the printer's output goes to a file named here
+                If d.PrintToFile OrElse d.PrinterSettings.PrintToFile Then   ' "Print to file" (Mono ticks it in PrinterSettings only): the printer's output goes to a file named here
                     Using s As New SaveFileDialog With {.Title = "Print to File", .Filter = "PostScript (*.ps)|*.ps|All files (*.*)|*.*"}
                         If s.ShowDialog() <> DialogResult.OK Then Return
                         Doc.PrintFileName = s.FileName
