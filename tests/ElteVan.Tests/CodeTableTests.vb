@@ -163,6 +163,48 @@ Public Class CodeTableTests
         Assert.True(New FileInfo(mAttachFileName).Length > 0)
     End Sub
 
+    <Fact>
+    Public Sub ReportViewerPrintsTheReportToAFile()
+        FirstStart().Dispose()
+        TwoFamilies()
+        Using b As New Drawing.Bitmap(35, 15) : b.Save(mPath1 & "Logo.jpg", Drawing.Imaging.ImageFormat.Jpeg) : End Using
+        Dim ps = Path.Combine(Environment.CurrentDirectory, "families.ps")
+        File.Delete(ps)
+        Dim all As Func(Of Control, IEnumerable(Of Control)) = Function(c) c.Controls.Cast(Of Control)().SelectMany(Function(k) {k}.Concat(all(k)))
+        ' the viewer's Print; in the print dialog "Print to file" ticked, OK; in the file dialog the name, Save
+        Using New Ui(Function(x)
+                         Dim v = TryCast(x, CRPrint)
+                         If v IsNot Nothing Then
+                             Ui.Raise(v, "Toolbar3_ToolClick", New Infragistics.Win.UltraWinToolbars.ToolClickEventArgs(v.Toolbar3.Tools("Print"), Nothing))
+                             v.Close()
+                             Return True
+                         End If
+                         If Not x.GetType().Name.EndsWith("DialogForm") Then Return False
+                         Dim cs = all(x).ToList()
+                         Dim tick = cs.OfType(Of CheckBox)().FirstOrDefault(Function(c) c.Text.Replace("&", "") = "Print to file")
+                         If tick IsNot Nothing Then tick.Checked = True
+                         Dim name = cs.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                         If tick Is Nothing AndAlso name IsNot Nothing Then name.Text = ps
+                         cs.OfType(Of Button)().First(Function(c) c.Text = "OK" OrElse c.Text.Replace("&", "") = "Save").PerformClick()
+                         Return True
+                     End Function)
+            Dim t As New PCFTAB_Familias
+            t.Show()
+            Press(t, "ImprimeToolStripMenuItem_Click")
+            t.Dispose()
+        End Using
+        Assert.DoesNotContain(Ui.Messages, Function(m) m.Contains("not printed"))
+        ' a PostScript file of one page holding the families (its text read back with ghostscript)
+        Dim text = File.ReadAllText(ps)
+        Assert.StartsWith("%!PS", text)
+        Assert.Contains("%%Pages: 1", text)
+        Using p = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("gs", "-q -dNOPAUSE -dBATCH -sDEVICE=txtwrite -sOutputFile=- """ & ps & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim printed = p.StandardOutput.ReadToEnd()
+            Assert.Contains("Family F1", printed)
+            Assert.Contains("Family F2", printed)
+        End Using
+    End Sub
+
     ''' <summary>First start, logged in; clients C0001 and C0002 made through PCFCLI_New.</summary>
     Private Shared Sub TwoClients()
         Dim f = FirstStart()
