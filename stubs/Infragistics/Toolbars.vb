@@ -726,6 +726,7 @@ Namespace Infragistics.Win.UltraWinToolbars
                 If TypeOf item Is ToolStripMenuItem Then DirectCast(item, ToolStripMenuItem).Checked = DirectCast(root, StateButtonTool).Checked
             End If
             item.Text = sp.Caption
+            If onToolbar AndAlso sp.Caption = "" AndAlso TypeOf root IsNot PopupMenuTool Then item.Text = root.Key   ' shown by its key until an image comes (the forms' resx hold none)
             item.ToolTipText = sp.ToolTipText
             item.Enabled = sp.Enabled
             If Not sp.Visible Then item.Visible = False
@@ -733,7 +734,7 @@ Namespace Infragistics.Win.UltraWinToolbars
             Dim app As Appearance = If(large, If(sp.AppearancesLarge.Appearance, sp.AppearancesSmall.Appearance), If(sp.AppearancesSmall.Appearance, sp.AppearancesLarge.Appearance))
             Dim img As Image = If(app Is Nothing, Nothing, app.GetImage(If(large, If(ImageListLarge, ImageListSmall), If(ImageListSmall, ImageListLarge))))
             If img IsNot Nothing Then
-                item.Image = img
+                item.Image = img : item.Text = sp.Caption
                 If onToolbar Then
                     item.DisplayStyle = ToolStripItemDisplayStyle.ImageAndText
                     If large Then item.TextImageRelation = TextImageRelation.ImageAboveText : item.ImageScaling = ToolStripItemImageScaling.None
