@@ -57,6 +57,9 @@ Friend Module Run
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             f.Dispose()
         Next
+        ' their finalizers run now, not beside this test's drawing: libgdiplus can free a font twice
+        ' when the finalizer thread deletes one while the UI thread makes another
+        GC.Collect() : GC.WaitForPendingFinalizers()
         NewRunFolder()
         Using New Ui(AddressOf CreateDatabase)
             Dim f As New Login1
