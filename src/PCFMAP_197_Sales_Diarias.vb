@@ -121,7 +121,7 @@ Public Class PCFMAP_197_Sales_Diarias
 
         w_data = CDate(sDateFrom.Value)
         Do While w_data <= sDateTo.Value
-            w_diadasemana = WeekdayName(Weekday(w_data, FirstDayOfWeek.Sunday), False, FirstDayOfWeek.System)
+            w_diadasemana = WeekdayName(Weekday(w_data, FirstDayOfWeek.Sunday), False, FirstDayOfWeek.Sunday)
             w_xdata = DTOS(w_data)
             sx_AppendBlank()
             sx_PutDateString("DATA", w_data)
