@@ -71,7 +71,7 @@ Public Class PCFMAP_Periodo
         sx_CreateNew(w_file & ".DBF", "Tmp", SDEFOX, xCampos.Length)
         For Each c In xCampos
             Dim p() As String = Split(c, ",")
-            sx_CreateField(p(0), p(1), CInt(p(2)), IIf(p.Length > 3, CInt(Val(p(3))), 0))
+            sx_CreateField(p(0), p(1), CInt(p(2)), If(p.Length > 3, CInt(Val(p(3))), 0))
         Next
         sx_CreateExec()
         sx_Close()
