@@ -199,7 +199,6 @@ Public Class PCFGRA_160_Melhores_Clients
         End If
         sx_GoBottom()
         For I As Object = 0 To 9
-            If sx_Bof() <> 0 Then xClient(I) = "" : tClient(I) = "" : xValor(I) = 0 : xLucro(I) = 0 : Continue For ' fewer than ten clients
             xClient(I) = sx_GetString("Client")
             tClient(I) = sx_GetString("NOME")
             xValor(I) = sx_GetDouble("VALOR")
