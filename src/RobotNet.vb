@@ -645,20 +645,37 @@ Partial Module RobotNet
     ''' closes (OnFormClosed). Many screens end with Me.Dispose(), which skips that, and the screen
     ''' that opened them would stay disabled. Each modal dialog is watched from the idle loop and,
     ''' when disposed, enables the forms it disabled, as closing it would.
+    ''' Mono also ends the loop of a disposed modal dialog by posting a quit at once (its context's
+    ''' HandleDestroyed handler), and a dialog that the same handler opens next (Me.Dispose() then
+    ''' v.ShowDialog()) takes that quit and closes, leaving the first loop waiting for ever. So the
+    ''' handler is taken off, and the quit is posted from the idle loop once the disposed dialog's
+    ''' loop is the current one again (the handler has returned), as Windows ends it.
     ''' </summary>
     Sub New()
         AddHandler Application.Idle, AddressOf xWatchModals
     End Sub
 
     Private ReadOnly mModals As New List(Of Form)
+    Private mQuitFor As ApplicationContext
+    Private Const cNP = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
 
     Private Sub xWatchModals(ByVal sender As Object, ByVal e As EventArgs)
+        Dim fc = GetType(Form).GetField("context", cNP), mf = GetType(ApplicationContext).GetField("main_form", cNP)
+        Dim t = GetType(Application).GetNestedType("MWFThread", Reflection.BindingFlags.NonPublic)
+        If fc Is Nothing OrElse mf Is Nothing OrElse t Is Nothing Then Exit Sub ' not Mono
         For Each f As Form In Application.OpenForms
             If f.Modal AndAlso Not mModals.Contains(f) Then
                 mModals.Add(f)
                 AddHandler f.Disposed, AddressOf xModalDisposed
+                Dim c = fc.GetValue(f)
+                If c IsNot Nothing Then RemoveHandler f.HandleDestroyed, CType([Delegate].CreateDelegate(GetType(EventHandler), c, GetType(ApplicationContext).GetMethod("OnMainFormClosed", cNP)), EventHandler)
             End If
         Next
+        Dim cur As ApplicationContext = t.GetProperty("Context").GetValue(t.GetProperty("Current").GetValue(Nothing))
+        If cur Is Nothing OrElse cur Is mQuitFor OrElse cur.MainForm Is Nothing OrElse Not (cur.MainForm.IsDisposed AndAlso cur.MainForm.Modal) Then Exit Sub
+        ' posted as Mono does for a loop with no form: a destroyed form's window would drop it
+        Dim m = cur.MainForm
+        mQuitFor = cur : mf.SetValue(cur, Nothing) : cur.ExitThread() : mf.SetValue(cur, m)
     End Sub
 
     Private Sub xModalDisposed(ByVal sender As Object, ByVal e As EventArgs)
