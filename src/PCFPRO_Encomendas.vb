@@ -80,9 +80,9 @@ Public Class PCFPRO_Encomendas
     End Sub
 
     Private Sub btnBob_Click(sender As Object, e As EventArgs) Handles btnBob.Click
+        Me.Dispose()
         Dim vBob As New PCFPRO_Bobines
         vBob.ShowDialog()
-        Me.Dispose()
     End Sub
 
     Private Sub btnNext_Click(sender As Object, e As EventArgs) Handles btnNext.Click
