@@ -647,39 +647,42 @@ Partial Module RobotNet
     ''' when disposed, enables the forms it disabled, as closing it would.
     ''' Mono also ends the loop of a disposed modal dialog by posting a quit at once (its context's
     ''' HandleDestroyed handler), and a dialog that the same handler opens next (Me.Dispose() then
-    ''' v.ShowDialog()) takes that quit and closes, leaving the first loop waiting for ever. So the
-    ''' handler is taken off, and the quit is posted from the idle loop once the disposed dialog's
-    ''' loop is the current one again (the handler has returned), as Windows ends it.
+    ''' v.ShowDialog()) takes that quit and closes, leaving the first loop waiting for ever; that
+    ''' dialog's drop-down menus also look for the disposed form as the loop's main form. So the
+    ''' handler is taken off, the main form is cleared while disposed, and the quit is posted from the
+    ''' idle loop once that loop is the current one again (the handler has returned), as on Windows.
     ''' </summary>
     Sub New()
         AddHandler Application.Idle, AddressOf xWatchModals
     End Sub
 
-    Private ReadOnly mModals As New List(Of Form)
-    Private mQuitFor As ApplicationContext
+    Private ReadOnly mModals As New List(Of ApplicationContext)
+    Private ReadOnly mEnding As New Dictionary(Of ApplicationContext, Form)
     Private Const cNP = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+    Private ReadOnly fContext As Reflection.FieldInfo = GetType(Form).GetField("context", cNP)
+    Private ReadOnly fMainForm As Reflection.FieldInfo = GetType(ApplicationContext).GetField("main_form", cNP)
 
     Private Sub xWatchModals(ByVal sender As Object, ByVal e As EventArgs)
-        Dim fc = GetType(Form).GetField("context", cNP), mf = GetType(ApplicationContext).GetField("main_form", cNP)
         Dim t = GetType(Application).GetNestedType("MWFThread", Reflection.BindingFlags.NonPublic)
-        If fc Is Nothing OrElse mf Is Nothing OrElse t Is Nothing Then Exit Sub ' not Mono
+        If fContext Is Nothing OrElse fMainForm Is Nothing OrElse t Is Nothing Then Exit Sub ' not Mono
+        mModals.RemoveAll(Function(x) x.MainForm Is Nothing)
         For Each f As Form In Application.OpenForms
-            If f.Modal AndAlso Not mModals.Contains(f) Then
-                mModals.Add(f)
+            Dim c As ApplicationContext = fContext.GetValue(f)
+            If f.Modal AndAlso c IsNot Nothing AndAlso c.MainForm Is f AndAlso Not mModals.Contains(c) Then
+                mModals.Add(c)
                 AddHandler f.Disposed, AddressOf xModalDisposed
-                Dim c = fc.GetValue(f)
-                If c IsNot Nothing Then RemoveHandler f.HandleDestroyed, CType([Delegate].CreateDelegate(GetType(EventHandler), c, GetType(ApplicationContext).GetMethod("OnMainFormClosed", cNP)), EventHandler)
+                RemoveHandler f.HandleDestroyed, CType([Delegate].CreateDelegate(GetType(EventHandler), c, GetType(ApplicationContext).GetMethod("OnMainFormClosed", cNP)), EventHandler)
             End If
         Next
         Dim cur As ApplicationContext = t.GetProperty("Context").GetValue(t.GetProperty("Current").GetValue(Nothing))
-        If cur Is Nothing OrElse cur Is mQuitFor OrElse cur.MainForm Is Nothing OrElse Not (cur.MainForm.IsDisposed AndAlso cur.MainForm.Modal) Then Exit Sub
-        ' posted as Mono does for a loop with no form: a destroyed form's window would drop it
-        Dim m = cur.MainForm
-        mQuitFor = cur : mf.SetValue(cur, Nothing) : cur.ExitThread() : mf.SetValue(cur, m)
+        If cur Is Nothing OrElse Not mEnding.ContainsKey(cur) Then Exit Sub
+        cur.ExitThread() : fMainForm.SetValue(cur, mEnding(cur)) : mEnding.Remove(cur) ' with no main form: posted as Mono does
     End Sub
 
     Private Sub xModalDisposed(ByVal sender As Object, ByVal e As EventArgs)
-        mModals.Remove(sender)
+        RemoveHandler DirectCast(sender, Form).Disposed, AddressOf xModalDisposed
+        Dim c = mModals.Find(Function(x) x.MainForm Is sender) ' the form's own context field is cleared by now
+        If c IsNot Nothing Then mModals.Remove(c) : mEnding(c) = sender : fMainForm.SetValue(c, Nothing)
         Dim fi = GetType(Form).GetField("disabled_by_showdialog", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Dim l As ArrayList = If(fi Is Nothing, Nothing, fi.GetValue(sender))
         If l Is Nothing Then Exit Sub
