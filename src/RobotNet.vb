@@ -646,24 +646,44 @@ Partial Module RobotNet
     ''' closes (OnFormClosed). Many screens end with Me.Dispose(), which skips that, and the screen
     ''' that opened them would stay disabled. Each modal dialog is watched from the idle loop and,
     ''' when disposed, enables the forms it disabled, as closing it would.
+    ''' Mono also ends the loop of a disposed modal dialog by posting a quit at once (its context's
+    ''' HandleDestroyed handler), and a dialog that the same handler opens next (Me.Dispose() then
+    ''' v.ShowDialog()) takes that quit and closes, leaving the first loop waiting for ever; that
+    ''' dialog's drop-down menus also look for the disposed form as the loop's main form. So the
+    ''' handler is taken off, the main form is cleared while disposed, and the quit is posted from the
+    ''' idle loop once that loop is the current one again (the handler has returned), as on Windows.
     ''' </summary>
     Sub New()
         AddHandler Application.Idle, AddressOf xWatchModals
     End Sub
 
-    Private ReadOnly mModals As New List(Of Form)
+    Private ReadOnly mModals As New List(Of ApplicationContext)
+    Private ReadOnly mEnding As New Dictionary(Of ApplicationContext, Form)
+    Private Const cNP = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+    Private ReadOnly fContext As Reflection.FieldInfo = GetType(Form).GetField("context", cNP)
+    Private ReadOnly fMainForm As Reflection.FieldInfo = GetType(ApplicationContext).GetField("main_form", cNP)
 
     Private Sub xWatchModals(ByVal sender As Object, ByVal e As EventArgs)
+        Dim t = GetType(Application).GetNestedType("MWFThread", Reflection.BindingFlags.NonPublic)
+        If fContext Is Nothing OrElse fMainForm Is Nothing OrElse t Is Nothing Then Exit Sub ' not Mono
+        mModals.RemoveAll(Function(x) x.MainForm Is Nothing)
         For Each f As Form In Application.OpenForms
-            If f.Modal AndAlso Not mModals.Contains(f) Then
-                mModals.Add(f)
+            Dim c As ApplicationContext = fContext.GetValue(f)
+            If f.Modal AndAlso c IsNot Nothing AndAlso c.MainForm Is f AndAlso Not mModals.Contains(c) Then
+                mModals.Add(c)
                 AddHandler f.Disposed, AddressOf xModalDisposed
+                RemoveHandler f.HandleDestroyed, CType([Delegate].CreateDelegate(GetType(EventHandler), c, GetType(ApplicationContext).GetMethod("OnMainFormClosed", cNP)), EventHandler)
             End If
         Next
+        Dim cur As ApplicationContext = t.GetProperty("Context").GetValue(t.GetProperty("Current").GetValue(Nothing))
+        If cur Is Nothing OrElse Not mEnding.ContainsKey(cur) Then Exit Sub
+        cur.ExitThread() : fMainForm.SetValue(cur, mEnding(cur)) : mEnding.Remove(cur) ' with no main form: posted as Mono does
     End Sub
 
     Private Sub xModalDisposed(ByVal sender As Object, ByVal e As EventArgs)
-        mModals.Remove(sender)
+        RemoveHandler DirectCast(sender, Form).Disposed, AddressOf xModalDisposed
+        Dim c = mModals.Find(Function(x) x.MainForm Is sender) ' the form's own context field is cleared by now
+        If c IsNot Nothing Then mModals.Remove(c) : mEnding(c) = sender : fMainForm.SetValue(c, Nothing)
         Dim fi = GetType(Form).GetField("disabled_by_showdialog", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Dim l As ArrayList = If(fi Is Nothing, Nothing, fi.GetValue(sender))
         If l Is Nothing Then Exit Sub
