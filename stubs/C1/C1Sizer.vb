@@ -61,6 +61,9 @@ Namespace C1.Win.C1Sizer
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             mInInit = False
             For Each t In mTargets
+                ' the design proportions are kept here: Mono's font-based autoscale would scale the
+                ' controls a second time (its font measures differ from the designer's 5x13 base)
+                If TypeOf t Is Form Then DirectCast(t, Form).AutoScale = False
                 Record(t)
             Next
         End Sub
