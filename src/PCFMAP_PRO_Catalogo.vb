@@ -310,7 +310,7 @@ Public Class PCFMAP_PRO_Catalogo
             ' Only products whose photo path is not blank and points to an existing file are
             ' copied and counted.
             If Trim(w_photo) <> "" Then
-                If File.Exists(w_photo) Then
+                If File.Exists(Trim(w_photo)) Then
                     w_cntpro = w_cntpro + 1
 
                     mProduct = sx_GetString("P_PRODUCT")

@@ -515,4 +515,40 @@ Public Class ProductTests
         Assert.Equal({"A0000001,PART A,," & Today.AddDays(-1).ToString("dd-MM-yyyy") & ",0.4", "B0000001,PART B,,,0.25"},
                      r.Where(Function(x) x.StartsWith("A0") Or x.StartsWith("B0")).ToArray())
     End Sub
+    <Fact>
+    Public Sub CatalogueTakesTheProductsWithAPhoto()
+        NewDatabase()
+        NewProduct("A0000001", "WIDGET", "50", "20")
+        NewProduct("B0000001", "GADGET", "30", "10")
+        Dim jpg = Path.Combine(Environment.CurrentDirectory, "widget.jpg")
+        Using b As New Drawing.Bitmap(20, 20) : b.Save(jpg, Drawing.Imaging.ImageFormat.Jpeg) : End Using
+        Dim l As New PCFPRO_Lista
+        l.Show()
+        ' the widget's photo through its card: Get Image (the file dialog answered), Save
+        Open(l, "xiView_Click", "A0000001", Function(f)
+                                                Dim c = TryCast(f, PCFPRO_Ficha_Produto)
+                                                If c Is Nothing Then Return False
+                                                Using New Ui(Function(d)
+                                                                 If Not d.GetType().Name.EndsWith("DialogForm") Then Return False
+                                                                 Dim all As Func(Of Control, IEnumerable(Of Control)) = Function(k) k.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(all(x)))
+                                                                 all(d).OfType(Of ComboBox)().First(Function(x) x.DropDownStyle = ComboBoxStyle.DropDown).Text = jpg
+                                                                 all(d).OfType(Of Button)().First(Function(x) x.Text.Replace("&", "") = "Open").PerformClick()
+                                                                 Return True
+                                                             End Function)
+                                                    Ui.Raise(c, "btnGetImage_Click")
+                                                End Using
+                                                Ui.Raise(c, "btnSavePic_Click")
+                                                c.Dispose()
+                                                Return True
+                                            End Function)
+        l.Dispose()
+        Assert.EndsWith("PRO_A0000001.jpg", Trim(Field(fPCFPRO, 1, "P_PHOTO")))
+        ' the catalogue copies the one product with a photo into its Access file
+        Dim cat As New PCFMAP_PRO_Catalogo
+        cat.Show()
+        Using New Ui() : Ui.Raise(cat, "btnPrint_Click") : End Using
+        Assert.True(Ui.Messages.Any(Function(m) m.Contains("Seleccionou 1 registos")), String.Join("|", Ui.Messages))
+        Assert.True(cat.IsDisposed)
+    End Sub
+
 End Class
