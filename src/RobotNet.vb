@@ -662,10 +662,11 @@ Partial Module RobotNet
     Private Const cNP = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
     Private ReadOnly fContext As Reflection.FieldInfo = GetType(Form).GetField("context", cNP)
     Private ReadOnly fMainForm As Reflection.FieldInfo = GetType(ApplicationContext).GetField("main_form", cNP)
+    Private ReadOnly fDisabled As Reflection.FieldInfo = GetType(Form).GetField("disabled_by_showdialog", cNP)
+    Private ReadOnly tThread As Type = GetType(Application).GetNestedType("MWFThread", Reflection.BindingFlags.NonPublic)
 
     Private Sub xWatchModals(ByVal sender As Object, ByVal e As EventArgs)
-        Dim t = GetType(Application).GetNestedType("MWFThread", Reflection.BindingFlags.NonPublic)
-        If fContext Is Nothing OrElse fMainForm Is Nothing OrElse t Is Nothing Then Exit Sub ' not Mono
+        If fContext Is Nothing OrElse fMainForm Is Nothing OrElse tThread Is Nothing Then Exit Sub ' not Mono
         mModals.RemoveAll(Function(x) x.MainForm Is Nothing)
         For Each f As Form In Application.OpenForms
             Dim c As ApplicationContext = fContext.GetValue(f)
@@ -675,7 +676,7 @@ Partial Module RobotNet
                 RemoveHandler f.HandleDestroyed, CType([Delegate].CreateDelegate(GetType(EventHandler), c, GetType(ApplicationContext).GetMethod("OnMainFormClosed", cNP)), EventHandler)
             End If
         Next
-        Dim cur As ApplicationContext = t.GetProperty("Context").GetValue(t.GetProperty("Current").GetValue(Nothing))
+        Dim cur As ApplicationContext = tThread.GetProperty("Context").GetValue(tThread.GetProperty("Current").GetValue(Nothing))
         If cur Is Nothing OrElse Not mEnding.ContainsKey(cur) Then Exit Sub
         cur.ExitThread() : fMainForm.SetValue(cur, mEnding(cur)) : mEnding.Remove(cur) ' with no main form: posted as Mono does
     End Sub
@@ -684,8 +685,7 @@ Partial Module RobotNet
         RemoveHandler DirectCast(sender, Form).Disposed, AddressOf xModalDisposed
         Dim c = mModals.Find(Function(x) x.MainForm Is sender) ' the form's own context field is cleared by now
         If c IsNot Nothing Then mModals.Remove(c) : mEnding(c) = sender : fMainForm.SetValue(c, Nothing)
-        Dim fi = GetType(Form).GetField("disabled_by_showdialog", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Dim l As ArrayList = If(fi Is Nothing, Nothing, fi.GetValue(sender))
+        Dim l As ArrayList = If(fDisabled Is Nothing, Nothing, fDisabled.GetValue(sender))
         If l Is Nothing Then Exit Sub
         For Each f As Form In l
             If Not f.IsDisposed Then f.Enabled = True

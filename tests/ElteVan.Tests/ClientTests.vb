@@ -108,10 +108,6 @@ Public Class ClientTests
         Return v
     End Function
 
-    Private Shared Function All(ByVal c As Control) As IEnumerable(Of Control)
-        Return {c}.Concat(c.Controls.Cast(Of Control)().SelectMany(Function(x) All(x)))
-    End Function
-
     ''' <summary>Appends one record: pairs of field name and value (dates, numbers, text).</summary>
     Friend Shared Sub Rec(ByVal file As String, ByVal ParamArray kv() As Object)
         XUSE(file, "RW")
@@ -392,7 +388,7 @@ Public Class ClientTests
         xGetNotes("C", "C001")
         Assert.Equal("Pays by transfer", Trim(mNotesText))
         ' generic info of the client
-        OnRow(l, "C002", "Generic", Answer(Of PCFCLI_Generic_Info)(Sub(g) seen = String.Join("|", All(g).Select(Function(c) c.Text))))
+        OnRow(l, "C002", "Generic", Answer(Of PCFCLI_Generic_Info)(Sub(g) seen = String.Join("|", Ui.All(g).Select(Function(c) c.Text))))
         Assert.Contains("BETA SUPPLIES", seen)
         l.Dispose()
     End Sub

@@ -170,7 +170,6 @@ Public Class CodeTableTests
         Using b As New Drawing.Bitmap(35, 15) : b.Save(mPath1 & "Logo.jpg", Drawing.Imaging.ImageFormat.Jpeg) : End Using
         Dim ps = Path.Combine(Environment.CurrentDirectory, "families.ps")
         File.Delete(ps)
-        Dim all As Func(Of Control, IEnumerable(Of Control)) = Function(c) c.Controls.Cast(Of Control)().SelectMany(Function(k) {k}.Concat(all(k)))
         ' the viewer's Print; in the print dialog "Print to file" ticked, OK; in the file dialog the name, Save
         Using New Ui(Function(x)
                          Dim v = TryCast(x, CRPrint)
@@ -180,7 +179,7 @@ Public Class CodeTableTests
                              Return True
                          End If
                          If Not x.GetType().Name.EndsWith("DialogForm") Then Return False
-                         Dim cs = all(x).ToList()
+                         Dim cs = Ui.All(x).ToList()
                          Dim tick = cs.OfType(Of CheckBox)().FirstOrDefault(Function(c) c.Text.Replace("&", "") = "Print to file")
                          If tick IsNot Nothing Then tick.Checked = True
                          Dim name = cs.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)

@@ -530,9 +530,8 @@ Public Class ProductTests
                                                 If c Is Nothing Then Return False
                                                 Using New Ui(Function(d)
                                                                  If Not d.GetType().Name.EndsWith("DialogForm") Then Return False
-                                                                 Dim all As Func(Of Control, IEnumerable(Of Control)) = Function(k) k.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(all(x)))
-                                                                 all(d).OfType(Of ComboBox)().First(Function(x) x.DropDownStyle = ComboBoxStyle.DropDown).Text = jpg
-                                                                 all(d).OfType(Of Button)().First(Function(x) x.Text.Replace("&", "") = "Open").PerformClick()
+                                                                 Ui.All(d).OfType(Of ComboBox)().First(Function(x) x.DropDownStyle = ComboBoxStyle.DropDown).Text = jpg
+                                                                 Ui.All(d).OfType(Of Button)().First(Function(x) x.Text.Replace("&", "") = "Open").PerformClick()
                                                                  Return True
                                                              End Function)
                                                     Ui.Raise(c, "btnGetImage_Click")

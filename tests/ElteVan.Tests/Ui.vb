@@ -66,6 +66,11 @@ Public Class Ui
         Next
     End Sub
 
+    ''' <summary>The control and every control inside it.</summary>
+    Public Shared Function All(ByVal c As Control) As IEnumerable(Of Control)
+        Return {c}.Concat(c.Controls.Cast(Of Control)().SelectMany(Function(x) All(x)))
+    End Function
+
     ''' <summary>Calls a private handler of the form as the event would.</summary>
     Public Shared Sub Raise(target As Object, handler As String, Optional e As EventArgs = Nothing)
         target.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(target, New Object() {target, If(e, EventArgs.Empty)})
