@@ -44,14 +44,14 @@ Public Class InvoiceTests
         Return CInt(mPointer1)
     End Function
 
-    Private Shared Function Quit(x As Form) As Boolean
+    Friend Shared Function Quit(x As Form) As Boolean
         If TypeOf x IsNot PCF120 Then Return False
         x.Dispose()
         Return True
     End Function
 
     ''' <summary>Answers the unlock key the credit limit asks for with the first operator.</summary>
-    Private Shared Function Key(x As Form) As Boolean
+    Friend Shared Function Key(x As Form) As Boolean
         Dim p = TryCast(x, PCFSYS_Pede_Password)
         If p Is Nothing Then Return False
         p.sOperId.Text = Oper : p.sPass.Text = Pass
