@@ -237,7 +237,7 @@ Public Class PCFFOR
 
     End Sub
 
-    Private Sub Toolbar1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles Toolbar1.ToolClick
+    Private Sub Toolbar1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs)
         Select Case e.Tool.Key
             Case "Return"
                 mFilter = ""

@@ -48,6 +48,37 @@ Public Class SupplierTests
         Click(l, "MainMenu01_ToolClick", New Infragistics.Win.UltraWinToolbars.ToolClickEventArgs(New Infragistics.Win.UltraWinToolbars.ButtonTool(k), Nothing), answers)
     End Sub
 
+    ''' <summary>Clicks a key of the list's toolbar as the mouse does: the toolbar raises ToolClick to
+    ''' the handlers the list joined to it.</summary>
+    Private Shared Sub Tool(ByVal l As PCFFOR, ByVal k As String, ByVal ParamArray answers() As Func(Of Form, Boolean))
+        Dim b = Ui.All(l).OfType(Of ToolStrip)().SelectMany(Function(s) s.Items.Cast(Of ToolStripItem)()).First(
+            Function(i) TypeOf i.Tag Is Infragistics.Win.UltraWinToolbars.ToolBase AndAlso CType(i.Tag, Infragistics.Win.UltraWinToolbars.ToolBase).Key = k)
+        Using New Ui(answers)
+            b.PerformClick()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SupplierToolbarKeysRunOnce()
+        Dim l = Start()
+        ' CRM arms the list for the supplier's activities; the general CRM list does not open
+        Dim general As Boolean
+        Tool(l, "CRM", Answer(Of PCFCLI_CRM_Lista_Activities)(Sub(c) general = True))
+        Assert.False(general)
+        Assert.Equal("Activities", mFunction)
+        ' the card key arms the card, with no "not defined"; Enter opens the card of the row
+        Tool(l, "Ficha")
+        Assert.False(Said("not defined"))
+        Dim seen As String = Nothing
+        l.Grid2.Row = RowOf(l.Grid2, "S002")
+        Key(l, ChrW(13), Answer(Of PCFFOR_Ficha_Supplier)(Sub(c) seen = c.sForNm.Text))
+        Assert.Equal("ALPHA METALS", seen)
+        ' one page down: both suppliers are on the first page, so the end of the file is said once
+        Tool(l, "Pg Dn")
+        Assert.Equal(1, Ui.Messages.Where(Function(m) m.Contains("End of file")).Count())
+        l.Dispose()
+    End Sub
+
     <Fact>
     Public Sub SupplierListSearchCardNewSupplierModifyAndSave()
         Dim l = Start()
