@@ -161,6 +161,11 @@ Public Class PCFCNF
       MsgBox(mMsg, MsgBoxStyle.Critical)
       Exit Sub
     End If
+    ' Login1 checks these folders as "<folder>\" at the next start; under Mono that is a folder of its own
+    ' name, so it is made here as database creation makes it.
+    For Each sFolder As String In New String() {sPath1, sPath2, sPath3, sPath8}
+      System.IO.Directory.CreateDirectory(sFolder & "\")
+    Next
     mPointer = 0
     Dim sPath4 As String
     Dim sPath6 As String

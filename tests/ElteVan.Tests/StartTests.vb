@@ -41,14 +41,14 @@ Public Class StartTests
         f.Dispose()
     End Sub
     ''' <summary>Answers the first-start question with Locate and points PCFCNF, permanently, at the
-    ''' database of run folder db.</summary>
+    ''' database of run folder db and at the reports of the run folder it runs in (as start.sh makes it).</summary>
     Private Shared Function Locate(ByVal db As String) As Func(Of Form, Boolean)
         Return Function(f)
                    If TypeOf f Is PCFLOG_Database_Question Then Ui.Raise(f, "btnLocalizar_Click") : Return True
                    Dim c = TryCast(f, PCFCNF)
                    If c Is Nothing Then Return False
                    c.txPath1.Text = Path.Combine(db, "db", "DATA") : c.txPath2.Text = Path.Combine(db, "db", "USER")
-                   c.txPath3.Text = Path.Combine(db, "db", "SYST") : c.txPath8.Text = Path.Combine(db, "Reports")
+                   c.txPath3.Text = Path.Combine(db, "db", "SYST") : c.txPath8.Text = Path.Combine(Environment.CurrentDirectory, "Reports")
                    c.txPath9.Text = db
                    c.Check1.Checked = True
                    Ui.Raise(c, "btnPerm_Click")
@@ -63,7 +63,7 @@ Public Class StartTests
     End Function
 
     <Fact>
-    Public Sub LocatePointsAtAnExistingDatabaseAndExitEnds()
+    Public Sub LocatePointsAtAnExistingDatabaseTheNextStartLogsInAndExitEnds()
         FirstStart().Dispose()
         Dim db = Environment.CurrentDirectory
         ' another run folder, blank PCFENG: Exit leaves without a database
@@ -85,6 +85,22 @@ Public Class StartTests
         sx_Use(fPCFDIR & ".DBF", "PCFENG", OPEN_READONLY, SDEFOX)
         Assert.Equal(Path.Combine(db, "db", "DATA"), Trim(sx_GetString("D_PATH1")))
         sx_Close()
+        Using New Ui()
+            LogIn(l, Oper, Pass)
+        End Using
+        Assert.NotNull(F180)
+        CloseLists()
+        l.Dispose()
+        ' the next start finds the located database and asks for the login only
+        Dim asked As String = Nothing
+        Using New Ui(Function(f)
+                         If TypeOf f Is PCFCNF OrElse TypeOf f Is PCFLOG_Database_Question Then asked = f.GetType().Name : f.Close() : Return True
+                         Return False
+                     End Function)
+            l = New Login1
+            l.Show()
+        End Using
+        Assert.Null(asked)
         Using New Ui()
             LogIn(l, Oper, Pass)
         End Using
