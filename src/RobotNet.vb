@@ -530,7 +530,8 @@ Partial Module RobotNet
                     MsgBox("Help file not found: " & mHelpFile, MsgBoxStyle.Information, mSystemName)
                 End If
             Case "Menu"
-                If mContext Is Nothing AndAlso xForm IsNot Nothing Then mContext = xForm.ContextMenuStrip
+                ' A form that hands no menu shows its own, on itself or on a control of it (PCF580's grid, PCF590's sizer).
+                If mContext Is Nothing AndAlso xForm IsNot Nothing Then mContext = xContextMenuOf(xForm)
                 If TypeOf mContext Is ContextMenuStrip Then
                     CType(mContext, ContextMenuStrip).Show(Cursor.Position)
                 ElseIf TypeOf mContext Is ContextMenu AndAlso xForm IsNot Nothing Then
@@ -618,6 +619,16 @@ Partial Module RobotNet
                 xNotDefined(mKey)
         End Select
     End Sub
+
+    ''' <summary>The context menu of c, or else the first one a control inside it carries.</summary>
+    Private Function xContextMenuOf(ByVal c As Control) As ContextMenuStrip
+        If c.ContextMenuStrip IsNot Nothing Then Return c.ContextMenuStrip
+        For Each x As Control In c.Controls
+            Dim m As ContextMenuStrip = xContextMenuOf(x)
+            If m IsNot Nothing Then Return m
+        Next
+        Return Nothing
+    End Function
 
     Private Sub xNotDefined(ByVal mKey As String)
         MsgBox(mKey & xLang(" não definida", " not defined", " no esta definida", "???"), MsgBoxStyle.Information, mSystemName)

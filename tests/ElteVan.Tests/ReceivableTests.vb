@@ -225,6 +225,25 @@ Public Class ReceivableTests
         Assert.True(PrintList(New PCF573_Lista_de_Recibos, "T0000573") >= 1)
     End Sub
 
+    ''' <summary>The toolbar's Menu key opens the list's own menu: the receivables' (on its sizer) and
+    ''' the received payments' (on its grid).</summary>
+    <Fact>
+    Public Sub MenuKeyOpensTheListsOwnMenu()
+        ClientTests.LoggedIn()
+        Dim menu = New Infragistics.Win.UltraWinToolbars.ToolClickEventArgs(New Infragistics.Win.UltraWinToolbars.ButtonTool("Menu"), Nothing)
+        Dim l = Receivables()
+        Ui.Raise(l, "Toolbar1_ToolClick", menu)
+        Assert.True(l.Context590X.Visible)
+        l.Context590X.Close()
+        l.Dispose()
+        Dim r As New PCF580_Lista
+        r.Show()
+        Ui.Raise(r, "Toolbar1_ToolClick", menu)
+        Assert.True(r.Context580X.Visible)
+        r.Context580X.Close()
+        r.Dispose()
+    End Sub
+
     ''' <summary>Job 2, beyond the cheque: a bill of exchange pays the second invoice (bill
     ''' account), a provisional receipt is registered.</summary>
     <Fact>
