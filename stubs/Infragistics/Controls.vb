@@ -319,6 +319,7 @@ Namespace Infragistics.Win.UltraWinEditors
                 rb.Font = Font
                 rb.ForeColor = ForeColor
                 Dim sz As Size = rb.PreferredSize
+                rb.Size = sz   ' Mono's AutoSize keeps the default width, which covered the next item's button
                 If y > mOrigin.Y AndAlso y + sz.Height > ClientSize.Height Then
                     x += colW + mSpacingH : y = mOrigin.Y : colW = 0
                 End If
