@@ -40,6 +40,8 @@ Partial Class PCFOPE_Profile
         Me.sPass2 = New System.Windows.Forms.TextBox
         Me.btnSave = New System.Windows.Forms.Button
         Me.btnReturn = New System.Windows.Forms.Button
+        Me.btnNewOper = New System.Windows.Forms.Button
+        Me.btnOpers = New System.Windows.Forms.Button
         Me.grpMail.SuspendLayout()
         Me.grpPass.SuspendLayout()
         Me.SuspendLayout()
@@ -268,6 +270,22 @@ Partial Class PCFOPE_Profile
         Me.btnReturn.Name = "btnReturn"
         Me.btnReturn.TabIndex = 23
         '
+        'btnNewOper
+        '
+        Me.btnNewOper.Location = New System.Drawing.Point(12, 344)
+        Me.btnNewOper.Size = New System.Drawing.Size(96, 30)
+        Me.btnNewOper.Text = "New Operator"
+        Me.btnNewOper.Name = "btnNewOper"
+        Me.btnNewOper.TabIndex = 24
+        '
+        'btnOpers
+        '
+        Me.btnOpers.Location = New System.Drawing.Point(116, 344)
+        Me.btnOpers.Size = New System.Drawing.Size(96, 30)
+        Me.btnOpers.Text = "Operators"
+        Me.btnOpers.Name = "btnOpers"
+        Me.btnOpers.TabIndex = 25
+        '
         'PCFOPE_Profile
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -283,6 +301,8 @@ Partial Class PCFOPE_Profile
         Me.Controls.Add(Me.grpPass)
         Me.Controls.Add(Me.btnSave)
         Me.Controls.Add(Me.btnReturn)
+        Me.Controls.Add(Me.btnNewOper)
+        Me.Controls.Add(Me.btnOpers)
         Me.CancelButton = Me.btnReturn
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
@@ -322,4 +342,6 @@ Partial Class PCFOPE_Profile
     Friend WithEvents sPass2 As System.Windows.Forms.TextBox
     Friend WithEvents btnSave As System.Windows.Forms.Button
     Friend WithEvents btnReturn As System.Windows.Forms.Button
+    Friend WithEvents btnNewOper As System.Windows.Forms.Button
+    Friend WithEvents btnOpers As System.Windows.Forms.Button
 End Class

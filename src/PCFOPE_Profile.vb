@@ -29,6 +29,8 @@ Public Class PCFOPE_Profile
     Private Sub PCFOPE_Profile_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         sStart.Items.AddRange(mModules)
         sOper.Text = Trim(mOper)
+        ' The operators right (O_PCF064, opOpers at login) opens the operators' screens from here.
+        btnNewOper.Visible = (opOpers = "S") : btnOpers.Visible = btnNewOper.Visible
 
         XUSE(fPCFOPE, "SHARE")
         Dim xFound As Boolean = xSeekOper("PCFOPE")
@@ -64,6 +66,23 @@ Public Class PCFOPE_Profile
 
     Private Sub btnReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReturn.Click
         Me.Close()
+    End Sub
+
+    Private Sub btnNewOper_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewOper.Click
+        Dim f As New PCFOPE_New
+        f.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' PCFOPE_Modify shows the PCFOPE record at mPointer1: this operator's, and Prev/Next the others.
+    ''' </summary>
+    Private Sub btnOpers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpers.Click
+        XUSE(fPCFOPE, "SHARE")
+        If Not xSeekOper("PCFOPE") Then sx_GoTop()
+        mPointer1 = sx_RecNo()
+        sx_Close()
+        Dim f As New PCFOPE_Modify
+        f.ShowDialog()
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click

@@ -109,24 +109,28 @@ Public Class StartTests
         l.Dispose()
     End Sub
 
-    ''' <summary>Adds operator LIM through PCFOPE_New: read-only everywhere, receipts denied.</summary>
+    ''' <summary>ADM, logged in with the operators right, opens PCFOPE_New from his profile and adds
+    ''' operator LIM: read-only everywhere, receipts denied; the same code again is refused.</summary>
     Private Shared Sub AddLimitedOperator()
-        mOperType = "S"
-        Using New Ui()
-            Dim n As New PCFOPE_New
-            n.Show()
-            n.sOper.Text = "LIM" : n.sName.Text = "Limited One" : n.sPass.Text = "LP" : n.sPassEnc.Text = "LP"
-            n.sAuth5.CheckedIndex = 2
-            n.xSaveOpe()
-            n.Dispose()
-            ' a code already there is refused
-            Dim n2 As New PCFOPE_New
-            n2.Show()
-            n2.sOper.Text = "LIM" : n2.sName.Text = "Again"
-            n2.xSaveOpe()
-            Assert.Contains(Ui.Messages, Function(m) m.Contains("already exists"))
-            n2.Dispose()
-        End Using
+        Dim p As New PCFOPE_Profile
+        p.Show()
+        Assert.True(p.btnNewOper.Visible AndAlso p.btnOpers.Visible)
+        ClientTests.Click(p, "btnNewOper_Click", ClientTests.Answer(Of PCFOPE_New)(
+            Sub(n)
+                n.sOper.Text = "LIM" : n.sName.Text = "Limited One" : n.sPass.Text = "LP" : n.sPassEnc.Text = "LP"
+                For Each o In Ui.All(n).OfType(Of Infragistics.Win.UltraWinEditors.UltraOptionSet)().Where(Function(x) x.Name.StartsWith("sAuth"))
+                    o.CheckedIndex = 1
+                Next
+                n.sAuth5.CheckedIndex = 2
+                Ui.Raise(n, "btnSave_Click")
+            End Sub))
+        ClientTests.Click(p, "btnNewOper_Click", ClientTests.Answer(Of PCFOPE_New)(
+            Sub(n)
+                n.sOper.Text = "LIM" : n.sName.Text = "Again"
+                Ui.Raise(n, "btnSave_Click")
+            End Sub))
+        Assert.True(ClientTests.Said("already exists"))
+        p.Dispose()
     End Sub
 
     Private Shared Sub CloseLists()
@@ -139,6 +143,10 @@ Public Class StartTests
     <Fact>
     Public Sub OperatorsAddedModifiedAndProfiledShowTheirChangesAtTheNextLogin()
         Dim l = FirstStart()
+        Using New Ui()
+            LogIn(l, Oper, Pass)
+        End Using
+        CloseLists()
         AddLimitedOperator()
         Using New Ui()
             LogIn(l, "LIM", "LP")
@@ -147,10 +155,11 @@ Public Class StartTests
         Assert.Equal("AD", mTab5)
         Assert.NotNull(F180)
         CloseLists()
-        ' his profile: start in receipts, which he may not open
+        ' his profile, without the operators' buttons (no operators right): start in receipts, which he may not open
         Using New Ui()
             Dim p As New PCFOPE_Profile
             p.Show()
+            Assert.False(p.btnNewOper.Visible Or p.btnOpers.Visible)
             p.sStart.SelectedIndex = 3
             Ui.Raise(p, "btnSave_Click")
             LogIn(l, "LIM", "LP")
@@ -159,25 +168,32 @@ Public Class StartTests
         Assert.Equal("Limitado", mOperType)
         Assert.NotNull(F180)
         CloseLists()
-        ' the supervisor gives him receipts (PCFOPE_Modify on his record)
-        XUSE(fPCFOPE, "SHARE")
-        sx_SetOrder(sx_TagArea("PCFOPE"))
-        sx_Seek("LIM ")
-        mPointer1 = sx_RecNo()
-        sx_Close()
+        ' the list he was in became his start module (xProfileUpd): receipts again
         Using New Ui()
-            Dim m As New PCFOPE_Modify
-            m.Show()
-            Assert.Equal(2, m.sAuth5.CheckedIndex)
-            m.sAuth5.CheckedIndex = 0
-            Ui.Raise(m, "btnSave_Click")
-            m.Dispose()
-            ' the list he was in became his start module (xProfileUpd): receipts again
             Dim p As New PCFOPE_Profile
             p.Show()
             p.sStart.SelectedIndex = 3
             Ui.Raise(p, "btnSave_Click")
-            Ui.Messages.Clear()
+        End Using
+        ' ADM gives him receipts: PCFOPE_Modify, opened from ADM's profile on ADM's record, Next to LIM's
+        Using New Ui()
+            LogIn(l, Oper, Pass)
+        End Using
+        CloseLists()
+        Dim seen As New List(Of String)
+        Dim a As New PCFOPE_Profile
+        a.Show()
+        ClientTests.Click(a, "btnOpers_Click", ClientTests.Answer(Of PCFOPE_Modify)(
+            Sub(m)
+                seen.Add(Trim(m.sOper.Text))
+                Ui.Raise(m, "btnNext_Click")
+                seen.Add(Trim(m.sOper.Text) & " " & m.sAuth5.CheckedIndex)
+                m.sAuth5.CheckedIndex = 0
+                Ui.Raise(m, "btnSave_Click")
+            End Sub))
+        a.Dispose()
+        Assert.Equal({Oper, "LIM 2"}, seen)
+        Using New Ui()
             LogIn(l, "LIM", "LP")
             Assert.DoesNotContain(Ui.Messages, Function(x) x.Contains("Limited access"))
         End Using
