@@ -3,9 +3,9 @@ Imports Apollo.ApolloAPI
 ''' <summary>
 ''' Cancels the client document chosen in the list (mNumber at record mPointer1), once the list has
 ''' checked it may be cancelled and an authorised operator has allowed it. The reason is kept in
-''' F_MOTIVO (PCF112 shows it for status D). The document and its lines get status "D"; lines
-''' that moved stock stop moving it (A_STOCK_TP "N") and the products' stock is summed again;
-''' shipping document lines invoiced by it are free to be invoiced again.
+''' F_MOTIVO (PCF112 shows it for status D). The document and its lines get status "D" and its
+''' current account entry goes; lines that moved stock stop moving it (A_STOCK_TP "N") and the
+''' products' stock is summed again; shipping document lines invoiced by it are free to be invoiced again.
 ''' </summary>
 Public Class PCF113_Cancel_Document
 
@@ -26,6 +26,7 @@ Public Class PCF113_Cancel_Document
         sx_Go(mPointer1)
         If Trim(sx_GetString("F_NUMBER")) <> Trim(mNumber) Then sx_Close() : MsgBox("Document not found", MsgBoxStyle.Critical) : Exit Sub
         Dim xOld As String = sx_GetString("F_STATUS"), xDate As Date = xx_GetDateString("F_INV_DT")
+        Dim xType As String = sx_GetString("F_TYPE"), xCli As String = sx_GetString("F_CLIENT")
         sx_Rlock(mPointer1)
         sx_PutString("F_STATUS", "D")
         sx_PutString("F_MOTIVO", Trim(sMotivo.Text))
@@ -35,6 +36,7 @@ Public Class PCF113_Cancel_Document
         sx_Commit()
         sx_Unlock(mPointer1)
         sx_Close()
+        xUnpostDoc(xType, Trim(mNumber), xCli)
         ' The lines: status D, out of the stock; the products moved are summed again afterwards.
         Dim xProds As New List(Of String)
         XUSE(fPCFMOV, "RW")

@@ -145,7 +145,7 @@ Public Class PCF128_Copy_Itens
             sx_SetOrder(sx_TagArea("PCFICL4")) : sx_Seek("A" & mCli)
         End If
         Do While Not sx_Eof()
-            If IIf(mEnc <> "", Trim(sx_GetString("I_NUMBER")) <> mEnc, sx_GetString("I_STATUS") & sx_GetString("I_CLIENT") <> "A" & mCli) Then Exit Do
+            If IIf(mEnc <> "", Trim(sx_GetString("I_NUMBER")) <> mEnc, sx_GetString("I_STATUS") & Trim(sx_GetString("I_CLIENT")) <> "A" & Trim(mCli)) Then Exit Do
             Dim xPend As Double = sx_GetDouble("I_QUANT") - sx_GetDouble("I_DELIVERE")
             If sx_GetString("I_STATUS") = "A" And xPend > 0 Then
                 Dim d = xLeItem()

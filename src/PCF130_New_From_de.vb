@@ -61,7 +61,7 @@ Public Class PCF130_New_From_de
         End If
         For Each d In xLinhas
             PCF128_Copy_Itens.xMostra(Grid1, d)
-            Grid1.Rows(Grid1.Rows.Count - 1).Cells("From").Value = Trim(IIf(d.ContainsKey("From"), d("From"), d("A_ENCNUM")))
+            Grid1.Rows(Grid1.Rows.Count - 1).Cells("From").Value = Trim(If(d.ContainsKey("From"), d("From"), d("A_ENCNUM")))
             d.Remove("From")
         Next
         If xLinhas.Count = 0 Then MsgBox("Nothing to invoice for this client", MsgBoxStyle.Information, mSystemName)

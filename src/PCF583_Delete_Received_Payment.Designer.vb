@@ -17,7 +17,7 @@ Partial Class PCF583_Delete_Received_Payment
         '
         'PCF583_Delete_Received_Payment
         '
-        Me.Controls.Add(Me.btnDelete)
+        Me.NicePanel1.Controls.Add(Me.btnDelete)
         Me.Name = "PCF583_Delete_Received_Payment"
         Me.Text = "Received Payment - Delete"
         Me.ResumeLayout(False)

@@ -2,9 +2,9 @@
 ''' The profile of the operator who is logged in (mOper), opened from every list's Utilities menu.
 ''' The operator keeps here what is his own: name, e-mail account (O_ML_ADDR, O_ML_SMTP,
 ''' O_ML_USER, O_ML_PASS in PCFOPE), the module he starts in (O_PCF01 in PCFOPP, read by Login1 at
-''' the next login) and his password (O_PASS, stored through xPass as PCFOPE_Modify does). Rights
-''' stay with PCFOPE_Modify. The e-mail settings and name take effect at once, the start module at
-''' the next login.
+''' the next login) and his password (O_PASS, stored through xPass as PCFOPE_Modify does, and
+''' O_PASS_ENC with it where that key was the same). Rights stay with PCFOPE_Modify. The e-mail
+''' settings and name take effect at once, the start module at the next login.
 ''' </summary>
 Public Class PCFOPE_Profile
 
@@ -106,6 +106,8 @@ Public Class PCFOPE_Profile
         sx_PutString("O_ML_SMTP", Trim(sMlSmtp.Text))
         sx_PutString("O_ML_USER", Trim(sMlUser.Text))
         sx_PutString("O_ML_PASS", Trim(sMlPass.Text))
+        ' The supervisor key (O_PASS_ENC, PCFSYS_Pede_Password) follows the password where it was the same.
+        If xNewPass <> "" And sx_GetString("O_PASS_ENC") = sx_GetString("O_PASS") Then sx_PutString("O_PASS_ENC", xNewPass)
         If xNewPass <> "" Then sx_PutString("O_PASS", xNewPass)
         sx_Commit()
         sx_Unlock(sx_RecNo())

@@ -343,7 +343,8 @@ Partial Module RobotNet
 
     ''' <summary>
     ''' Closes an open client document: totals recalculated, status "B" (closed, to be paid) on the document and its
-    ''' lines, digital signature from 2011 on. False when it is missing or not open.
+    ''' lines, an invoice, debit or credit note posted to the client's current account (PCFCUR), digital signature
+    ''' from 2011 on. False when it is missing or not open.
     ''' </summary>
     Public Function xFecha(ByVal mDocNum As Object) As Boolean
         Dim xNum As String = Trim(CStr(mDocNum))
@@ -361,7 +362,19 @@ Partial Module RobotNet
         End If
         Dim xCli As String = sx_GetString("F_CLIENT")
         Dim xDate As Object = xx_GetDateString("F_INV_DT")
+        Dim xType As String = sx_GetString("F_TYPE"), xModo As String = sx_GetString("F_MOEDA"), xRef As String = sx_GetString("F_REF")
+        Dim xValue As Double = sx_GetDouble("F_TOTLIQ"), xCambio As Double = sx_GetDouble("F_CAMBIO")
         xDocStatus(xRec, xNum, "B")
+        ' Invoices and debit notes are debits of the client's current account, credit notes credits.
+        If InStr("FCD", xType) > 0 Then
+            XUSE(fPCFCUR, "RW")
+            sx_AppendBlank()
+            sx_PutString("C_CLIENT", xCli) : sx_PutString("C_DOCUM", xNum) : sx_PutString("C_TYPE", xType)
+            sx_PutDateString("C_ENTRY_DT", xDate) : sx_PutDouble("C_VALUE", xValue)
+            sx_PutString("C_MODO", xModo) : sx_PutDouble("C_CAMBIO", IIf(xCambio = 0, 1, xCambio)) : sx_PutString("C_REF", xRef)
+            sx_Commit()
+            sx_Close()
+        End If
         If Year(xDate) > 2010 Then xSignDoc(xRec)
         mStatus = "B"
         xLog("CLOSED", "CLIENT DOCUMENT", xNum, xCli, "", "", "")
@@ -369,7 +382,7 @@ Partial Module RobotNet
     End Function
 
     ''' <summary>
-    ''' Reopens a closed client document: status "A" on the document and its lines.
+    ''' Reopens a closed client document: status "A" on the document and its lines, its current account entry off.
     ''' </summary>
     Public Function xReabre(ByVal mDocNum As Object) As Boolean
         Dim xNum As String = Trim(CStr(mDocNum))
@@ -381,11 +394,28 @@ Partial Module RobotNet
         End If
         Dim xOld As String = sx_GetString("F_STATUS")
         Dim xCli As String = sx_GetString("F_CLIENT")
+        Dim xType As String = sx_GetString("F_TYPE")
         xDocStatus(xRec, xNum, "A")
+        xUnpostDoc(xType, xNum, xCli)
         mStatus = "A"
         xLog("REOPENED", "CLIENT DOCUMENT", xNum, xCli, "", "", "STAT: " & xOld & " -> A")
         Return True
     End Function
+
+    ''' <summary>
+    ''' Takes the current account entry that closing posted for a client document off PCFCUR (reopened or
+    ''' cancelled).
+    ''' </summary>
+    Public Sub xUnpostDoc(ByVal xType As String, ByVal xNum As String, ByVal xCli As String)
+        XUSE(fPCFCUR, "RW")
+        sx_SetOrder(sx_TagArea("PCFCUR2"))
+        sx_Seek(xType & xNum)
+        Do While sx_Eof() = False AndAlso sx_GetString("C_TYPE") = xType AndAlso Trim(sx_GetString("C_DOCUM")) = xNum
+            If Trim(sx_GetString("C_CLIENT")) = Trim(xCli) Then sx_Rlock(sx_RecNo()) : sx_Delete() : sx_Commit() : Exit Do
+            sx_Skip(1)
+        Loop
+        sx_Close()
+    End Sub
 
     ''' <summary>
     ''' Gives the temporary document mNumber ("ZZ...") the next permanent number of its type and
