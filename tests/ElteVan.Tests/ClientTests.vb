@@ -279,7 +279,7 @@ Public Class ClientTests
                                                              c.sVend.EditText = "V1" : c.sCountry.Text = "United Kingdom"
                                                              Ui.Raise(c, "btnSave_Click")
                                                          End Sub))
-        Dim refused As Boolean, rows As String = Nothing, camps As String = Nothing, stats As String = Nothing
+        Dim refused As Boolean, rows As String = Nothing, camps As String = Nothing, stats As String = Nothing, statsV1 As String = Nothing
         Click(Nothing, "CRM", Answer(Of PCFCLI_CRM_Lista_Activities)(
             Sub(c)
                 ' a phone call: the client is required
@@ -304,10 +304,14 @@ Public Class ClientTests
                     End Sub))
                 ' print the activities
                 Click(c, "miPrintList_Click", Answer(Of PCFCLI_CRM_Imprime_Activities)(Sub(p) Click(p, "btnPrint_Click", Report())))
-                ' statistics: one open activity (the call), one pending (the campaign visit)
+                ' statistics: one open activity (the call), one pending (the campaign visit); V1 chosen
+                ' from its list: the campaign visit is his
                 Click(c, "miEstatiticas_Click", Answer(Of PCFCLI_CRM_Stats)(Sub(s)
                                                                                  Dim v = CType(s.GetType().GetField("aValores", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(s), Integer())
                                                                                  stats = String.Join(",", v)
+                                                                                 s.sVend.EditText = s.sVend.ItemText(0, 0)
+                                                                                 Ui.Raise(s, "btnCalc_Click")
+                                                                                 statsV1 = String.Join(",", v)
                                                                              End Sub))
             End Sub))
         Assert.True(refused)
@@ -320,6 +324,7 @@ Public Class ClientTests
         Assert.True(PrintedText().Contains("Price list"), PrintedText())
         Assert.Contains("Spring visits", PrintedText())
         Assert.StartsWith("1,1,", stats)
+        Assert.StartsWith("0,1,", statsV1)
         l.Dispose()
     End Sub
 

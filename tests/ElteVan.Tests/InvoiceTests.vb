@@ -59,8 +59,8 @@ Public Class InvoiceTests
         Return True
     End Function
 
-    ''' <summary>PCF122: product code and Enter, quantity, first discount, Save.</summary>
-    Private Shared Sub AddItem(rec As Integer, prod As String, qty As String, Optional disc As String = "", Optional vat As String = "")
+    ''' <summary>PCF122: product code and Enter, quantity, first discount, the invoice a credit refers to, Save.</summary>
+    Private Shared Sub AddItem(rec As Integer, prod As String, qty As String, Optional disc As String = "", Optional vat As String = "", Optional inv As String = "")
         mPointer1 = rec
         Dim f As New PCF122
         f.Show()
@@ -69,6 +69,7 @@ Public Class InvoiceTests
         f.sQuant.Text = qty
         If disc <> "" Then f.sDesct1.Text = disc
         If vat <> "" Then f.sTaxaIva.EditText = vat
+        If inv <> "" Then f.sInvoice.Text = inv
         Using New Ui(AddressOf Key)
             Ui.Raise(f, "btnSave_Click")
         End Using
@@ -213,6 +214,55 @@ Public Class InvoiceTests
                                                         Return True
                                                     End Function)
         Assert.Equal(0, CDbl(xBalance("C0001")), 2)
+    End Sub
+
+    ''' <summary>The client's current account entries (PCFCUR): type, document and value, in file order.</summary>
+    Private Shared Function Posted() As List(Of String)
+        Dim l As New List(Of String)
+        XUSE(fPCFCUR, "SHARE")
+        sx_GoTop()
+        Do While sx_Eof() = 0
+            l.Add(sx_GetString("C_TYPE") & " " & Trim(sx_GetString("C_DOCUM")) & " " & sx_GetDouble("C_VALUE").ToString("0.00", Globalization.CultureInfo.InvariantCulture))
+            sx_Skip(1)
+        Loop
+        sx_Close()
+        Return l
+    End Function
+
+    ''' <summary>Closing posts a document to the client's current account: an invoice a debit under its
+    ''' permanent number, a credit note a credit; reopening takes the entry off (closing again posts it
+    ''' once), cancelling too. The account screen's balance is debits less credits.</summary>
+    <Fact>
+    Public Sub ClosingPostsTheDocumentToTheClientsCurrentAccount()
+        Dim l = Start()
+        Dim num As String = Field(AcmeInvoice(l), "F_NUMBER")
+        Assert.Equal({"F " & num & " 79.95"}, Posted())
+        ListDo(l, "Reopen", num)
+        Assert.Empty(Posted())
+        Refresh(l)
+        ListDo(l, "Close", num)
+        Assert.Equal({"F " & num & " 79.95"}, Posted())
+        ' a credit note of one cable, closed from the list (its permanent number)
+        Dim cr = NewDoc("C", "C0001")
+        AddItem(cr, "P0000001", "1", inv:=num)
+        Refresh(l)
+        ListDo(l, "Close", Field(cr, "F_NUMBER"))
+        Dim cnum As String = Field(cr, "F_NUMBER")
+        Assert.Equal({"F " & num & " 79.95", "C " & cnum & " 12.30"}, Posted())
+        Dim saldo As String = Nothing
+        Refresh(l)
+        ListDo(l, "Account", num, Answer(Of PCFCLI_Current_Account)(Sub(a)
+                                                                         saldo = a.sSaldo.Text
+                                                                         a.Close()
+                                                                     End Sub))
+        Assert.Equal("67.65", saldo)
+        ' the invoice cancelled
+        Refresh(l)
+        ListDo(l, "Anula", num, Answer(Of PCF113_Cancel_Document)(Sub(c)
+                                                                       c.sMotivo.Text = "WRONG CLIENT"
+                                                                       Ui.Raise(c, "btnOK_Click")
+                                                                   End Sub), AddressOf Key)
+        Assert.Equal({"C " & cnum & " 12.30"}, Posted())
     End Sub
 
     <Fact>

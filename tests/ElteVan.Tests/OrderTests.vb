@@ -444,6 +444,33 @@ Public Class OrderTests
         Assert.Equal("A", Field(fPCFICL, l(1), "I_STATUS"))
     End Sub
 
+    ''' <summary>An invoice made from the client's orders (PCF130, From Client Orders): the open lines of
+    ''' that client alone, delivered on their order by the invoice.</summary>
+    <Fact>
+    Public Sub InvoiceFromTheClientsOrdersTakesTheirOpenLines()
+        NewDatabase()
+        Dim o1 = NewOrder("C0001") : AddItem("P0000001", "3")
+        NewOrder("C0002") : AddItem("P0000002", "1")
+        Using New Ui()
+            Dim n As New PCF130_New_From_de
+            n.Show()
+            n.rbEnc.Checked = True : n.sCliCode.Text = "C0001"
+            Ui.Raise(n, "btnShow_Click")
+            Assert.DoesNotContain(Ui.Messages, Function(m) m.Contains("Nothing to invoice"))
+            Assert.Equal(1, n.Grid1.Rows.Count)
+            Assert.Equal(o1, CStr(n.Grid1.Rows(0).Cells("From").Value))
+            n.Grid1.Rows(0).Cells("Sel").Value = True
+            Ui.Raise(n, "btnOK_Click")
+        End Using
+        Dim inv = Trim(mNumber)
+        XUSE(fPCFFCT, "SHARE") : sx_SetOrder(sx_TagArea("PCFFCT1")) : sx_Seek(inv)
+        Assert.Equal(36.9, sx_GetDouble("F_TOTLIQ"), 2)                 ' 3 x 10, VAT 23%
+        sx_Close()
+        Dim l = Lines(o1)
+        Assert.Equal("C", Field(fPCFICL, l(0), "I_STATUS"))
+        Assert.Equal(inv, Field(fPCFICL, l(0), "I_DOC"))
+    End Sub
+
     ''' <summary>Order totals: cascaded line discounts, VAT by rate, cost and margin, E_TOTAL with VAT.</summary>
     <Fact>
     Public Sub OrderTotalsRules()

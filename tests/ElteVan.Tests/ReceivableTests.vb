@@ -339,7 +339,17 @@ Public Class ReceivableTests
             c.sCliCode.Text = "C0000001"
             Ui.Raise(c, "btnPrint_Click")
             c.Dispose()
+            ' the balances list: the two invoices less the cheque
+            mSubFunction = "Saldos"
+            Dim b As New PCF574_Print_CC_Clientes
+            b.Show()
+            Ui.Raise(b, "btnPrint_Click")
+            b.Dispose()
+            mSubFunction = "Corrente"
         End Using
+        XUSE(mTempFolder & "T0000574", "SHARE") : sx_GoTop()
+        Assert.Equal(269.0, sx_GetDouble("VALOR"), 2)
+        sx_Close()
         Assert.True(Count(mTempFolder & "T0000CCF") > 0)
         XUSE(mTempFolder & "T0000CCF", "SHARE") : sx_GoBottom()
         Assert.True(Trim(sx_GetString("DATA")) <> "")
@@ -349,8 +359,10 @@ Public Class ReceivableTests
         Assert.Equal(1, PrintList(New PCF577_Lista_de_Predatados, "T0000577"))
         ' the client's current account print from the account screen: the same report fields
         l.Grid1.Row = RowOf(l.Grid1, 3, n2)
+        Dim saldo As String = Nothing
         Using New Ui(AddressOf CloseReport, Function(f)
                                                If TypeOf f IsNot PCFCLI_Current_Account Then Return False
+                                               saldo = DirectCast(f, PCFCLI_Current_Account).sSaldo.Text
                                                DirectCast(f, PCFCLI_Current_Account).xPrintContaCorrenteCli()
                                                f.Close()
                                                Return True
@@ -358,9 +370,10 @@ Public Class ReceivableTests
             Ui.Raise(l, "cbAccount_Click")
             Ui.Raise(l, "Grid1_DoubleClick")
         End Using
+        ' the account: the invoices posted at closing (246.00 and 123.00) less the post-dated cheque
+        Assert.Equal("269.00", saldo)
         XUSE(mTempFolder & "T0000CCF", "SHARE") : sx_GoBottom()
-        ' the account holds what the code posts there: the post-dated cheque (a credit)
-        Assert.Equal(-100.0, sx_GetDouble("BALANCO"), 2)
+        Assert.Equal(269.0, sx_GetDouble("BALANCO"), 2)
         Assert.True(Trim(sx_GetString("DATA")) <> "")
         sx_Close()
         ' payment request of the client's open documents
@@ -382,6 +395,17 @@ Public Class ReceivableTests
         Assert.Equal(2, nReq)
         Assert.Equal(2, Count(mTempFolder & "T0000593"))
     End Sub
+
+    ''' <summary>The visible control a click on the middle of c reaches (the topmost at each level of the form).</summary>
+    Private Shared Function Hit(ByVal f As Form, ByVal c As Control) As Control
+        Dim pt = c.PointToScreen(New Drawing.Point(c.Width \ 2, c.Height \ 2))
+        Dim h As Control = f
+        Do
+            Dim n = h.GetChildAtPoint(h.PointToClient(pt), GetChildAtPointSkip.Invisible)
+            If n Is Nothing Then Return h
+            h = n
+        Loop
+    End Function
 
     ''' <summary>The balance rules: a partial payment leaves the invoice to receive with what is
     ''' left, a full one closes it, a deleted payment gives its amount back to the invoice.</summary>
@@ -405,6 +429,7 @@ Public Class ReceivableTests
         Using New Ui()
             Dim d As New PCF583_Delete_Received_Payment
             d.Show()
+            Assert.Same(d.btnDelete, Hit(d, d.btnDelete))
             Ui.Raise(d, "btnDelete_Click")
         End Using
         Assert.Equal("B", Field(fPCFFCT, 1, "F_STATUS"))

@@ -217,6 +217,48 @@ Public Class StartTests
         End Using
     End Sub
 
+    ''' <summary>The supervisor's password screen as the code opens it: True when it lets oper with pass through.</summary>
+    Private Shared Function Unlocks(ByVal oper As String, ByVal pass As String) As Boolean
+        mAutorizado = False
+        Dim p As New PCFSYS_Pede_Password
+        p.Show()
+        p.sOperId.Text = oper : p.sPass.Text = pass
+        Ui.Raise(p, "btnOK_Click")
+        If Not p.IsDisposed Then p.Dispose()
+        Return mAutorizado
+    End Function
+
+    ''' <summary>A password changed in My Profile is the operator's key for what needs a supervisor, as it
+    ''' was before; a key made apart from the password (PCFOPE_New) stays as it was.</summary>
+    <Fact>
+    Public Sub AProfilePasswordChangeIsTheSupervisorKeyToo()
+        Dim l = FirstStart()
+        mOperType = "S"
+        Using New Ui()
+            Dim n As New PCFOPE_New
+            n.Show()
+            n.sOper.Text = "CLK" : n.sName.Text = "Clerk" : n.sPass.Text = "CP" : n.sPassEnc.Text = "CK" : n.sAuthEnc.Checked = True
+            n.xSaveOpe()
+            n.Dispose()
+            For Each o In {New String() {Oper, Pass, "NEWPW"}, New String() {"CLK", "CP", "CP2"}}
+                LogIn(l, o(0), o(1))
+                CloseLists()
+                Dim p As New PCFOPE_Profile
+                p.Show()
+                p.sOldPass.Text = o(1) : p.sPass.Text = o(2) : p.sPass2.Text = o(2)
+                Ui.Raise(p, "btnSave_Click")
+            Next
+            Assert.False(Unlocks(Oper, Pass))
+            Assert.True(Unlocks(Oper, "NEWPW"))
+            Assert.True(Unlocks("CLK", "CK"))
+            Assert.False(Unlocks("CLK", "CP2"))
+            LogIn(l, Oper, "NEWPW")
+        End Using
+        Assert.NotNull(F180)
+        CloseLists()
+        l.Dispose()
+    End Sub
+
     <Fact>
     Public Sub SystemScreensDoWhatTheirNamesSay()
         FirstStart().Dispose()
