@@ -232,7 +232,7 @@ Public Class PCFK31_Orçamento_Excel
         Call sx_CloseAll()
 
         Dim tt As Object
-        tt = LTrim(Str(row1 - 1))
+        tt = LTrim(Str(row1))
         Dim linha3 As Object, linha4 As Object
         linha3 = "SUM(E15:E" & tt & ")"
         linha4 = "SUM(K15:K" & tt & ")"

@@ -405,7 +405,7 @@ nextc1:
                         End If
                         ' Gross profit is the net value minus quantity times the unit cost
                         ' A_CUSTOS.
-                        mLiq = mLiq - (sx_GetDouble("A_QUANT") * sx_GetDouble("A_CUSTOS"))
+                        mLiq = mLiq - (mQuant * sx_GetDouble("A_CUSTOS"))
                     ElseIf TipoMapa.CheckedIndex = 2 Then
                         mProduct = sx_GetString("A_PRODUCT")
                         mLiq = 0

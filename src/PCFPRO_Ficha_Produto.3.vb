@@ -236,7 +236,7 @@ Partial Public Class PCFPRO_Ficha_Produto
         sNameEng.Text = sx_GetString("P_NAME_ENG")
         sAdded.Text = xx_GetDateString("P_ADDED")
         sIVA.Text = sx_GetDouble("P_IVA")
-        If sx_GetString("P_IVA_TP") = "-" Then
+        If sx_GetString("P_IVA_TP") <> "-" Then
             sIvaTp.Checked = False
         Else
             sIvaTp.Checked = True

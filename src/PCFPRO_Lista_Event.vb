@@ -496,14 +496,15 @@ Partial Public Class PCFPRO_Lista
             mFilterPro = "SUBSTR(P_REF_GEN, 1, " & mLen & ") = '" & Replace(Trim(sGen.Text), "'", "''") & "'"
             mSeqP = 4
         Else
-            ' Example: "ABC" gives mLen 3 and the filter SUBSTR(P_PRODUCT, 1, 3) = 'ABC'.
+            ' Example: "ABC    Cables" gives mLen 3 and the filter SUBSTR(P_PRODUCT, 1, 3) = 'ABC'.
             mLen = Len(Trim(Mid(sGen.Text, 1, 4)))
-            mFilterPro = "SUBSTR(P_PRODUCT, 1, " & mLen & ") = '" & Replace(Trim(sGen.Text), "'", "''") & "'"
+            mFilterPro = "SUBSTR(P_PRODUCT, 1, " & mLen & ") = '" & Replace(Trim(Mid(sGen.Text, 1, 4)), "'", "''") & "'"
             mSeqP = 4
         End If
 
         ' Show_Data runs even when mFilterPro has not changed, so picking the same group again
         ' still reloads the grid.
+        mPointerP1 = 0
         Show_Data()
 
     End Sub

@@ -245,6 +245,7 @@ Public Class PCFTAB_Tabelas
             sx_PutString("T_DESCR", sName.Text)
             sx_Commit()
             sx_Close()
+            mTblRec = 0
             Get_Table_Items()
             Grid1.Focus()
         Else

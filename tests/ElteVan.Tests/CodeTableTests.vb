@@ -88,9 +88,14 @@ Public Class CodeTableTests
             t.sName.Text = "Cable, any"
             Press(t, "btnSave_Click")
             Assert.Equal("Cable, any", Trim(t.Grid1.GetData(RowOf(t.Grid1, "GEN-CABLE"), 2)))
+            ' a code typed after the Modify is added, the modified one stays
+            t.sCode.Text = "GEN-LAMP" : t.sName.Text = "Generic lamp"
+            Press(t, "btnSave_Click")
+            Assert.Equal(4, t.Grid1.Rows.Count)
+            Assert.Equal("Cable, any", Trim(t.Grid1.GetData(RowOf(t.Grid1, "GEN-CABLE"), 2)))
             Press(t, "EliminaToolStripMenuItem_Click")
             t.Grid1.Row = RowOf(t.Grid1, "GEN-SWITCH") : t.xDecideWhatToDo()
-            Assert.Equal(2, t.Grid1.Rows.Count)
+            Assert.Equal(3, t.Grid1.Rows.Count)
             t.Dispose()
             ' another table of PCFTAB does not see them
             mTabela = "M"

@@ -145,6 +145,12 @@ Public Class ProductTests
         NewProduct("A01", "SHORT", "1", "1")         ' not mProdlen characters: refused
         Assert.Equal(2, Count(fPCFPRO))
         Assert.Equal(20.0, CDbl(Field(fPCFPRO, 1, "#P_EPMC")))
+        For Each fam In {({"A", "WIDGETS"}), ({"B", "GADGETS"})}
+            Dim t As New PCFTAB_Familias
+            t.Show() : t.sCode.Text = fam(0) : t.sName.Text = fam(1)
+            Using New Ui() : GetType(PCFTAB_Base).GetMethod("btnSave_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(t, {t, EventArgs.Empty}) : End Using
+            t.Dispose()
+        Next
         Dim l As New PCFPRO_Lista
         l.Show()
         Assert.Equal({"A0000001", "B0000001"}, Lines(l.Grid2).Select(Function(x) x.Split("|"c)(0)).Where(Function(x) x <> "").ToArray())
@@ -165,16 +171,25 @@ Public Class ProductTests
             Open(l, "xiView_Click", "B0000001", Function(f)
                                                    If TypeOf f IsNot PCFPRO_Ficha_Produto Then Return False
                                                    Dim c = DirectCast(f, PCFPRO_Ficha_Produto)
-                                                   card.Add(Trim(c.sProduct.Text))
+                                                   card.Add(Trim(c.sProduct.Text) & " " & c.sIvaTp.Checked)
                                                    c.sName.Text = "GADGET XL" : c.sVen2E.Text = "28"
                                                    Ui.Raise(c, "btnSave_Click")
                                                    c.Dispose()
                                                    Return True
                                                End Function)
         End Using
-        Assert.Equal("B0000001", card.Single())
+        ' VAT not included on the price ("+", as a new product has it): shown and saved so
+        Assert.Equal("B0000001 False", card.Single())
         Assert.Equal("GADGET XL", Field(fPCFPRO, 2, "P_NAME"))
         Assert.Equal(28.0, CDbl(Field(fPCFPRO, 2, "#P_VEN2E")))
+        Assert.Equal("+", Field(fPCFPRO, 2, "P_IVA_TP"))
+        ' Filter, Family: the products whose code starts with the family's, from the first one
+        ' (the list stood at B0000001 after the search)
+        For Each fam In {({"A", "A0000001"}), ({"B", "B0000001"})}
+            l.sGen.SelectedIndex = Enumerable.Range(0, l.sGen.Items.Count).First(Function(i) l.sGen.Items(i).DisplayText.StartsWith(fam(0) & " "))
+            Ui.Raise(l, "sGen_SelectionChangeCommitted")
+            Assert.Equal({fam(1)}, Lines(l.Grid2).Select(Function(x) x.Split("|"c)(0)).Where(Function(x) x <> "").ToArray())
+        Next
         l.Dispose()
     End Sub
 

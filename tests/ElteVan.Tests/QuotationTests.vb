@@ -313,11 +313,15 @@ Public Class QuotationTests
         Assert.Equal("P0000001", mProd)
         Assert.Equal(5.0, CDbl(Field(fPCFITE, 1, "#I_QUANT")))
         Assert.True(File.Exists("c:\Orçamento.xls"))
+        Dim totals As Object() = Nothing
         Act(l, l.miExcelCabos, "00000001", Answer(Of PCFK31_Orçamento_Excel)(Sub(x)
+                                                                              totals = {x.FpSpread1.Sheets(0).Cells(17, 4).Value, x.FpSpread1.Sheets(0).Cells(17, 10).Value}
                                                                               Ui.Raise(x, "btnExport_Click")
                                                                               Ui.Raise(x, "btnReturn_Click")
                                                                           End Sub))
         Assert.True(File.Exists("c:\00000001.xls"))
+        ' totals of both lines (rows 15 and 16): 5 x 10 + 45, without and with the copper
+        Assert.Equal({95.0, 95.0}, totals.Select(Function(v) CDbl(v)).ToArray())
         ' the client's quotations (Reports, Quotations)
         Tool(l, "miPrtOrc", AddressOf CloseReport, Answer(Of PCFMAP_K32_Orçamentos)(Sub(r)
                                                                                        r.sCliCode.Text = "C0000001"
