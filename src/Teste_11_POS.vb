@@ -2,8 +2,8 @@ Imports Apollo.ApolloAPI
 
 ''' <summary>
 ''' Test 11, point of sale: products (code and quantity) are added to a ticket at their price 1
-''' with VAT; Print sends the ticket to the receipt printer, here the stand-in on this machine
-''' (PCFL_LocalHost), which prints it and answers with the lines and the total it took.
+''' with VAT; Print sends the ticket to the receipt printer, here its stand-in (stubs/Hosts),
+''' which prints it and answers with the lines and the total it took.
 ''' </summary>
 Public Class Teste_11_POS
     Private mTicket As New List(Of String), mTotal As Double
@@ -31,15 +31,9 @@ Public Class Teste_11_POS
         sText1.Text = "" : sText2.Text = "1" : sText1.Focus()
     End Sub
 
-    ''' <summary>The receipt printer: counts the lines of the ticket it is sent.</summary>
-    Private Shared Function xPrinter(ByVal req As String) As String
-        Dim p() As String = Split(req, "|")
-        Return "PRINTED " & (p.Length - 1) & " lines, total " & p(0)
-    End Function
-
     Private Sub btnGo2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGo2.Click
         If mTicket.Count = 0 Then Exit Sub
-        MsgBox(PCFL_LocalHost.Exchange(Format(mTotal, "0.00") & "|" & Join(mTicket.ToArray(), "|"), AddressOf xPrinter), MsgBoxStyle.Information)
+        MsgBox(Hosts.ReceiptPrinter.Exchange(Format(mTotal, "0.00") & "|" & Join(mTicket.ToArray(), "|")), MsgBoxStyle.Information)
         mTicket.Clear() : mTotal = 0 : sOut.Text = ""
     End Sub
 
