@@ -171,7 +171,7 @@ Err_Renamed:
         Dim mControl As Object
         'Verificar Control
         If sControl.Text <> 0 Then
-            mControl = CDbl(sValor.Text) + CDbl(sDesct.Text) - CDbl(sControl.Text)
+            mControl = Val(sValor.Text) + Val(sDesct.Text) - CDbl(sControl.Text)
             MsgBox("Control Amount must come to zero. Payment should be " & Format(mControl, "###,##0.00"), MsgBoxStyle.Exclamation)
             Return
         End If
@@ -194,7 +194,7 @@ Err_Renamed:
             If Trim(sCheque.Text) = "" Then
                 mMsg = mMsg & "Cheque number or Payment number must be entered." & vbCrLf
             End If
-            If sValor.Text <= 0 Then
+            If Val(sValor.Text) <= 0 Then
                 mMsg = mMsg & "Value must be greater than zero" & vbCrLf
             End If
 
@@ -208,7 +208,7 @@ Err_Renamed:
             If sDate.Text >= sDeposito.Text Then
                 mMsg = mMsg & "Deposit date must be equal or greater than date the received" & vbCrLf
             End If
-            If sValor.Text <= 0 Then
+            If Val(sValor.Text) <= 0 Then
                 mMsg = mMsg & "Value must be greater than zero" & vbCrLf
             End If
 
@@ -219,7 +219,7 @@ Err_Renamed:
             If Trim(sCheque.Text) = "" Then
                 mMsg = mMsg & "Cheque number or Payment number must be entered." & vbCrLf
             End If
-            If sValor.Text <= 0 Then
+            If Val(sValor.Text) <= 0 Then
                 mMsg = mMsg & "Value must be greater than zero" & vbCrLf
             End If
 
@@ -230,7 +230,7 @@ Err_Renamed:
             If Trim(sCheque.Text) = "" Then
                 mMsg = mMsg & "Credit Note number must be entered." & vbCrLf
             End If
-            If sValor.Text <= 0 Then
+            If Val(sValor.Text) <= 0 Then
                 mMsg = mMsg & "Value must be greater than zero" & vbCrLf
             End If
         End If
@@ -324,7 +324,7 @@ Err_Renamed:
     Private Sub Grid1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Grid1.DragDrop
         'Efectuar a Escrita da Reconciliação
 
-        If sValor.Text = 0 Then
+        If Val(sValor.Text) = 0 Then
             MsgBox("Please enter the Payment amount first.", MsgBoxStyle.Critical)
             Return
         End If
@@ -540,7 +540,7 @@ Err_Renamed:
 
             ' The control amount is what is still unallocated. For example, 1,000.00 paid, 50.00
             ' discount and 400.00 reconciled leave 550.00.
-            ST = vpp - vdesc - SomaReconc
+            ST = Val(vpp) - Val(vdesc) - SomaReconc
             sControl.Text = Format(ST, "#,###,##0.00")
         End If
 

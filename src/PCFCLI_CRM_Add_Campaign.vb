@@ -248,7 +248,7 @@ Public Class PCFCLI_CRM_Add_Campaign
             End If
             'Faturação menos de XXX Euros neste ano civil - para.
             If ok = True Then
-                If CType(sCompras.Text, Double) > 0 Then
+                If Val(sCompras.Text) > 0 Then
                     Dim fat As Double = 0
                     sx_Select(mFct)
                     ' The seek key is the client code joined to DTOS of the after date. Soft seek
@@ -496,7 +496,7 @@ Public Class PCFCLI_CRM_Add_Campaign
                 sx_PutString("C_FOLLOW", "N")
             End If
             sx_PutString("C_DESCR", sDescr.Text)
-            sx_PutDouble("C_COMPRAS", CType(sCompras.Text, Double))
+            sx_PutDouble("C_COMPRAS", Val(sCompras.Text))
             sx_PutDateString("C_AFTER", sAfter.Text)
             sx_PutString("C_FAMILIAS", sFamilias.Text)
 

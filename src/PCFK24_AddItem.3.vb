@@ -14,9 +14,9 @@ Partial Public Class PCFK24_AddItem
         ' Example: quantity 3, unit 10.00 and mLiq 27.00 give 30.00 before discount, 3.00
         ' discount, and with cost 8.00 a profit of 27.00 - 24.00 = 3.00.
         sComDesc.Text = Format(mLiq, "###,##0.00")
-        sSemDesc.Text = Format(sQuant.Text * sUnit.Text, "###,##0.00")
+        sSemDesc.Text = Format(Val(sQuant.Text) * Val(sUnit.Text), "###,##0.00")
         sDesconto.Text = Format(sSemDesc.Text - sComDesc.Text, "###,##0.00")
-        sLucro.Text = Format(sComDesc.Text - sCusto.Text * sQuant.Text, "###,##0.00")
+        sLucro.Text = Format(sComDesc.Text - Val(sCusto.Text) * Val(sQuant.Text), "###,##0.00")
         ' mDec of 5 shows the discounted unit price with five decimals. Any other value shows two.
         If mDec = 5 Then
             sUnitCom.Text = Format(mUnitAfterDiscount, "###,##0.00000")
@@ -46,7 +46,7 @@ Partial Public Class PCFK24_AddItem
         '=============================================================================================================
         ' Sem PRODUCT CODE e com Preço Zero
         '=============================================================================================================
-        If Trim(sProduct.Text) = "" And sUnit.Text = 0 Then
+        If Trim(sProduct.Text) = "" And Val(sUnit.Text) = 0 Then
             ' An empty code with a zero price needs its own confirmation. A non-empty code with a
             ' zero price gets the one below.
             If MsgBox("Sem Product Code e preço zero?", MsgBoxStyle.YesNo, mSystemName) = MsgBoxResult.No Then
@@ -57,7 +57,7 @@ Partial Public Class PCFK24_AddItem
             '
             ' Sem preço e com Product Code
             '
-            If sUnit.Text = 0 Then
+            If Val(sUnit.Text) = 0 Then
                 If MsgBox("Price unitário igual a zero ?!", MsgBoxStyle.YesNo, mSystemName) = MsgBoxResult.No Then
                     btnSave.Enabled = True
                     Exit Sub
@@ -100,7 +100,7 @@ Partial Public Class PCFK24_AddItem
         '=============================================================================================================
         ' Com Preço Custo Zero
         '=============================================================================================================
-        If sCusto.Text = 0 Then
+        If Val(sCusto.Text) = 0 Then
             ' A zero cost is allowed only after the user accepts it.
             If MsgBox("Price de Custo igual a zero! Aceita?", MsgBoxStyle.YesNo, mSystemName) = MsgBoxResult.No Then
                 btnSave.Enabled = True
@@ -178,9 +178,9 @@ Partial Public Class PCFK24_AddItem
     Private Sub btnCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalc.Click
         xCalcItem(sQuant.Text, sUnit.Text, sDesct1.Text, sDesct2.Text, sDesct3.Text, sDesct4.Text, mIvaTp, sTaxaIva.EditText, mMoeda, mCambio)
         sComDesc.Text = Format(mLiq, "###,##0.00")
-        sSemDesc.Text = Format(sQuant.Text * sUnit.Text, "###,##0.00")
+        sSemDesc.Text = Format(Val(sQuant.Text) * Val(sUnit.Text), "###,##0.00")
         sDesconto.Text = Format(sSemDesc.Text - sComDesc.Text, "###,##0.00")
-        sLucro.Text = Format(sComDesc.Text - sCusto.Text * sQuant.Text, "###,##0.00")
+        sLucro.Text = Format(sComDesc.Text - Val(sCusto.Text) * Val(sQuant.Text), "###,##0.00")
         If mDec = 5 Then
             sUnitCom.Text = Format(mUnitAfterDiscount, "###,##0.00000")
             Exit Sub

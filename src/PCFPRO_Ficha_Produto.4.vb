@@ -273,8 +273,8 @@ Partial Public Class PCFPRO_Ficha_Produto
 
         ' Stock value is initial stock times initial average cost, e.g. 100 x 2.50 = 250; zero or
         ' negative initial stock shows 0.
-        If sStkIni.Text > 0 Then
-            sStkVal.Text = sStkIni.Text * sPMCInit.Text
+        If Val(sStkIni.Text) > 0 Then
+            sStkVal.Text = Val(sStkIni.Text) * Val(sPMCInit.Text)
         Else
             sStkVal.Text = 0
         End If
@@ -294,7 +294,7 @@ Partial Public Class PCFPRO_Ficha_Produto
 
         ' Mirror of sStkIni_Change, so editing either input keeps sStkVal and sStkAct in step.
         If Val(sPMCInit.Text) > 0 Then
-            sStkVal.Text = sStkIni.Text * sPMCInit.Text
+            sStkVal.Text = Val(sStkIni.Text) * Val(sPMCInit.Text)
         Else
             sStkVal.Text = 0
         End If

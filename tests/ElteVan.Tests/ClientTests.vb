@@ -296,7 +296,7 @@ Public Class ClientTests
                     Sub(lc)
                         Click(lc, "btnNew_Click", Answer(Of PCFCLI_CRM_Add_Campaign)(Sub(ac)
                                                                                          ac.sCampName.Text = "Spring visits" : ac.sVend.EditText = "V1"
-                                                                                         ac.sTypeAct.EditText = "VIS" : ac.sCompras.Text = "0"
+                                                                                         ac.sTypeAct.EditText = "VIS"
                                                                                          Ui.Raise(ac, "btnExtract_Click")
                                                                                          Ui.Raise(ac, "btnGera_Click")
                                                                                      End Sub))

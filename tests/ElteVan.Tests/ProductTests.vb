@@ -178,6 +178,38 @@ Public Class ProductTests
         l.Dispose()
     End Sub
 
+    ''' <summary>The card of a product with initial stock opens, and takes a new initial stock typed in
+    ''' the cleared box: an empty box counts as none, the initial value is stock times unit cost.</summary>
+    <Fact>
+    Public Sub CardTakesANewInitialStockAndOpensWithIt()
+        NewDatabase()
+        NewProduct("A0000001", "WIDGET", "50", "20")
+        Dim l As New PCFPRO_Lista
+        l.Show()
+        Dim seen As New List(Of String)
+        Dim card = Function(act As Action(Of PCFPRO_Ficha_Produto)) Function(f As Form)
+                                                                        If TypeOf f IsNot PCFPRO_Ficha_Produto Then Return False
+                                                                        Try
+                                                                            act(DirectCast(f, PCFPRO_Ficha_Produto))
+                                                                        Catch ex As Exception
+                                                                            seen.Add("ERROR " & ex.ToString())
+                                                                        End Try
+                                                                        f.Dispose()
+                                                                        Return True
+                                                                    End Function
+        Open(l, "xiView_Click", "A0000001", card(Sub(c)
+                                                      c.sStkIni.Text = ""
+                                                      seen.Add(c.sStkVal.Text)
+                                                      c.sStkIni.Text = "10" : c.sPMCInit.Text = "3"
+                                                      Ui.Raise(c, "btnSave_Click")
+                                                  End Sub))
+        Assert.Equal(10.0, CDbl(Field(fPCFPRO, 1, "#P_STK_INI")))
+        Assert.Equal(30.0, CDbl(Field(fPCFPRO, 1, "#P_STK_VAL")))
+        Open(l, "xiView_Click", "A0000001", card(Sub(c) seen.Add(c.sStkIni.Text & "|" & c.sPMCInit.Text & "|" & c.sStkVal.Text & "|" & c.sStkAct.Text)))
+        Assert.Equal({"0", "10|3|30|10"}, seen.ToArray())
+        l.Dispose()
+    End Sub
+
     <Fact>
     Public Sub ProductScreensShowItsStockSalesAndCodes()
         NewDatabase()

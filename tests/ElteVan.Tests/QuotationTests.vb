@@ -299,6 +299,28 @@ Public Class QuotationTests
         l.Dispose()
     End Sub
 
+    ''' <summary>An item saved with nothing typed: zero quantity and price count as such, and the line
+    ''' is written once the zero price and the zero cost are accepted.</summary>
+    <Fact>
+    Public Sub ItemSavedWithNothingTypedIsAZeroLine()
+        Start()
+        Dim l = List()
+        NewQuotation(l, "OBRA 12")
+        Dim said As New List(Of String)
+        Act(l, l.miDetails, "00000001", Answer(Of PCFK24_AddItem)(Sub(f) Ui.Raise(f, "btnSave_Click")),
+            Answer(Of PCFK23_ListItems)(Sub(i)
+                                           Ui.Raise(i, "btnAdd_Click")
+                                           said.AddRange(Ui.Messages)
+                                           Ui.Raise(i, "btnReturn_Click")
+                                       End Sub))
+        Assert.Contains(said, Function(m) m.Contains("Sem Product Code e preço zero?"))
+        Assert.Contains(said, Function(m) m.Contains("Price de Custo igual a zero! Aceita?"))
+        Assert.Equal(1, Count(fPCFITE))
+        Assert.Equal(0.0, CDbl(Field(fPCFITE, 1, "#I_QUANT")))
+        Assert.Equal(0.0, CDbl(Field(fPCFITE, 1, "#I_UNIT")))
+        l.Dispose()
+    End Sub
+
     <Fact>
     Public Sub SpreadsheetExcelAndClientHistory()
         Dim l = QuotationWithTwoLines()

@@ -122,13 +122,35 @@ Public Class ReceivableTests
         If mKind > 0 Then c.sDeposito.Text = Today.AddDays(k).ToShortDateString()
         c.sValor.Text = CStr(mPay)
         For Each d In mDocs
-            For Each r In c.Grid2.Rows
-                If Trim(CStr(r.Cells("Invoice").Value)) = d Then c.Grid2.ActiveRow = r
-            Next
-            Ui.Raise(c, "Grid1_DragOver", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
-            Ui.Raise(c, "Grid1_DragDrop", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+            Reconcile(c, d)
         Next
         Ui.Raise(c, "btnFecha_Click")
+        Return True
+    End Function
+
+    ''' <summary>Drags document d from the client's documents onto the reconciled grid.</summary>
+    Private Shared Sub Reconcile(ByVal c As CALVALIX510_Cobrança, ByVal d As String)
+        For Each r In c.Grid2.Rows
+            If Trim(CStr(r.Cells("Invoice").Value)) = d Then c.Grid2.ActiveRow = r
+        Next
+        Ui.Raise(c, "Grid1_DragOver", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+        Ui.Raise(c, "Grid1_DragDrop", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+    End Sub
+
+    ''' <summary>Answers the collection screen: 300.00 typed, the first document reconciled, the
+    ''' amount cleared again; keeps the control amount, tries to close, then abandons.</summary>
+    Private Shared mControl As String
+
+    Private Shared Function Cleared(ByVal f As Form) As Boolean
+        Dim c = TryCast(f, CALVALIX510_Cobrança)
+        If c Is Nothing Then Return False
+        c.sBank.EditText = "B1" : c.sCheque.Text = "CH9"
+        c.sValor.Text = "300"
+        Reconcile(c, mDocs(0))
+        c.sValor.Text = ""
+        mControl = c.sControl.Text
+        Ui.Raise(c, "btnFecha_Click")
+        Ui.Raise(c, "btnReturn_Click")
         Return True
     End Function
 
@@ -158,6 +180,17 @@ Public Class ReceivableTests
         Dim n1 = CStr(Field(fPCFFCT, 1, "F_NUMBER")), n2 = CStr(Field(fPCFFCT, 2, "F_NUMBER"))
         Dim l = Receivables()
         Assert.Equal(2, l.Grid1.Rows.Count - 1)
+        ' the amount cleared once the first invoice is reconciled: it counts as none, and closing
+        ' asks for the 246.00 reconciled
+        mDocs = {n1}
+        l.Grid1.Row = RowOf(l.Grid1, 3, n1)
+        Using New Ui(AddressOf Cleared)
+            Ui.Raise(l, "cbPayment_Click")
+            Ui.Raise(l, "Grid1_DoubleClick")
+            Assert.Equal("-246.00", mControl)
+            Assert.Contains(Ui.Messages, Function(m) m.Contains("Payment should be 246.00"))
+        End Using
+        Assert.Equal("B", Field(fPCFFCT, 1, "F_STATUS"))
         ' a cheque of 300.00: the first invoice paid (closed), the second one 54.00 of 123.00
         Pay(l, 300, 0, n1, n2)
         Assert.Equal("C", Field(fPCFFCT, 1, "F_STATUS"))
