@@ -144,6 +144,7 @@ Namespace Infragistics.Win.UltraWinEditors
         Inherits CheckBox
         Implements ISupportInitialize
         Private mApp As AppearanceSlot
+        Private mInit As Boolean
         Public Sub New()
             mApp = New AppearanceSlot(Sub() If mApp.IsSet Then mApp.Peek.ApplyTo(Me))
         End Sub
@@ -168,9 +169,16 @@ Namespace Infragistics.Win.UltraWinEditors
         End Property
         Public Property GlyphStyle As Object
         Public Property UseOsThemes As DefaultableBoolean
+        ''' <summary>Between BeginInit and EndInit (the designer's settings) a change of Checked
+        ''' raises no CheckedChanged.</summary>
+        Protected Overrides Sub OnCheckedChanged(e As EventArgs)
+            If Not mInit Then MyBase.OnCheckedChanged(e)
+        End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            mInit = True
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            mInit = False
         End Sub
     End Class
 

@@ -210,6 +210,18 @@ Public Class ClientTests
                                                                                                                                       End Sub))
                                                                    End Sub))
         Assert.Contains("P1", seen)
+        ' Totals of the client last chosen in the list: C002's monthly sales (its 500.00 without VAT), not all clients'
+        Rec(fPCFFCT, "F_TYPE", "F", "F_NUMBER", "F0000002", "F_CLIENT", "C002", "F_NAME", "BETA SUPPLIES", "F_INV_DT", Today.AddDays(-2), "F_STATUS", "B",
+            "F_MOEDA", "GBP", "F_CAMBIO", 1.0, "F_TOTLIQ", 615.0, "F_IVA", 115.0)
+        OnRow(l, "C002", "View", Answer(Of PCFCLI_Ficha)(Sub(c) Return))
+        Dim all As Boolean = True, sales As Double
+        Click(l, "Toolbar1_ToolClick", New Infragistics.Win.UltraWinToolbars.ToolClickEventArgs(l.Toolbar1.Tools("Totais"), Nothing),
+              Answer(Of PCFGRA_162_Totais_de_Sales)(Sub(g)
+                                                        all = g.sTodos.Checked
+                                                        sales = g.Chart1.Series("Sales").Points.Sum(Function(p) CDbl(p.YValues(0)))
+                                                    End Sub))
+        Assert.False(all)
+        Assert.Equal(500.0, sales)
         l.Dispose()
     End Sub
 
