@@ -1083,7 +1083,7 @@ Namespace Infragistics.Win.UltraWinGrid
                 mFilling = False
             End Try
             If keep >= 0 AndAlso keep < RowCount0 Then ActiveRow = RowAt(keep)
-            mLastRow = If(CurrentRow Is Nothing, -1, CurrentRow.Index)
+            mLastRow = If(newSource OrElse CurrentRow Is Nothing, -1, CurrentRow.Index)
         End Sub
 
         Friend ReadOnly Property RowCount0 As Integer
@@ -1263,15 +1263,27 @@ Namespace Infragistics.Win.UltraWinGrid
                     v.GridRow.Selected = True
                 Catch ex As InvalidOperationException
                 End Try
+                RaiseRowActivate()
             End Set
         End Property
 
-        Protected Overrides Sub OnCurrentCellChanged(e As EventArgs)
-            MyBase.OnCurrentCellChanged(e)
+        ''' <summary>Raises AfterRowActivate when the current row is not the row last activated;
+        ''' after a new data source no row is, though the grid shows its first row as current.</summary>
+        Private Sub RaiseRowActivate()
             Dim idx As Integer = If(CurrentCell Is Nothing, -1, CurrentCell.RowIndex)
             If mFilling OrElse idx = mLastRow Then Return
             mLastRow = idx
             If idx >= 0 Then RaiseEvent AfterRowActivate(Me, EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub OnCurrentCellChanged(e As EventArgs)
+            MyBase.OnCurrentCellChanged(e)
+            RaiseRowActivate()
+        End Sub
+
+        Protected Overrides Sub OnCellClick(e As DataGridViewCellEventArgs)
+            MyBase.OnCellClick(e)
+            RaiseRowActivate()
         End Sub
 
         Protected Overrides Sub OnCellValueChanged(e As DataGridViewCellEventArgs)

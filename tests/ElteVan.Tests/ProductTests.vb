@@ -226,8 +226,11 @@ Public Class ProductTests
         Assert.Contains("|00000001|ALPHA LTD|2|50", last(0))
         Open(l, "xiCapacities_Click", "A0000001", Grab(Of PCFPRO_Capacities)(cap))
         Assert.StartsWith("Total||0|5|-5", cap.Last())
-        Open(l, "xiTrans_Click", "A0000001", Grab(Of PCFPRO_Transacções)(tr, "UltraGrid1"))
+        ' the current (first) transaction fills the detail pane
+        Dim pane As String = Nothing
+        Open(l, "xiTrans_Click", "A0000001", Grab(Of PCFPRO_Transacções)(tr, "UltraGrid1", Sub(t) pane = Trim(t.sNumber.Text) & "|" & t.sQuant.Text))
         Assert.Equal(2, tr.Where(Function(x) x.Contains("00000001")).Count())
+        Assert.Equal("00000001|" & tr(0).Split("|"c)(8), pane)
         ' the last code of each family and the next free one
         Using New Ui(Grab(Of PCFPRO_Last)(codes)) : Ui.Raise(l, "xiLast_Click") : End Using
         Assert.StartsWith("*|All products|1|A0000001|A0000002", codes.Last())
