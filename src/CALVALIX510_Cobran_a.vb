@@ -74,6 +74,8 @@ Public Class CALVALIX510_Cobrança
             sMoeda.set_ItemText(i, 0, Moeda(i))
         Next i
         sMoeda.EditText = Moeda(0)
+        ' Setting EditText raises no SelChange, so the rate of GBP is set here, as pcf110 does.
+        sCambio.Text = 1
 
         Dim c As System.Data.DataColumn
         ' Columns are added to DT1 only here. Running Load twice on the same instance would throw

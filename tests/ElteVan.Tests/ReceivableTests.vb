@@ -198,6 +198,19 @@ Public Class ReceivableTests
         Assert.Equal(54.0, CDbl(Field(fPCFFCT, 2, "#F_RECVD")), 2)
         Assert.Equal(1, l.Grid1.Rows.Count - 1)
         Assert.Equal(69.0, CDbl(l.Grid1.GetData(1, 13)), 2)
+        ' the receipt keeps the rate of its currency (GBP, 1): the client's account credits the 300.00
+        Dim credits As String = Nothing
+        l.Grid1.Row = 1
+        Using New Ui(Function(f)
+                         If TypeOf f IsNot PCFCLI_Current_Account Then Return False
+                         credits = DirectCast(f, PCFCLI_Current_Account).sTotCred.Text
+                         f.Close()
+                         Return True
+                     End Function)
+            Ui.Raise(l, "cbAccount_Click")
+            Ui.Raise(l, "Grid1_DoubleClick")
+        End Using
+        Assert.Equal("300.00", credits)
         l.Dispose()
     End Sub
 
