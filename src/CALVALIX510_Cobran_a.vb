@@ -75,6 +75,8 @@ Public Class CALVALIX510_Cobrança
             sMoeda.set_ItemText(i, 0, Moeda(i))
         Next i
         sMoeda.EditText = Moeda(0)
+        ' Setting EditText raises no SelChange, so the rate of GBP is set here, as pcf110 does.
+        sCambio.Text = 1
 
         Dim c As System.Data.DataColumn
         ' Columns are added to DT1 only here. Running Load twice on the same instance would throw
@@ -172,7 +174,7 @@ Err_Renamed:
         Dim mControl As Object
         'Verificar Control
         If sControl.Text <> 0 Then
-            mControl = CDbl(sValor.Text) + CDbl(sDesct.Text) - CDbl(sControl.Text)
+            mControl = Val(sValor.Text) + Val(sDesct.Text) - CDbl(sControl.Text)
             MsgBox("Control Amount must come to zero. Payment should be " & Format(mControl, "###,##0.00"), MsgBoxStyle.Exclamation)
             Return
         End If
@@ -195,7 +197,7 @@ Err_Renamed:
             If Trim(sCheque.Text) = "" Then
                 mMsg = mMsg & "Cheque number or Payment number must be entered." & vbCrLf
             End If
-            If sValor.Text <= 0 Then
+            If Val(sValor.Text) <= 0 Then
                 mMsg = mMsg & "Value must be greater than zero" & vbCrLf
             End If
 
@@ -209,7 +211,7 @@ Err_Renamed:
             If sDate.Text >= sDeposito.Text Then
                 mMsg = mMsg & "Deposit date must be equal or greater than date the received" & vbCrLf
             End If
-            If sValor.Text <= 0 Then
+            If Val(sValor.Text) <= 0 Then
                 mMsg = mMsg & "Value must be greater than zero" & vbCrLf
             End If
 
@@ -220,7 +222,7 @@ Err_Renamed:
             If Trim(sCheque.Text) = "" Then
                 mMsg = mMsg & "Cheque number or Payment number must be entered." & vbCrLf
             End If
-            If sValor.Text <= 0 Then
+            If Val(sValor.Text) <= 0 Then
                 mMsg = mMsg & "Value must be greater than zero" & vbCrLf
             End If
 
@@ -231,7 +233,7 @@ Err_Renamed:
             If Trim(sCheque.Text) = "" Then
                 mMsg = mMsg & "Credit Note number must be entered." & vbCrLf
             End If
-            If sValor.Text <= 0 Then
+            If Val(sValor.Text) <= 0 Then
                 mMsg = mMsg & "Value must be greater than zero" & vbCrLf
             End If
         End If
@@ -325,7 +327,7 @@ Err_Renamed:
     Private Sub Grid1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Grid1.DragDrop
         'Efectuar a Escrita da Reconciliação
 
-        If sValor.Text = 0 Then
+        If Val(sValor.Text) = 0 Then
             MsgBox("Please enter the Payment amount first.", MsgBoxStyle.Critical)
             Return
         End If
@@ -541,7 +543,7 @@ Err_Renamed:
 
             ' The control amount is what is still unallocated. For example, 1,000.00 paid, 50.00
             ' discount and 400.00 reconciled leave 550.00.
-            ST = vpp - vdesc - SomaReconc
+            ST = Val(vpp) - Val(vdesc) - SomaReconc
             sControl.Text = Format(ST, "#,###,##0.00")
         End If
 

@@ -193,6 +193,38 @@ Public Class ProductTests
         l.Dispose()
     End Sub
 
+    ''' <summary>The card of a product with initial stock opens, and takes a new initial stock typed in
+    ''' the cleared box: an empty box counts as none, the initial value is stock times unit cost.</summary>
+    <Fact>
+    Public Sub CardTakesANewInitialStockAndOpensWithIt()
+        NewDatabase()
+        NewProduct("A0000001", "WIDGET", "50", "20")
+        Dim l As New PCFPRO_Lista
+        l.Show()
+        Dim seen As New List(Of String)
+        Dim card = Function(act As Action(Of PCFPRO_Ficha_Produto)) Function(f As Form)
+                                                                        If TypeOf f IsNot PCFPRO_Ficha_Produto Then Return False
+                                                                        Try
+                                                                            act(DirectCast(f, PCFPRO_Ficha_Produto))
+                                                                        Catch ex As Exception
+                                                                            seen.Add("ERROR " & ex.ToString())
+                                                                        End Try
+                                                                        f.Dispose()
+                                                                        Return True
+                                                                    End Function
+        Open(l, "xiView_Click", "A0000001", card(Sub(c)
+                                                      c.sStkIni.Text = ""
+                                                      seen.Add(c.sStkVal.Text)
+                                                      c.sStkIni.Text = "10" : c.sPMCInit.Text = "3"
+                                                      Ui.Raise(c, "btnSave_Click")
+                                                  End Sub))
+        Assert.Equal(10.0, CDbl(Field(fPCFPRO, 1, "#P_STK_INI")))
+        Assert.Equal(30.0, CDbl(Field(fPCFPRO, 1, "#P_STK_VAL")))
+        Open(l, "xiView_Click", "A0000001", card(Sub(c) seen.Add(c.sStkIni.Text & "|" & c.sPMCInit.Text & "|" & c.sStkVal.Text & "|" & c.sStkAct.Text)))
+        Assert.Equal({"0", "10|3|30|10"}, seen.ToArray())
+        l.Dispose()
+    End Sub
+
     <Fact>
     Public Sub ProductScreensShowItsStockSalesAndCodes()
         NewDatabase()
@@ -209,8 +241,11 @@ Public Class ProductTests
         Assert.Contains("|00000001|ALPHA LTD|2|50", last(0))
         Open(l, "xiCapacities_Click", "A0000001", Grab(Of PCFPRO_Capacities)(cap))
         Assert.StartsWith("Total||0|5|-5", cap.Last())
-        Open(l, "xiTrans_Click", "A0000001", Grab(Of PCFPRO_Transacções)(tr, "UltraGrid1"))
+        ' the current (first) transaction fills the detail pane
+        Dim pane As String = Nothing
+        Open(l, "xiTrans_Click", "A0000001", Grab(Of PCFPRO_Transacções)(tr, "UltraGrid1", Sub(t) pane = Trim(t.sNumber.Text) & "|" & t.sQuant.Text))
         Assert.Equal(2, tr.Where(Function(x) x.Contains("00000001")).Count())
+        Assert.Equal("00000001|" & tr(0).Split("|"c)(8), pane)
         ' the last code of each family and the next free one
         Using New Ui(Grab(Of PCFPRO_Last)(codes)) : Ui.Raise(l, "xiLast_Click") : End Using
         Assert.StartsWith("*|All products|1|A0000001|A0000002", codes.Last())
