@@ -42,9 +42,8 @@ Public Class CALVALIX510_Cobrança
         sTipoCob.CheckedIndex = 0
 
         sDate.Text = Today
-        ' The amount fields start at zero, as the numeric edits show them (the control amount is computed from them),
-        ' and the rate at 1, that of GBP, the currency the screen starts in (posted with the payment).
-        sValor.Text = 0 : sDesct.Text = 0 : sCambio.Text = 1
+        ' The amount fields start at zero, as the numeric edits show them (the control amount is computed from them).
+        sValor.Text = 0 : sDesct.Text = 0
 
         'Banks
         XUSE(fPCFBAN, "SHARE")
