@@ -4,7 +4,18 @@ Imports Apollo.ApolloAPI
 Friend Class Login1
     <STAThread()> _
     Public Shared Sub Main()
+        AddHandler System.Windows.Forms.Application.ThreadException, AddressOf Application_ThreadException
         System.Windows.Forms.Application.Run(My.Forms.Login1)
+    End Sub
+
+    ''' <summary>
+    ''' What .NET does by default with an exception that leaves an event handler, and Mono does not (it
+    ''' ends the program): the standard exception dialog; the program goes on after Ignore, ends after Abort.
+    ''' </summary>
+    Private Shared Sub Application_ThreadException(ByVal sender As Object, ByVal e As System.Threading.ThreadExceptionEventArgs)
+        Using d As New ThreadExceptionDialog(e.Exception)
+            If d.ShowDialog() = DialogResult.Abort Then Environment.Exit(0)
+        End Using
     End Sub
 
     Dim mPass As String

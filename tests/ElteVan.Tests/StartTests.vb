@@ -274,4 +274,58 @@ Public Class StartTests
             e.Dispose()
         End Using
     End Sub
+
+    ''' <summary>Sends a window message to a control as Mono's X11 driver dispatches one from the X
+    ''' server (XplatUI.SendMessage, through NativeWindow.WndProc).</summary>
+    Private Shared Sub Send(ByVal c As Control, ByVal msg As Integer, ByVal wParam As Integer, ByVal lParam As Integer)
+        Dim a = GetType(Control).Assembly, tMsg = a.GetType("System.Windows.Forms.Msg")
+        a.GetType("System.Windows.Forms.XplatUI").GetMethod("SendMessage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static, Nothing,
+            {GetType(IntPtr), tMsg, GetType(IntPtr), GetType(IntPtr)}, Nothing).Invoke(Nothing, {c.Handle, [Enum].ToObject(tMsg, msg), New IntPtr(wParam), New IntPtr(lParam)})
+    End Sub
+
+    ''' <summary>Issue 23: as on .NET, an exception that leaves an event handler shows the standard
+    ''' exception dialog, and after Ignore the screen and the list go on.</summary>
+    <Fact>
+    Public Sub AnExceptionLeavingAHandlerShowsTheExceptionDialogAndIgnoreGoesOn()
+        CloseLists()
+        FirstStart().Dispose()
+        ' started as the program starts; Help > Version of the invoicing list, its web link clicked:
+        ' the handler's Process.Start finds no browser
+        Dim details As String = Nothing, versionOpen, listEnabled As Boolean
+        Dim answer = Function(f As Form) As Boolean
+                         If TypeOf f Is Login1 Then
+                             LogIn(DirectCast(f, Login1), Oper, Pass)
+                             ' Mono, with no handler of the program's, ends the screens' loops at the exception
+                             ' and this run would not end
+                             If GetType(Application).GetField("ThreadException", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing) IsNot Nothing Then
+                                 Ui.Raise(F180, "UltraToolbarsManager1_ToolClick", New Infragistics.Win.UltraWinToolbars.ToolClickEventArgs(New Infragistics.Win.UltraWinToolbars.ButtonTool("miHelpVersion"), Nothing))
+                             End If
+                             listEnabled = F180.Enabled
+                             F180.Dispose() : F180 = Nothing
+                             f.Dispose()                      ' the end of Main
+                         ElseIf TypeOf f Is PCFVER Then
+                             Dim k = DirectCast(f, PCFVER).LinkLabel1, p = (k.Height \ 2) << 16 Or (k.Width \ 2)
+                             Send(k, &H201, 1, p) : Send(k, &H202, 0, p)      ' left button down, up
+                             versionOpen = f.Visible AndAlso f.Enabled AndAlso Not f.IsDisposed
+                             Send(f, &H100, CInt(Keys.Escape), 0)             ' its KeyDown closes it
+                         ElseIf TypeOf f Is ThreadExceptionDialog Then
+                             details = String.Join(" ", Ui.All(f).Select(Function(c) c.Text))
+                             Ui.All(f).OfType(Of Button)().First(Function(b) b.DialogResult = DialogResult.Ignore).PerformClick()
+                         Else
+                             Return False
+                         End If
+                         Return True
+                     End Function
+        Try
+            Using New Ui(answer)
+                Login1.Main()
+            End Using
+        Finally
+            RemoveHandler Application.ThreadException, CType([Delegate].CreateDelegate(GetType(Threading.ThreadExceptionEventHandler),
+                GetType(Login1).GetMethod("Application_ThreadException", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)), Threading.ThreadExceptionEventHandler)
+        End Try
+        Assert.Contains("PCFVER.LinkLabel1_LinkClicked", details)
+        Assert.True(versionOpen)
+        Assert.True(listEnabled)
+    End Sub
 End Class
