@@ -652,6 +652,12 @@ Partial Module RobotNet
     ''' dialog's drop-down menus also look for the disposed form as the loop's main form. So the
     ''' handler is taken off, the main form is cleared while disposed, and the quit is posted from the
     ''' idle loop once that loop is the current one again (the handler has returned), as on Windows.
+    ''' A dialog that has closed and is not disposed is left to the collector. Mono's finalizer
+    ''' (Form.Dispose(False)) then takes the message boxes shown over it (Mono makes the loop's main form
+    ''' their owner) off it, which lays the dialog out on the finalizer thread, where GDI+ fails and the
+    ''' program ends; on .NET a finalized form leaves its owner alone. A closed dialog's window is gone, so
+    ''' each modal dialog (message boxes too) is taken off the finalizer's list when first watched;
+    ''' Dispose, where the code calls it, still does all its work.
     ''' </summary>
     Sub New()
         AddHandler Application.Idle, AddressOf xWatchModals
@@ -672,6 +678,7 @@ Partial Module RobotNet
             Dim c As ApplicationContext = fContext.GetValue(f)
             If f.Modal AndAlso c IsNot Nothing AndAlso c.MainForm Is f AndAlso Not mModals.Contains(c) Then
                 mModals.Add(c)
+                GC.SuppressFinalize(f)
                 AddHandler f.Disposed, AddressOf xModalDisposed
                 RemoveHandler f.HandleDestroyed, CType([Delegate].CreateDelegate(GetType(EventHandler), c, GetType(ApplicationContext).GetMethod("OnMainFormClosed", cNP)), EventHandler)
             End If

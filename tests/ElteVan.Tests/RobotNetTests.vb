@@ -1,3 +1,5 @@
+Imports System.Windows.Forms
+Imports Infragistics.Win.UltraWinToolbars
 Imports ElteVan
 
 ''' <summary>The shared procedures of the RobotNet modules that the jobs rest on.</summary>
@@ -37,5 +39,52 @@ Public Class RobotNetTests
         ' a key with no note gives no text, not the note of the next key
         xGetNotes("C", "00000002")
         Assert.Equal("", Trim(mNotesText))
+    End Sub
+
+    ''' <summary>
+    ''' Utilities > Message of the invoicing list, Send with no operator chosen (a message box over the
+    ''' dialog, which Mono makes the box's owner), then Close: a dialog closed, not disposed, and let go.
+    ''' Each layout of such a dialog is noted with its thread.
+    ''' </summary>
+    <Runtime.CompilerServices.MethodImpl(Runtime.CompilerServices.MethodImplOptions.NoInlining)>
+    Private Shared Sub MessageDialogs(ByVal n As Integer, ByVal threads As List(Of Integer))
+        Using New Ui(Function(d)
+                         If TypeOf d IsNot PCFSYS_Nova_Mensagem Then Return False
+                         AddHandler d.Layout, Sub() threads.Add(Threading.Thread.CurrentThread.ManagedThreadId)
+                         Ui.Raise(d, "btnSend_Click")
+                         Ui.Raise(d, "btnClose_Click")
+                         Return True
+                     End Function)
+            For i As Integer = 1 To n
+                Ui.Raise(F180, "UltraToolbarsManager1_ToolClick", New ToolClickEventArgs(New ButtonTool("miUtilMessage"), Nothing))
+            Next
+        End Using
+        Assert.Equal(n, Ui.Messages.Where(Function(x) x.Contains("Choose the operator to write to")).Count())
+    End Sub
+
+    <Fact>
+    Public Sub ClosedDialogsAreCollectedWithoutTheFinalizerLayingThemOutAndTheListsGoOn()
+        Dim l = FirstStart()
+        Using New Ui() : LogIn(l, Oper, Pass) : End Using
+        Dim threads As New List(Of Integer)
+        MessageDialogs(6, threads)
+        GC.Collect() : GC.WaitForPendingFinalizers()
+        ' Mono's finalizer would take the message boxes off their dialogs, laying them out on its thread
+        Assert.DoesNotContain(threads, Function(t) t <> Threading.Thread.CurrentThread.ManagedThreadId)
+        ' the list still opens the dialog, and it sends a message
+        Using New Ui(Function(d)
+                         Dim m = TryCast(d, PCFSYS_Nova_Mensagem)
+                         If m Is Nothing Then Return False
+                         m.sTo.SelectedIndex = 0 : m.sSubject.Text = "Stock count"
+                         Ui.Raise(m, "btnSend_Click")
+                         Ui.Raise(m, "btnClose_Click")
+                         Return True
+                     End Function)
+            Ui.Raise(F180, "UltraToolbarsManager1_ToolClick", New ToolClickEventArgs(New ButtonTool("miUtilMessage"), Nothing))
+            Assert.Contains(Ui.Messages, Function(x) x.Contains("Message sent to " & Oper))
+        End Using
+        Assert.True(F180.Enabled)
+        F180.Dispose() : F180 = Nothing
+        l.Dispose()
     End Sub
 End Class
