@@ -11,9 +11,15 @@ Friend Class Login1
     ''' <summary>
     ''' What .NET does by default with an exception that leaves an event handler, and Mono does not (it
     ''' ends the program): the standard exception dialog; the program goes on after Ignore, ends after Abort.
+    ''' Mono's dialog also calls Application.Exit from its Abort button, and a list's closing (Exit_Query's
+    ''' End) inside that call waits for ever on Mono's shutdown, so that handler is taken off there.
     ''' </summary>
     Private Shared Sub Application_ThreadException(ByVal sender As Object, ByVal e As System.Threading.ThreadExceptionEventArgs)
         Using d As New ThreadExceptionDialog(e.Exception)
+            Dim a As EventHandler = [Delegate].CreateDelegate(GetType(EventHandler), d, "buttonAbort_Click", False, False)
+            For Each b As Control In d.Controls
+                If a IsNot Nothing AndAlso TypeOf b Is Button AndAlso CType(b, Button).DialogResult = DialogResult.Abort Then RemoveHandler b.Click, a
+            Next
             If d.ShowDialog() = DialogResult.Abort Then Environment.Exit(0)
         End Using
     End Sub
