@@ -61,9 +61,10 @@ Namespace C1.Win.C1Sizer
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             mInInit = False
             For Each t In mTargets
-                ' the design proportions are kept here: Mono's font-based autoscale would scale the
-                ' controls a second time (its font measures differ from the designer's 5x13 base)
-                If TypeOf t Is Form Then DirectCast(t, Form).AutoScale = False
+                ' the design proportions are kept here: Mono's font-based autoscale (AutoScaleBaseSize
+                ' and AutoScaleMode.Font alike) would scale the controls a second time (its font
+                ' measures differ from the designer's 5x13 and 6x13 bases)
+                If TypeOf t Is Form Then DirectCast(t, Form).AutoScaleMode = AutoScaleMode.None
                 Record(t)
             Next
         End Sub

@@ -201,17 +201,25 @@ Public Class ClientTests
         Assert.Contains("Lines: 2", bal)
         OnRow(l, "C001", "Consulta", Answer(Of PCFCLI_Inquiry)(Sub(c) seen = Cells(c.Grid1)))
         Assert.Contains("P1", seen)
-        ' price analysis from the generic info of the client
+        ' price analysis from the generic info of the client (its client box and Compute inside the screen)
+        Dim onScreen As Boolean
         OnRow(l, "C001", "Generic", Answer(Of PCFCLI_Generic_Info)(Sub(g)
                                                                        Click(g, "btnPrecos_Click", Answer(Of PCFCLI_Análise_de_Preços)(Sub(p)
+                                                                                                                                          onScreen = Inside(p, p.sCli2) AndAlso Inside(p, p.btnCalc)
                                                                                                                                           p.sCli2.SelectedIndex = 0 : p.sNumero.Text = "3"
                                                                                                                                           Ui.Raise(p, "btnCalc_Click")
                                                                                                                                           seen = Cells(p.Grid2)
                                                                                                                                       End Sub))
                                                                    End Sub))
         Assert.Contains("P1", seen)
+        Assert.True(onScreen)
         l.Dispose()
     End Sub
+
+    ''' <summary>The control lies wholly inside the client area of its screen (where a person sees it).</summary>
+    Friend Shared Function Inside(ByVal f As Form, ByVal c As Control) As Boolean
+        Return f.ClientRectangle.Contains(f.RectangleToClient(c.RectangleToScreen(c.ClientRectangle)))
+    End Function
 
     ''' <summary>Answers the report viewer: keeps the rows it shows (exported as CSV) in Printed.</summary>
     Friend Shared Printed As New List(Of String)

@@ -121,6 +121,8 @@ Public Class CodeTableTests
         Using New Ui()
             Dim g As New PCFUTL_Report_Gen1
             g.Show()
+            ' Extract and Return lie inside the screen
+            Assert.True(ClientTests.Inside(g, g.btnCriaFich) AndAlso ClientTests.Inside(g, g.btnReturn))
             g.sFile.EditText = "PCFFAM - Families"
             Ui.Raise(g, "sFile_SelChange")
             Dim nFields = 0
