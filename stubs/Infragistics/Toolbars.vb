@@ -653,7 +653,9 @@ Namespace Infragistics.Win.UltraWinToolbars
             Next
             If Ribbon.Visible Then
                 For Each tab As RibbonTab In Ribbon.Tabs
-                    Dim strip As New ToolStrip With {.Text = tab.Caption, .GripStyle = ToolStripGripStyle.Hidden}
+                    ' the ribbon lays all its groups out in the width it has: the tools wrap onto
+                    ' further rows instead of going into an overflow menu
+                    Dim strip As New ToolStrip With {.Text = tab.Caption, .GripStyle = ToolStripGripStyle.Hidden, .LayoutStyle = ToolStripLayoutStyle.Flow}
                     For Each g As RibbonGroup In tab.Groups
                         g.Tools.SetManager(Me)
                         If strip.Items.Count > 0 Then strip.Items.Add(New ToolStripSeparator())

@@ -288,6 +288,7 @@ Public Class ClientTests
                                                              Ui.Raise(c, "btnSave_Click")
                                                          End Sub))
         Dim refused As Boolean, rows As String = Nothing, camps As String = Nothing, stats As String = Nothing
+        Dim onRibbon As Boolean, ribbonCamps As String = Nothing
         Click(Nothing, "CRM", Answer(Of PCFCLI_CRM_Lista_Activities)(
             Sub(c)
                 ' a phone call: the client is required
@@ -310,6 +311,12 @@ Public Class ClientTests
                                                                                      End Sub))
                         camps = Cells(lc.Grid1)
                     End Sub))
+                ' the ribbon's Campaigns tool, on the ribbon itself, opens the same list
+                Dim tool = Ui.All(c).OfType(Of ToolStrip)().SelectMany(Function(s) s.Items.Cast(Of ToolStripItem)()).First(Function(t) t.Text = "Campaigns")
+                onRibbon = tool.Placement = ToolStripItemPlacement.Main
+                Using New Ui(Answer(Of PCFCLI_CRM_Lista_Campaigns)(Sub(lc) ribbonCamps = Cells(lc.Grid1)))
+                    tool.PerformClick()
+                End Using
                 ' print the activities
                 Click(c, "miPrintList_Click", Answer(Of PCFCLI_CRM_Imprime_Activities)(Sub(p) Click(p, "btnPrint_Click", Report())))
                 ' statistics: one open activity (the call), one pending (the campaign visit)
@@ -324,6 +331,8 @@ Public Class ClientTests
         Assert.Contains("Price list", rows)
         Assert.StartsWith("1|CA-00001|Spring visits|", camps)
         Assert.Contains("|1.00|", camps)   ' one client
+        Assert.True(onRibbon)
+        Assert.Equal(camps, ribbonCamps)
         Assert.Equal("VIS", Field(fPCFMKT, "PCFMKT1", "ACT00002", "K_TYPE_ACT"))   ' numbered on from the call ACT00001
         Assert.True(PrintedText().Contains("Price list"), PrintedText())
         Assert.Contains("Spring visits", PrintedText())
