@@ -313,17 +313,20 @@ Namespace Infragistics.Win.UltraWinEditors
             Dim rb As RadioButton = DirectCast(sender, RadioButton)
             If rb.Checked Then CheckedIndex = mButtons.IndexOf(rb)
         End Sub
+        ''' <summary>An item is as high as its text (at least its 13-pixel round glyph), as in the real
+        ''' option set; a WinForms radio button adds padding to that, so it is centred on its item.</summary>
         Private Sub ArrangeButtons()
             Dim x As Integer = mOrigin.X + Padding.Left, y As Integer = mOrigin.Y, colW As Integer = 0
+            Dim h As Integer = Math.Max(Font.Height, 13)
             For Each rb As RadioButton In mButtons
                 rb.Font = Font
                 rb.ForeColor = ForeColor
                 Dim sz As Size = rb.PreferredSize
-                If y > mOrigin.Y AndAlso y + sz.Height > ClientSize.Height Then
+                If y > mOrigin.Y AndAlso y + h > ClientSize.Height Then
                     x += colW + mSpacingH : y = mOrigin.Y : colW = 0
                 End If
-                rb.Location = New Point(x, y)
-                y += sz.Height + mSpacingV
+                rb.Location = New Point(x, y - (sz.Height - h) \ 2)
+                y += h + mSpacingV
                 colW = Math.Max(colW, sz.Width)
             Next
         End Sub

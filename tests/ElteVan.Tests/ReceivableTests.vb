@@ -105,14 +105,16 @@ Public Class ReceivableTests
     End Function
 
     ''' <summary>Answers the collection screen: a payment of mPay (mKind = sTipoCob index: 0
-    ''' cheque, 1 post-dated, 2 bill) of bank B1, the documents mDocs dragged onto the reconciled
-    ''' grid, closed.</summary>
-    Private Shared mPay As Double, mKind As Integer, mDocs() As String
+    ''' cheque, 1 post-dated, 2 bill, 4 credit note, clicked on the screen; mKindShown: its item
+    ''' lies inside the box) of bank B1, the documents mDocs dragged onto the reconciled grid, closed.</summary>
+    Private Shared mPay As Double, mKind As Integer, mDocs() As String, mKindShown As Boolean
 
     Private Shared Function Collect(ByVal f As Form) As Boolean
         Dim c = TryCast(f, CALVALIX510_Cobrança)
         If c Is Nothing Then Return False
-        c.sTipoCob.CheckedIndex = mKind
+        Dim item = c.sTipoCob.Controls.OfType(Of RadioButton)().ElementAt(mKind)
+        mKindShown = c.sTipoCob.ClientRectangle.Contains(item.Left + item.Width \ 2, item.Top + item.Height \ 2)
+        item.PerformClick()
         c.sBank.EditText = "B1" : c.sCheque.Text = "CH" & mKind
         ' the screen compares the two dates as text: a deposit date that sorts after today
         Dim k = 1
@@ -285,18 +287,21 @@ Public Class ReceivableTests
         Pay(l, 123, 0, n2)
         l.Dispose()
         Dim rec1 = CStr(Field(fPCFREC, 1, "R_RECNUM"))
-        ' view and modify
+        ' view and modify: the cheque stays a bank deposit
         mPointer1 = 1
         Dim v As New PCF592_View_Item_Recebido
         v.Show()
         Assert.Equal(rec1, Trim(v.sRecibo.Text))
+        Assert.Equal("Bank Deposit", v.sTipoDeposito.CheckedItem.DisplayText)
         v.Dispose()
         Dim m As New PCF581_Modify
         m.Show()
+        Assert.Equal("Bank Deposit", m.sTipoDeposito.CheckedItem.DisplayText)
         m.sObs.Text = "PAID AT THE COUNTER"
         Ui.Raise(m, "btnSave_Click")
         m.Dispose()
         Assert.Equal("PAID AT THE COUNTER", Field(fPCFREC, 1, "R_COMM_1"))
+        Assert.Equal("D", Field(fPCFREC, 1, "R_TRANSF"))
         ' return note of the first payment: its invoice open again, debited to the account
         mNumber = rec1
         Using New Ui(AddressOf Undo)
@@ -317,6 +322,25 @@ Public Class ReceivableTests
         r.Dispose()
         Assert.Equal("B", Field(fPCFFCT, 2, "F_STATUS"))
         Assert.Equal(1, Count(fPCFREC))
+    End Sub
+
+    ''' <summary>A credit note, chosen on the collection screen, pays the first invoice: the
+    ''' receipt is of type C and View shows it so.</summary>
+    <Fact>
+    Public Sub CreditNotePaysAnInvoiceAndViewShowsIt()
+        NewDatabase()
+        Dim n1 = CStr(Field(fPCFFCT, 1, "F_NUMBER"))
+        Dim l = Receivables()
+        Pay(l, 246, 4, n1)
+        l.Dispose()
+        Assert.True(mKindShown)
+        Assert.Equal("C", Field(fPCFREC, 1, "R_TYPE"))
+        Assert.Equal("C", Field(fPCFFCT, 1, "F_STATUS"))
+        mPointer1 = 1
+        Dim v As New PCF592_View_Item_Recebido
+        v.Show()
+        Assert.Equal("CREDIT NOTE", v.sTipoCob.Text)
+        v.Dispose()
     End Sub
 
     ''' <summary>Job 4: balances to receive, the client's current account print (both screens
