@@ -189,10 +189,12 @@ Namespace ApolloEngine
         Public KeyLen As Integer
         Public Fields As New HashSet(Of Integer)
 
+        ''' Key order, records of equal keys by number; descending is the exact reverse (as
+        ''' sx_IndexFlip leaves the list), so the position of a record is found again.
         Public Function Cmp(a As Integer, b As Integer) As Integer
             Dim c = String.CompareOrdinal(Keys(a - 1), Keys(b - 1))
-            If Descending Then c = -c
-            Return If(c <> 0, c, a.CompareTo(b))
+            If c = 0 Then c = a.CompareTo(b)
+            Return If(Descending, -c, c)
         End Function
 
         Public Function PosOf(rec As Integer) As Integer

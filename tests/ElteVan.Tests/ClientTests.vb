@@ -201,7 +201,10 @@ Public Class ClientTests
         Assert.Contains("Lines: 2", bal)
         OnRow(l, "C001", "Consulta", Answer(Of PCFCLI_Inquiry)(Sub(c) seen = Cells(c.Grid1)))
         Assert.Contains("P1", seen)
-        ' price analysis from the generic info of the client (its client box and Compute inside the screen)
+        ' price analysis from the generic info of the client (its client box and Compute inside the
+        ' screen): each delivery note line of P1, a second one added to the first
+        Rec(fPCFMOV, "A_TYPE", "2", "A_NUMBER", "G0000002", "A_LINHA", "001", "A_CLIENT", "C001", "A_PRODUCT", "P1", "A_DESC_1", "CABLE",
+            "A_DATE", Today, "A_DOC_TP", "G", "A_STATUS", "A", "A_MOEDA", "GBP", "A_CAMBIO", 1.0, "A_QUANT", 1.0, "A_UNIT", 42.0, "A_IVA", 23.0)
         Dim onScreen As Boolean
         OnRow(l, "C001", "Generic", Answer(Of PCFCLI_Generic_Info)(Sub(g)
                                                                        Click(g, "btnPrecos_Click", Answer(Of PCFCLI_Análise_de_Preços)(Sub(p)
@@ -211,7 +214,8 @@ Public Class ClientTests
                                                                                                                                           seen = Cells(p.Grid2)
                                                                                                                                       End Sub))
                                                                    End Sub))
-        Assert.Contains("P1", seen)
+        Assert.Contains("|G0000001|", seen)
+        Assert.Contains("|G0000002|", seen)
         Assert.True(onScreen)
         l.Dispose()
     End Sub
