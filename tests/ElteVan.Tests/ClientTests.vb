@@ -201,15 +201,22 @@ Public Class ClientTests
         Assert.Contains("Lines: 2", bal)
         OnRow(l, "C001", "Consulta", Answer(Of PCFCLI_Inquiry)(Sub(c) seen = Cells(c.Grid1)))
         Assert.Contains("P1", seen)
-        ' price analysis from the generic info of the client
+        ' price analysis from the generic info of the client (its client box and Compute inside the
+        ' screen): each delivery note line of P1, a second one added to the first
+        Rec(fPCFMOV, "A_TYPE", "2", "A_NUMBER", "G0000002", "A_LINHA", "001", "A_CLIENT", "C001", "A_PRODUCT", "P1", "A_DESC_1", "CABLE",
+            "A_DATE", Today, "A_DOC_TP", "G", "A_STATUS", "A", "A_MOEDA", "GBP", "A_CAMBIO", 1.0, "A_QUANT", 1.0, "A_UNIT", 42.0, "A_IVA", 23.0)
+        Dim onScreen As Boolean
         OnRow(l, "C001", "Generic", Answer(Of PCFCLI_Generic_Info)(Sub(g)
                                                                        Click(g, "btnPrecos_Click", Answer(Of PCFCLI_Análise_de_Preços)(Sub(p)
+                                                                                                                                          onScreen = Inside(p, p.sCli2) AndAlso Inside(p, p.btnCalc)
                                                                                                                                           p.sCli2.SelectedIndex = 0 : p.sNumero.Text = "3"
                                                                                                                                           Ui.Raise(p, "btnCalc_Click")
                                                                                                                                           seen = Cells(p.Grid2)
                                                                                                                                       End Sub))
                                                                    End Sub))
-        Assert.Contains("P1", seen)
+        Assert.Contains("|G0000001|", seen)
+        Assert.Contains("|G0000002|", seen)
+        Assert.True(onScreen)
         ' Totals of the client last chosen in the list: C002's monthly sales (its 500.00 without VAT), not all clients'
         Rec(fPCFFCT, "F_TYPE", "F", "F_NUMBER", "F0000002", "F_CLIENT", "C002", "F_NAME", "BETA SUPPLIES", "F_INV_DT", Today.AddDays(-2), "F_STATUS", "B",
             "F_MOEDA", "GBP", "F_CAMBIO", 1.0, "F_TOTLIQ", 615.0, "F_IVA", 115.0)
@@ -224,6 +231,11 @@ Public Class ClientTests
         Assert.Equal(500.0, sales)
         l.Dispose()
     End Sub
+
+    ''' <summary>The control lies wholly inside the client area of its screen (where a person sees it).</summary>
+    Friend Shared Function Inside(ByVal f As Form, ByVal c As Control) As Boolean
+        Return f.ClientRectangle.Contains(f.RectangleToClient(c.RectangleToScreen(c.ClientRectangle)))
+    End Function
 
     ''' <summary>Answers the report viewer: keeps the rows it shows (exported as CSV) in Printed.</summary>
     Friend Shared Printed As New List(Of String)
@@ -292,6 +304,7 @@ Public Class ClientTests
                                                              Ui.Raise(c, "btnSave_Click")
                                                          End Sub))
         Dim refused As Boolean, rows As String = Nothing, camps As String = Nothing, stats As String = Nothing, statsV1 As String = Nothing
+        Dim onRibbon As Boolean, ribbonCamps As String = Nothing
         Click(Nothing, "CRM", Answer(Of PCFCLI_CRM_Lista_Activities)(
             Sub(c)
                 ' a phone call: the client is required
@@ -314,6 +327,12 @@ Public Class ClientTests
                                                                                      End Sub))
                         camps = Cells(lc.Grid1)
                     End Sub))
+                ' the ribbon's Campaigns tool, on the ribbon itself, opens the same list
+                Dim tool = Ui.All(c).OfType(Of ToolStrip)().SelectMany(Function(s) s.Items.Cast(Of ToolStripItem)()).First(Function(t) t.Text = "Campaigns")
+                onRibbon = tool.Placement = ToolStripItemPlacement.Main
+                Using New Ui(Answer(Of PCFCLI_CRM_Lista_Campaigns)(Sub(lc) ribbonCamps = Cells(lc.Grid1)))
+                    tool.PerformClick()
+                End Using
                 ' print the activities
                 Click(c, "miPrintList_Click", Answer(Of PCFCLI_CRM_Imprime_Activities)(Sub(p) Click(p, "btnPrint_Click", Report())))
                 ' statistics: one open activity (the call), one pending (the campaign visit); V1 chosen
@@ -332,6 +351,8 @@ Public Class ClientTests
         Assert.Contains("Price list", rows)
         Assert.StartsWith("1|CA-00001|Spring visits|", camps)
         Assert.Contains("|1.00|", camps)   ' one client
+        Assert.True(onRibbon)
+        Assert.Equal(camps, ribbonCamps)
         Assert.Equal("VIS", Field(fPCFMKT, "PCFMKT1", "ACT00002", "K_TYPE_ACT"))   ' numbered on from the call ACT00001
         Assert.True(PrintedText().Contains("Price list"), PrintedText())
         Assert.Contains("Spring visits", PrintedText())
