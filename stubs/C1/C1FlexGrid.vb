@@ -5,7 +5,8 @@
 ' scroll position, Styles colour rows and the cursor, SaveExcel writes an Excel 2003 XML workbook
 ' and PrintGrid prints the rows through a print preview. ColumnInfo (the designer's column list)
 ' is read for count, captions, widths, visibility, editing and Boolean columns; without it the
-' columns fit the first row AddItem gives after the grid was emptied.
+' column count comes from the first row AddItem gives after the grid was emptied and the columns
+' fit the rows' text. The grid draws cell text itself, on one line, so that low rows show it too.
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Drawing.Printing
@@ -639,7 +640,8 @@ Namespace C1.Win.C1FlexGrid
 
         ''' <summary>Adds a row at the end; the tab-separated items go to columns 0, 1, 2, ...
         ''' A row wider than the grid widens it (C1 would drop the extra items, but the code reads
-        ''' the record number from the last column).</summary>
+        ''' the record number from the last column). The row is filled before it is added: Mono
+        ''' sizes auto-fit columns when a row comes in, not when a cell changes.</summary>
         Public Sub AddItem(ByVal item As String)
             Dim parts = If(item, "").Split(ControlChars.Tab)
             Dim n = parts.Length
@@ -654,10 +656,12 @@ Namespace C1.Win.C1FlexGrid
                 End While
                 If n > Columns.Count Then SetColCount(n)
             End If
-            Dim r = MyBase.Rows.Add()
+            Dim r = DirectCast(RowTemplate.Clone(), DataGridViewRow)
+            r.CreateCells(Me)
             For c = 0 To Math.Min(n, Columns.Count) - 1
-                SetCell(MyBase.Rows(r).Cells(c), parts(c))
+                SetCell(r.Cells(c), parts(c))
             Next
+            MyBase.Rows.Add(r)
         End Sub
 
         Private Shared Sub SetCell(ByVal cell As DataGridViewCell, ByVal v As Object)
@@ -688,6 +692,27 @@ Namespace C1.Win.C1FlexGrid
         End Sub
 
         ' ---- events and keys
+
+        ''' <summary>Draws the text of a cell or a caption on one line, cut to the cell: Mono draws none
+        ''' in a row lower than a full line of text (17 pixels and less), where C1 shows it.</summary>
+        Protected Overrides Sub OnCellPainting(ByVal e As DataGridViewCellPaintingEventArgs)
+            MyBase.OnCellPainting(e)
+            If e.Handled OrElse e.ColumnIndex < 0 OrElse (e.PaintParts And DataGridViewPaintParts.ContentForeground) = 0 Then Return
+            If e.RowIndex >= 0 Then
+                Dim cell = MyBase.Rows(e.RowIndex).Cells(e.ColumnIndex)
+                If Not TypeOf cell Is DataGridViewTextBoxCell OrElse cell.IsInEditMode Then Return
+            End If
+            e.Paint(e.ClipBounds, e.PaintParts And Not DataGridViewPaintParts.ContentForeground)
+            Dim text = If(e.RowIndex < 0, Columns(e.ColumnIndex).HeaderText, Convert.ToString(e.FormattedValue))
+            If text <> "" Then
+                Dim selected = (e.State And DataGridViewElementStates.Selected) <> 0
+                Dim flags = TextFormatFlags.SingleLine Or TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis Or TextFormatFlags.NoPrefix
+                If e.CellStyle.Alignment = DataGridViewContentAlignment.MiddleRight Then flags = flags Or TextFormatFlags.Right
+                Dim b = e.CellBounds
+                TextRenderer.DrawText(e.Graphics, text, e.CellStyle.Font, New Rectangle(b.X, b.Y, b.Width - 2, b.Height - 2), If(selected, e.CellStyle.SelectionForeColor, e.CellStyle.ForeColor), flags)
+            End If
+            e.Handled = True
+        End Sub
 
         Protected Overrides Sub OnCurrentCellChanged(ByVal e As EventArgs)
             MyBase.OnCurrentCellChanged(e)

@@ -392,4 +392,25 @@ Public Class ClientTests
         Assert.Contains("BETA SUPPLIES", seen)
         l.Dispose()
     End Sub
+
+    ''' <summary>Search by Name leaves one client on the page: each column of the list shows its
+    ''' caption over the client's field, wide enough for both (issue 25).</summary>
+    <Fact>
+    Public Sub ClientListFoundByNameShowsItsOneRowUnderTheCaptions()
+        Dim l = Start()
+        Click(l, "mxFindName_Click", Answer(Of PCFCLI_Pesquisa)(Sub(p)
+                                                                     p.sText.Text = "BETA" : Ui.Raise(p, "btnOk_Click")
+                                                                 End Sub))
+        Dim g = l.Grid2, seen As New List(Of String)
+        Assert.Equal(2, g.Rows.Count)
+        For c = 1 To g.Cols.Count - 1
+            If Not g.Columns(c).Visible Then Continue For
+            Dim caption = g.Cols(c).Caption, text = Trim(CStr(g.GetData(1, c)))
+            seen.Add(caption & "=" & text)
+            Dim need = Math.Max(TextRenderer.MeasureText(caption, g.Font).Width, TextRenderer.MeasureText(text, g.Font).Width)
+            Assert.True(g.Cols(c).Width >= need, caption & ": " & g.Cols(c).Width & " < " & need)
+        Next
+        Assert.Equal("St=A|Name=BETA SUPPLIES|Code=C002|Phone=|Tax No=|Tp=|Class=|Group=|Contact=|Region=|Credit Limit=0.00|Int. Limit=0.00|Sales=", String.Join("|", seen))
+        l.Dispose()
+    End Sub
 End Class
