@@ -452,7 +452,7 @@ Public Class PCF140_Register_Payment
 
         sx_PutString("C_CLIENT", mCliCode)
         sx_PutString("C_DOCUM", mInvNum)                                                'Document No.
-        sx_PutString("C_TYPE", "F")
+        sx_PutString("C_TYPE", "R")
         sx_PutDateString("C_ENTRY_DT", sPayDt.Text)
         sx_PutDouble("C_VALUE", sAmtRecvd.Text)                                        'Amount
         sx_PutString("C_MODO", "GBP")

@@ -214,6 +214,14 @@ Public Class InvoiceTests
                                                         Return True
                                                     End Function)
         Assert.Equal(0, CDbl(xBalance("C0001")), 2)
+        ' on the current account the payment is a receipt (R), a credit against the invoice
+        Dim saldo As String = Nothing
+        Refresh(l)
+        ListDo(l, "Account", Field(rec, "F_NUMBER"), Answer(Of PCFCLI_Current_Account)(Sub(a)
+                                                                                           saldo = a.sSaldo.Text
+                                                                                           a.Close()
+                                                                                       End Sub))
+        Assert.Equal("0.00", saldo)
     End Sub
 
     ''' <summary>The client's current account entries (PCFCUR): type, document and value, in file order.</summary>
