@@ -460,15 +460,15 @@ Public Class PCF140_Register_Payment
         sx_PutString("C_REF", mInv)
         sx_Commit()
 
-        ' The adjustment entry of type "X" is posted only when mDiff is not zero, so the account
-        ' shows the deposited amount and the difference as separate lines.
+        ' The adjustment entry of type "Y" (a credit, as the receipt) is posted only when mDiff is
+        ' not zero, so the account shows the deposited amount and the difference as separate lines.
         If mDiff <> 0 Then
             sx_AppendBlank()
             sx_Rlock(sx_RecNo)
 
             sx_PutString("C_CLIENT", mCliCode)
             sx_PutString("C_DOCUM", mInvNum)                                                'Document No.
-            sx_PutString("C_TYPE", "X")
+            sx_PutString("C_TYPE", "Y")
             sx_PutDateString("C_ENTRY_DT", sPayDt.Text)
             sx_PutDouble("C_VALUE", mDiff)                                        'Amount
             sx_PutString("C_MODO", "GBP")

@@ -210,11 +210,13 @@ Public Class InvoiceTests
         Assert.Equal(79.95, CDbl(xBalance("C0001")), 2)
         ListDo(l, "Payment", Field(rec, "F_NUMBER"), Function(x)
                                                         If TypeOf x IsNot PCF140_Register_Payment Then Return False
+                                                        ' 4.95 of bank charges: the adjustment settles the rest
+                                                        CType(x, PCF140_Register_Payment).sAmtRecvd.Text = "75.00"
                                                         Ui.Raise(x, "btnSave_Click")
                                                         Return True
                                                     End Function)
         Assert.Equal(0, CDbl(xBalance("C0001")), 2)
-        ' on the current account the payment is a receipt (R), a credit against the invoice
+        ' on the current account the receipt (R) and the adjustment (Y) are credits against the invoice
         Dim saldo As String = Nothing
         Refresh(l)
         ListDo(l, "Account", Field(rec, "F_NUMBER"), Answer(Of PCFCLI_Current_Account)(Sub(a)
