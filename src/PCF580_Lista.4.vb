@@ -186,7 +186,7 @@ Partial Public Class PCF580_Lista
 
     End Sub
 
-    Private Sub miFindEnc_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles miFindEnc2.Click
+    Private Sub miFindEnc_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles miFindEnc2.Click, miFindReceipt.Click
         ' mFindInd is set before the modal dialog opens, and mRecFilter returns to All. Show_Data
         ' runs only after the dialog closes.
         RobotNet.mFindInd = "Num"
@@ -196,7 +196,7 @@ Partial Public Class PCF580_Lista
         Show_Data()
     End Sub
 
-    Private Sub miFindCli_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles miFindCli2.Click
+    Private Sub miFindCli_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles miFindCli2.Click, miFinfClient.Click
         RobotNet.mFindInd = "Cli"
         RobotNet.mRecFilter = "All"
         Dim sForm As New PCFL85_Pesquisa_Cliente
@@ -204,7 +204,7 @@ Partial Public Class PCF580_Lista
         Show_Data()
     End Sub
 
-    Private Sub miFindDatR_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles miFindDate2.Click
+    Private Sub miFindDatR_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles miFindDate2.Click, miFindDate.Click
         RobotNet.mFindInd = "Date"
         RobotNet.mRecFilter = "All"
         Dim sForm As New PCFL84_Pesquisa

@@ -527,7 +527,7 @@ Public Class PCFFOR
         mAfterScroll = True
     End Sub
 
-    Private Sub VScroll1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub VScroll1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles VScroll1.MouseUp
         Show_Data()
     End Sub
 

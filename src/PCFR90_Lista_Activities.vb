@@ -178,7 +178,7 @@ Public Class PCFR90_Lista_Activities
     End Sub
 
 
-    Private Sub VScroll1_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs)
+    Private Sub VScroll1_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles VScroll1.Scroll
         Dim yo As Object = e.NewValue
         Dim xx As Object
         Dim xTotRec As Object
@@ -206,7 +206,7 @@ Public Class PCFR90_Lista_Activities
         mAfterScroll = True
     End Sub
 
-    Private Sub VScroll1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub VScroll1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles VScroll1.MouseUp
         Show_Data()
     End Sub
 

@@ -11,7 +11,7 @@ Namespace Hosts
             Dim p() As String = Split(req, "|")
             If p.Length < 3 OrElse p(0) <> "SEND" Then Return "ERR bad request"
             Dim n As String = Replace(Replace(p(1), " ", ""), "+", "")
-            If n.Length < 9 OrElse Not IsNumeric(n) Then Return "ERR invalid number " & p(1)
+            If Len(n) < 9 OrElse Not IsNumeric(n) Then Return "ERR invalid number " & p(1)
             If p(2).Length = 0 OrElse p(2).Length > 160 Then Return "ERR message must have 1 to 160 characters"
             Return "OK " & Format(Now, "yyyyMMddHHmmss") & " delivered to " & n
         End Function

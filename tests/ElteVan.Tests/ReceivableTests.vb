@@ -389,6 +389,32 @@ Public Class ReceivableTests
         Assert.Equal(1, Count(fPCFREC))
     End Sub
 
+    ''' <summary>The list's menu Find a Receipt > Receipt: a number that doesn't exist is refused,
+    ''' the second receipt's number lists from it.</summary>
+    <Fact>
+    Public Sub FindAReceiptFromTheListsMenu()
+        NewDatabase()
+        Dim l = Receivables()
+        Pay(l, 246, 0, CStr(Field(fPCFFCT, 1, "F_NUMBER")))
+        Pay(l, 123, 0, CStr(Field(fPCFFCT, 2, "F_NUMBER")))
+        l.Dispose()
+        Dim rec2 = CStr(Field(fPCFREC, 2, "R_RECNUM"))
+        Dim r As New PCF580_Lista
+        r.Show()
+        Using New Ui(Function(f)
+                         Dim s = TryCast(f, PCFL84_Pesquisa)
+                         If s Is Nothing Then Return False
+                         s.tbCliEnc.Text = "R9999999" : Ui.Raise(s, "btnOK_Click")
+                         s.tbCliEnc.Text = rec2 : Ui.Raise(s, "btnOK_Click")
+                         Return True
+                     End Function)
+            r.miFindReceipt.PerformClick()
+            Assert.Contains(Ui.Messages, Function(m) m.Contains("does not exist"))
+        End Using
+        Assert.Equal(rec2, Trim(r.Grid1.GetData(1, 4)))
+        r.Dispose()
+    End Sub
+
     ''' <summary>A credit note, chosen on the collection screen, pays the first invoice: the
     ''' receipt is of type C and View shows it so.</summary>
     <Fact>
