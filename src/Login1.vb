@@ -5,6 +5,10 @@ Friend Class Login1
     <STAThread()> _
     Public Shared Sub Main()
         AddHandler System.Windows.Forms.Application.ThreadException, AddressOf Application_ThreadException
+        ' the main form for the whole run, hidden and never disposed: off the finalizer's list, as RobotNet's
+        ' modal dialogs are (at End Mono's finalizer would take the message boxes shown over it off it and
+        ' lay it out on the finalizer thread, where GDI+ fails and the program ends with a fatal exception)
+        GC.SuppressFinalize(My.Forms.Login1)
         System.Windows.Forms.Application.Run(My.Forms.Login1)
     End Sub
 
