@@ -30,7 +30,7 @@ Public Class PCF710_Registo_de_Pagamento
             Dim t As Double = sx_GetDouble("P_TOTAL"), p As Double = sx_GetDouble("P_PAID"), d As Double = sx_GetDouble("P_DISCOUNT")
             If Math.Round(t - p - d, 2) <> 0 Then
                 gridOpen.Rows.Add(sx_GetString("P_TYPE"), Trim(sx_GetString("P_DOCUM")), pcDate("P_DATE").ToShortDateString,
-                                  pcDate("P_VENC_DT").ToShortDateString, t, p + d, Math.Round(t - p - d, 2), 0, 0, sx_RecNo())
+                                  pcDate("P_VENC_DT").ToShortDateString, t, p + d, Math.Round(t - p - d, 2), 0.0, 0.0, sx_RecNo())
             End If
             sx_Skip(1)
         Loop

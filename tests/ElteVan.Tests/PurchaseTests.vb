@@ -654,4 +654,31 @@ Public Class PurchaseTests
         sx_Close()
         Return v
     End Function
+
+    ''' <summary>Issue 32: an amount with pence typed in the Pay cell of the payment screen is taken and
+    ''' saved (the cell once took whole numbers only).</summary>
+    <Fact>
+    Public Sub PaymentWithPenceTypedInThePayCellIsSaved()
+        NewCompany()
+        Invoice("FT1", "2", "10")                       ' payable of 24.60
+        Using New Ui(Answer(Of PCF710_Registo_de_Pagamento)(Sub(p)
+                                                                p.cboSupplier.Text = "F001"
+                                                                Ui.Raise(p, "cboSupplier_Changed")
+                                                                ' a click on the Pay cell, then 12.34 typed in it
+                                                                p.gridOpen.Focus() : Application.DoEvents()
+                                                                p.gridOpen.CurrentCell = p.gridOpen.Rows(0).Cells("nPay")
+                                                                p.gridOpen.BeginEdit(True)
+                                                                p.gridOpen.EditingControl.Text = "12.34"
+                                                                p.btnSave.Focus() : Application.DoEvents()   ' the click on Save takes the focus
+                                                                Ui.Raise(p, "btnSave_Click")
+                                                                p.Close()
+                                                            End Sub))
+            Dim f As New PCF710_Registo_de_Pagamento
+            f.ShowDialog()
+            f.Dispose()
+        End Using
+        Assert.Equal({24.6, 12.34, 0.0}, Pay("FT1"))
+        Assert.Equal(12.34, CDbl(Field(fPCFPAG, 1, "#R_VALUE")), 2)
+        DisposeAnswered()
+    End Sub
 End Class
