@@ -19,9 +19,15 @@ Public Class PCF710_Registo_de_Pagamento
         gridOpen.Columns("nRec").Visible = False
     End Sub
 
+    Private xSupplier As String     ' the supplier whose open documents the grid holds
+
     Private Sub cboSupplier_Changed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboSupplier.SelectedIndexChanged, cboSupplier.Leave
-        gridOpen.Rows.Clear()
+        ' Leave comes also when the focus only passes through the box (Mono's grid hands it on when
+        ' Enter or Tab ends a cell's edit): the same supplier keeps the amounts typed.
         Dim mCod As String = pcCode(cboSupplier.Text)
+        If mCod = xSupplier Then Exit Sub
+        xSupplier = mCod
+        gridOpen.Rows.Clear()
         If mCod = "" Then Exit Sub
         XUSE(fPCFPAY, "SHARE")
         sx_SetOrder(sx_TagArea("PCFPAY1"))
