@@ -19,9 +19,15 @@ Public Class PCF710_Registo_de_Pagamento
         gridOpen.Columns("nRec").Visible = False
     End Sub
 
+    Private xSupplier As String     ' the supplier whose open documents the grid holds
+
     Private Sub cboSupplier_Changed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboSupplier.SelectedIndexChanged, cboSupplier.Leave
-        gridOpen.Rows.Clear()
+        ' Leave comes also when the focus only passes through the box (Mono's grid hands it on when
+        ' Enter or Tab ends a cell's edit): the same supplier keeps the amounts typed.
         Dim mCod As String = pcCode(cboSupplier.Text)
+        If mCod = xSupplier Then Exit Sub
+        xSupplier = mCod
+        gridOpen.Rows.Clear()
         If mCod = "" Then Exit Sub
         XUSE(fPCFPAY, "SHARE")
         sx_SetOrder(sx_TagArea("PCFPAY1"))
@@ -30,7 +36,7 @@ Public Class PCF710_Registo_de_Pagamento
             Dim t As Double = sx_GetDouble("P_TOTAL"), p As Double = sx_GetDouble("P_PAID"), d As Double = sx_GetDouble("P_DISCOUNT")
             If Math.Round(t - p - d, 2) <> 0 Then
                 gridOpen.Rows.Add(sx_GetString("P_TYPE"), Trim(sx_GetString("P_DOCUM")), pcDate("P_DATE").ToShortDateString,
-                                  pcDate("P_VENC_DT").ToShortDateString, t, p + d, Math.Round(t - p - d, 2), 0, 0, sx_RecNo())
+                                  pcDate("P_VENC_DT").ToShortDateString, t, p + d, Math.Round(t - p - d, 2), 0.0, 0.0, sx_RecNo())
             End If
             sx_Skip(1)
         Loop
