@@ -207,7 +207,7 @@ Err_Renamed:
             If Trim(sCheque.Text) = "" Then
                 mMsg = mMsg & "Cheque number or Payment number must be entered." & vbCrLf
             End If
-            If sDate.Text >= sDeposito.Text Then
+            If CDate(sDate.Text) >= CDate(sDeposito.Text) Then
                 mMsg = mMsg & "Deposit date must be equal or greater than date the received" & vbCrLf
             End If
             If Val(sValor.Text) <= 0 Then

@@ -532,9 +532,7 @@ Public Class PCFCLI_Análise_de_Preços
             mCount = 0
             Do While RobotNet.mProduct = Apollo.ApolloAPI.sx_GetString("CODIGO") And Apollo.ApolloAPI.sx_Eof = 0
                 mCount = mCount + 1
-                ' sNumero.Text is compared to the running count through late binding, so it must
-                ' hold a number.
-                If mCount > sNumero.Text Then
+                If mCount > Val(sNumero.Text) Then
                     ' The marker fills the six-character GRUPO field exactly, so the exact
                     ' comparison in the next pass matches it.
                     Apollo.ApolloAPI.sx_PutString("GRUPO", "XXXXXX")

@@ -232,6 +232,28 @@ Public Class ClientTests
         l.Dispose()
     End Sub
 
+    ''' <summary>Price analysis with "Number of entries" as the screen opens it (empty): counted as none,
+    ''' no exception and the screen usable again; with 10 it lists the delivery note line once.</summary>
+    <Fact>
+    Public Sub PriceAnalysisWithNumberOfEntriesEmpty()
+        Dim l = Start()
+        Documents()
+        Dim usable As Boolean, seen As String = Nothing
+        OnRow(l, "C001", "Generic", Answer(Of PCFCLI_Generic_Info)(Sub(g)
+                                                                       Click(g, "btnPrecos_Click", Answer(Of PCFCLI_Análise_de_Preços)(Sub(p)
+                                                                                                                                          p.sCli2.SelectedIndex = 0
+                                                                                                                                          Ui.Raise(p, "btnCalc_Click")
+                                                                                                                                          usable = p.btnCalc.Enabled AndAlso p.sNumero.Enabled
+                                                                                                                                          p.sNumero.Text = "10"
+                                                                                                                                          Ui.Raise(p, "btnCalc_Click")
+                                                                                                                                          seen = Cells(p.Grid2)
+                                                                                                                                      End Sub))
+                                                                   End Sub))
+        Assert.True(usable)
+        Assert.Single(seen.Split("|"c), Function(x) x = "G0000001")
+        l.Dispose()
+    End Sub
+
     ''' <summary>The control lies wholly inside the client area of its screen (where a person sees it).</summary>
     Friend Shared Function Inside(ByVal f As Form, ByVal c As Control) As Boolean
         Return f.ClientRectangle.Contains(f.RectangleToClient(c.RectangleToScreen(c.ClientRectangle)))

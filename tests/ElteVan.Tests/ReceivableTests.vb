@@ -116,12 +116,7 @@ Public Class ReceivableTests
         mKindShown = c.sTipoCob.ClientRectangle.Contains(item.Left + item.Width \ 2, item.Top + item.Height \ 2)
         item.PerformClick()
         c.sBank.EditText = "B1" : c.sCheque.Text = "CH" & mKind
-        ' the screen compares the two dates as text: a deposit date that sorts after today
-        Dim k = 1
-        Do While mKind > 0 AndAlso Today.AddDays(k).ToShortDateString() <= Today.ToShortDateString()
-            k += 1
-        Loop
-        If mKind > 0 Then c.sDeposito.Text = Today.AddDays(k).ToShortDateString()
+        If mKind > 0 Then c.sDeposito.Text = Today.AddDays(1).ToShortDateString()
         c.sValor.Text = CStr(mPay)
         For Each d In mDocs
             Reconcile(c, d)
@@ -318,6 +313,36 @@ Public Class ReceivableTests
         End Using
         Assert.Equal("+", Field(fPCFREC, 2, "R_TYPE"))
         Assert.Equal(50.0, CDbl(Field(fPCFREC, 2, "#R_VALUE")), 2)
+    End Sub
+
+    ''' <summary>A post-dated cheque received 15/12/2026 for deposit on 14/01/2027 (later as a date,
+    ''' earlier as day-first text) is applied; a deposit date before the received date is refused.</summary>
+    <Fact>
+    Public Sub PostDatedChequeDepositedTheNextYear()
+        NewDatabase()
+        Dim n1 = CStr(Field(fPCFFCT, 1, "F_NUMBER"))
+        Dim l = Receivables()
+        l.Grid1.Row = RowOf(l.Grid1, 3, n1)
+        Using New Ui(AddressOf CloseReport, Function(f)
+                                               Dim c = TryCast(f, CALVALIX510_Cobrança)
+                                               If c Is Nothing Then Return False
+                                               c.sTipoCob.CheckedIndex = 1
+                                               c.sBank.EditText = "B1" : c.sCheque.Text = "CH1" : c.sValor.Text = "246"
+                                               Reconcile(c, n1)
+                                               c.sDate.Text = "15/12/2026" : c.sDeposito.Text = "14/12/2026"
+                                               Ui.Raise(c, "btnFecha_Click")
+                                               c.sDeposito.Text = "14/01/2027"
+                                               Ui.Raise(c, "btnFecha_Click")
+                                               If Not c.IsDisposed Then Ui.Raise(c, "btnReturn_Click") ' refused: abandoned
+                                               Return True
+                                           End Function)
+            Ui.Raise(l, "cbPayment_Click")
+            Ui.Raise(l, "Grid1_DoubleClick")
+            Assert.Single(Ui.Messages, Function(m) m.Contains("Deposit date must be"))
+        End Using
+        l.Dispose()
+        Assert.Equal("C", Field(fPCFFCT, 1, "F_STATUS"))
+        Assert.Equal("20270114", Field(fPCFREC, 1, "R_VENC_DT"))
     End Sub
 
     ''' <summary>Answers PCF583 (Delete, yes) and PCF582 (reason, OK, yes).</summary>
