@@ -35,13 +35,22 @@ Public Class Ui
                 Dim b = f.Controls.OfType(Of Button)().OrderBy(Function(x) x.Left).FirstOrDefault()
                 If b IsNot Nothing Then b.PerformClick() Else f.Close()
             ElseIf f.Visible AndAlso mAnswered.Add(f) Then
-                ' posted, so that a dialog the answer opens runs its own loop after this tick
+                ' posted, so that a dialog the answer opens runs its own loop after this tick, and only from
+                ' the next idle: a tick can come before the dialog's loop has been idle once, and a dialog
+                ' that disposes itself before RobotNet's idle watcher has seen it leaves the forms under it
+                ' disabled (Mono then ignores their Close)
                 Dim target = f
-                f.BeginInvoke(New Action(Sub()
-                                             For Each a In mAnswers
-                                                 If a(target) Then Exit For
-                                             Next
-                                         End Sub))
+                Dim idle As EventHandler = Nothing
+                idle = Sub()
+                           RemoveHandler Application.Idle, idle
+                           If Not target.IsHandleCreated Then Return ' closed meanwhile
+                           target.BeginInvoke(New Action(Sub()
+                                                             For Each a In mAnswers
+                                                                 If a(target) Then Exit For
+                                                             Next
+                                                         End Sub))
+                       End Sub
+                AddHandler Application.Idle, idle
             End If
         Next
     End Sub
