@@ -562,31 +562,19 @@ Public Class PurchaseTests
 
         ' balances: a partly paid payable stays open with the rest, a paid one is no longer offered,
         ' and neither it nor its document can be deleted while it has payments
-        Using New Ui(Answer(Of PCF710_Registo_de_Pagamento)(Sub(p)
-                                                                p.cboSupplier.Text = "F001"
-                                                                Ui.Raise(p, "cboSupplier_Changed")
-                                                                Ui.Raise(p, "btnAll_Click")
-                                                                Assert.Equal("9.84", p.txtTotal.Text)   ' 22.14 - 12.30
-                                                                p.gridOpen.Rows(0).Cells("nPay").Value = 10
-                                                                Ui.Raise(p, "btnSave_Click")
-                                                            End Sub))
-            Dim f As New PCF710_Registo_de_Pagamento
-            f.ShowDialog()
-            f.Dispose()
-        End Using
+        PaymentToF001(Sub(p)
+                          Ui.Raise(p, "btnAll_Click")
+                          Assert.Equal("9.84", p.txtTotal.Text)   ' 22.14 - 12.30
+                          p.gridOpen.Rows(0).Cells("nPay").Value = 10
+                          Ui.Raise(p, "btnSave_Click")
+                      End Sub)
         Assert.Equal({22.14, 10.0, 0.0}, Pay("FT1"))
         Assert.Equal({-12.3, -12.3, 0.0}, Pay("NC1"))
         Dim open As Integer = -1
-        Using New Ui(Answer(Of PCF710_Registo_de_Pagamento)(Sub(p)
-                                                                p.cboSupplier.Text = "F001"
-                                                                Ui.Raise(p, "cboSupplier_Changed")
-                                                                open = p.gridOpen.Rows.Count
-                                                                p.Close()
-                                                            End Sub))
-            Dim f As New PCF710_Registo_de_Pagamento
-            f.ShowDialog()
-            f.Dispose()
-        End Using
+        PaymentToF001(Sub(p)
+                          open = p.gridOpen.Rows.Count
+                          p.Close()
+                      End Sub)
         Assert.Equal(1, open)
         Using New Ui(Answer(Of PCF723_Del_Item)(Sub(m) RaiseIn(GetType(PCF720_Add_Item), m, "btnOK_Click", True)))
             XUSE(fPCFPAY, "SHARE") : sx_GoTop() : mPointer1 = sx_RecNo() : sx_Close()
@@ -661,24 +649,31 @@ Public Class PurchaseTests
     Public Sub PaymentWithPenceTypedInThePayCellIsSaved()
         NewCompany()
         Invoice("FT1", "2", "10")                       ' payable of 24.60
+        PaymentToF001(Sub(p)
+                          ' a click on the Pay cell, then 12.34 typed in it
+                          p.gridOpen.Focus() : Application.DoEvents()
+                          p.gridOpen.CurrentCell = p.gridOpen.Rows(0).Cells("nPay")
+                          p.gridOpen.BeginEdit(True)
+                          p.gridOpen.EditingControl.Text = "12.34"
+                          p.btnSave.Focus() : Application.DoEvents()   ' the click on Save takes the focus
+                          Ui.Raise(p, "btnSave_Click")
+                          p.Close()
+                      End Sub)
+        Assert.Equal({24.6, 12.34, 0.0}, Pay("FT1"))
+        Assert.Equal(12.34, CDbl(Field(fPCFPAG, 1, "#R_VALUE")), 2)
+        DisposeAnswered()
+    End Sub
+
+    ''' <summary>The payment screen, opened on its own with supplier F001 chosen; the action works it.</summary>
+    Private Shared Sub PaymentToF001(ByVal work As Action(Of PCF710_Registo_de_Pagamento))
         Using New Ui(Answer(Of PCF710_Registo_de_Pagamento)(Sub(p)
                                                                 p.cboSupplier.Text = "F001"
                                                                 Ui.Raise(p, "cboSupplier_Changed")
-                                                                ' a click on the Pay cell, then 12.34 typed in it
-                                                                p.gridOpen.Focus() : Application.DoEvents()
-                                                                p.gridOpen.CurrentCell = p.gridOpen.Rows(0).Cells("nPay")
-                                                                p.gridOpen.BeginEdit(True)
-                                                                p.gridOpen.EditingControl.Text = "12.34"
-                                                                p.btnSave.Focus() : Application.DoEvents()   ' the click on Save takes the focus
-                                                                Ui.Raise(p, "btnSave_Click")
-                                                                p.Close()
+                                                                work(p)
                                                             End Sub))
             Dim f As New PCF710_Registo_de_Pagamento
             f.ShowDialog()
             f.Dispose()
         End Using
-        Assert.Equal({24.6, 12.34, 0.0}, Pay("FT1"))
-        Assert.Equal(12.34, CDbl(Field(fPCFPAG, 1, "#R_VALUE")), 2)
-        DisposeAnswered()
     End Sub
 End Class
