@@ -17,8 +17,9 @@ Public Class BAR_Nova
             MsgBox("Não adicionou entrada")
             Exit Sub
         ElseIf (Len(Trim(Me.sProd.Text)) <> 8) Then
-            ' A wrong length only warns; with no Exit Sub here the save still goes ahead.
+            ' A wrong length stops here so the entry is not saved.
             MsgBox("Cod de Prod must be 8 characters")
+            Exit Sub
 
         End If
 
@@ -27,6 +28,7 @@ Public Class BAR_Nova
             Exit Sub
         ElseIf (Len(Trim(Me.sBarras.Text)) <> 13) Then
             MsgBox("Cod de Barras must be 13 characters")
+            Exit Sub
 
         End If
 
@@ -63,11 +65,11 @@ Public Class BAR_Nova
 
         sx_AppendBlank()
         sx_Rlock(sx_RecNo)
-        sx_PutString("B_REF", Me.sProd.Text)
+        sx_PutString("B_REF", Trim(Me.sProd.Text))
         sx_PutString("B_NOME", Me.sNome.Text)
         sx_PutString("B_COR", Me.sCor.Text)
         sx_PutString("B_Pack", Me.sPack.Text)
-        sx_PutString("B_BARRAS", Me.sBarras.Text)
+        sx_PutString("B_BARRAS", Trim(Me.sBarras.Text))
         sx_Commit()
         sx_Close()
         ' Set only after a successful insert; Cancel disposes without setting it.
