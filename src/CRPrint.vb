@@ -71,6 +71,7 @@ Public Class CRPrint
         mSubFilter = ""
         mSummary = False
         mRepName = ""
+        oRpt.Close()
         Cursor = Cursors.Arrow
     end Sub
     
@@ -81,6 +82,8 @@ Public Class CRPrint
             oRpt.Load(mReport)
         Catch ex As Exception
             MessageBox.Show(ex.ToString)
+            Cursor = Cursors.Arrow
+            Exit Function
         End Try
         ' Every report opened here must contain a text object named RepName, or this cast fails.
         CType(oRpt.ReportDefinition.ReportObjects.Item("RepName"), CrystalDecisions.CrystalReports.Engine.TextObject).Text = mRepName
@@ -196,7 +199,7 @@ Public Class CRPrint
         If mSelectedSort <> "" Then
             Dim xfic2 As String
             xfic2 = oRpt.Database.Tables(mFichPrincipal).Name
-            Dim iX2 As Object = oRpt.DataDefinition.SortFields.Item(mFichPrincipal)
+            Dim iX2 As Object = oRpt.DataDefinition.SortFields
             Dim fl As CrystalDecisions.CrystalReports.Engine.FieldDefinition
             fl = oRpt.Database.Tables(mFichPrincipal).Fields.Item(fx)
             oRpt.DataDefinition.Groups.Item(0).ConditionField = fl
@@ -259,6 +262,7 @@ Public Class CRPrint
                 mSummary = False
                 mRepName = ""
                 Cursor = Cursors.Arrow
+                oRpt.Close()
                 Dispose()
             Case Is = "First Page"
                 CRView1.ShowFirstPage()
@@ -336,6 +340,7 @@ Public Class CRPrint
             mSummary = False
             mRepName = ""
             Cursor = Cursors.Default
+            oRpt.Close()
             Dispose()
         End If
     End Sub
@@ -378,7 +383,7 @@ Public Class CRPrint
             End If
 
             xfic2 = oRpt.Database.Tables(mFichPrincipal).Name
-            Dim iX2 As Object = oRpt.DataDefinition.SortFields.Item(mFichPrincipal)
+            Dim iX2 As Object = oRpt.DataDefinition.SortFields
             Dim fl As CrystalDecisions.CrystalReports.Engine.FieldDefinition
             fl = oRpt.Database.Tables(mFichPrincipal).Fields.Item(xSeq)
             ' The selected field becomes the first group's condition, so the report regroups by
