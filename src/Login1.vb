@@ -121,7 +121,7 @@ Friend Class Login1
         '----------------------------
         Label5.Text = "Version " & mVersion & " UK" 'added UK mark on 25 Apr 2019.
         fPCFDIR = mTempFolder & "PCFENG"
-        If File.Exists(fPCFDIR & ".DBF") = False Then
+        If File.Exists(fPCFDIR & ".DBF") = False AndAlso File.Exists(mJalvoTroFolder & "\PCFENG.DBF") Then
             File.Copy(mJalvoTroFolder & "\PCFENG.DBF", fPCFDIR & ".DBF", False)
         End If
         If File.Exists(mHelpFile) = True Then
@@ -427,6 +427,8 @@ Friend Class Login1
                 Dim x9 As New CrystalDecisions.CrystalReports.Engine.ReportDocument
                 mReport = mPath8 & "CR_PCFCLI1.rpt"
                 x9.Load(mReport)
+                x9.Close()
+                x9.Dispose()
                 xDefineAcessos()
                 mLast = ""
                 mOperType = "Standard"
@@ -474,8 +476,10 @@ Friend Class Login1
                 Exit Sub
             Else
                 mMsg = "Password invalid."
+                MsgBox(mMsg, MsgBoxStyle.Critical)
+                sPass.Text = ""
                 sOper.Focus()
-                mEnters = "on"
+                mEnters = "On"
             End If
         End If
     End Sub
@@ -638,7 +642,7 @@ Friend Class Login1
         Dim processes() As Process = System.Diagnostics.Process.GetProcesses()
 
         For Each p In processes
-            If p.ProcessName = defaultBrowser Then
+            If String.Equals(p.ProcessName, Path.GetFileNameWithoutExtension(defaultBrowser), StringComparison.OrdinalIgnoreCase) Then
                 p.Kill()
                 Exit For
             End If
