@@ -26,7 +26,7 @@ Partial Public Class PCF112
         If Trim(sMethod.EditText) = "" Then mMsg = mMsg & "A Payment Method must be selected" & vbCrLf
 
         If mDocTp = "$" Then
-            If Len(Trim(sName.Text)) = 0 Then MsgBox("Please enter a Client Name", MsgBoxStyle.Exclamation, mSystemName)
+            If Len(Trim(sName.Text)) = 0 Then mMsg = mMsg & "Please enter a Client Name" & vbCrLf
 
             ' On "$" documents in GBP the exchange rate is forced to 1 before it is written to the
             ' header and to every line.
@@ -172,19 +172,20 @@ Partial Public Class PCF112
         Dim mCount As Integer
         Dim mArea
 
-        Dim Mat5 As Array
+        Dim Mat5() As String
         mCount = 0
 
         mArea = XUSE(fPCFMOV, "SHARE")
         sx_SetOrder(sx_TagArea("PCFMOV1"))
         sx_Seek("2" & mCliCode & mNumber & mType)
-        Do While sx_GetString("A_TYPE") = "2" And sx_GetString("A_CLIENT") = mCliCode And sx_GetString("A_NUMBER") = Nothing And sx_GetString("A_DOC_TP") = mType And Not sx_Eof
+        Do While sx_GetString("A_TYPE") = "2" And sx_GetString("A_CLIENT") = mCliCode And sx_GetString("A_NUMBER") = mNumber And sx_GetString("A_DOC_TP") = mType And Not sx_Eof
             ' Len is used as a condition, so a zero length skips the line.
             If Len(Trim(sx_GetString("A_PRODUCT"))) Then
                 ' mEcoProd is excluded only when it is not blank; a blank mEcoProd excludes
                 ' nothing.
                 If Not (Len(Trim(mEcoProd)) <> 0 And Trim(sx_GetString("A_PRODUCT")) = Trim(mEcoProd)) Then
                     mCount = mCount + 1
+                    ReDim Preserve Mat5(mCount)
                     Mat5(mCount) = sx_GetString("A_PRODUCT")
                 End If
             End If
@@ -311,12 +312,12 @@ Partial Public Class PCF112
 
         UltraTabControl1.Focus()
 
-        If UltraTabControl1.TabIndex = 0 Then
+        If UltraTabControl1.SelectedTab.Index = 0 Then
             sDate.Focus()
-        ElseIf UltraTabControl1.TabIndex = 1 Then
+        ElseIf UltraTabControl1.SelectedTab.Index = 1 Then
             sLocal.Focus()
-        ElseIf UltraTabControl1.TabIndex = 2 Then
-        ElseIf UltraTabControl1.TabIndex = 3 Then
+        ElseIf UltraTabControl1.SelectedTab.Index = 2 Then
+        ElseIf UltraTabControl1.SelectedTab.Index = 3 Then
             sObs1.Focus()
         End If
 
