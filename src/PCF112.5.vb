@@ -45,7 +45,11 @@ Partial Public Class PCF112
             Me.sCambio.Text = 1.0
             sCambio.Refresh()
         Else
-            getExchangeRate112()
+            Try
+                getExchangeRate112()
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
             sCambio.Refresh()
         End If
     End Sub
