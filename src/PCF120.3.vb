@@ -147,7 +147,7 @@ Partial Public Class PCF120
         Dim mLoc As Object
         Dim mDate As Object
 
-        If mGridActive = True Then
+        If mGridActive = True And Grid1.Row >= Grid1.Rows.Fixed Then
             If mFunction = "Modify Item" Or mFunction = "Delete Item" Then
                 ' Only documents whose DTOS(mInvDt) starts with four characters above "2010",
                 ' compared as text, are locked once mStatus is not "A". Documents at or before
@@ -161,6 +161,7 @@ Partial Public Class PCF120
             ' The last grid column holds the record position that sx_Go uses below, so it must
             ' stay last whenever columns are added.
             mMovRec = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
+            mGridActive = False
             Grid1.FocusRect = 0
             Grid1.HighLight = 0
             Grid1.FocusRect = 0
@@ -197,7 +198,7 @@ Partial Public Class PCF120
                     ' afterwards.
                     XUSE(RobotNet.fPCFMOV, "RW")
                     sx_Go(mMovRec)
-                    mItemRec = sx_GetString("A_NUMBER") 'Guardando registo
+                    mItemRec = sx_RecNo() 'Guardando registo
                     mNumber = sx_GetString("A_NUMBER")
                     mType = sx_GetString("A_DOC_TP")
                     mProduct = Trim(sx_GetString("A_PRODUCT"))
