@@ -52,20 +52,20 @@ Partial Public Class PCF120
         Dim aDesct2 = sx_GetDouble("A_DESCT2")
         Dim aDesct3 = sx_GetDouble("A_DESCT3")
         Dim aDesct4 = sx_GetDouble("A_DESCT4")
-        ' Only non-zero discounts are joined, with "+". For example, 10 and 5 give "10.0+5.0". If
-        ' only the second is set, the text starts with "+".
+        ' Only non-zero discounts are joined, with "+". For example, 10 and 5 give "10.0+5.0", and
+        ' only the second set at 5 gives "5.0".
         Dim mStrDiscounts = ""
         If aDesct <> 0 Then
             mStrDiscounts = Trim(Format(aDesct, "#0.0"))
         End If
         If aDesct2 <> 0 Then
-            mStrDiscounts = mStrDiscounts & "+" & Trim(Format(aDesct2, "#0.0"))
+            mStrDiscounts = mStrDiscounts & IIf(mStrDiscounts = "", "", "+") & Trim(Format(aDesct2, "#0.0"))
         End If
         If aDesct3 <> 0 Then
-            mStrDiscounts = mStrDiscounts & "+" & Trim(Format(aDesct3, "#0.0"))
+            mStrDiscounts = mStrDiscounts & IIf(mStrDiscounts = "", "", "+") & Trim(Format(aDesct3, "#0.0"))
         End If
         If aDesct4 <> 0 Then
-            mStrDiscounts = mStrDiscounts & "+" & Trim(Format(aDesct4, "#0.0"))
+            mStrDiscounts = mStrDiscounts & IIf(mStrDiscounts = "", "", "+") & Trim(Format(aDesct4, "#0.0"))
         End If
         If Trim(mStrDiscounts) = "" Then
             mStrDiscounts = "0%"
@@ -80,10 +80,10 @@ Partial Public Class PCF120
 
         sCusto.Text = Format(mCusto, "##,###,##0.00")
 
-        ' Cost and quantity are read back from the label text, so they carry the display rounding:
-        ' cost to two decimals, quantity to whole units. Changing those formats changes the
-        ' profit. For example, net 100, cost 30 and quantity 2 give 40.
-        mLucro = mLiq - sCusto.Text * sQuant.Text
+        ' Cost and quantity are taken from the record values, not from the label text, so the
+        ' display formats do not change the profit. For example, net 100, cost 30 and quantity 2
+        ' give 40.
+        mLucro = mLiq - mCusto * mQuant
 
         sLucro.Text = Format(mLucro, "###,##0.00")
 
