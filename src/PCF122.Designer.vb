@@ -753,7 +753,7 @@ Partial Class PCF122
         '
         'sDesct2
         '
-        Me.sDesct2.Location = New System.Drawing.Point(121, 232)
+        Me.sDesct2.Location = New System.Drawing.Point(168, 232)
         Me.sDesct2.Name = "sDesct2"
         Me.sDesct2.OcxState = CType(resources.GetObject("sDesct2.OcxState"), System.Windows.Forms.AxHost.State)
         Me.sDesct2.Size = New System.Drawing.Size(40, 22)
