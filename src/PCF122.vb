@@ -27,6 +27,8 @@ Public Class PCF122
     ''' Record number of the credited invoice line. It stays zero until btnCheck finds one.
     ''' </summary>
     Dim mNumeroInvoice As Double
+    Dim mHdrRegion As String
+    Dim mHdrDept As String
 
 
 #Region "Eventos"
@@ -55,8 +57,10 @@ Public Class PCF122
         Dim mTaxa = sx_GetString("F_TAXA")
         mRound = sx_GetInteger("F_ROUND")
         Dim mDept = sx_GetString("F_DEPT")
+        mHdrDept = mDept
         mStockTp = sx_GetString("F_STOCK_TP")
         Dim mRegion = sx_GetString("F_REGION")
+        mHdrRegion = mRegion
         mDownTp = sx_GetString("F_DOWN_TP")
         mDown = sx_GetDouble("F_DOWN")
 
@@ -357,8 +361,8 @@ Public Class PCF122
         Dim xErrosTexto
         Dim xTotEnc
         Dim mEncNum
-        Dim mRegion
-        Dim mDept
+        Dim mRegion = mHdrRegion
+        Dim mDept = mHdrDept
 
         ' Recomputes before any check, so mLiq and mUnitAfterDiscount match the fields as they are
         ' now. The cost check below depends on mUnitAfterDiscount.
@@ -465,11 +469,11 @@ Public Class PCF122
 
                 Dim mBalance
                 mBalance = xBalance(mCliCode)
-                xEncOpen("no", mCliCode)
+                xTotEnc = xEncOpen("no", mCliCode)
 
                 xCalcDocCli(mNumber)
 
-                mBalTotal = Round(mBalance + mTotComIva + mTotComIva + xTotEnc, 2)
+                mBalTotal = Round(mBalance + mTotComIva + xTotEnc, 2)
                 mLimite = mPlafond + mPlafInt
                 If mBalTotal > mLimite Then
                     mVal1 = mBalTotal
@@ -482,7 +486,8 @@ Public Class PCF122
                     mAlreadyAsked = True
                 End If
 
-            Else
+            End If
+            If mWarnings = "S" And mCliCode <> "99999999" And mAlreadyAsked = False Then
                 ' With no extra plafond, the limit is the plain credit limit.
                 If mPlafInt = 0 Then
                     mLimite = mPlafond
@@ -571,7 +576,7 @@ Public Class PCF122
         sx_PutString("A_MOEDA", mMoeda)
         sx_PutDouble("A_CAMBIO", mCambio)
         sx_PutString("A_TAXA", "C")
-        sx_PutInteger("A_ROUND", mDec)
+        sx_PutInteger("A_ROUND", mRound)
         sx_PutString("A_ENCNUM", mEncNum)
         sx_PutString("A_STATUS", "A")
         sx_PutString("A_LINHA", sLinha.Text)
@@ -607,13 +612,15 @@ Public Class PCF122
 
         ' Altera o documento incial
 
-        sx_Go(CInt(mNumeroInvoice))
-        ' mNumeroInvoice is the record number btnCheck found. Unless Check Invoice was clicked
-        ' first, no original line is marked with this document's number and line.
-        sx_Rlock(sx_RecNo())
-        sx_PutString("A_CREDNUM", mNumber)
-        sx_PutString("A_CREDLIN", sLinha.Text)
-        sx_Commit()
+        If mType = "C" And mNumeroInvoice > 0 Then
+            sx_Go(CInt(mNumeroInvoice))
+            ' mNumeroInvoice is the record number btnCheck found. Unless Check Invoice was clicked
+            ' first, no original line is marked with this document's number and line.
+            sx_Rlock(sx_RecNo())
+            sx_PutString("A_CREDNUM", mNumber)
+            sx_PutString("A_CREDLIN", sLinha.Text)
+            sx_Commit()
+        End If
 
         sx_Close()
 
