@@ -285,7 +285,7 @@ Public Class PCF124_Modify
         ' A_PMC receives the same cost as A_CUSTOS.
         sx_PutDouble("A_PMC", Me.sCusto.Text)
         sx_PutString("A_CLIENC", Me.sCliEnc.Text)
-        Dim xEncNum As Object
+        Dim xEncNum As Object = sx_GetString("A_ENCNUM")
         sx_PutString("A_ENCNUM", xEncNum)
         sx_PutString("A_LINHA", Me.sLinha.Text)
         sx_PutString("A_OBS", Me.sObs.Text)
@@ -430,10 +430,14 @@ Public Class PCF124_Modify
         Me.sSemDesc.Text = Format(Me.sQuant.Text * Me.sUnit.Text, "###,##0.00")
         Me.sDesconto.Text = Format(Me.sSemDesc.Text - Me.sComDesc.Text, "###,##0.00")
         Me.sLucro.Text = Format((Me.sComDesc.Text - Me.sCusto.Text * Me.sQuant.Text), "###,##0.00")
-        If mDec = 2 Then
-            Me.sUnitCom.Text = Format(mLiq / Me.sQuant.Text, "###,##0.00")
+        If Me.sQuant.Text <> 0 Then
+            If mDec = 2 Then
+                Me.sUnitCom.Text = Format(mLiq / Me.sQuant.Text, "###,##0.00")
+            Else
+                Me.sUnitCom.Text = Format(mLiq / Me.sQuant.Text, "###,##0.00000")
+            End If
         Else
-            Me.sUnitCom.Text = Format(mLiq / Me.sQuant.Text, "###,##0.00000")
+            Me.sUnitCom.Text = "0.00"
         End If
         Me.sIVAValue.Text = Format((mIvaAmt), "###,##0.00")
         Me.sTotal.Text = Format((mValComIva), "###,##0.00")
