@@ -198,8 +198,8 @@ Public Class PCF129_Imprime_Serie_Invoices
             MsgBox("Documents têm de ser da mesma série (3 primeiros characters)", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
-        ' The copies field must hold a number from 1 to 4. Non-numeric text makes CDbl throw.
-        If CDbl(sCopys.Text) < 1 Or CDbl(sCopys.Text) > 4 Then
+        ' The copies field must hold a number from 1 to 4. Non-numeric text gets the same message.
+        If Not IsNumeric(sCopys.Text) OrElse CDbl(sCopys.Text) < 1 OrElse CDbl(sCopys.Text) > 4 Then
             MsgBox("Cópias tem de ser entre 1 e 4", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
@@ -311,9 +311,10 @@ Public Class PCF129_Imprime_Serie_Invoices
             Exit Sub
         End If
 
-        Dim x1 As New CRPrint
+        Dim x1 As CRPrint
         x1 = New CRPrint
         x1.ShowDialog()
+        x1.Dispose()
 
     End Sub
 
@@ -367,6 +368,7 @@ Public Class PCF129_Imprime_Serie_Invoices
 
     Private Sub sInicio_TextChanged1(ByVal sender As Object, ByVal e As System.EventArgs) Handles sInicio.TextChanged
         If mLoading = True Then Exit Sub
+        If Not IsDate(sInicio.Text) Then Exit Sub
         xLoadGrid()
     End Sub
 
@@ -383,6 +385,7 @@ Public Class PCF129_Imprime_Serie_Invoices
     End Sub
 
     Private Sub NicePanel1_DragOver(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles NicePanel1.DragOver
+        If Grid1.ActiveRow Is Nothing Then Exit Sub
         e.Effect = DragDropEffects.Copy
         Dim w_Row As Object = Grid1.ActiveRow.Index
         Dim RecNo As Object = Grid1.Rows(w_Row).Cells("Recno").Text
