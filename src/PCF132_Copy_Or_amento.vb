@@ -75,6 +75,7 @@ Public Class PCF132_Copy_Orçamento
         Dim xXTemp
         Dim xVAL, xPedeDt
         XUSE(fPCFORC, "SHARE")
+        Try
         sx_SetOrder(sx_TagArea("PCFORC1"))
         sx_Seek(mNumber)
         xVAL = (sx_GetDouble("K_VALID"))
@@ -94,13 +95,15 @@ Public Class PCF132_Copy_Orçamento
         Me.sPedeDt.Text = xPedeDt
         Me.sValidade.Text = xVAL
         ' Expiry is the requested date plus the validity in days, e.g. a request on the 1st with
-        ' 30 days gives the 31st. CDate throws if K_PEDE_DT is empty or not a date.
-        Me.sExpDt.Text = DateAdd(DateInterval.Day, xVAL, CDate(xPedeDt))
+        ' 30 days gives the 31st. The expiry is left empty if K_PEDE_DT is empty or not a date.
+        If IsDate(xPedeDt) Then Me.sExpDt.Text = DateAdd(DateInterval.Day, xVAL, CDate(xPedeDt)) Else Me.sExpDt.Text = ""
         Me.sTot.Text = Format(sx_GetDouble("K_TOTLIQ"), "##,###,##0.00 € ")
         ' The three remark fields are trimmed and joined with no separator, so words at the joins
         ' run together.
         Me.sObs.Text = Trim(sx_GetString("K_COMM_1")) & Trim(sx_GetString("K_COMM_2")) & Trim(sx_GetString("K_COMM_3"))
+        Finally
         sx_Close()
+        End Try
 
         ' Every field is locked again after each load so the panel stays read-only.
         Me.sStatus.Locked = True
