@@ -11,7 +11,7 @@ Partial Public Class PCF180_Lista
         Dim i As Object
         Dim m As Object
         Dim xHash, xHashStr As Object
-        If mGridActive Then
+        If mGridActive And Grid1.Row >= Grid1.Rows.Fixed Then
             ' The last grid column must hold the record number of the header in the FCT file,
             ' because sx_Go below positions on it.
             mPointer1 = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
@@ -139,6 +139,8 @@ Partial Public Class PCF180_Lista
             oReport.RecordSelectionFormula = xWhere
             ' Prints one collated copy of pages 1 to 999.
             oReport.PrintToPrinter(1, True, 1, 999)
+            oReport.Close()
+            oReport.Dispose()
 
         ElseIf mFunction = "Modify" Then
             Dim frmp As PCF183_Modify_NonEssential = New PCF183_Modify_NonEssential
