@@ -73,11 +73,13 @@ Partial Public Class PCF180_Lista
         If (e.KeyChar = "G" Or e.KeyChar = "g") And mAutorizaRentabilidades = "S" Then
             Dim lwFrm As New PCFGRA_182_Total_Invoices
             lwFrm.ShowDialog()
+            lwFrm.Dispose()
         End If
 
         If (e.KeyChar = "T" Or e.KeyChar = "t") And mAutorizaRentabilidades = "S" Then
             Dim lwFrm As New PCFGRA_181_Total_Sales
             lwFrm.ShowDialog()
+            lwFrm.Dispose()
         End If
 
         If (e.KeyChar = "P" Or e.KeyChar = "p") And mAutorizaRentabilidades = "S" Then
@@ -134,11 +136,13 @@ Partial Public Class PCF180_Lista
         If e.Tool.Key = "Totals" Then
             Dim lwFrm As New PCFGRA_182_Total_Invoices
             lwFrm.ShowDialog()
+            lwFrm.Dispose()
             Exit Sub
         End If
         If e.Tool.Key = "Sales" Then
             Dim lwFrm As New PCFGRA_181_Total_Sales
             lwFrm.ShowDialog()
+            lwFrm.Dispose()
             Exit Sub
         End If
 
