@@ -19,6 +19,8 @@ Partial Public Class PCF220_ListItens
 #End Region
 
 
+    Private mVatRowsAdded As Boolean
+
     Private Sub Get_PcfMov_Items()
 
         'uses fPCFENT
@@ -99,9 +101,10 @@ Partial Public Class PCF220_ListItens
 
         ' The four rates of the chosen country go into combo rows 0 to 3 in the order of nt.
         For i = 0 To 3
-            sTaxaIva.AddRow()
+            If Not mVatRowsAdded Then sTaxaIva.AddRow()
             sTaxaIva.ItemText(i, 0) = nt(i)
         Next
+        mVatRowsAdded = True
 
         '+++++++++++++++++++++++++++++++++++++++++++++++++++++++
 
@@ -145,11 +148,11 @@ Partial Public Class PCF220_ListItens
 
             mDescStr = ""
             ' Non-zero discounts are joined with "+". Example: 10 and 5 give "10.0+5.0". A zero
-            ' first discount with a second of 5 gives "+5.0".
+            ' first discount with a second of 5 gives "5.0".
             If mDesct <> 0 Then mDescStr = Trim(Format(mDesct, "#0.0"))
-            If mDesct2 <> 0 Then mDescStr = mDescStr & "+" & Trim(Format(mDesct2, "#0.0"))
-            If mDesct3 <> 0 Then mDescStr = mDescStr & "+" & Trim(Format(mDesct3, "#0.0"))
-            If mDesct4 <> 0 Then mDescStr = mDescStr & "+" & Trim(Format(mDesct4, "#0.0"))
+            If mDesct2 <> 0 Then mDescStr = mDescStr & IIf(mDescStr = "", "", "+") & Trim(Format(mDesct2, "#0.0"))
+            If mDesct3 <> 0 Then mDescStr = mDescStr & IIf(mDescStr = "", "", "+") & Trim(Format(mDesct3, "#0.0"))
+            If mDesct4 <> 0 Then mDescStr = mDescStr & IIf(mDescStr = "", "", "+") & Trim(Format(mDesct4, "#0.0"))
 
             ' The leading tab leaves the first grid column empty, so the line number starts in
             ' column 1.
@@ -297,7 +300,7 @@ Partial Public Class PCF220_ListItens
         sx_Go(mPointer1)
         sx_Skip(-1)
 
-        If sx_Eof() <> 0 Then
+        If sx_Bof() <> 0 Then
             MsgBox("Beginning of File", MsgBoxStyle.Information)
             sx_Close()
             Exit Sub
@@ -336,7 +339,7 @@ Partial Public Class PCF220_ListItens
     Function xDecideWhatToDo()
         ' this function uses fPCFMOV mMovRec (current pos 1stqt mNumber)
 
-        If mGridActive = False Then Exit Function
+        If mGridActive = False Or Grid1.Row < Grid1.Rows.Fixed Then Exit Function
 
         ' This is the PCFMOV record number of the selected row, taken from the last grid column.
         mMovRec = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
