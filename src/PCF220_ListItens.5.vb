@@ -144,7 +144,7 @@ Partial Public Class PCF220_ListItens
 
             ' Suppliers outside Portugal get zero VAT with type "+", whatever rate the product or
             ' order line had.
-            If mForCountry <> "PORTUGAL" Then
+            If Trim(mForCountry) <> "PORTUGAL" Then
                 mTaxaIva = 0
                 mIvaTp = "+"
             End If
@@ -243,8 +243,8 @@ Partial Public Class PCF220_ListItens
             Dim mLocationCode As String
             mLocationCode = mArmazemDefeito
 
-            ' Stock is updated with a quantity of 1, not the quantity written to the line.
-            mQuant = 1
+            ' Stock is updated with the quantity written to the line.
+            mQuant = mPending
 
             ' Only stock-updating documents with a product code move stock.
             If mStockTp = "S" And Trim(mProduct) <> "" Then
