@@ -38,7 +38,6 @@ Partial Public Class PCF220_ListItens
         mDesct3 = sx_GetDouble("A_DESCT3")
         mDesct4 = sx_GetDouble("A_DESCT4")
 
-        Dim mIvaTp
         mIvaTp = sx_GetString("A_IVA_TP")
         mTaxaIva = sx_GetDouble("A_IVA")
         mMoeda = sx_GetString("A_MOEDA")
@@ -142,7 +141,7 @@ Partial Public Class PCF220_ListItens
         sLiqComDesc.Text = Format(mLiq, "###,##0.00")
 
         If mMoeda = "GBP" Then
-            Hdr1.Text = "Euros"
+            Hdr1.Text = mMoeda
         Else
             Hdr1.Text = mMoeda
             Hdr2.Text = "Euros"
