@@ -1,7 +1,7 @@
 Public Class PCF224_Modify
     ''' <summary>
     ''' mIvaTp is assigned only in btnSave_Click. xGetItem declares a local of the same name, so
-    ''' btnCalc_Click passes whatever the last save left here.
+    ''' btnCalc_Click takes the tax-included code from the checkbox instead.
     ''' </summary>
     Dim mDocDt, xLoc, xLinha, mIvaTp As String
     Dim xQuant As Double
@@ -219,7 +219,7 @@ Public Class PCF224_Modify
     ''' Same display refresh as a save, but nothing is written to the table.
     ''' </summary>
     Private Sub btnCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalc.Click
-        xCalcItem(sQuant.Text, sUnitSemDesconto.Text, sDesct1.Text, sDesct2.Text, sDesct3.Text, sDesct4.Text, mIvaTp, sTaxaIva.EditText, mMoeda, mCambio)
+        xCalcItem(sQuant.Text, sUnitSemDesconto.Text, sDesct1.Text, sDesct2.Text, sDesct3.Text, sDesct4.Text, IIf(sIvaTp.Checked, "-", "+"), sTaxaIva.EditText, mMoeda, mCambio)
         sUnitSemDesconto.Text = mUnit
         sUnitComDesconto.Text = mUnitAfterDiscount
         'Tratar os valores do decimais...
@@ -341,7 +341,7 @@ Public Class PCF224_Modify
         sDesconto.Text = Format(mDesctAmt, "###,##0.00")
         sLiqComDesc.Text = Format(mLiq, "###,##0.00")
         If mMoeda = "GBP" Then
-            Hdr1.Text = "Euros"
+            Hdr1.Text = mMoeda
         Else
             Hdr1.Text = mMoeda
             Hdr2.Text = "Euros"
