@@ -292,7 +292,11 @@ Partial Public Class PCF280_Lista
                 mOutStr = mOutStr & sx_GetString("F_MOEDA") & vbTab
                 mOutStr = mOutStr & Format(sx_GetDouble("F_CAMBIO"), "#,##0.00000") & vbTab
                 ' Amount in the second currency: 1,000.00 at a rate of 2.00000 shows 500.00.
-                mOutStr = mOutStr & Format(sx_GetDouble("F_TOTLIQ") / sx_GetDouble("F_CAMBIO"), "###,###,##0.00") & vbTab
+                If sx_GetDouble("F_CAMBIO") <> 0 Then
+                    mOutStr = mOutStr & Format(sx_GetDouble("F_TOTLIQ") / sx_GetDouble("F_CAMBIO"), "###,###,##0.00") & vbTab
+                Else
+                    mOutStr = mOutStr & vbTab
+                End If
                 mOutStr = mOutStr & sx_GetString("F_STOCK_TP") & vbTab
                 mOutStr = mOutStr & sx_GetString("F_CLASS") & vbTab
                 mOutStr = mOutStr & sx_GetString("F_GUIA") & vbTab
@@ -318,7 +322,6 @@ Show_Exit:
 
         MsgBox("Sorry. This section is not implemented yet." & vbCrLf & "Options available are show on the following menu", MsgBoxStyle.Exclamation, mSystemName)
         Context280.Show(Me, New Point(300, 300))
-        mPointer = 0
         mLast = "280"
         mInvFilter = "All"
 
