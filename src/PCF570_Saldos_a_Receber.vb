@@ -84,7 +84,11 @@ Public Class PCF570_Saldos_a_Receber
         ' The typed name is padded or cut to 35 characters before the seek on PCFCLI2, the order
         ' the wide C_NAME list is filled from.
         sx_Seek(Mid(mCode & Space(35), 1, 35))
-        mCliCode = sx_GetString("C_CLIENT")
+        If sx_Eof() = 0 Then
+            mCliCode = sx_GetString("C_CLIENT")
+        Else
+            mCliCode = mCode
+        End If
         sx_Close()
         sCliCode.Text = mCliCode
         sCliCode.Refresh()
@@ -197,11 +201,12 @@ Public Class PCF570_Saldos_a_Receber
     End Sub
 
     ''' <summary>
-    ''' Escape disposes the form without setting lCancel.
+    ''' Escape sets lCancel and disposes the form.
     ''' </summary>
     Private Sub PCFL32S_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
 
         If e.KeyCode = Keys.Escape Then  ' esc
+            lCancel = True
             Me.Dispose()
         End If
 
@@ -374,7 +379,7 @@ Public Class PCF570_Saldos_a_Receber
                 Dim mDept As String = sx_GetString("F_DEPT")
                 Dim mClass As String = sx_GetString("F_CLASS")
                 mVend = sx_GetString("F_VEND")
-                Dim mReceived As Double = sx_GetDouble("F_RECVD")
+                Dim mReceived As Double = sx_GetDouble("F_RECVD") * sx_GetDouble("F_CAMBIO")
                 Dim mProforma As Double = sx_GetDouble("F_PROFORMA")
                 Dim mPayDays As Double = sx_GetDouble("F_DAYS_PP")
                 mMoeda = sx_GetDouble("F_MOEDA")
@@ -600,7 +605,7 @@ Public Class PCF570_Saldos_a_Receber
                     Dim mClass As String = sx_GetString("F_CLASS")
                     mVend = sx_GetString("F_VEND")
                     Dim mValue As Double = sx_GetDouble("F_TOTLIQ")
-                    Dim mReceived As Double = sx_GetDouble("F_RECVD")
+                    Dim mReceived As Double = sx_GetDouble("F_RECVD") * sx_GetDouble("F_CAMBIO")
                     Dim mProforma As Double = sx_GetDouble("F_PROFORMA")
                     Dim mPayDays As Double = sx_GetDouble("F_DAYS_PP")
                     mMoeda = sx_GetDouble("F_MOEDA")
@@ -829,6 +834,7 @@ Public Class PCF570_Saldos_a_Receber
 
         UltraProgressBar1.Value = UltraProgressBar1.Maximum
         UltraProgressBar1.Refresh()
+        Return True
 
     End Function
 
@@ -836,8 +842,11 @@ Public Class PCF570_Saldos_a_Receber
 
         Me.Cursor = Cursors.WaitCursor
 
-        ' This only narrows the boxes. A name left in a wide box is turned back into a code by the
-        ' Enter and GotFocus handlers, not here.
+        ' A name left in the wide client box is turned back into a code here; the salesperson box
+        ' is resolved by the GotFocus handler. Then both boxes are narrowed.
+        If sCliCode.Width = mWid2 Then
+            xPosCli()
+        End If
         sCliCode.Width = mWid1
         sVendCode.Width = mWid1
 
@@ -859,7 +868,10 @@ Public Class PCF570_Saldos_a_Receber
         w_file = mTempFolder + "T0000570"
         xCriaTempFile(w_file)
 
-        xExtraiDados()
+        If xExtraiDados() Is Nothing Then
+            If Not Me.IsDisposed Then Me.Cursor = Cursors.Default
+            Exit Sub
+        End If
 
         ' Index 0 (Standard List) prints CR_PCF570.rpt, and index 1 (By Period, the Load default)
         ' prints CR_PCF571.rpt.
@@ -954,7 +966,6 @@ Public Class PCF570_Saldos_a_Receber
                     mLate = 0
                 End If
                 'De acordo com os criterios selecionados no painel sim ou nao
-                lAkzeptieren = True
                 If sSoAtrazadas.Checked = True And mLate = 0 Then
                     lAkzeptieren = False
                 End If
@@ -1035,6 +1046,11 @@ Public Class PCF570_Saldos_a_Receber
             If xx_GetDateString("R_VENC_DT") <= Today Then
                 lAkzeptieren = False
             End If
+            If sCliCode.Text <> "" Then
+                If sx_GetString("R_CLIENT") <> Mid(sCliCode.Text, 1, 8) Then
+                    lAkzeptieren = False
+                End If
+            End If
             If lAkzeptieren = True Then
                 Dim mClient As String = sx_GetString("R_CLIENT")
                 Dim mName As String = sx_GetString("R_NAME")
@@ -1055,9 +1071,13 @@ Public Class PCF570_Saldos_a_Receber
                 sx_PutString("NUMBER", mNumber)
                 sx_PutDateString("DATE", mSchedDt)
                 sx_PutDateString("SCHED_DT", mSchedDt)
-                ' Here MONTH is characters 4-5 of the culture's short date text (the month under
-                ' dd/MM/yyyy), not the yyyy/MM form used for invoice rows.
-                Dim mMonth As String = Mid(CDate(mSchedDt), 4, 2)
+                ' Here MONTH uses the same yyyy/MM form as invoice rows.
+                Dim mMonth As String
+                If mSchedDt.Month < 10 Then
+                    mMonth = mSchedDt.Year & "/0" & mSchedDt.Month
+                Else
+                    mMonth = mSchedDt.Year & "/" & mSchedDt.Month
+                End If
                 sx_PutString("MONTH", mMonth)
                 sx_PutString("SCHED_MTH", mMonth)
                 sx_PutDouble("PAY_DAYS", 0)
@@ -1093,6 +1113,7 @@ Public Class PCF570_Saldos_a_Receber
         ElseIf sPrazo.CheckedIndex = 1 Then
             TrackBar1.Visible = True
             TrackBar1.Value = 60
+            mDays = 60
 
         End If
         Label3.Refresh()
