@@ -258,7 +258,7 @@ Partial Public Class PCF580_Lista
         End Select
         Dim recStr
         If mRecFilter = "All" Then : recStr = ""
-        ElseIf mRecFilter = "Rec" Then : recStr = "R_TYPE = 'R'"
+        ElseIf mRecFilter = "Che" Then : recStr = "R_TYPE = 'R'"
         ElseIf mRecFilter = "Let" Then : recStr = "R_TYPE = 'L'"
         ElseIf mRecFilter = "Pre" Then : recStr = "R_TYPE = 'P'"
         ElseIf mRecFilter = "Cre" Then : recStr = "R_TYPE = 'C'"
@@ -301,7 +301,7 @@ Partial Public Class PCF580_Lista
         End Select
         Dim recStr
         If mRecFilter = "All" Then : recStr = ""
-        ElseIf mRecFilter = "Rec" Then : recStr = "R_TYPE = 'R'"
+        ElseIf mRecFilter = "Che" Then : recStr = "R_TYPE = 'R'"
         ElseIf mRecFilter = "Let" Then : recStr = "R_TYPE = 'L'"
         ElseIf mRecFilter = "Pre" Then : recStr = "R_TYPE = 'P'"
         ElseIf mRecFilter = "Cre" Then : recStr = "R_TYPE = 'C'"
