@@ -340,7 +340,7 @@ Partial Public Class PCF580_Lista
 
         Dim mMustRefresh
 
-        If JalvoTro.mGridActive Then
+        If JalvoTro.mGridActive And Grid1.Row >= Grid1.Rows.Fixed Then
             ' The last grid column holds the receipt's record number, which is used below to
             ' position the receipts table on the selected row.
             JalvoTro.mPointer1 = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
@@ -350,6 +350,7 @@ Partial Public Class PCF580_Lista
             Grid1.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Never
             Grid1.Styles.Focus.BackColor = Color.LightGoldenrodYellow
             Grid1.ShowCursor = False
+            JalvoTro.mGridActive = False
             mMustRefresh = False
 
             XUse(fPCFREC, "SHARE")
