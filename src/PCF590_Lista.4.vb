@@ -9,7 +9,7 @@ Partial Public Class PCF590_Lista
     Private Function xDecideWhatToDo()
 
         ' Does nothing until a button has armed a function and set mGridActive.
-        If Not mGridActive Then
+        If Not mGridActive Or Grid1.Row < Grid1.Rows.Fixed Then
             Exit Function
         End If
 
@@ -80,12 +80,13 @@ Partial Public Class PCF590_Lista
 
             ' After the payment form closes, the temp file is recreated and refilled. The list is
             ' then shown from the top with no filter and in sequence 1.
+            Grid1.BackColor = System.Drawing.Color.LightCyan
+            mCRFilter = "All"
             xCriaFich()
             xExtraiDados()
 
             mPointer = 0
             mSeq = 1
-            mCRFilter = "All"
             Show_Data()
 
         ElseIf mFunction = "PedePag" Then
