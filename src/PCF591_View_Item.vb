@@ -66,9 +66,9 @@ Public Class PCF591_View_Item
         Else
             sTipo.Text = "???" & sx_GetString("TYPE")
         End If
-        ' Outstanding is the value converted at RATE minus RECVD as stored. For example, VALUE
-        ' 100, RATE 1.2 and RECVD 50 give 70.
-        w_outst = sx_GetDouble("VALUE") * sx_GetDouble("RATE") - sx_GetDouble("RECVD")
+        ' Outstanding is the value converted at RATE minus RECVD converted at RATE. For example, VALUE
+        ' 100, RATE 1.2 and RECVD 50 give 60.
+        w_outst = sx_GetDouble("VALUE") * sx_GetDouble("RATE") - sx_GetDouble("RECVD") * sx_GetDouble("RATE")
         sNumber.Text = sx_GetString("NUMBER")
         sCliCode.Text = sx_GetString("CLIENT")
         ' The current account button seeks this client code.
