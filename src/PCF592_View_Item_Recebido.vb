@@ -24,7 +24,13 @@ Public Class PCF592_View_Item_Recebido
         sx_Close()
         xLoadRecibo()
 
-        Select Case ""
+        Dim mType As String
+        XUSE(fPCFREC, "SHARE")
+        sx_Go(mPointer1)
+        mType = sx_GetString("R_TYPE")
+        sx_Close()
+
+        Select Case mType
             Case "R"
                 Label2.Text = "Cheque number"
                 sBankDep.Enabled = True
