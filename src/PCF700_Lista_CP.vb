@@ -308,7 +308,7 @@ Public Class PCF700_Lista_CP
     End Sub
 
     Private Sub CliControl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CliControl.Click
-        ' Switches between a narrow list sorted by client code and a wide list sorted by name. The
+        ' Switches between a narrow list sorted by supplier code and a wide list sorted by name. The
         ' width is tested again after the switch to pick the order.
         If sFornCode.Width = mWid1 Then
             sFornCode.Width = mWid2
@@ -319,19 +319,19 @@ Public Class PCF700_Lista_CP
             sDate.Focus()
         End If
         sFornCode.Items.Clear()
-        XUSE(fPCFCLI, "SHARE")
+        XUSE(fPCFFOR, "SHARE")
         If sFornCode.Width = mWid1 Then
-            sx_SetOrder(sx_TagArea("PCFCLI1"))
+            sx_SetOrder(sx_TagArea("PCFFOR1"))
             sx_GoTop()
             Do While sx_Eof() = 0
-                sFornCode.Items.Add(sx_GetString("C_CLIENT") & sx_GetString("C_NAME"))
+                sFornCode.Items.Add(sx_GetString("F_SUPPLIER") & sx_GetString("F_NAME"))
                 sx_Skip(1)
             Loop
         Else
-            sx_SetOrder(sx_TagArea("PCFCLI2"))
+            sx_SetOrder(sx_TagArea("PCFFOR2"))
             sx_GoTop()
             Do While sx_Eof() = 0
-                sFornCode.Items.Add(sx_GetString("C_NAME") & sx_GetString("C_CLIENT"))
+                sFornCode.Items.Add(sx_GetString("F_NAME") & sx_GetString("F_SUPPLIER"))
                 sx_Skip(1)
             Loop
         End If
@@ -365,8 +365,8 @@ Public Class PCF700_Lista_CP
                 mForName = Space(40)
             End If
         Else
-            ' A blank or unmatched search resets the code to 8 spaces and the name to 40.
-            w_name = Space(8)
+            ' A blank search clears the code and resets the name to 40 spaces; an unmatched one uses 8 spaces for the code.
+            w_name = ""
             mForName = Space(40)
         End If
         sFornCode.Text = w_name
