@@ -290,8 +290,6 @@ Partial Public Class PCF770_Lista
                "Options available are show on the following menu", MsgBoxStyle.Exclamation, mSystemName)
 
         Context770.Show(Me, New Point(300, 300))
-        ' Cleared so the next call computes its starting record again.
-        mPointer = 0
         mLast = "770"
         mInvFilter = "All"
         m_next_prg = "PCF180"
