@@ -156,6 +156,7 @@ Partial Public Class PCF770_Lista
             ' the screen.
             Dim oForm As PCF710_Registo_de_Pagamento = New PCF710_Registo_de_Pagamento
             oForm.ShowDialog()
+            oForm.Dispose()
             Show_Data()
         ElseIf e.KeyChar = "A" Or e.KeyChar = "a" Then
             Dim xObject As PCF720_Add_Item = New PCF720_Add_Item
@@ -225,7 +226,7 @@ Partial Public Class PCF770_Lista
     ''' </summary>
     Private Function xDecideWhatToDo()
 
-        If mGridActive = True Then
+        If mGridActive = True And Grid1.Row >= Grid1.Rows.Fixed Then
             ' The last grid column holds the record number used by sx_Go below, and column 1 holds
             ' the account type.
             mPointer1 = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
@@ -282,6 +283,7 @@ Partial Public Class PCF770_Lista
                     Dim xObject As ElteVan.PCFFOR_Conta_Corrente = New ElteVan.PCFFOR_Conta_Corrente
                     xObject.ShowDialog()
                 Else
+                    sx_Close()
                     MsgBox("Erro: não encontra fornecedor " & xCodigo, MsgBoxStyle.Critical)
                     Exit Function
                 End If
