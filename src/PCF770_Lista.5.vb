@@ -109,6 +109,7 @@ Partial Public Class PCF770_Lista
         ' ShowDialog blocks until the registration form closes, so Show_Data runs afterwards and
         ' the list reflects new payments.
         TmpForm.ShowDialog()
+        TmpForm.Dispose()
         Show_Data()
     End Sub
 
