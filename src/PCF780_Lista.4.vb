@@ -9,7 +9,7 @@ Partial Public Class PCF780_Lista
     ''' </summary>
     Private Function xDecideWhatToDo()
 
-        If mGridActive = True Then
+        If mGridActive = True And Grid1.Row >= Grid1.Rows.Fixed Then
 
 
             ' The last grid column holds the record number of the payment, which sx_Go uses below
@@ -107,10 +107,10 @@ Partial Public Class PCF780_Lista
                 ' One row is written, so the report prints a single payment.
                 sx_AppendBlank()
                 sx_PutString("TIPO", mType)
-                sx_PutString("ACCOUNT", xConta)
+                sx_PutString("CONTA", xConta)
                 sx_PutDateString("ENTRY_DT", xEntry)
                 sx_PutString("DOCUM", xDocum)
-                sx_PutString("BANK", mBank)
+                sx_PutString("BANCO", mBank)
                 sx_PutString("BANKNM", xNameB)
                 sx_PutString("REF", xRef)
                 sx_PutString("EXTENSO", mExtenso)
@@ -122,7 +122,7 @@ Partial Public Class PCF780_Lista
                 sx_PutString("CITY", xCity)
                 sx_PutString("POSTAL", xPost)
                 sx_PutString("PTL_NM", xPTNM)
-                sx_PutString("COUNTRY", xPais)
+                sx_PutString("PAIS", xPais)
                 ' The row is committed before the file is closed and the report is opened.
                 sx_Commit()
 
@@ -195,6 +195,7 @@ Partial Public Class PCF780_Lista
                 ' After the seek, Eof means no supplier has this account.
                 If sx_Eof() Then
                     MsgBox("Erro: não encontra fornecedor " & xConta, MsgBoxStyle.Critical)
+                    sx_Close()
                     Exit Function
                 End If
                 ' The supplier's record number is handed to the account statement form.
