@@ -123,7 +123,7 @@ Partial Public Class PCFCLI
         If mFRec <> "" Then
             sx_Query(mFRec)
             sx_GoTop()
-            mPointerP1 = sx_RecNo()
+            If mPointerP1 = 0 Then mPointerP1 = sx_RecNo()
         End If
 
         TotRec = sx_RecCount()

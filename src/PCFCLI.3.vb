@@ -38,6 +38,7 @@ Partial Public Class PCFCLI
             ' find this area still open.
             Apollo.ApolloAPI.sx_Close()
 
+            RobotNet.mPointerP1 = 0
             Show_Data()
 
             Return True

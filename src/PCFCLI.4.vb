@@ -109,6 +109,7 @@ Partial Public Class PCFCLI
         ' 'O''Neil'. Only the first character of C_TYPE is compared. This replaces mFilter
         ' entirely, so a status filter chosen earlier is dropped.
         mFilter = "SUBSTR(C_TYPE, 1, 1) = '" + Replace(Trim(sType.EditText), "'", "''") + "'"
+        mPointerP1 = 0
         Call Show_Data()
     End Sub
 
@@ -117,6 +118,7 @@ Partial Public Class PCFCLI
         ' test keeps the reload to the newly checked button.
         If rbActivos.Checked = True Then
             mFilter = "(C_STATUS = 'A')"
+            mPointerP1 = 0
             Call Show_Data()
         End If
     End Sub
@@ -132,6 +134,7 @@ Partial Public Class PCFCLI
     Private Sub rbCongelados_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbCongelados.CheckedChanged
         If rbCongelados.Checked = True Then
             mFilter = "(C_STATUS = 'X')"
+            mPointerP1 = 0
             Call Show_Data()
         End If
     End Sub
