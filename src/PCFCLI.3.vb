@@ -54,7 +54,7 @@ Partial Public Class PCFCLI
 	Private Function xDecideWhatToDo() As Object
 		'UPGRADE_WARNING: Couldn't resolve default property of object RobotNet.mPointerP2. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 		'UPGRADE_WARNING: Couldn't resolve default property of object Grid2.GetData(). Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
-		If RobotNet.mGridActive = True Then
+		If RobotNet.mGridActive = True And Grid2.Row >= Grid2.Rows.Fixed Then
 			
 			' The last grid column holds the record number. The Memorize branch passes it to
 			' sx_Go, and Print and Generic pass it to xLoadClientData.
@@ -133,11 +133,12 @@ Partial Public Class PCFCLI
 				Dim f As New PCF282_Print_Cli_Instructions
 				f.ShowDialog()
 			ElseIf RobotNet.mFunction = "Sales" Then 
-				' mFunction is overwritten with "Cli" before the form opens. It stays "Cli"
-				' afterwards, so the next double-click falls through to the final Else.
+				' mFunction is overwritten with "Cli" before the form opens. It is set back to
+				' "Sales" afterwards, so the next double-click shows the totals again.
 				RobotNet.mFunction = "Cli"
 				Dim f As New PCFGRA_162_Totais_de_Sales
 				f.ShowDialog()
+				RobotNet.mFunction = "Sales"
 			ElseIf RobotNet.mFunction = "Docs" Then 
 				RobotNet.mCallFrom = "C"
 				Dim f As New PCFSYS_List_Documents
@@ -406,7 +407,7 @@ Partial Public Class PCFCLI
         Grid2.FocusRect = FocusRectEnum.Solid
         Grid2.Styles.Focus.BackColor = System.Drawing.Color.DarkSeaGreen
 
-        RobotNet.mFunction = "Memos"
+        RobotNet.mFunction = "Memorize"
 		RobotNet.mGridActive = True
 	End Sub
 
