@@ -85,6 +85,7 @@ Partial Public Class PCFCLI
                 Dim Form As PCFGRA_162_Totais_de_Sales
                 Form = New PCFGRA_162_Totais_de_Sales
                 Call Form.ShowDialog()
+                Form.Dispose()
             Case "CRM"
                 Grid2.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Always
                 Grid2.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.Solid
@@ -163,18 +164,22 @@ Partial Public Class PCFCLI
                 Dim Form As PCFCLI_New
                 Form = New PCFCLI_New
                 Call Form.ShowDialog()
+                Form.Dispose()
             Case "List of Clientes"
                 Dim Form As PCFCLI_Imprime
                 Form = New PCFCLI_Imprime
                 Call Form.ShowDialog()
+                Form.Dispose()
             Case "List of Contacts"
                 Dim Form As PCFMAP_CLI_Imprime_Contacts
                 Form = New PCFMAP_CLI_Imprime_Contacts
                 Call Form.ShowDialog()
+                Form.Dispose()
             Case "Controlo Financeiro"
                 Dim Form As PCFMAP_CLI_Print_Financeiro
                 Form = New PCFMAP_CLI_Print_Financeiro
                 Call Form.ShowDialog()
+                Form.Dispose()
             Case "Client Data"
                 Grid2.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Always
                 Grid2.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.Solid
@@ -187,6 +192,7 @@ Partial Public Class PCFCLI
                 Dim Form As PCFCLI_Labels
                 Form = New PCFCLI_Labels
                 Call Form.ShowDialog()
+                Form.Dispose()
             Case "Address Label"
                 Grid2.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Always
                 Grid2.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.Solid
