@@ -347,6 +347,7 @@ Public Class PCFCLI_CRM_Add_Campaign
         sTypeCli.MaxVisible = nTot
         sx_GoTop()
         j = 0
+        sTypeCli.Clear()
         Do While sx_Eof() = 0
             sTypeCli.AddRow()
             sTypeCli.ItemText(j, 0) = sx_GetString("T_CODE")
@@ -367,6 +368,7 @@ Public Class PCFCLI_CRM_Add_Campaign
         sRegion.MaxVisible = nTot
         sx_GoTop()
         j = 0
+        sRegion.Clear()
         Do While sx_Eof() = 0
             sRegion.AddRow()
             sRegion.ItemText(j, 0) = sx_GetString("R_CODE")
@@ -584,11 +586,11 @@ Public Class PCFCLI_CRM_Add_Campaign
             sx_PutDouble("C_ITEMS", ItNum)
             sx_Commit()
             sx_Close()
-            'Store next activity number
+            'Store last used activity number
             XUSE(fPCFCNF, "RW")
             sx_GoTop()
             sx_Rlock(1)
-            sx_PutString("R_ACTIVNUM", ANumPref & Mid(100001 + ANumSuf, 2, 5))
+            sx_PutString("R_ACTIVNUM", ANumPref & Mid(100000 + ANumSuf, 2, 5))
             sx_Commit()
             sx_Close()
             Show_Clientes()
