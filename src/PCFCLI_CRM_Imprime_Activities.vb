@@ -301,6 +301,9 @@ Public Class PCFCLI_CRM_Imprime_Activities
             If w_data < sFrom.Text Or w_data > sTo.Text Then
                 w_ok = False
             End If
+            If w_select = "S" And (w_followdt < sFromFollow.Text Or w_followdt > sToFollow.Text) Then
+                w_ok = False
+            End If
 
             If w_ok = True Then
                 '
@@ -350,6 +353,8 @@ Public Class PCFCLI_CRM_Imprime_Activities
                 sx_PutString("ASSUNTO", w_assunto)
                 sx_PutDateString("FOLLOW", w_followdt)
                 sx_PutString("STATUS", mStatus)
+                sx_PutString("CAMPANHA", w_camp)
+                sx_PutString("CAMP_NM", w_camp_nm)
                 sx_PutString("OPER", w_oper)
             End If
             ' The activity file must be current again before the skip, or the temporary file would
