@@ -333,8 +333,8 @@ Public Class PCFCLI_Encomendas
         sDocDt.Text = xx_GetDateString("I_DOC_DT")
         sEncDt.Text = xx_GetDateString("I_DATE")
         sPrevDt.Text = xx_GetDateString("I_PREVISTA")
-        Dim mEnt = Format(sx_GetDouble("I_Delivered"), "###,###,##0")
-        sDelivered.Text = mEnt
+        Dim mEnt = sx_GetDouble("I_Delivered")
+        sDelivered.Text = Format(mEnt, "###,###,##0")
         Dim mFalt = mQuant - mEnt
         sMissing.Text = Format(mFalt, "###,###,##0")
         sLiq.Text = Format(mLiq, "###,###,##0.00")
@@ -359,6 +359,7 @@ Public Class PCFCLI_Encomendas
         sUn.Text = ""
         sPack.Text = ""
         sUnit.Text = 0
+        sUnit2.Text = 0
         sKm.Checked = False
         sDesct1.Text = 0
         sDesct2.Text = 0
@@ -606,6 +607,7 @@ Public Class PCFCLI_Encomendas
             mfalta = mQuant - mEntreg
             mUnit = sx_GetDouble("I_UNIT")
             mTaxaIva = sx_GetInteger("I_IVA")
+            mIvaTp = sx_GetString("I_IVA_TP")
             mDesct1 = sx_GetDouble("I_DESCT")
             mDesct2 = sx_GetDouble("I_DESCT2")
             mDesct3 = sx_GetDouble("I_DESCT3")
