@@ -160,7 +160,7 @@ Partial Public Class PCFCLI_Ficha
             Call sx_PutString("C_DPT", sDept.EditText) : Call sx_PutString("C_GRUPO", sGrupo.Text)
             Call sx_PutString("C_VEND", sVend.EditText) : Call sx_PutInteger("C_DAYS_PP", sPrazo.Text)
             Call sx_PutDouble("C_PLAFOND", sPlafond.Text) : Call sx_PutDouble("C_PLAF_INT", sPlafInt.Text)
-            Call sx_PutString("C_WARN", sObs.Text)
+            Call sx_PutString("C_WARN", sObs.Text) : Call sx_PutString("C_DEPT", sFunction1.Text)
             Call sx_PutString("C_CONTACT1", sNome2.Text) : Call sx_PutString("C_EMAIL1", sEmail2.Text)
             Call sx_PutString("C_DEPT1", sFunction2.Text) : Call sx_PutString("C_TEL1", sPhone2.Text)
             Call sx_PutString("C_TELMOV1", sMobile2.Text)
