@@ -140,9 +140,8 @@ Partial Public Class PCFCLI_Labels
             End If
             '
             If w_ok = True Then
-                ' This counts every client that passes the filters, including those skipped below
-                ' for a blank address, so the message can show more than the rows written.
-                I = I + 1
+                ' The count is taken below, only for clients that get a label row, so the message
+                ' matches the rows written.
                 zCliCode = sx_GetString("C_CLIENT")
                 zCliName = sx_GetString("C_NAME")
                 w_addr1 = sx_GetString("C_ADDR_1")
@@ -154,6 +153,7 @@ Partial Public Class PCFCLI_Labels
                 ' Only clients with a non-blank first address line get a label row.
                 If Len(Trim(w_addr1)) > 0 Then
                     sx_Select(w_Select1)
+                    I = I + 1
                     sx_AppendBlank()
                     sx_PutString("CODE", zCliCode)
                     sx_PutString("NOME", zCliName)
@@ -205,9 +205,10 @@ Partial Public Class PCFCLI_Labels
             Exit Sub
         End If
 
-        Dim w_Open As New CRPrint
+        Dim w_Open As CRPrint
         w_Open = New CRPrint
         w_Open.ShowDialog()
+        w_Open.Dispose()
         Me.Dispose()
     End Sub
 
