@@ -20,9 +20,10 @@ Public Class PCFF24_AddItem
     ''' </summary>
     Dim mPmc As Double
     Dim mIvaTp As String
+    Dim mEncNum As String
 
     Private Sub PCFF24_AddItem_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim mPrazoLocal, mPrazo, z, mControl, mAutoriza, mTaxa, mEncNum As Object
+        Dim mPrazoLocal, mPrazo, z, mControl, mAutoriza, mTaxa As Object
 
         xSetTooltips()
 
@@ -370,7 +371,7 @@ Public Class PCFF24_AddItem
             sUnitCom.Text = Format(mUnitAfterDiscount, "##,###,##0.00")
         End If
         ' CDate raises an error if sPrevista does not hold a date. I_PREVISTA is written from
-        ' mPrevDt, not from this field.
+        ' this field.
         mDataPrev = CDate(sPrevista.Text)
         ' Whole days between the header order date and the header expected date. An order on the
         ' 10th that is expected on the 25th gives 15.
@@ -462,7 +463,7 @@ Public Class PCFF24_AddItem
         sx_PutString("I_IVA_TP", mIvaTp)
         sx_PutDateString("I_DATE", mEncDt)
         sx_PutInteger("I_PRAZO", mPrazo)
-        sx_PutDateString("I_PREVISTA", mPrevDt)
+        sx_PutDateString("I_PREVISTA", mDataPrev)
         sx_PutDouble("I_CUSTO", sCusto.Text)
         sx_PutString("I_REMARKS", sNotes.Text)
         sx_PutDouble("I_Delivered", 0)
@@ -471,7 +472,7 @@ Public Class PCFF24_AddItem
         sx_PutDouble("I_CAMBIO", mCambio)
         sx_PutString("I_TAXA", "C")
         sx_PutInteger("I_ROUND", Val(mDec))
-        sx_PutString("I_ENCNUM", z)
+        sx_PutString("I_ENCNUM", mEncNum)
         sx_PutString("I_FLAG", "C")
         sx_PutString("I_STATUS", "A")
         ' Writes mLinha as computed at load. Edits made in sLinha are not read here.
@@ -676,6 +677,7 @@ Public Class PCFF24_AddItem
                 sTaxaIva.EditText = mTaxaIva
                 ' Gross value, quantity times price level 1, before discounts.
                 mLiq = sQuant.Text * mUnit
+                xCalcItem(sQuant.Text, sUnit.Text, sDesct1.Text, sDesct2.Text, sDesct3.Text, sDesct4.Text, mIvaTp, sTaxaIva.EditText, mMoeda, mCambio)
 
                 If mDec = 5 Then
                     sUnitCom.Text = Format(mUnitAfterDiscount, "###,##0.00000")
@@ -718,6 +720,11 @@ Public Class PCFF24_AddItem
 
         XUSE(fPCFPRO, "SHARE")
         sx_Go(Y)
+        If sx_GetString("P_STATUS") = "X" Then
+            sx_Close()
+            MsgBox("Produto na situação X - Não pode ser usado")
+            Exit Sub
+        End If
         mProduct = sx_GetString("P_PRODUCT")
         Dim mProductName As String = sx_GetString("P_NAME")
         mPmc = sx_GetDouble("P_EPMC")
