@@ -175,7 +175,7 @@ Public Class PCFFOR
     Private Sub Page_Down()
         Me.Cursor = Cursors.WaitCursor
         XUSE(fPCFFOR, "SHARE")
-        Select Case mSeq
+        Select Case mSeqP
             Case 1
                 sx_SetOrder(sx_TagArea("PCFFOR1"))
             Case 2
@@ -210,7 +210,7 @@ Public Class PCFFOR
     Private Sub Page_Up()
         Me.Cursor = Cursors.WaitCursor
         XUSE(fPCFFOR, "SHARE")
-        Select Case mSeq
+        Select Case mSeqP
             Case 1
                 sx_SetOrder(sx_TagArea("PCFFOR1"))
             Case 2
@@ -391,7 +391,7 @@ Public Class PCFFOR
     ''' goes into mPointerP2, and the grid is disarmed before any dialog opens.
     ''' </summary>
     Private Function xDecideWhatToDo()
-        If mGridActive = True Then
+        If mGridActive = True And Grid2.Row >= Grid2.Rows.Fixed Then
             mPointerP2 = Grid2.GetData(Grid2.Row, Grid2.Cols.Count - 1)
             Grid2.FocusRect = FocusRectEnum.None
             Grid2.HighLight = HighLightEnum.Never
@@ -502,6 +502,8 @@ Public Class PCFFOR
                 Tag = d4tag(db, "PCFFOR1")
             Case 2
                 Tag = d4tag(db, "PCFFOR2")
+            Case 3
+                Tag = d4tag(db, "PCFFOR3")
         End Select
         d4tagSelect(db, Tag)
         ' d4positionSet takes a fraction of the selected tag from 0.0 to 1.0. For example,
