@@ -596,6 +596,7 @@ Public Class PCFFOR_Encomendas
             Dim mFalta As Double = mQuant - mDelivered
             mUnit = ApolloAPI.sx_GetDouble("I_UNIT")
             mTaxaIva = ApolloAPI.sx_GetInteger("I_IVA")
+            mIvaTp = ApolloAPI.sx_GetString("I_IVA_TP")
             mDesct1 = ApolloAPI.sx_GetDouble("I_DESCT")
             mDesct2 = ApolloAPI.sx_GetDouble("I_DESCT2")
             mDesct3 = ApolloAPI.sx_GetDouble("I_DESCT3")
