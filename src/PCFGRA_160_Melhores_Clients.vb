@@ -199,11 +199,15 @@ Public Class PCFGRA_160_Melhores_Clients
         End If
         sx_GoBottom()
         For I As Object = 0 To 9
-            xClient(I) = sx_GetString("Client")
-            tClient(I) = sx_GetString("NOME")
-            xValor(I) = sx_GetDouble("VALOR")
-            xLucro(I) = sx_GetDouble("LUCRO")
-            sx_Skip(-1)
+            If sx_Bof() = 0 Then
+                xClient(I) = sx_GetString("Client")
+                tClient(I) = sx_GetString("NOME")
+                xValor(I) = sx_GetDouble("VALOR")
+                xLucro(I) = sx_GetDouble("LUCRO")
+                sx_Skip(-1)
+            Else
+                xClient(I) = "" : tClient(I) = "" : xValor(I) = 0 : xLucro(I) = 0
+            End If
         Next
         sx_Close()
     End Function
@@ -467,7 +471,7 @@ Public Class PCFGRA_160_Melhores_Clients
                 ' When the count reaches the bar maximum it wraps, so the bar starts over instead
                 ' of going past Maximum.
                 If rCountx >= UltraProgressBar1.Maximum Then
-                    rCount = mDivider : rCountx = 0
+                    If UltraProgressBar1.Maximum > 0 Then rCountx = rCountx Mod UltraProgressBar1.Maximum Else rCountx = 0
                 End If
 
                 UltraProgressBar1.Value = rCountx
