@@ -338,8 +338,8 @@ Partial Public Class PCFGRA_162_Totais_de_Sales
             mFunction = "Cli"
             XUSE(fPCFFCT, "SHARE")
 
-            ' The filter keeps only records whose F_TYPE is one of F, C or D.
-            sx_SetFilter("F_TYPE $ 'FCD'")
+            ' The filter keeps only records whose F_TYPE is one of F, C, D, $ or X.
+            sx_SetFilter("F_TYPE $ 'FCD$X'")
 
             sx_SetOrder(sx_TagArea("PCFFCT2"))
             sx_Seek(mCliCode)
