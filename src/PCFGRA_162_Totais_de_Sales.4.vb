@@ -80,7 +80,7 @@ Partial Public Class PCFGRA_162_Totais_de_Sales
             If sProject.Checked = True Then Chart1.Titles(2).Text = "Total Sales Last 3 Years (with Sales Projections)"
         Else
             If sProject.Checked = False Then Chart1.Titles(2).Text = "Sales Last 3 Years for Client " & Trim(mCliName)
-            If sProject.Checked = True Then Chart1.Titles(2).Text = "Sales Last 3 Years for Cient " & Trim(mCliName) & " (with Sales Projections)"
+            If sProject.Checked = True Then Chart1.Titles(2).Text = "Sales Last 3 Years for Client " & Trim(mCliName) & " (with Sales Projections)"
         End If
 
         If mLabels = True Then
@@ -324,16 +324,18 @@ Partial Public Class PCFGRA_162_Totais_de_Sales
         stringFormat.Alignment = StringAlignment.Center
         ' The title is drawn at a fixed point, and the chart is placed just below it at y = 200.
         ev.Graphics.DrawString(titleString, titleFont, Brushes.Blue, 200, 150)
+        titleFont.Dispose()
+        stringFormat.Dispose()
 
         Dim chartRect As New Rectangle(ev.MarginBounds.X, 200, _
         Chart1.Size.Width, Chart1.Size.Height)
 
 
         Dim xScaleCoef As Single = ((ev.MarginBounds.Width / 1.0F) / chartRect.Width)
-        Dim yScaleCoef As Single = ((ev.MarginBounds.Height / 1.0F) / chartRect.Height)
+        Dim yScaleCoef As Single = (((ev.MarginBounds.Bottom - 200) / 1.0F) / chartRect.Height)
 
         ' The smaller of the two ratios is used so the chart keeps its aspect ratio. For example,
-        ' an 800x600 chart with 1000x700 margins gives ratios of 1.25 and 1.167, so it prints at
+        ' an 800x600 chart with 1000x700 of room below y = 200 gives ratios of 1.25 and 1.167, so it prints at
         ' 933x700.
         chartRect.Width = chartRect.Width * Math.Min(xScaleCoef, yScaleCoef)
         chartRect.Height = chartRect.Height * Math.Min(xScaleCoef, yScaleCoef)
@@ -352,6 +354,7 @@ Partial Public Class PCFGRA_162_Totais_de_Sales
             ' The amounts are added only after the dialog closes.
             Dim mProject As New PCFUTL_Project
             mProject.ShowDialog()
+            mProject.Dispose()
 
             ' Only the newest year (Mes3, Tri3, Tot1(2)) takes the projection. That year is
             ' plotted last, under mAnoA, in mCor3.
