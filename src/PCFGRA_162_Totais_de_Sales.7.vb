@@ -98,10 +98,11 @@ Partial Public Class PCFGRA_162_Totais_de_Sales
         sx_SetOrder(sx_TagArea("PCFCLI2"))
         Dim xPCFCLI2 As Object
         xPCFCLI2 = Trim(mcode) : sx_Seek(xPCFCLI2)
-        If sx_Eof() Then MsgBox(xPCFCLI2 & " - Not found")
-        mCliCode = sx_GetString("C_CLIENT")
+        Dim mFound As Boolean = Not sx_Eof()
+        If Not mFound Then MsgBox(xPCFCLI2 & " - Not found")
+        If mFound Then mCliCode = sx_GetString("C_CLIENT")
         sx_Close()
-        sCliCode.Text = mCliCode
+        If mFound Then sCliCode.Text = mCliCode
         sCliCode.Refresh()
 
     End Function
