@@ -129,7 +129,8 @@ Public Class PCFGRA_182_Total_Invoices
         Dim sTipo As Object
         XUSE(fPCFVEN, "SHARE")
         ' The salesperson is found by exact name, and the box then gets that record's A_CODE.
-        sx_Locate("A_NAME = '" & xDescr & "'", 0, 0)
+        Dim mQuote As String = If(InStr(xDescr, "'") > 0, """", "'")
+        sx_Locate("A_NAME = " & mQuote & xDescr & mQuote, 0, 0)
         sTipo = sx_GetString("A_CODE")
         sx_Close()
         sVendCode.Text = sTipo
@@ -275,12 +276,12 @@ Public Class PCFGRA_182_Total_Invoices
         Dim xExp As String = "F_TYPE $ 'FCD$' .AND. F_STATUS $ 'BCX' .AND. " & _
                         "DTOS(F_INV_DT) >= '" & "20000101" & "'"
         ' The client and salesperson filters are added only when their box is non-empty. A record
-        ' passes when its trimmed code occurs inside the typed text.
+        ' passes when its trimmed code equals the typed text.
         If sCliCode.Text <> "" Then
-            xExp = xExp & ".AND. TRIM(F_CLIENT) $ '" & Trim(sCliCode.Text) & "'"
+            xExp = xExp & ".AND. TRIM(F_CLIENT) $ '" & Trim(sCliCode.Text) & "' .AND. '" & Trim(sCliCode.Text) & "' $ TRIM(F_CLIENT)"
         End If
         If sVendCode.Text <> "" Then
-            xExp = xExp & ".AND. TRIM(F_VEND) $ '" & Trim(sVendCode.Text) & "'"
+            xExp = xExp & ".AND. TRIM(F_VEND) $ '" & Trim(sVendCode.Text) & "' .AND. '" & Trim(sVendCode.Text) & "' $ TRIM(F_VEND)"
         End If
         sx_Query(xExp)
         sx_SetOrder(sx_TagArea("PCFFCT3"))
@@ -609,12 +610,12 @@ teste3:
 
                 ' Every point is repainted with its base colour before the hovered one is tinted,
                 ' so at most one point stays highlighted.
-                CType(Chart1.Series("Sales").Points(0), Dundas.Charting.WinControl.DataPointAttributes).Color = mCor0
-                CType(Chart1.Series("Sales").Points(1), Dundas.Charting.WinControl.DataPointAttributes).Color = mCor1
-                CType(Chart1.Series("Sales").Points(2), Dundas.Charting.WinControl.DataPointAttributes).Color = mCor2
-                CType(Chart1.Series("Profit").Points(0), Dundas.Charting.WinControl.DataPointAttributes).Color = mCor3
-                CType(Chart1.Series("Profit").Points(1), Dundas.Charting.WinControl.DataPointAttributes).Color = mCor4
-                CType(Chart1.Series("Profit").Points(2), Dundas.Charting.WinControl.DataPointAttributes).Color = mCor5
+                CType(Chart1.Series("Sales").Points(0), Dundas.Charting.WinControl.DataPointAttributes).Color = mCor1
+                CType(Chart1.Series("Sales").Points(1), Dundas.Charting.WinControl.DataPointAttributes).Color = mCor2
+                CType(Chart1.Series("Sales").Points(2), Dundas.Charting.WinControl.DataPointAttributes).Color = mCor3
+                CType(Chart1.Series("Profit").Points(0), Dundas.Charting.WinControl.DataPointAttributes).Color = mCor4
+                CType(Chart1.Series("Profit").Points(1), Dundas.Charting.WinControl.DataPointAttributes).Color = mCor5
+                CType(Chart1.Series("Profit").Points(2), Dundas.Charting.WinControl.DataPointAttributes).Color = mCor6
 
                 If xSer = "Sales" Then
                     ' The tooltip index equals the point index, because xTipsVen and xTipsLuc are
