@@ -6,6 +6,9 @@ Partial Public Class PCFK24_AddItem
 
     Private Sub Grid1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Grid1.DoubleClick
 
+        Dim xEl = Grid1.DisplayLayout.UIElement.LastElementEntered
+        If xEl Is Nothing OrElse xEl.GetContext(GetType(Infragistics.Win.UltraWinGrid.UltraGridRow)) Is Nothing OrElse Grid1.ActiveRow Is Nothing Then Exit Sub
+
         Dim xRow = Grid1.ActiveRow.Index
 
         sProduct.Text = Grid1.Rows(xRow).Cells("Product").Text
@@ -137,7 +140,7 @@ Partial Public Class PCFK24_AddItem
         mErrosTexto = ""
 
         Dim cPreco = sUnit.Text
-        Dim cPreco6
+        Dim cPreco6 = mUnit6
         If mContrib = "501744720" AndAlso cPreco < cPreco6 Then mErrosTexto = mErrosTexto & vbCrLf & "Price de Sale ‚ menor que Preço 6"
 
         Dim cPacking = sPack.EditText
@@ -308,6 +311,9 @@ Partial Public Class PCFK24_AddItem
 
     Private Sub Grid2_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Grid2.DoubleClick
 
+        Dim xEl = Grid2.DisplayLayout.UIElement.LastElementEntered
+        If xEl Is Nothing OrElse xEl.GetContext(GetType(Infragistics.Win.UltraWinGrid.UltraGridRow)) Is Nothing OrElse Grid2.ActiveRow Is Nothing Then Exit Sub
+
         Dim xRow = Grid2.ActiveRow.Index
         ' mRecNo is shared with Grid1, but here it holds a reel record number, not a product
         ' record number, when xCopyRecord reads it.
@@ -339,6 +345,7 @@ Partial Public Class PCFK24_AddItem
 
     Private Sub sPrazoEnt_Change(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sPrazoEnt.Change
         ' Int truncates the typed days, so "7.9" adds 7 days to the quote date.
+        If Trim(sPrazoEnt.Text) = "" Then Exit Sub
         sPrazoEntDt.Text = DateAdd(DateInterval.Day, Int(sPrazoEnt.Text), DateValue(mOrcDt))
     End Sub
 

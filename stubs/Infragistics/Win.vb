@@ -633,6 +633,12 @@ Namespace Infragistics.Win
             Dim h As DataGridView.HitTestInfo = mGrid.HitTest(pt.X, pt.Y)
             Return New UIElement(mGrid, h.RowIndex, h.ColumnIndex)
         End Function
+        ''' <summary>The element under the mouse pointer now.</summary>
+        Public ReadOnly Property LastElementEntered As UIElement
+            Get
+                Return ElementFromPoint(mGrid.PointToClient(System.Windows.Forms.Cursor.Position))
+            End Get
+        End Property
         Public Function GetContext(type As Type) As Object
             Dim g As UltraWinGrid.UltraGrid = TryCast(mGrid, UltraWinGrid.UltraGrid)
             If g Is Nothing Then Return Nothing
