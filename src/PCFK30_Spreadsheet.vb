@@ -35,8 +35,8 @@ Public Class PCFK30_Spreadsheet
 
         ' Sets numbers of columns and initial values
         FpSpread1.Sheets(0).ColumnCount = 16
-        ' The totals row goes at index mRow, so 100 rows hold at most 99 item lines plus that
-        ' row.
+        ' The totals row goes at index mRow. The load loop adds rows when 100 are not enough
+        ' for the item lines plus that row.
         FpSpread1.Sheets(0).RowCount = 100
         FpSpread1.Sheets(0).ColumnHeader.Cells(0, 0).Text = "Lin"
         FpSpread1.Sheets(0).ColumnHeader.Cells(0, 1).Text = "Product"
@@ -116,6 +116,7 @@ Public Class PCFK30_Spreadsheet
         ' Reads lines while the quote number still matches, starting from the record sx_Seek
         ' found in PCFITE1 order. mRow ends as the count of lines read.
         Do While sx_GetString("I_ORCAM") = mNumber And sx_Eof = 0
+            If mRow + 1 >= FpSpread1.Sheets(0).RowCount Then FpSpread1.Sheets(0).RowCount = mRow + 2
 
             mQuant = sx_GetDouble("I_QUANT")
             mUnit = sx_GetDouble("I_UNIT")
@@ -196,9 +197,11 @@ Public Class PCFK30_Spreadsheet
         Dim mFillIn9 = "SUM(J1:J" & mRem3 & ")"
         Dim mFillIn10 = "SUM(K1:K" & mRem3 & ")"
 
+        If mRow > 0 Then
         FpSpread1.Sheets(0).Cells(mRow, 8).Formula = mFillIn8
         FpSpread1.Sheets(0).Cells(mRow, 9).Formula = mFillIn9
         FpSpread1.Sheets(0).Cells(mRow, 10).Formula = mFillIn10
+        End If
 
         FpSpread1.EditModeReplace = True
         Dim cell1 As FarPoint.Win.Spread.Cell
@@ -208,6 +211,7 @@ Public Class PCFK30_Spreadsheet
 
         ' Quantity, unit price and the four discount columns stay unlocked and yellow, as the
         ' instruction text says. Identifiers and formula columns are locked.
+        If mRow > 0 Then
         cell1 = FpSpread1.Sheets(0).Cells(0, 0, mRow - 1, 3)
         cell1.BackColor = Color.LightCyan
         cell1.Locked = True
@@ -223,6 +227,7 @@ Public Class PCFK30_Spreadsheet
         cell4 = FpSpread1.Sheets(0).Cells(0, 12, mRow - 1, 15)
         cell4.BackColor = Color.LightGoldenrodYellow
         cell4.Locked = False
+        End If
 
         ' The totals row is labelled in the cost column and locked in full.
         FpSpread1.Sheets(0).Cells(mRow, 7, mRow, 7).Text = "Total"
@@ -281,10 +286,10 @@ Public Class PCFK30_Spreadsheet
                 mDescript = FpSpread1.ActiveSheet.GetValue(i, 1)
                 Dim mQuant = FpSpread1.ActiveSheet.GetValue(i, 4)
                 Dim mUnit = FpSpread1.ActiveSheet.GetValue(i, 5)
-                mDesct1 = FpSpread1.ActiveSheet.GetValue(i, 12) * 100
-                mDesct2 = FpSpread1.ActiveSheet.GetValue(i, 13) * 100
-                mDesct3 = FpSpread1.ActiveSheet.GetValue(i, 14) * 100
-                mDesct4 = FpSpread1.ActiveSheet.GetValue(i, 15) * 100
+                mDesct1 = CDec(FpSpread1.ActiveSheet.GetValue(i, 12)) * 100
+                mDesct2 = CDec(FpSpread1.ActiveSheet.GetValue(i, 13)) * 100
+                mDesct3 = CDec(FpSpread1.ActiveSheet.GetValue(i, 14)) * 100
+                mDesct4 = CDec(FpSpread1.ActiveSheet.GetValue(i, 15)) * 100
 
                 ' The seek key joins the quote number, line and product exactly as they are
                 ' read from columns 0 and 1.
@@ -587,9 +592,10 @@ Public Class PCFK30_Spreadsheet
                     If sx_Eof() = False Then mEPMC = sx_GetDouble("P_EPMC")
                 End If
 
-                FpSpread1.Sheets(0).Cells(i, 12).Value = mEPMC
+                FpSpread1.Sheets(0).Cells(i, 5).Value = mEPMC
 
             Next i
+            sx_Close()
 
             xRecalc()
 
