@@ -62,6 +62,10 @@ Public Class PCFMAP_K32_Orçamentos
 
         Cursor = Cursors.WaitCursor
 
+        If sCliCode.Width = mWid2 Then
+            xPosCli()
+        End If
+
         sCliCode.Items.Clear()
         XUSE(fPCFCLI, "SHARE")
         sx_SetOrder(sx_TagArea("PCFCLI1"))
