@@ -60,6 +60,8 @@ Public Class PCFK41_Add_FollowUp
         Else
             XUSE(fPCFFLU, "SHARE")
             ApolloAPI.sx_Go(mFlupRec)
+            sDate.Text = xx_GetDateString("F_DATE")
+            sHour.Text = Trim(ApolloAPI.sx_GetString("F_HOUR"))
             sContact.Text = Trim(ApolloAPI.sx_GetString("F_CONTACT"))
             sPhone.Text = Trim(ApolloAPI.sx_GetString("F_TEL"))
             sMeio.EditText = ApolloAPI.sx_GetString("F_MEIO")
