@@ -148,6 +148,9 @@ Partial Public Class PCFK80_Lista
                         Call sx_SetSoftSeek(0)
                         If sx_Eof() <> 0 Then
                             mPointer = 0
+                            ' Past the last date: show the last page instead.
+                            Call sx_GoBottom()
+                            Call sx_Skip(-NumRows + 1)
                         Else
                             If mTp <> "" Then
                                 ' The seek ignores the status filter, so this moves forward to the
@@ -161,7 +164,7 @@ Partial Public Class PCFK80_Lista
                     ElseIf mSeq = 3 Then
                         Call sx_Seek(mSearchClient)
                         If mTp <> "" Then
-                            Do While sx_GetString("K_STATUS") <> mTp And sx_GetString("K_CLIENT") <> mSearchClient And sx_Eof() = 0
+                            Do While sx_GetString("K_STATUS") <> mTp And sx_GetString("K_CLIENT") = mSearchClient And sx_Eof() = 0
                                 Call sx_Skip(1)
                             Loop
                         End If
@@ -195,8 +198,8 @@ Partial Public Class PCFK80_Lista
                 mTotLiq = sx_GetDouble("K_TOTLIQ") - sx_GetDouble("K_IVA")
                 mTotCus = sx_GetDouble("K_TOTCUSTO")
                 mLucro = mTotLiq - mTotCus
-                ' A quotation with no cost is shown as 100% profit.
-                If mTotCus <> 0 Then
+                ' A quotation with no cost, or with no net total, is shown as 100% profit.
+                If mTotCus <> 0 And mTotLiq <> 0 Then
                     mPercLcr = mLucro * 100 / mTotLiq
                 Else
                     mPercLcr = 100
@@ -246,8 +249,8 @@ Partial Public Class PCFK80_Lista
         Grid1.Focus()
         MsgBox("Sorry. This section is not implemented yet." & vbCrLf & "Options available are show on the following menu", MsgBoxStyle.Exclamation, mSystemName)
         ContextK80.Show(Me, New Point(300, 300))
-        ' The same values as in Load are set again after the menu is shown.
-        mPointer = 0
+        ' The same values as in Load are set again after the menu is shown. mPointer keeps the
+        ' first record of the page for Page_Down and Page_Up.
         mLast = "K80"
         mInvFilter = "All"
         m_next_prg = "PCF180"
