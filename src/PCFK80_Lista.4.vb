@@ -111,7 +111,7 @@ Partial Public Class PCFK80_Lista
 	Private Function xDecideWhatToDo() As Object
 
 		Dim mAction As Object
-		If mGridActive = True Then
+		If mGridActive = True And Grid1.Row >= Grid1.Rows.Fixed Then
 			' The last grid column holds the record number used by sx_Go.
 			mPointer1 = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
 			Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
@@ -313,6 +313,7 @@ Partial Public Class PCFK80_Lista
 				mCallFrom = "X"
 				Dim xForm As New PCFK29_Muda_Situação
 				xForm.ShowDialog()
+				mAction = True
 
 			ElseIf mFunction = "Account" Then
 				' The cash sales client has no current account.
