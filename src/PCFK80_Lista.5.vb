@@ -282,10 +282,11 @@ Partial Public Class PCFK80_Lista
                 MsgBox("Report " & ElteVan.RobotNet.mReport & " does not exist", MsgBoxStyle.Critical)
             Else
                 Dim f_crystal = New CRPrint
-                Dim frm = New CRPrint()
+                Dim frm = f_crystal
                 ' ShowDialog blocks until the report window closes, and only then is this form
                 ' disposed.
                 frm.ShowDialog()
+                frm.Dispose()
                 ' After this call the form and its controls are disposed, so no statement after
                 ' the dialog may touch them.
                 Me.Dispose()
