@@ -33,6 +33,7 @@ Partial Public Class PCFK80_Lista
             conn.Open()
         End If
 
+        Try
         mResult = 0
         ' The item and product areas are opened in SHARE mode, each with its own tag order, before
         ' either is searched.
@@ -57,9 +58,9 @@ Partial Public Class PCFK80_Lista
             sx_Seek(mReg)
             If sx_Eof = 0 Then
                 mImagem = sx_GetString("P_PHOTO")
-                ' Only products found and with a non-blank photo path are counted and copied.
+                ' Only products found and with a photo file that exists are counted and copied.
                 ' Items whose product is missing or has no photo are passed over silently.
-                If Trim(mImagem) <> "" Then
+                If Trim(mImagem) <> "" AndAlso File.Exists(Trim(mImagem)) Then
                     reg = reg + 1
                     mProduct = sx_GetString("P_PRODUCT")
                     mName = sx_GetString("P_NAME")
@@ -73,9 +74,9 @@ Partial Public Class PCFK80_Lista
 
                     ' The photo path is opened for reading, and the whole file is read into the
                     ' byte array that goes into the Foto column.
-                    Dim fs As New FileStream(mImagem, FileMode.OpenOrCreate, FileAccess.Read)
+                    Dim fs As New FileStream(mImagem, FileMode.Open, FileAccess.Read)
 
-                    ReDim mFotoProduto(fs.Length)
+                    ReDim mFotoProduto(fs.Length - 1)
 
                     Dim bytesRead As Integer = fs.Read(mFotoProduto, 0, Convert.ToInt32(fs.Length))
                     fs.Close()
@@ -111,12 +112,14 @@ Partial Public Class PCFK80_Lista
             sx_Select(mAreaIte)
             sx_Skip(1)
         Loop
+        Finally
         ' All areas are closed before the count is reported.
         sx_CloseAll()
         If conn IsNot Nothing Then
             If conn.State = ConnectionState.Open Then conn.Close()
             conn.Dispose()
         End If
+        End Try
 
         ' reg counts only the rows written to Produtos, not every item on the quotation.
         If reg = 0 Then
