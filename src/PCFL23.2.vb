@@ -272,13 +272,13 @@ Partial Public Class PCFL23
                 vDescList = Trim(Format(vDescList0, "#0.0"))
             End If
             If vDescList2 <> 0 Then
-                vDescList = vDescList & "+" & Trim(Format(vDescList2, "#0.0"))
+                vDescList = vDescList & IIf(vDescList = "", "", "+") & Trim(Format(vDescList2, "#0.0"))
             End If
             If vDescList3 <> 0 Then
-                vDescList = vDescList & "+" & Trim(Format(vDescList3, "#0.0"))
+                vDescList = vDescList & IIf(vDescList = "", "", "+") & Trim(Format(vDescList3, "#0.0"))
             End If
             If vDescList4 <> 0 Then
-                vDescList = vDescList & "+" & Trim(Format(vDescList4, "#0.0"))
+                vDescList = vDescList & IIf(vDescList = "", "", "+") & Trim(Format(vDescList4, "#0.0"))
             End If
 
             ' Each row is one tab-separated string whose fields must follow the Grid1 column
@@ -415,7 +415,7 @@ Partial Public Class PCFL23
         sx_Go(mPointer1)
         sx_Skip(-1)
 
-        If sx_Eof() <> 0 Then
+        If sx_Bof() <> 0 Then
             MsgBox("Beginning of File", MsgBoxStyle.Information)
             sx_Close()
         Else
