@@ -11,7 +11,7 @@ Partial Public Class PCFL23
     Inherits System.Windows.Forms.Form
 
     Public Function xDecideWhatToDo()
-        If mGridActive = True Then
+        If mGridActive = True And Grid1.Row >= Grid1.Rows.Fixed Then
             '++++++++++++++++++++++++++++++++++++++
             mIclRec = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
             '++++++++++++++++++++++++++++++++++++++
@@ -188,9 +188,9 @@ Partial Public Class PCFL23
         If mAlreadyAsked = False Then
             If mWarnings = "S" And mCliCode <> "99999999" Then
                 Dim W_MontaEncs = xBalance(mCliCode)
-                xEncOpen(mNumber, mCliCode)
+                mTotal = xEncOpen(mNumber, mCliCode)
                 xCalcEncCli(mNumber)
-                mBalTotal = Round(W_MontaEncs + mTotComIva + mTotComIva + mTotal, 2)
+                mBalTotal = Round(W_MontaEncs + mTotComIva + mTotal, 2)
 
                 ' Only this taxpayer number gets the percentage margin when no extra plafond is
                 ' set.
