@@ -43,20 +43,20 @@ Partial Public Class PCFL23
         mDesct3 = sx_GetDouble("I_DESCT3")
         mDesct4 = sx_GetDouble("I_DESCT4")
 
-        ' Non-zero discounts are joined with "+", for example 10 and 5 give "10.0+5.0". A zero
-        ' first discount with a non-zero second gives "+5.0". All zero gives "0%".
+        ' Non-zero discounts are joined with "+", for example 10 and 5 give "10.0+5.0", and a zero
+        ' first discount with a non-zero second gives "5.0". All zero gives "0%".
         mDesct = ""
         If mDesct1 <> 0 Then
             mDesct = Trim(Format$(mDesct1, "#0.0"))
         End If
         If mDesct2 <> 0 Then
-            mDesct = mDesct & "+" & Trim(Format$(mDesct2, "#0.0"))
+            mDesct = mDesct & IIf(mDesct = "", "", "+") & Trim(Format$(mDesct2, "#0.0"))
         End If
         If mDesct3 <> 0 Then
-            mDesct = mDesct & "+" & Trim(Format$(mDesct3, "#0.0"))
+            mDesct = mDesct & IIf(mDesct = "", "", "+") & Trim(Format$(mDesct3, "#0.0"))
         End If
         If mDesct4 <> 0 Then
-            mDesct = mDesct & "+" & Trim(Format$(mDesct4, "#0.0"))
+            mDesct = mDesct & IIf(mDesct = "", "", "+") & Trim(Format$(mDesct4, "#0.0"))
         End If
         If Trim(mDesct) = "" Then
             mDesct = "0%"
@@ -76,7 +76,11 @@ Partial Public Class PCFL23
         ' 40 and margin 40.0.
         mLucro = mLiq - sCusto.Text * sQuant.Text
         sLucro.Text = Format(mLucro, "###,##0.00")
-        sMargem.Text = Format((mLucro / mLiq * 100), "###.#")
+        If mLiq <> 0 Then
+            sMargem.Text = Format((mLucro / mLiq * 100), "###.#")
+        Else
+            sMargem.Text = ""
+        End If
 
         sEncCli.Text = sx_GetString("I_ENCCLI")
         sEmb.Text = sx_GetString("I_Pack")
