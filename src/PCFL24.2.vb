@@ -1,6 +1,8 @@
 Partial Public Class PCFL24
     Inherits System.Windows.Forms.Form
 
+    Dim mENCNUM As String
+
     Private Sub PCFL24_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         xSetTooltips()
@@ -23,7 +25,7 @@ Partial Public Class PCFL24
         mCambio = sx_GetDouble("E_CAMBIO")
         Dim mTaxa As String = sx_GetString("E_TAXA")
         mRound = sx_GetInteger("E_ROUND")
-        Dim mENCNUM As String = sx_GetString("E_ENCNUM")
+        mENCNUM = sx_GetString("E_ENCNUM")
         mLocalX = sx_GetString("E_LOCAL")
         ' Each file is closed before the next one is opened with XUSE.
         sx_Close()
@@ -91,7 +93,7 @@ Partial Public Class PCFL24
         mDim3(8) = "PEC"
         mDim3(9) = "ROL"
 
-        For i As Integer = 0 To 10
+        For i As Integer = 0 To 9
             sCorte.AddRow()
             sCorte.set_ItemText(i, 0, mDim3(i))
         Next
