@@ -127,7 +127,7 @@ Partial Public Class PCFL24
             xxx = xBalance(mCliCode)
             mSaldoNow = xEncOpen(mNumber, mCliCode)
             xCalcEncCli(mNumber)
-            mBalTotal = Round(xxx + mTotComIva + mTotComIva + mCom, 2)
+            mBalTotal = Round(xxx + mSaldoNow + mTotComIva + mCom, 2)
             If Trim(mContrib) = "502884347" Then
                 If mPlafInt = 0 Then
                     Dim mPct As Object
@@ -145,6 +145,7 @@ Partial Public Class PCFL24
                         If mAutorizado = True Then
                             mAlreadyAsked = True
                         Else
+                            btnSave.Enabled = True
                             Exit Sub
                         End If
                     End If
@@ -162,6 +163,7 @@ Partial Public Class PCFL24
                         If mAutorizado = True Then
                             mAlreadyAsked = True
                         Else
+                            btnSave.Enabled = True
                             Exit Sub
                         End If
                     End If
@@ -181,6 +183,7 @@ Partial Public Class PCFL24
                         If mAutorizado = True Then
                             mAlreadyAsked = True
                         Else
+                            btnSave.Enabled = True
                             Exit Sub
                         End If
                     End If
@@ -196,6 +199,7 @@ Partial Public Class PCFL24
                         If mAutorizado = True Then
                             mAlreadyAsked = True
                         Else
+                            btnSave.Enabled = True
                             Exit Sub
                         End If
                     End If
@@ -228,7 +232,7 @@ Partial Public Class PCFL24
         sx_PutString("I_IVA_TP", mIvaTp)
         sx_PutDateString("I_DATE", mEncDt)
         sx_PutInteger("I_PRAZO", mPrazo)
-        sx_PutDateString("I_PREVISTA", mPrevDt)
+        sx_PutDateString("I_PREVISTA", mTmpDt)
         sx_PutDouble("I_CUSTO", sCusto.Text)
         sx_PutString("I_REMARKS", sNotes.Text)
         ' A new line starts with nothing delivered.
@@ -238,7 +242,7 @@ Partial Public Class PCFL24
         sx_PutDouble("I_CAMBIO", mCambio)
         sx_PutString("I_TAXA", "C")
         sx_PutInteger("I_ROUND", Val(mDec))
-        sx_PutString("I_ENCNUM", mTextos)
+        sx_PutString("I_ENCNUM", mENCNUM)
         sx_PutString("I_FLAG", "C")
         sx_PutString("I_STATUS", "A")
         sx_PutString("I_LINHA", mLinha)
