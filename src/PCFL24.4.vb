@@ -141,12 +141,15 @@ Partial Public Class PCFL24
                 ' This is the line value without discounts, e.g. 10 × 2.50 = 25.00.
                 mLiq = sQuant.Text * mUnit
 
+                xCalcItem(sQuant.Text, sUnit.Text, sDesct1.Text, sDesct2.Text, sDesct3.Text, sDesct4.Text, mIvaTp, sTaxaIva.EditText(), mMoeda, mCambio)
                 ' With mDec = 5 the discounted unit price shows five decimals, otherwise two.
                 If mDec = 5 Then
                     sUnitCom.Text = Format(mUnitAfterDiscount, "###,##0.00000")
                 Else
                     sUnitCom.Text = Format(mUnitAfterDiscount, "##,###,##0.00")
                 End If
+
+                Call xCalcDescontos()
 
                 If mContrib = "502884347" Then
                     sKm.Checked = True
@@ -180,6 +183,7 @@ Partial Public Class PCFL24
     ''' Field reads here mirror the Enter/Tab lookup and must be kept in step with it.
     ''' </summary>
     Private Sub Grid1_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles Grid1.DoubleClick
+        If Grid1.ActiveRow Is Nothing Then Exit Sub
         Dim mRow = Grid1.ActiveRow.Index
 
         sProduct.Text = Grid1.Rows(mRow).Cells("Product").Text
@@ -191,6 +195,11 @@ Partial Public Class PCFL24
         ' Goes to the record number held in the hidden Recno column instead of seeking by code. An
         ' empty Recno makes CInt fail.
         sx_Go(CInt(mRecno))
+        If sx_GetString("P_STATUS") = "X" Then
+            sx_Close()
+            MsgBox("Produto na situação X - Não pode ser usado")
+            Exit Sub
+        End If
         mProduct = sx_GetString("P_PRODUCT")
         Dim mName = sx_GetString("P_NAME")
         mPmc = sx_GetDouble("P_EPMC")
