@@ -6,6 +6,7 @@ Partial Public Class PCFL24
     Private Sub Grid2_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Grid2.DoubleClick
         Dim xStock
         Dim xBobine
+        If Grid2.ActiveRow Is Nothing Then Exit Sub
         xBobine = Grid2.ActiveRow.Index
         xBobine = Grid2.Rows(xBobine).Cells("Recno").Text
         RobotNetX.XUSE(fPCFBOB, "SHARE")
@@ -86,7 +87,6 @@ Partial Public Class PCFL24
         sQuant.Text = 1
         ' The pack and cut rules further down branch on this same value.
         If mContrib = "500000000" Then sKm.Checked = True
-        xCalcDescontos()
 
         '------ Bobine details ------------------------------------------------------------
         RobotNetX.XUSE(fPCFBOB, "SHARE")
@@ -158,6 +158,7 @@ Partial Public Class PCFL24
         sLucro.Text = Format(sComDesc.Text - (sCusto.Text * sQuant.Text), "###,##0.00")
         ' Five-decimal currencies show the net unit price with five places.
         If mDec = 5 Then sUnitCom.Text = Format(mUnitAfterDiscount, "###,##0.00000") Else sUnitCom.Text = Format(mUnitAfterDiscount, "##,###,##0.00")
+        xCalcDescontos()
 
         ' This keeps the level-1 price as loaded from the product.
         xOriginalUnit = mUnit
