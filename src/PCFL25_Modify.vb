@@ -54,7 +54,7 @@ Public Class PCFL25_Modify
         micorte(9) = "ROL"
 
         i = 0
-        Do While i <= 10
+        Do While i <= 9
             sCorte.AddRow()
             sCorte.set_ItemText(i, 0, micorte(i))
             i = i + 1
@@ -291,7 +291,7 @@ Public Class PCFL25_Modify
         If mContrib = "502884347" Then
             mPack = sPack.EditText
             If Trim(mPack) <> "" And mPack <> "BOB" And mPack <> "PEC" And mPack <> "ROL" Then
-                mErrosTexto = mCoisas & vbCrLf & "Packing tem de ser BOB, PEC, ROL ou espaço"
+                mErrosTexto = mErrosTexto & vbCrLf & "Packing tem de ser BOB, PEC, ROL ou espaço"
             End If
         End If
         If mContrib = "502884347" Then
@@ -299,13 +299,13 @@ Public Class PCFL25_Modify
             ' InStr tests whether the cut code is contained in the joined list. For example, "B13"
             ' gives 1 and "B15" gives 0.
             If mPack = "BOB" And (InStr("B13_B16", mCorte) = 0 Or mCorte = "") Then
-                mErrosTexto = mCoisas & vbCrLf & "Origem do Corte tem de ser B13 ou B16"
+                mErrosTexto = mErrosTexto & vbCrLf & "Origem do Corte tem de ser B13 ou B16"
             End If
         End If
         If mContrib = "502884347" Then
             mCorte = Trim(sCorte.EditText)
             If Len(Trim(mCorte)) > 0 And (InStr("B16_B14_B13_B12_B10_B08_B06_PEC_ROL", mCorte) = 0) Then
-                mErrosTexto = mCoisas & vbCrLf & "Origem do Corte invalid"
+                mErrosTexto = mErrosTexto & vbCrLf & "Origem do Corte invalid"
             End If
         End If
         ' Any validation message keeps the form open with nothing written.
@@ -330,6 +330,7 @@ Public Class PCFL25_Modify
                 End If
             End If
         End If
+        mCusto = dxNum(sCusto.Text)
         If mUnitAfterDiscount < mCusto Then
             If MsgBox("Sale inferior ao custo ?!", MsgBoxStyle.YesNo, mSystemName) = MsgBoxResult.No Then
                 btnSave.Enabled = True
@@ -352,9 +353,9 @@ Public Class PCFL25_Modify
         If mAlreadyAsked = False And mWarnings = "S" And mCliCode <> "99999999" Then
             Dim mTemp
             mTemp = xBalance(mCliCode)
-            Call xEncOpen(mNumber, mCliCode)
+            mBalance = xEncOpen(mNumber, mCliCode)
             Call xCalcEncCli(mNumber)
-            mBalTotal = Round(mTemp + mTotComIva + mTotComIva + mBalance, 2)
+            mBalTotal = Round(mTemp + mTotComIva + mBalance, 2)
             If Trim(mContrib) = "502884347" Then
                 If mPlafInt = 0 Then
                     Dim mPercent
@@ -572,9 +573,9 @@ Public Class PCFL25_Modify
     End Sub
 
     Private Sub btnCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalc.Click
-        ' Recalculates from the current screen text without saving. The VAT type passed is mIvaTp
-        ' as loaded, not the sIvaTp checkbox.
-        Call xCalcItem(sQuant.Text, sUnit.Text, sDesct1.Text, sDesct2.Text, sDesct3.Text, sDesct4.Text, mIvaTp, sTaxaIva.Text, mMoeda, mCambio)
+        ' Recalculates from the current screen text without saving. The VAT type passed comes from
+        ' the sIvaTp checkbox, as Save writes it.
+        Call xCalcItem(sQuant.Text, sUnit.Text, sDesct1.Text, sDesct2.Text, sDesct3.Text, sDesct4.Text, IIf(sIvaTp.Checked, "-", "+"), sTaxaIva.Text, mMoeda, mCambio)
         sComDesc.Text = Format(mLiq, "###,##0.00")
         sSemDesc.Text = Format(sQuant.Text * sUnit.Text, "###,##0.00")
         sDesconto.Text = Format(CDbl(sSemDesc.Text) - CDbl(sComDesc.Text), "###,##0.00")
