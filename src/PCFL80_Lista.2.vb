@@ -5,6 +5,9 @@ Imports RobotNet2 = ElteVan.RobotNet2
 Partial Public Class PCFL80_Lista
     Inherits System.Windows.Forms.Form
 
+    ' True once the scrollbar row has been taken from NumRows since it was last computed.
+    Private mScrollRowTaken As Boolean
+
     Private Sub InitializeToolbarsManager1()
         With MainMenu0L
             With .Toolbars("MainMenu0L")
@@ -81,6 +84,7 @@ Partial Public Class PCFL80_Lista
                     RobotNet.NumRows = (Grid1.Height / RobotNet.mGridFactor) 'fits n rows
                 End If
             End With
+            mScrollRowTaken = False
             Show_Data()
         End If
 
@@ -92,8 +96,9 @@ Partial Public Class PCFL80_Lista
         ' calling Show_Data again.
         mFormLoaded = False
         ' A visible horizontal scrollbar takes up the height of one row.
-        If Grid1.ScrollBarsVisible = ScrollBars.Horizontal Then
+        If Grid1.ScrollBarsVisible = ScrollBars.Horizontal AndAlso Not mScrollRowTaken Then
             RobotNet.NumRows = RobotNet.NumRows - 1
+            mScrollRowTaken = True
         End If
         Grid1.Height = RobotNet.NumRows * RobotNet.mGridFactor
         mFormLoaded = True
@@ -159,6 +164,9 @@ Partial Public Class PCFL80_Lista
                         Apollo.sx_SetSoftSeek(0)
                         If Apollo.sx_Eof() Then
                             RobotNet.mPointer = 0
+                            ' Past the last key: show the last page instead.
+                            Apollo.sx_GoBottom()
+                            Apollo.sx_Skip(0 - RobotNet.NumRows + 1)
                         Else
                             If Filter2 <> "" Then
                                 ' Move forward to the first record whose status matches the
