@@ -9,9 +9,8 @@ Partial Public Class PCFL80_Lista
     ''' </summary>
     Public Function set_prompts(ByVal mLang As String)
         ' Each branch overwrites only the items it names. An item named in this branch but not in
-        ' the other keeps its old text when the other code is used later. For example, after a
-        ' call with "e" and then "s", "Send Message", "Best Clients", "Document Scanning" and the
-        ' two barcode print entries still show English.
+        ' the other keeps its old text when the other code is used later. Both branches name the
+        ' same items, so switching between "e" and "s" replaces every caption either one sets.
         If mLang = "e" Then
             Me.Text = "RobotNet - Client Orders"
             ' Main menu tools are looked up by key, so each key string must match the tool key in
@@ -106,7 +105,7 @@ Partial Public Class PCFL80_Lista
             ContextL80.MenuItems(2).MenuItems(0).Text = "Order Form"
             ContextL80.MenuItems(2).MenuItems(1).Text = "Word Document"
             ContextL80.MenuItems(2).MenuItems(2).Text = "Order Status"
-            ' Index 3 is skipped. Entries 4 and 5 are captioned only in this branch.
+            ' Index 3 is skipped. Entries 4 and 5 are captioned in both branches.
             ContextL80.MenuItems(2).MenuItems(4).Text = "Print a Barcode"
             ContextL80.MenuItems(2).MenuItems(5).Text = "Barcodes for a Document"
 
@@ -148,7 +147,7 @@ Partial Public Class PCFL80_Lista
             eBar.Groups(5).Text = "Tests"
 
         ElseIf mLang = "s" Then
-            ' This branch covers fewer items than the English branch. Whatever it leaves out keeps
+            ' This branch covers the same items as the English branch. Whatever it leaves out keeps
             ' its current text, as noted above the English branch.
             Me.Text = "RobotNet - Requests de Clientes"
             MainMenu0L.Tools("miEncCli").SharedProps.Caption = "Opciones"
@@ -185,8 +184,8 @@ Partial Public Class PCFL80_Lista
             MainMenu0L.Tools("miBaseTabMet").SharedProps.Caption = "Metodos de Pago"
             MainMenu0L.Tools("miBaseMemos").SharedProps.Caption = "Memos/Notes"
             MainMenu0L.Tools("miUtil").SharedProps.Caption = "Utilities"
-            ' miUtilMessage gets no caption in this branch, and neither does miUtilMelhores.
             MainMenu0L.Tools("miUtilEmail").SharedProps.Caption = "Email"
+            MainMenu0L.Tools("miUtilMessage").SharedProps.Caption = "Enviar Mensaje"
             MainMenu0L.Tools("miUtilCalc").SharedProps.Caption = "Calculadora"
             MainMenu0L.Tools("miUtilCalend").SharedProps.Caption = "Calendar"
             MainMenu0L.Tools("miUtilLang").SharedProps.Caption = "Language"
@@ -195,6 +194,7 @@ Partial Public Class PCFL80_Lista
             MainMenu0L.Tools("miUtilLangSpa").SharedProps.Caption = "Espanhol"
             MainMenu0L.Tools("miUtilLangFre").SharedProps.Caption = "Francês"
             MainMenu0L.Tools("miUtilConfig").SharedProps.Caption = "Database Location"
+            MainMenu0L.Tools("miUtilMelhores").SharedProps.Caption = "Mejores Clientes"
             MainMenu0L.Tools("miHelp").SharedProps.Caption = "Help"
             MainMenu0L.Tools("miHelpManual").SharedProps.Caption = "Manual"
             MainMenu0L.Tools("miWebPage").SharedProps.Caption = "Pagina en la Internet"
@@ -215,8 +215,8 @@ Partial Public Class PCFL80_Lista
             ContextL80.MenuItems(7).Text = "Annotaciones"
             ContextL80.MenuItems(8).Text = "Total de Requests"
             ContextL80.MenuItems(10).Text = "Pesquisar"
-            ' Index 13 gets no caption in this branch.
             ContextL80.MenuItems(11).Text = "Cambia la Sequencia"
+            ContextL80.MenuItems(13).Text = "Escaneo de Documentos"
 
 
             'Pasta
@@ -231,8 +231,9 @@ Partial Public Class PCFL80_Lista
             'Imprimir
             ContextL80.MenuItems(2).MenuItems(0).Text = "Formulario del Request"
             ContextL80.MenuItems(2).MenuItems(1).Text = "Documento en Word"
-            ' Print submenu entries 4 and 5 get no caption in this branch.
             ContextL80.MenuItems(2).MenuItems(2).Text = "Situacione del Request"
+            ContextL80.MenuItems(2).MenuItems(4).Text = "Imprimir un Codigo de Barras"
+            ContextL80.MenuItems(2).MenuItems(5).Text = "Codigos de Barras para un Documento"
 
 
             'Pesquisar
