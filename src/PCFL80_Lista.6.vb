@@ -219,6 +219,7 @@ Partial Public Class PCFL80_Lista
                 ' Jet OLEDB:Engine Type=5 makes Jet create the file in Jet 4.0 format.
                 Dim connStr As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=c:\NewMDB.mdb;Jet OLEDB:Engine Type=5"
                 cat.Create(connStr)
+                CType(cat.ActiveConnection, ADODB.Connection).Close()
                 MsgBox("File c:\NewMDB.mdb foi criado!")
 
             Case "Teste Y Cria Tabela"
@@ -237,6 +238,7 @@ Partial Public Class PCFL80_Lista
 
                 '// Open the Catalog.
                 cn.Open(connStr)
+                Try
                 ' The catalog works through this open connection, so it must be set before
                 ' Tables.Append.
                 cat.ActiveConnection = cn
@@ -263,9 +265,11 @@ Partial Public Class PCFL80_Lista
                 cat.Tables.Append(tbl)
                 tbl = Nothing
 
+                Finally
                 ' The table is already written to the file by Tables.Append. Closing only ends the
                 ' connection.
                 cn.Close()
+                End Try
                 cn = Nothing
 
                 MsgBox("Tabela Produtos adicionada ao c:\NewMDB.mdb!")
