@@ -190,7 +190,7 @@ Public Class PCFL84_Pesquisa
             Else
                 Me.UltraLabel1.Text = "Find a Date"
             End If
-        ElseIf mModulo = "PCF280" Then
+        ElseIf mModulo = "PCF280" Or mModulo = "PCF580" Then
             If mFindInd = "Num" Then
                 Me.UltraLabel1.Text = "Find a Document"
             Else
