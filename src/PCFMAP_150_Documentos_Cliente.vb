@@ -126,13 +126,19 @@ Partial Public Class PCFMAP_150_Documentos_Cliente
         ' Disabled so a second click cannot start another extraction while one is running.
         btnPrint.Enabled = False
 
-        sCliCode.Width = mWid1
+        If sCliCode.Width = mWid2 Then
+            Call xPosCli()
+        End If
         sVendCode.Width = mWid1
         ' Fixed file name in the temp folder, overwritten on each print.
         w_file = RobotNet.mTempFolder & "T0000150"
         Call xCriaTempFile(w_file)
         Call xExtraiDados()
-        If lCancel Then Exit Sub
+        If lCancel Then
+            lCancel = False
+            btnPrint.Enabled = True
+            Exit Sub
+        End If
 
         RobotNet.mReport = RobotNet.mPath8 & "CR_PCF150.rpt"
         RobotNet.mRepName = "Client Documents between " & sDateFrom.Text & " and " & sDateTo.Text
@@ -147,15 +153,16 @@ Partial Public Class PCFMAP_150_Documentos_Cliente
         Me.Cursor = Cursors.Default
         If System.IO.File.Exists(RobotNet.mReport) = False Then
             MsgBox("Report " & RobotNet.mReport & " does not exist!", MsgBoxStyle.Critical)
+            btnPrint.Enabled = True
             Exit Sub
         End If
 
         ' The report viewer takes its settings from the RobotNet values set above, so they must be
         ' assigned before CRPrint is shown.
         Me.Dispose()
-        Dim printmain As New CRPrint()
         Dim W As New CRPrint
         W.ShowDialog()
+        W.Dispose()
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
@@ -174,7 +181,12 @@ Partial Public Class PCFMAP_150_Documentos_Cliente
         XUSE(RobotNet.fPCFCLI, "SHARE")
         sx_SetOrder(sx_TagArea("PCFCLI2"))
         sx_Seek(Mid(w_key1 & Space(35), 1, 35))
-        RobotNet.mCliCode = sx_GetString("C_CLIENT")
+        If sx_Found() <> 0 Then
+            RobotNet.mCliCode = sx_GetString("C_CLIENT")
+        Else
+            If Trim(w_key1) <> "" Then MsgBox("Client " & Trim(w_key1) & " not found", MsgBoxStyle.Exclamation)
+            RobotNet.mCliCode = w_key1
+        End If
         sx_Close()
         sCliCode.Text = RobotNet.mCliCode
         sCliCode.Refresh()
@@ -188,7 +200,8 @@ Partial Public Class PCFMAP_150_Documentos_Cliente
         Dim w_key1, w_code As String
         w_key1 = Trim(sVendCode.Text)
         XUSE(RobotNet.fPCFVEN, "SHARE")
-        If sx_Locate("A_NAME = '" & w_key1 & "'", 0) Then
+        Dim w_quote As String = If(InStr(w_key1, "'") > 0, """", "'")
+        If sx_Locate("A_NAME = " & w_quote & w_key1 & w_quote, 0) Then
             w_code = sx_GetString("A_CODE")
         Else
             w_code = ""
@@ -277,10 +290,12 @@ Partial Public Class PCFMAP_150_Documentos_Cliente
         Dim w_key1 As String = Format(sDateFrom.Value, "yyyyMMdd")
         Dim w_RecCount = sx_RecCount()
         ' The seek key is the start date as yyyyMMdd, so with soft seek on, the cursor lands on
-        ' the first key at or after that date. Eof here means no document from that date onward.
+        ' the first key at or after that date. Eof here, or a first key past the end date, means
+        ' no document in the period.
         sx_SetSoftSeek(-1)
         sx_Seek(w_key1)
-        If sx_Eof() = -1 Then
+        sx_SetSoftSeek(0)
+        If sx_Eof() = -1 OrElse (Mid(sx_GetString("F_INV_DT"), 1, 1) <> Space(1) AndAlso xx_GetDateString("F_INV_DT") > CDate(sDateTo.Value)) Then
             sx_SetSoftSeek(0)
             MsgBox("No documents found for the specified period.", vbInformation)
             sx_Close()
