@@ -58,6 +58,7 @@ Public Class PCFMAP_151_Sales_por_Salesperson
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
 
         Gauge2.Visible = True
+        lCancel = False
         mPrtFilter = ""
         mRepName = Trim(sReportNm.Text)
 
@@ -65,6 +66,7 @@ Public Class PCFMAP_151_Sales_por_Salesperson
         ' exclusively.
         w_file = mTempFolder & "T0000" & "151"
 
+        btnPrint.Enabled = False
         xCriaTempFile(w_file)
 
         If xExtraiDados() Then 'Generates a temporary selection DBF Table in TEMPFOLDER
@@ -81,15 +83,19 @@ Public Class PCFMAP_151_Sales_por_Salesperson
                 Me.Cursor = Cursors.Default
                 If Not File.Exists(mReport) Then
                     MsgBox("Report " & mReport & " does not exist", MsgBoxStyle.Critical)
+                    btnPrint.Enabled = True
                     Exit Sub
                 End If
 
                 Me.Dispose()
-                Dim frm As New CRPrint
+                Dim frm As CRPrint
                 frm = New CRPrint()
                 frm.ShowDialog()
+                frm.Dispose()
             End If
 
+        Else
+            If Not Me.IsDisposed Then btnPrint.Enabled = True
         End If
 
     End Sub
@@ -577,7 +583,7 @@ Public Class PCFMAP_151_Sales_por_Salesperson
         ' For more than 60 clients, the gauge takes about 20 steps. For example, 1000 clients
         ' gives a step every 50 rows and a maximum of 20.
         If wRec > 60 Then
-            wSpeed = wRec / 20
+            wSpeed = wRec \ 20
         Else
             wSpeed = 1
         End If
