@@ -91,7 +91,9 @@ Public Class PCFMAP_153_Invoices
 
     Private Sub btnPrint_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         btnPrint.Enabled = False
-        sCliCode.Width = mWid1
+        If sCliCode.Width = mWid2 Then
+            xPosCli()
+        End If
         sVendCode.Width = mWid1
 
         w_file = RobotNet.mTempFolder & "T0000153"
@@ -100,6 +102,8 @@ Public Class PCFMAP_153_Invoices
         ' lCancel is set when no documents fall in the range or the operator interrupts the
         ' extraction.
         If lCancel = True Then
+            lCancel = False
+            btnPrint.Enabled = True
             Exit Sub
         End If
 
@@ -112,13 +116,14 @@ Public Class PCFMAP_153_Invoices
         Me.Cursor = Cursors.Default
         If System.IO.File.Exists(RobotNet.mReport) = False Then
             MsgBox("Report " & RobotNet.mReport & " does not exist", MsgBoxStyle.Critical)
+            btnPrint.Enabled = True
             Exit Sub
         End If
         Me.Dispose()
-        Dim pForm As New CRPrint
 
         Dim CR_Preview As New CRPrint
         CR_Preview.ShowDialog()
+        CR_Preview.Dispose()
 
     End Sub
 
@@ -139,7 +144,12 @@ Public Class PCFMAP_153_Invoices
         XUSE(fPCFCLI, "SHARE")
         sx_SetOrder(sx_TagArea("PCFCLI2"))
         sx_Seek(Mid(w_cli & Space(35), 1, 35))
-        RobotNet.mCliCode = sx_GetString("C_CLIENT")
+        If sx_Found() <> 0 Then
+            RobotNet.mCliCode = sx_GetString("C_CLIENT")
+        Else
+            If Trim(w_cli) <> "" Then MsgBox("Client " & Trim(w_cli) & " not found", MsgBoxStyle.Exclamation)
+            RobotNet.mCliCode = w_cli
+        End If
         sx_Close()
         sCliCode.Text = RobotNet.mCliCode
         sCliCode.Refresh()
@@ -154,7 +164,8 @@ Public Class PCFMAP_153_Invoices
         Dim w_guib As String = Trim(sVendCode.Text)
         XUSE(fPCFVEN, "SHARE")
         Dim w_case
-        If sx_Locate("A_NAME = '" & w_guib & "'", 0, 0) Then
+        Dim w_quote As String = If(InStr(w_guib, "'") > 0, """", "'")
+        If sx_Locate("A_NAME = " & w_quote & w_guib & w_quote, 0, 0) Then
             w_case = sx_GetString("A_CODE")
         Else
             w_case = ""
@@ -243,12 +254,14 @@ Public Class PCFMAP_153_Invoices
         sx_SetOrder(sx_TagArea("PCFFCT3"))
         Dim w_Date As String = Format(sDateFrom.Value, "yyyyMMdd")
         Dim w_qtd = sx_RecCount()
-        ' Soft seek lands on the first key at or after the From date, so Eof here means every
-        ' document is dated before the range. The seek on a yyyyMMdd string and the stop test at
-        ' the bottom of the loop both rely on PCFFCT3 being in date order.
+        ' Soft seek lands on the first key at or after the From date, so Eof here, or a first
+        ' document dated after the To date, means no document in the range. The seek on a
+        ' yyyyMMdd string and the stop test at the bottom of the loop both rely on PCFFCT3 being
+        ' in date order.
         sx_SetSoftSeek(-1)
         sx_Seek(w_Date)
-        If sx_Eof() = True Then
+        sx_SetSoftSeek(0)
+        If sx_Eof() = True OrElse xx_GetDateString("F_INV_DT") > CDate(sDateTo.Value) Then
             sx_SetSoftSeek(0)
             MsgBox("No transactions for the selected dates", MsgBoxStyle.Information)
             sx_Close()
