@@ -86,12 +86,17 @@ Public Class PCFMAP_154_Sales_por_Cliente
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        lCancel = True
         Me.Dispose()
     End Sub
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
 
         btnPrint.Enabled = False
+        lCancel = False
+        If sCliCode.Width = mWid2 Then
+            xPosCli()
+        End If
         sCliCode.Width = mWid1
         sVendCode.Width = mWid1
 
@@ -104,6 +109,7 @@ Public Class PCFMAP_154_Sales_por_Cliente
         ' Extrai os Dados
         xExtraiDados()
         If lCancel = True Then
+            If Not Me.IsDisposed Then btnPrint.Enabled = True
             Exit Sub
         End If
 
@@ -120,14 +126,15 @@ Public Class PCFMAP_154_Sales_por_Cliente
         ' Verifica se o Relatório existe
         If System.IO.File.Exists(mReport) = False Then
             MsgBox("Report " & mReport & " does not exist", MsgBoxStyle.Critical)
+            btnPrint.Enabled = True
             Exit Sub
         End If
         Me.Dispose()
 
         ' Faz o Report
-        Dim PCFMAP_154_RELATORIO = New CRPrint
         Dim PCFMAP_154_Report = New CRPrint
         PCFMAP_154_Report.ShowDialog()
+        PCFMAP_154_Report.Dispose()
 
     End Sub
 
@@ -145,7 +152,12 @@ Public Class PCFMAP_154_Sales_por_Cliente
         ' PCFCLI2 is searched with the entered name padded to 35 characters. The text is then
         ' replaced by the client code found.
         sx_Seek(Mid(w_Codigo & Space(35), 1, 35))
-        mCliCode = sx_GetString("C_CLIENT")
+        If sx_Found() <> 0 Then
+            mCliCode = sx_GetString("C_CLIENT")
+        Else
+            If Trim(w_Codigo) <> "" Then MsgBox("Client " & Trim(w_Codigo) & " not found", MsgBoxStyle.Exclamation)
+            mCliCode = w_Codigo
+        End If
         sx_Close()
 
         ' Chama no Programa
@@ -166,7 +178,8 @@ Public Class PCFMAP_154_Sales_por_Cliente
         XUSE(fPCFVEN, "SHARE")
         ' The name is looked up and replaced by its code. If no name matches, the field is
         ' cleared, which removes the salesperson filter.
-        If sx_Locate("A_NAME = '" & w_Codigo & "'", 0, 0) <> 0 Then
+        Dim w_Delim As String = If(InStr(w_Codigo, "'") > 0, """", "'")
+        If sx_Locate("A_NAME = " & w_Delim & w_Codigo & w_Delim, 0, 0) <> 0 Then
             w_Nome = sx_GetString("A_CODE")
         Else
             w_Nome = ""
@@ -211,6 +224,7 @@ Public Class PCFMAP_154_Sales_por_Cliente
         sx_CreateField("PESO", "N", 12, 2)
         sx_CreateField("IVA", "N", 12, 2)
         sx_CreateField("CUSTO", "N", 12, 2)
+        sx_CreateField("RECVD", "N", 12, 2)
         ' RENTAB is N 7,2, so it holds from -999.99 to 9999.99.
         sx_CreateField("RENTAB", "N", 7, 2)
         sx_CreateField("LOGO", "C", 30, 0)
@@ -242,8 +256,8 @@ Public Class PCFMAP_154_Sales_por_Cliente
         ' on a day with invoices.
         sx_SetSoftSeek(-1)
         sx_Seek(lSeek)
-        If sx_Eof() = True Then
-            sx_SetSoftSeek(0)
+        sx_SetSoftSeek(0)
+        If sx_Eof() <> 0 OrElse CDate(xx_GetDateString("F_INV_DT")) > CDate(sDateTo.Value) Then
             MsgBox("No transactions for the selected dates")
             sx_Close()
             lCancel = True
@@ -416,12 +430,11 @@ Public Class PCFMAP_154_Sales_por_Cliente
 
                 ' Verifica se Ja existe agrupamento
                 sx_Select(lReply)
+                ' The walk-in code is replaced before the seek, so all such invoices share one row.
+                If mCliente = "99999999" Then mCliente = "V.D."
                 sx_Seek(mCliente)
                 If sx_Found() = 0 Then
                     sx_AppendBlank()
-                    ' The code is replaced only when the row is first created, after the seek has
-                    ' run.
-                    If mCliente = "99999999" Then mCliente = "V.D."
                     sx_PutString("CLIENTE", mCliente)
                     sx_PutString("NOME", mCliName)
                     sx_PutString("VEND", mVend)
@@ -575,6 +588,7 @@ Public Class PCFMAP_154_Sales_por_Cliente
 
     Private Sub PCFL32S_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.Escape Then
+            lCancel = True
             Me.Dispose()
         End If
     End Sub
