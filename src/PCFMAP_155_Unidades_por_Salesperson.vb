@@ -59,11 +59,13 @@ Public Class PCFMAP_155_Unidades_por_Salesperson
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        lCancel = True
         Me.Dispose()
     End Sub
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
 
+        btnPrint.Enabled = False
         Gauge2.Visible = True
         mPrtFilter = ""
         mRepName = Trim(sReportNm.Text)
@@ -90,15 +92,19 @@ Public Class PCFMAP_155_Unidades_por_Salesperson
                 Me.Cursor = Cursors.Default
                 If Not System.IO.File.Exists(mReport) Then
                     MsgBox("Report " & mReport & " does not exist", MsgBoxStyle.Critical)
+                    btnPrint.Enabled = True
                 Else
                     ' The report settings live in the shared variables set above, so they must be
                     ' assigned before CRPrint opens.
                     Me.Dispose()
-                    Dim fCRPrint As New CRPrint
+                    Dim fCRPrint As CRPrint
                     fCRPrint = New CRPrint
                     fCRPrint.ShowDialog()
+                    fCRPrint.Dispose()
                 End If
             End If
+        ElseIf Not lCancel Then
+            btnPrint.Enabled = True
         End If
     End Sub
 
