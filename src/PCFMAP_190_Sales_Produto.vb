@@ -156,6 +156,7 @@ Public Class PCFMAP_190_Sales_Produto
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         btnPrint.Enabled = False
+        lCancel = False
         mPrtFilter = ""
 
         mRepName = "Produts Sold between " + sDateFrom.Text + " and " + sDateTo.Text
@@ -184,15 +185,17 @@ Public Class PCFMAP_190_Sales_Produto
 
         If Not System.IO.File.Exists(mReport) Then
             MsgBox("Report " & mReport & " does not exist", 16)
+            btnPrint.Enabled = True
             Exit Sub
         End If
 
         ' The report reads its settings from the module values set above, so the form can be
         ' disposed before CRPrint is shown.
         Dispose()
-        Dim rptObj As New CRPrint
+        Dim rptObj As CRPrint
         rptObj = New CRPrint
         rptObj.ShowDialog()
+        rptObj.Dispose()
     End Sub
 
     ' Alterar o tamanho dos combos
@@ -206,7 +209,12 @@ Public Class PCFMAP_190_Sales_Produto
         sx_SetOrder(sx_TagArea("PCFCLI2"))
         ' The name is padded and cut to 35 characters to seek on the PCFCLI2 name order.
         sx_Seek(Mid(mCliName + Space(35), 1, 35))
-        mCliCode = sx_GetString("C_CLIENT")
+        If sx_Found() <> 0 Then
+            mCliCode = sx_GetString("C_CLIENT")
+        Else
+            If Trim(mCliName) <> "" Then MsgBox("Client " & Trim(mCliName) & " not found", MsgBoxStyle.Exclamation)
+            mCliCode = mCliName
+        End If
         sx_Close()
         sCliCode.Text = mCliCode
         sCliCode.Refresh()
@@ -346,15 +354,18 @@ Public Class PCFMAP_190_Sales_Produto
         ' that exact date.
         sx_SetSoftSeek(True)
         sx_Seek(dat_mov)
-        ' Eof here means no record on or after the From date. lCancel is set so btnPrint_Click
+        ' Eof here means no record on or after the From date, and a first record past the To date
+        ' means none in the range. lCancel is set so btnPrint_Click
         ' stops before opening the report.
-        If sx_Eof() = -1 Then
+        If sx_Eof() = -1 OrElse xx_GetDateString("A_DATE") > CDate(sDateTo.Value) Then
             sx_SetSoftSeek(False)
             MsgBox("No transactions for the selected dates", vbOKOnly + vbInformation)
             sx_Close()
+            btnPrint.Enabled = True
             lCancel = True
             Exit Function
         End If
+        sx_SetSoftSeek(False)
         lExtract.Visible = True
         lExtract.Refresh()
 
@@ -568,7 +579,7 @@ Public Class PCFMAP_190_Sales_Produto
 
             ' Tipo de Cliente
             If sType.EditText <> "" Then
-                Dim type_client
+                Dim type_client = ""
                 sx_Select(x_cli)
                 sx_Seek(w_client)
                 If sx_Eof() = 0 Then
@@ -632,7 +643,7 @@ Public Class PCFMAP_190_Sales_Produto
                 sx_PutString("DESC3", w_desc3)
                 sx_PutString("DESC4", w_desc4)
                 sx_PutString("CLIENTE", w_client)
-                sx_PutString("NOME", Trim(w_client) + " " + w_name)
+                sx_PutString("NOME", Trim(w_client))
                 sx_PutString("NUMERO", mNumber)
                 sx_PutDateString("DATA", w_dat_doc)
 
@@ -813,9 +824,12 @@ Public Class PCFMAP_190_Sales_Produto
         End If
     End Sub
     ''' <summary>
-    ''' This converts a salesperson name to a code before Print can run.
+    ''' This converts a client or salesperson name to a code before Print can run.
     ''' </summary>
     Private Sub btnPrint_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.GotFocus
+        If sCliCode.Width = mWid2 Then
+            xPosCli()
+        End If
         If sVendCode.Width = mWid2 Then
             xPosVend()
         End If
