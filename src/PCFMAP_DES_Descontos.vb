@@ -88,9 +88,10 @@ Public Class PCFMAP_DES_Descontos
             Exit Sub
         End If
 
-        Dim mRep As New CRPrint
+        Dim mRep As CRPrint
         mRep = New CRPrint
         mRep.ShowDialog()
+        mRep.Dispose()
         Me.Dispose()
 
     End Sub
