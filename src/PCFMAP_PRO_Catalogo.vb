@@ -169,6 +169,8 @@ Public Class PCFMAP_PRO_Catalogo
 
         If Not File.Exists(mReport) Then
             MsgBox("Report " & mReport & " does not exist", MsgBoxStyle.Critical)
+            btnPrint.Enabled = True
+            btnReturn.Enabled = True
             Exit Sub
         End If
 
@@ -325,7 +327,7 @@ Public Class PCFMAP_PRO_Catalogo
                     Dim w_p6 As Double = sx_GetDouble("P_VEN6E")
 
                     Dim fs As New FileStream(w_photo, FileMode.OpenOrCreate, FileAccess.Read)
-                    Dim Fotobuffer(fs.Length) As Byte
+                    Dim Fotobuffer(fs.Length - 1) As Byte
                     fs.Read(Fotobuffer, 0, Convert.ToInt32(fs.Length))
                     fs.Close()
                     'Fill a dataset from the database.
@@ -480,10 +482,6 @@ Public Class PCFMAP_PRO_Catalogo
 
         GC.Collect()
         GC.WaitForPendingFinalizers()
-
-        If File.Exists(w_file) Then
-            File.Delete(w_file)
-        End If
 
         UltraProgressBar1.Value = UltraProgressBar1.Maximum
         UltraProgressBar1.Refresh()
