@@ -150,6 +150,8 @@ Public Class PCFMAP_PRO_Imprime_Preços
             If Not File.Exists(mReport) Then
                 MsgBox("Report " & mReport & " does not exist", _
                     MsgBoxStyle.Critical, Nothing)
+                btnPrint.Enabled = True
+                btnReturn.Enabled = True
                 Exit Sub
             End If
             ' The form is disposed before the print dialog opens, so no control of this form may
@@ -157,7 +159,10 @@ Public Class PCFMAP_PRO_Imprime_Preços
             Me.Dispose()
             Dim frmPrint As New CRPrint
             frmPrint.ShowDialog()
+            frmPrint.Dispose()
 
+        Else
+            Me.Cursor = Cursors.Default
         End If
     End Sub
 
