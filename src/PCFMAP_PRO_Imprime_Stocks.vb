@@ -34,7 +34,7 @@ Public Class PCFMAP_PRO_Imprime_Stocks
     End Sub
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         Cursor = Cursors.WaitCursor
-        If sSumario.Checked = False Then
+        If sSumario.Checked = False Or sMapType.CheckedIndex = 5 Then
             ' Detail and summary modes use different temp files with different structures. The
             ' report chosen below must match the file that was filled.
             w_file = mTempFolder + "T0000PR2"
@@ -45,10 +45,13 @@ Public Class PCFMAP_PRO_Imprime_Stocks
             Call xCriaTempFileSum(w_file)
             Call xExtraiDadosSum()
         End If
+        Me.Cursor = Cursors.Default
+        btnPrint.Enabled = True
+        btnReturn.Enabled = True
         ' mResult is set by the extraction just run. Any validation failure sets it to "0".
         If mResult = "1" Then
-            ' sMapType_ValueChanged clears sSumario when this type is picked, so the price-control
-            ' report is normally fed from the detail file.
+            ' The price-control type is always extracted to the detail file, which this report
+            ' reads, even when sSumario is ticked again after sMapType_ValueChanged cleared it.
             If sMapType.CheckedIndex = 5 Then
                 mReport = mPath8 + "CR_PCFPRO8.rpt"
                 mSelectedSort = "FAM"
@@ -75,9 +78,10 @@ Public Class PCFMAP_PRO_Imprime_Stocks
                 ' The form is disposed before the report dialog opens. The dialog works only from
                 ' the global report settings assigned above.
                 Me.Dispose()
-                Dim frm As New CRPrint
+                Dim frm As CRPrint
                 frm = New CRPrint
                 frm.ShowDialog()
+                frm.Dispose()
             End If
         End If
     End Sub
@@ -558,6 +562,8 @@ Public Class PCFMAP_PRO_Imprime_Stocks
                 ElseIf sArm.CheckedIndex = 10 Then
                     w_stk = sx_GetDouble("P_INIT_H") + sx_GetDouble("P_QUAN_J")
                 End If
+                w_order = sx_GetDouble("P_ORDER")
+                w_stkmin = sx_GetDouble("P_STK_MIN")
                 If sMapType.CheckedIndex = 1 Then
                     If w_stk = 0 Then
                         w_incl = False
