@@ -155,7 +155,6 @@ Public Class PCFOPE_New
                 ' and taking the right four characters. For example, "0007" becomes 10008 and then
                 ' "0008", and "9999" becomes 20000 and then "0000".
                 vNewNum = VB.Right(Val(vRecord) + 10001, 4)
-                MsgBox(vNewNum)
                 Dim vFile = "F" & vNewNum & "COL.dbf"
                 If File.Exists("\pcffiles\user\" & vFile) = True Then
                     vRecord = vNewNum
@@ -387,7 +386,8 @@ Public Class PCFOPE_New
 
         XUSE(RobotNet.fPCFOPP, "RW")
         sx_SetOrder(sx_TagArea("PCFOPP"))
-        Dim vCounter
+        sx_Seek(VB.Left(sOper.Text & Space(4), 4))
+        Dim vCounter = sx_RecNo()
         sx_Go(vCounter)
         sx_Rlock(sx_RecNo)
         sx_PutString("O_PHOTO", sPhoto.Text)
@@ -398,17 +398,19 @@ Public Class PCFOPE_New
 
     Private Sub btnClearPic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClearPic.Click
         ' Clearing the picture also writes an empty O_PHOTO back to PCFOPP.
+        Dim vOldPhoto As String = sPhoto.Text
         sPhoto.Text = ""
         sPhoto.Refresh()
         Viewer1.Clear()
         Dim vAux
         Imaging1.CloseImage(vAux)
-        Dim vFile2
-        System.IO.File.Delete(vFile2)
+        Dim vFile2 = vOldPhoto
+        If vFile2 <> "" Then System.IO.File.Delete(vFile2)
 
         XUSE(RobotNet.fPCFOPP, "RW")
         sx_SetOrder(sx_TagArea("PCFOPP"))
-        Dim vCounter
+        sx_Seek(VB.Left(sOper.Text & Space(4), 4))
+        Dim vCounter = sx_RecNo()
         sx_Go(vCounter)
         sx_Rlock(sx_RecNo)
         sx_PutString("O_PHOTO", sPhoto.Text)
