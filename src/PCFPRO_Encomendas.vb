@@ -406,5 +406,11 @@ Public Class PCFPRO_Encomendas
         xLoadEncFor()
         xLoadEncCli()
 
+        mVirtual = mActual + mTotEncFor - mTotEncCli
+        sActual.Text = Format(mActual, "###,###,##0")
+        sTotEncCli.Text = Format(mTotEncCli, "###,###,##0")
+        sTotEncFor.Text = Format(mTotEncFor, "###,###,##0")
+        sVirtual.Text = Format(mVirtual, "###,###,##0")
+
     End Sub
 End Class
