@@ -262,7 +262,7 @@ Partial Public Class PCFPRO_Ficha_Produto
         ' The photo path is always built from the product code, so the P_PHOTO value read above is
         ' replaced here. Every character in the list below is dropped, so code "AB 12" gives
         ' "PRO_AB12.jpg".
-        sFile = mImageDirectory & "\PRO_" & Trim(mProduct) & ".jpg"
+        sFile = "PRO_" & Trim(mProduct) & ".jpg"
         Dim mInvalidCharacters As Char() = "!@#$%^&*(){}[]""+<>? ".ToCharArray()
         Dim sbBuf As New System.Text.StringBuilder
         For Each c As Char In sFile
@@ -270,7 +270,7 @@ Partial Public Class PCFPRO_Ficha_Produto
                 sbBuf.Append(c)
             End If
         Next
-        sPhoto.Text = sbBuf.ToString
+        sPhoto.Text = mImageDirectory & "\" & sbBuf.ToString
         mImageFile = Trim(sPhoto.Text)
         ' An empty path or a missing file leaves the viewer cleared.
         If mImageFile <> "" Then
