@@ -127,9 +127,9 @@ Public Class PCFPRO_Generic_Info
         ' active.
         RobotNet.mPointerP2 = sx_RecNo
         sx_Close()
+        xLoadProductData()
         xLoadEncCli()
         xLoadEncFor()
-        xLoadProductData()
         xLoadOrcProd()
         xShowTrans("final")
     End Sub
@@ -156,9 +156,9 @@ Public Class PCFPRO_Generic_Info
         End If
         RobotNet.mPointerP2 = sx_RecNo
         sx_Close()
+        xLoadProductData()
         xLoadEncCli()
         xLoadEncFor()
-        xLoadProductData()
         xLoadOrcProd()
         xShowTrans("final")
     End Sub
@@ -188,14 +188,16 @@ Public Class PCFPRO_Generic_Info
         Me.sVen5E.Text = sx_GetDouble("P_VEN5E")
         Me.sVen6E.Text = sx_GetDouble("P_VEN6E")
         sx_GetString("P_KM")
-        Me.sEncCli.Text = sx_GetDouble("P_ENC_CLI")
-        Me.sEncFor.Text = sx_GetDouble("P_ENC_FOR")
+        Dim mEncCli As Double = sx_GetDouble("P_ENC_CLI")
+        Dim mEncFor As Double = sx_GetDouble("P_ENC_FOR")
+        Me.sEncCli.Text = mEncCli
+        Me.sEncFor.Text = mEncFor
         Me.sWarn.Text = sx_GetString("P_WARN")
         sx_Close()
         xGetNotes("P", RobotNet.mProduct)
         Me.sNotes.Text = RobotNet.mNotesText
         RobotNet.mOrigNotes = Trim(RobotNet.mNotesText)
-        Dim mVirtual, mEncFor, mEncCli
+        Dim mVirtual
         mVirtual = mQST2 + mEncFor - mEncCli
         Me.sStkVirtual.Text = mVirtual
     End Function
@@ -336,12 +338,12 @@ Public Class PCFPRO_Generic_Info
             Dim mDesct3 As Double = sx_GetDouble("I_DESCT3")
             Dim mDesct4 As Double = sx_GetDouble("I_DESCT4")
             Dim mDesct = ""
-            ' Only non-zero discounts are joined with "+", e.g. 10, 0, 5, 0 gives "10.0+5.0". If
-            ' the first is zero, the text starts with "+".
+            ' Only non-zero discounts are joined with "+", e.g. 10, 0, 5, 0 gives "10.0+5.0", and
+            ' 0, 5 gives "5.0".
             If mDesct1 <> 0 Then mDesct = Trim(Format(mDesct1, "#0.0"))
-            If mDesct2 <> 0 Then mDesct = mDesct & "+" & Trim(Format(mDesct2, "#0.0"))
-            If mDesct3 <> 0 Then mDesct = mDesct & "+" & Trim(Format(mDesct3, "#0.0"))
-            If mDesct4 <> 0 Then mDesct = mDesct & "+" & Trim(Format(mDesct4, "#0.0"))
+            If mDesct2 <> 0 Then mDesct = mDesct & IIf(mDesct = "", "", "+") & Trim(Format(mDesct2, "#0.0"))
+            If mDesct3 <> 0 Then mDesct = mDesct & IIf(mDesct = "", "", "+") & Trim(Format(mDesct3, "#0.0"))
+            If mDesct4 <> 0 Then mDesct = mDesct & IIf(mDesct = "", "", "+") & Trim(Format(mDesct4, "#0.0"))
             Dim mCliI As String
             mCliI = sx_GetString("I_CLIENT")
             ' The item area is selected again before its fields are read for the row.
@@ -454,7 +456,7 @@ Public Class PCFPRO_Generic_Info
                 GridMov.ActiveRow = activerow
             End If
         End If
-        If Me.GridMov.Rows.Count > 0 Then
+        If Me.GridMov.Rows.Count > 0 And Not (xPos = "final" And Me.GridMov.Rows.Count > 20) Then
             Me.GridMov.ActiveRow = Me.GridMov.Rows(0)
         End If
         Cursor.Current = Cursors.Default
