@@ -3,6 +3,8 @@ Imports Apollo.ApolloAPI
 Partial Public Class PCFPRO_Lista
     Inherits System.Windows.Forms.Form
 
+    Private mNextP1 As Integer = 0
+
     ''' <summary>
     ''' Clears the filter so it does not carry into the next opening.
     ''' </summary>
@@ -12,6 +14,8 @@ Partial Public Class PCFPRO_Lista
 
     Private Sub PCFPRO_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim h, w As Object
+        h = Screen.PrimaryScreen.WorkingArea.Height
+        w = Screen.PrimaryScreen.WorkingArea.Width
 
         ' Each opening starts at the top, in the first order, with no filter.
         mPointerP1 = 0
@@ -52,7 +56,7 @@ Partial Public Class PCFPRO_Lista
 
             '-----------------------------------------------------------
             Me.ContextMenuStrip1.Items(12).Enabled = False 'Lotes
-            Me.ContextMenuStrip1.Items(10).Enabled = True 'Facturar Firmas 
+            Me.ContextMenuStrip1.Items(10).Enabled = False 'Facturar Firmas 
             Me.ContextMenuStrip1.Items(11).Enabled = True 'Facturar Firmas
             '-----------------------------------------------------------
 
@@ -159,6 +163,7 @@ Partial Public Class PCFPRO_Lista
 
         sx_Select(xArea1)
         Grid2.Rows.Count = 1
+        mNextP1 = 0
         If TotRec > 0 Then
 
             Dim xCont As Integer
@@ -284,6 +289,10 @@ Partial Public Class PCFPRO_Lista
                 End If
                 sx_Skip(1)
             Loop
+            ' Record after the last one read, where the next page starts; 0 at end of file.
+            If sx_Eof() = 0 Then
+                mNextP1 = sx_RecNo()
+            End If
         End If
         ' Closes every area opened above, including the order areas.
         sx_CloseAll()
@@ -310,11 +319,11 @@ Partial Public Class PCFPRO_Lista
         End If
 
         sx_Go(mPointerP1)
-        ' Moves one page on from the first row shown; at end of file the pointer is left as it was
-        ' and only a message is shown.
+        ' Moves on to the record after the last one the page read; at end of file the pointer is
+        ' left as it was and only a message is shown.
         sx_Skip(xNumRows)
-        If Not sx_Eof() Then
-            mPointerP1 = sx_RecNo()
+        If mNextP1 <> 0 Then
+            mPointerP1 = mNextP1
             sx_Close()
             Me.Cursor = Cursors.Default
             Call Show_Data()
