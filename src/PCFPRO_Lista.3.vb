@@ -205,7 +205,7 @@ Partial Public Class PCFPRO_Lista
     ''' another Enter repeats the same function. Always returns True.
     ''' </summary>
     Private Function xDecideWhatToDo()
-        If mGridActive = True Then
+        If mGridActive = True And Grid2.Row >= Grid2.Rows.Fixed Then
             mPointerP2 = Grid2.GetData(Grid2.Row, Grid2.Cols.Count - 1)
             Grid2.FocusRect = FocusRectEnum.None
             Grid2.HighLight = HighLightEnum.Never
@@ -269,6 +269,7 @@ Partial Public Class PCFPRO_Lista
                 Me.Cursor = Cursors.WaitCursor
                 Dim fr As New CRPrint()
                 fr.ShowDialog()
+                Me.Cursor = Cursors.Default
 
 
             ElseIf mFunction = "Memoriza" Then
