@@ -246,9 +246,9 @@ Public Class PCFPRO_Transacções
             End If
         End If
 
-        ' This runs after the "final" positioning, so a non-empty grid always ends up with its
-        ' first row active.
-        If UltraGrid1.Rows.Count > 0 Then
+        ' When the "final" positioning has not placed the active row, a non-empty grid ends up
+        ' with its first row active.
+        If UltraGrid1.Rows.Count > 0 And Not (xPos = "final" And UltraGrid1.Rows.Count > 20) Then
             UltraGrid1.ActiveRow = UltraGrid1.Rows(0)
         End If
 
@@ -470,7 +470,7 @@ Public Class PCFPRO_Transacções
                     ' For outputs, this is profit per unit: 10.00 - 7.50 = 2.50. For type 2 sales,
                     ' the margin is 2.50*100/10.00 = 25 %.
                     sCustoTot.Text = mUnitAfterDiscount - mCusto
-                    If mType = "2" And InStr("F$G", mDocTp) > 0 Then
+                    If mType = "2" And InStr("F$G", mDocTp) > 0 And mUnitAfterDiscount <> 0 Then
                         lMarMedia.Visible = True
                         sMarMedia.Visible = True
                         Dim mMargemMedia
