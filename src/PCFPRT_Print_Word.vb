@@ -51,10 +51,11 @@ Partial Public Class PCFPRT_Print_Word
         If Trim(sFormat.Text) = "" Then
             sFormat.Text = "Classic4"
         End If
-        ' The footer default is applied only together with the header default, so a stored footer
-        ' is kept only when a header is stored too.
+        ' The header and footer defaults are applied separately, so each stored value is kept.
         If Trim(sHeader.Text) = "" Then
             sHeader.Text = "E:\pcf32\Orc1C.txt"
+        End If
+        If Trim(sBottom.Text) = "" Then
             sBottom.Text = "E:\pcf32\Orc1R.txt"
         End If
         If Trim(sTemplate.Text) = "" Then
