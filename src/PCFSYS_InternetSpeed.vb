@@ -68,7 +68,7 @@ Public Class PCFSYS_InternetSpeed
         Catch ex As Exception
             myWebRequest = Nothing
             MsgBox("Internet connection does't seem to be available", MsgBoxStyle.Critical, RobotNet.mSystemName)
-            Exit Function
+            Return False
         End Try
 
         mTestFile = RobotNet.mTempFolder + "SpeedTest.txt"
@@ -98,6 +98,7 @@ Public Class PCFSYS_InternetSpeed
         ftpServer = "ftp.speedtest-host.example"
         ftpUser = "backup-user@speedtest-host.example"
         ftpPwd = "<FTP_PASSWORD>"
+        Try
 
         myFtp.Connect(ftpServer, ftpPort)
         myFtp.Login(ftpUser, ftpPwd)
@@ -105,6 +106,7 @@ Public Class PCFSYS_InternetSpeed
         myFtp.Passive = True
         myFtp.TransferType = FtpTransferType.Binary
         ' add handler
+        RemoveHandler myFtp.TransferProgress, AddressOf FtpProgress
         AddHandler myFtp.TransferProgress, AddressOf FtpProgress
         ' time file transfer
         inizio = Environment.TickCount
@@ -135,6 +137,7 @@ Public Class PCFSYS_InternetSpeed
         Timer1.Enabled = True
 
         ' add handler
+        RemoveHandler myFtp.TransferProgress, AddressOf FtpProgress
         AddHandler myFtp.TransferProgress, AddressOf FtpProgress
         myFtp.Connect(ftpServer, ftpPort)
         myFtp.Login(ftpUser, ftpPwd)
@@ -158,6 +161,14 @@ Public Class PCFSYS_InternetSpeed
         sDownloadGauge.CircularGauges("Default").Pointers("Default").Value = DownSpeed
         sDownloadGauge.NumericIndicators("NumericIndicator1").Value = DownSpeed
         sDownloadGauge.Refresh()
+        Catch ex As Exception
+            Timer1.Enabled = False
+            myFtp.Dispose()
+            myFtp = New Rebex.Net.Ftp
+            MsgBox(ex.Message, MsgBoxStyle.Critical, RobotNet.mSystemName)
+            Return False
+        End Try
+        Return True
     End Function
 
     Public Sub FtpProgress(ByVal sender As Object, ByVal e As FtpTransferProgressEventArgs)
@@ -222,9 +233,9 @@ Public Class PCFSYS_InternetSpeed
     End Sub
 
     Private Sub btnTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTest.Click
-        ' If the connection check fails, xSpeedTest returns early and the previous UpSpeed and
-        ' DownSpeed (0 on the first run) are still written below.
-        xSpeedTest()
+        ' If the connection check or a transfer fails, xSpeedTest returns False and nothing is
+        ' written below.
+        If Not CBool(xSpeedTest()) Then Exit Sub
         Dim xFilter As String
         xFilter = "T_TERMID = '" & RobotNet.mTermId & "'"
         RobotNetX.XUSE(RobotNet.fPCFTER, "RW")
