@@ -73,6 +73,7 @@ Public Class PCFTAB_Capacities
 		GroupBox1.Visible = True
 		Grid1.Height = 268
 
+		mFunction = ""
 		sDescr.Text = Space(12)
 		sPack.Text = Space(12)
 		sDescr.Focus()
@@ -120,7 +121,7 @@ Public Class PCFTAB_Capacities
 
 	Function xDecideWhatToDo() As Object
 		Dim dbresp As Long
-		If mGridActive And Grid1.Cols.Count > 1 Then
+		If mGridActive And Grid1.Cols.Count > 1 And Grid1.Row >= Grid1.Rows.Fixed Then
 			' The last column holds the record number written by Get_Table_Items. It stays in
 			' mTblRec for the later save.
 			mTblRec = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
@@ -177,6 +178,7 @@ Public Class PCFTAB_Capacities
 			GroupBox1.Visible = True
 			Grid1.Height = 268
 
+			mFunction = ""
 			sDescr.Text = Space(4)
 			sPack.Text = Space(30)
 			sDescr.Focus()

@@ -177,6 +177,12 @@ Namespace C1.Win.C1FlexGrid
                 mGrid.SetRowCount(Math.Max(0, v - 1))
             End Set
         End Property
+        ''' <summary>The header row is the one fixed row.</summary>
+        Public ReadOnly Property Fixed As Integer
+            Get
+                Return 1
+            End Get
+        End Property
         Default Public ReadOnly Property Item(ByVal index As Integer) As Row
             Get
                 If index < 0 OrElse index > mGrid.DataRows.Count Then Throw New ArgumentOutOfRangeException("index")
