@@ -55,14 +55,19 @@ Public Class PCFTAB_Tabelas
         End If
     End Sub
     ''' <summary>
-    ''' Rebuilds the file with the standard marketing activity codes.
+    ''' Rebuilds table K with the standard marketing activity codes; the other tables are kept.
     ''' </summary>
     Public Function xLoadActivities()
         x = XUSE(fPCFTAB, "EXCLUSIVE")
         sx_SetOrder(sx_TagArea("PCFTAB1"))
-        ' Zap empties the whole file, not just table K, so after this call only the nine activity
-        ' rows below remain in it.
-        sx_Zap()
+        ' Removes the existing table K entries, so after this call only the nine activity
+        ' rows below remain for table K.
+        sx_Seek("K")
+        Do While sx_Eof() = 0 And sx_GetString("T_TABELA") = "K"
+            sx_Delete()
+            sx_Seek("K")
+        Loop
+        sx_Pack()
         sx_AppendBlank()
         Call sx_PutString("T_TABELA", "K")
         Call sx_PutString("T_CODE", "NOT")
@@ -141,7 +146,7 @@ Public Class PCFTAB_Tabelas
         Call xDecideWhatToDo()
     End Sub
     Public Function xDecideWhatToDo()
-        If mGridActive And Grid1.Cols.Count > 1 Then
+        If mGridActive And Grid1.Cols.Count > 1 And Grid1.Row >= Grid1.Rows.Fixed Then
             ' The last grid column holds the record number written by Get_Table_Items; Go uses it
             ' to reach the row's record for modify and delete.
             mTblRec = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
@@ -248,6 +253,7 @@ Public Class PCFTAB_Tabelas
             mTblRec = 0
             Get_Table_Items()
             Grid1.Focus()
+            Return True
         Else
             x = XUSE(fPCFTAB, "EXCLUSIVE")
             sx_SetOrder(sx_TagArea("PCFTAB1"))
@@ -267,6 +273,7 @@ Public Class PCFTAB_Tabelas
                 Get_Table_Items()
                 mFunction = "Modify"
                 Grid1.Focus()
+                Return True
             End If
         End If
     End Function
@@ -349,9 +356,10 @@ Public Class PCFTAB_Tabelas
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
-        Call xEditUpdate()
-        sCode.Text = ""
-        sName.Text = ""
+        If xEditUpdate() Then
+            sCode.Text = ""
+            sName.Text = ""
+        End If
 
     End Sub
 
