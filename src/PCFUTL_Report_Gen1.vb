@@ -219,6 +219,7 @@ Public Class PCFUTL_Report_Gen1
 
         If mSelected = 0 Then
             MsgBox("You must select al least one field.", MsgBoxStyle.Exclamation, mSystemName)
+            btnCancel.Visible = False
             Me.Cursor = Cursors.Default
             Exit Sub
         End If
