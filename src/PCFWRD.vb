@@ -89,7 +89,7 @@ Public Class PCFWRD
 
     Private Sub FileDefaultDir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)   'Set Default Working Directory
 
-        mNewPath = FolderBrowserDialog1.ShowDialog
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then mNewPath = FolderBrowserDialog1.SelectedPath
 
     End Sub
 
@@ -105,8 +105,7 @@ Public Class PCFWRD
         Dim style As Object
         Dim ManageMsg As Object
 
-        ' SaveFileName is not reset, so a Save after clearing writes to the last opened or saved
-        ' path.
+        ' SaveFileName is reset on clearing, so a later Save asks for a new file name.
         If Editor.Modified = True Then
 
             msg = "The file was changed. Are you sure you want to delete it?"        ' Defines the message to display.
@@ -115,11 +114,13 @@ Public Class PCFWRD
 
             If ManageMsg = MsgBoxResult.Yes Then
                 Editor.Clear()
+                SaveFileName = ""
             End If
 
         Else
 
             Editor.Clear()
+            SaveFileName = ""
 
         End If
 
@@ -152,7 +153,7 @@ Public Class PCFWRD
         OpenFileDialog1.Filter = "Text Files|*.TXT|HTML Files|*.HTM|All Files|*.*"
         OpenFileDialog1.FilterIndex = 1
 
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         ' An empty name means no file was chosen, and the editor is left as it was.
         If OpenFileDialog1.FileName = "" Then
@@ -315,8 +316,8 @@ voltar:
 
     ''' <summary>
     ''' Loads a template into the editor without checking Modified, so unsaved text is replaced
-    ''' without a prompt. SaveFileName becomes the template path, so a later Save overwrites the
-    ''' template itself. Always returns Nothing.
+    ''' without a prompt. SaveFileName is cleared, so a later Save asks for a new file name and
+    ''' the template is kept. Always returns Nothing.
     ''' </summary>
     Public Function xTextoStandard(ByVal mTexto As String) As Object
 
@@ -327,7 +328,7 @@ voltar:
         objStreamReader = Nothing
         Editor.SelectionStart = 0
         Editor.SelectionLength = 0
-        SaveFileName = (mTexto)
+        SaveFileName = ""
 
     End Function
 
