@@ -16,15 +16,16 @@ Public Class Teste3
         ''' must pump messages themselves.
         ''' </summary>
         Public Sub TimerTask(ByVal Duration As Double)
-            Dim TimeNow As Double = Microsoft.VisualBasic.DateAndTime.Timer
+            Dim Watch As System.Diagnostics.Stopwatch = System.Diagnostics.Stopwatch.StartNew()
+            Dim TimeNow As Double = 0
             Dim LastTime As Double = TimeNow
-            Do Until Microsoft.VisualBasic.DateAndTime.Timer >= TimeNow + Duration
-                If Microsoft.VisualBasic.DateAndTime.Timer - LastTime >= 0.1 Then
+            Do Until Watch.Elapsed.TotalSeconds >= TimeNow + Duration
+                If Watch.Elapsed.TotalSeconds - LastTime >= 0.1 Then
                     ' Advances in fixed 0.1 steps rather than to the current time, so after a
                     ' delay several updates fire back to back until it catches up.
                     LastTime = LastTime + 0.1
                     ' Reports elapsed seconds since the start, not the 0.1 tick count.
-                    RaiseEvent UpdateTime(Microsoft.VisualBasic.DateAndTime.Timer - TimeNow)
+                    RaiseEvent UpdateTime(Watch.Elapsed.TotalSeconds - TimeNow)
                 End If
             Loop
 
@@ -33,6 +34,7 @@ Public Class Teste3
         End Sub
     End Class
     Private WithEvents mText As TimerState
+    Private mTimerRunning As Boolean = False
     Private Sub Teste3_Load(ByVal sender As Object, _
                   ByVal e As System.EventArgs) Handles MyBase.Load
         dataTable1.Columns.Add("Number")
@@ -127,6 +129,9 @@ Public Class Teste3
     End Sub
 
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If mTimerRunning Then Exit Sub
+        mTimerRunning = True
+        Try
         TextBox1.Text = "From Now"
         ' Repaints now, since the timer loop starts before the message queue runs again.
         TextBox1.Refresh()
@@ -134,14 +139,19 @@ Public Class Teste3
         TextBox2.Refresh()
         ' This value must match the "9.84" written by mText_ChangeText.
         mText.TimerTask(9.84)
+        Finally
+            mTimerRunning = False
+        End Try
     End Sub
 
     Private Sub mText_ChangeText() Handles mText.ChangeText
+        If Me.IsDisposed Then Return
         TextBox1.Text = "Until Now"
         TextBox2.Text = "9.84"
     End Sub
 
     Private Sub mText_UpdateTime(ByVal Jump As Double) Handles mText.UpdateTime
+        If Me.IsDisposed Then Return
         ' 3.456 shows as "3.46".
         TextBox2.Text = Format(Jump, "##0.00")
         ' Without this the form would not repaint until TimerTask returns, because the loop holds
