@@ -76,6 +76,7 @@ Partial Public Class pcf110
                     sx_Close()
                     MsgBox("Document Type Invalid: " & mDocTp, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, mSystemName)
                     Me.Dispose()
+                    Exit Sub
                 End If
             Else
                 MsgBox("Cannot add documents with dates before Jan 1, 2011", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly)
@@ -295,7 +296,11 @@ Partial Public Class pcf110
                     sCambio.Text = 1
                 Else
                     sMoeda.EditText = mMoC
-                    getExchangeRate110()
+                    Try
+                        getExchangeRate110()
+                    Catch ex As Exception
+                        MsgBox(ex.Message, MsgBoxStyle.Exclamation, mSystemName)
+                    End Try
                 End If
                 ' Invoices and shipping documents take the client's payment days and
                 ' cash-on-delivery discount. A proforma keeps the days and shows a zero cash
