@@ -14,7 +14,7 @@ Partial Public Class pcf110
         ' only if mMsg is non-blank.
         mMsg = ""
         If mDocTp = "$" And Len(Trim(sName.Text)) = 0 Then
-            MsgBox("Please enter the Client Name", MsgBoxStyle.Exclamation, mSystemName)
+            mMsg += "Please enter the Client Name" & vbCrLf
         End If
 
         ' The document file is opened shared only to read the latest date; it is reopened
@@ -266,7 +266,11 @@ Partial Public Class pcf110
             sCambio.Text = 1
             sCambio.Refresh()
         Else
-            getExchangeRate110()
+            Try
+                getExchangeRate110()
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, mSystemName)
+            End Try
             sCambio.Refresh()
         End If
     End Sub
