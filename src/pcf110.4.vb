@@ -80,6 +80,7 @@ Partial Public Class pcf110
     Private Sub btnRegion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRegion.Click
         Dim oRegion As PCFTAB_Regions = New PCFTAB_Regions
         oRegion.ShowDialog()
+        oRegion.Dispose()
         ' Reloads after the dialog closes so region edits made there appear.
         Call xLoadRegions()
     End Sub
