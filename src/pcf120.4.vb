@@ -278,11 +278,10 @@ xxx:
         Apollo.ApolloAPI.sx_PutDouble("A_DESCT2", 0)
         Apollo.ApolloAPI.sx_PutDouble("A_DESCT3", 0)
         Apollo.ApolloAPI.sx_PutDouble("A_DESCT4", 0)
-        Apollo.ApolloAPI.sx_PutDouble("A_IVA", mTaxaIva)
-
         If mTaxaIva = 21 And DateValue(mDate) >= mIva7Changed Then
             mTaxaIva = 23
         End If
+        Apollo.ApolloAPI.sx_PutDouble("A_IVA", mTaxaIva)
         Apollo.ApolloAPI.sx_PutString("A_IVA_TP", mIva)
         Apollo.ApolloAPI.sx_PutDouble("A_CUSTOS", mCusto)
         Apollo.ApolloAPI.sx_PutDouble("A_ECOVALOR", mEcoval)
@@ -319,7 +318,7 @@ xxx:
             Call xUpdatePro("Add", mproduct, mDocTp, mQuant, mTemp, mDate, 0, "")
         End If
 
-        RobotNet3.xLog("ADDED", "CLIENT DOCUMENT ITEM", mNumber, mCliCode, sProduct.Text, "", "")
+        RobotNet3.xLog("ADDED", "CLIENT DOCUMENT ITEM", mNumber, mCliCode, mproduct, "", "")
 
         ' The line list is reloaded so the grid shows the line just added.
         Get_PcfMov_Items()
