@@ -34,6 +34,7 @@ Public Class BAR_Modify
         Else
             If Len(Trim(sProd.Text)) <> 8 Then
                 MsgBox("Cod de Prod must be 8 characters")
+                Exit Sub
             End If
         End If
 
@@ -43,6 +44,7 @@ Public Class BAR_Modify
         Else
             If Len(Trim(sBarras.Text)) <> 13 Then
                 MsgBox("Cod de Barras must be 13 characters")
+                Exit Sub
             End If
         End If
 
@@ -76,11 +78,11 @@ Public Class BAR_Modify
         sx_Go(mPointer1)
         sx_Rlock(sx_RecNo())
 
-        sx_PutString("B_REF", sProd.Text)
+        sx_PutString("B_REF", Trim(sProd.Text))
         sx_PutString("B_NOME", sNome.Text)
         sx_PutString("B_COR", sCor.Text)
         sx_PutString("B_Pack", sPack.Text)
-        sx_PutString("B_BARRAS", sBarras.Text)
+        sx_PutString("B_BARRAS", Trim(sBarras.Text))
         sx_Commit()
         sx_Close()
 
