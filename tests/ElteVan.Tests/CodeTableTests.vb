@@ -258,6 +258,26 @@ Public Class CodeTableTests
     End Sub
 
     <Fact>
+    Public Sub CapacitiesAddAfterAModifyAddsAndKeepsTheModifiedEntry()
+        FirstStart().Dispose()
+        Using New Ui()
+            Dim t As New PCFTAB_Capacities
+            t.Show()
+            Ui.Raise(t, "miAdd_Click")
+            t.sDescr.Text = "REEL 500" : t.sPack.Text = "R500"
+            t.xEditUpdate()
+            ' Modify picks the row, then Add is chosen instead
+            Ui.Raise(t, "miMod_Click")
+            t.Grid1.Row = 1 : t.xDecideWhatToDo()
+            Ui.Raise(t, "miAdd_Click")
+            t.sDescr.Text = "REEL 100" : t.sPack.Text = "R100"
+            t.xEditUpdate()
+            Assert.Equal({"REEL 100", "REEL 500"}, {Trim(t.Grid1.GetData(1, 1)), Trim(t.Grid1.GetData(2, 1))})
+            t.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ClientDiscountsAddModifyDeleteAndPriceTheClientsLines()
         TwoClients()
         mCallFrom = "X" : mSubFunction = "C"

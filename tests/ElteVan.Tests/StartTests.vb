@@ -109,6 +109,19 @@ Public Class StartTests
         l.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub AMissingStartUpTableIsSaidAndAskedFor()
+        NewRunFolder()
+        File.Delete("\JalvoTro\PCFENG.DBF")
+        Using New Ui(AddressOf ExitProgram)
+            Dim f As New Login1
+            f.Show()
+            Assert.Contains(Ui.Messages, Function(m) m.Contains("PCFENG.DBF does Not exist"))
+            Assert.Equal("SAIR", mStatus)
+            f.Dispose()
+        End Using
+    End Sub
+
     ''' <summary>ADM, logged in with the operators right, opens PCFOPE_New from his profile and adds
     ''' operator LIM: read-only everywhere, receipts denied; the same code again is refused.</summary>
     Private Shared Sub AddLimitedOperator()
