@@ -184,7 +184,7 @@ Partial Public Class PCFL80_Lista
 
         '== Only if data Available
 
-        If mGridActive = True Then
+        If mGridActive = True And Grid1.Row >= Grid1.Rows.Fixed Then
 
             Dim xReload As Object
 
