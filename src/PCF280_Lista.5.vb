@@ -12,7 +12,7 @@ Partial Public Class PCF280_Lista
     Private Function xDecideWhatToDo()
 
 
-        If mGridActive Then
+        If mGridActive And Grid1.Row >= Grid1.Rows.Fixed Then
 
             ' The last grid column holds the record pointer that sx_Go uses to reach the row's
             ' record.
