@@ -140,7 +140,7 @@ Public Class PCFCLI_CRM_Lista_Activities
 
         ' Double-click acts only after a menu choice has set mAction and mGridActive. Otherwise
         ' browsing the list changes nothing.
-        If mGridActive Then
+        If mGridActive And Grid1.Row >= Grid1.Rows.Fixed Then
 
             ' Takes the record number from the last column of the clicked row. Every branch below
             ' positions on it with sx_Go.
