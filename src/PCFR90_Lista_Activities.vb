@@ -217,7 +217,7 @@ Public Class PCFR90_Lista_Activities
     Private Function xDecideWhatToDo()
 
         Dim mAction As Object
-        If mGridActive Then
+        If mGridActive And Grid4.Row >= Grid4.Rows.Fixed Then
             ' Record number of the selected row, taken from the last grid column.
             mPointerA1 = Grid4.GetData(Grid4.Row, Grid4.Cols.Count - 1)
             Grid4.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
