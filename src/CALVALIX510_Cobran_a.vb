@@ -617,7 +617,7 @@ Err_Renamed:
     ''' This runs only after Modify or Delete has armed the grid, and disarms it after one use.
     ''' </summary>
     Private Function xDecideWhatToDo()
-        If mGridActive Then
+        If mGridActive And Grid1.Row >= Grid1.Rows.Fixed Then
             mPointer1 = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
 
             Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
@@ -1217,7 +1217,7 @@ Err_Renamed:
 
     ''' <summary>
     ''' Fetches the GBP rate for the selected currency as comma-separated text and uses the second
-    ''' field. Nothing here catches a network or parse error.
+    ''' field. A network or parse error leaves the rate as it is (On Error below).
     ''' </summary>
     Function getExchangeRate() As String
         ' With no rate service reachable the rate stays as typed in sCambio.
