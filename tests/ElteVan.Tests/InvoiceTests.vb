@@ -299,8 +299,11 @@ Public Class InvoiceTests
         out.Clear()
         Dim p As New PCF129_Imprime_Serie_Invoices
         p.Show()
-        p.sFrom.Text = num : p.sTo.Text = num : p.sCopys.Text = "1"
+        p.sFrom.Text = num : p.sTo.Text = num : p.sCopys.Text = ""
         Using New Ui(viewer)
+            Ui.Raise(p, "btnPrint_Click")   ' no copies: the range message
+            Assert.Contains(Ui.Messages, Function(m) m.Contains("entre 1 e 4"))
+            p.sCopys.Text = "1"
             Ui.Raise(p, "btnPrint_Click")
         End Using
         p.Dispose()
@@ -409,6 +412,22 @@ Public Class InvoiceTests
         End Using
         Assert.True(l.Enabled)      ' the header screens hidden on the way are disposed with the items screen
         Assert.StartsWith("1 documents shown", Status(l))
+    End Sub
+
+    <Fact>
+    Public Sub ItemTakesTheHeadersDeptAndRegionAndTheCreditCheckCountsTheDocumentOnce()
+        Dim l = Start()
+        Dim rec = NewDoc("F", "C0001")
+        XUSE(fPCFFCT, "RW") : sx_Go(rec) : sx_PutString("F_DEPT", "D1") : sx_PutString("F_REGION", "R1") : sx_Commit() : sx_Close()
+        XUSE(fPCFCLI, "RW") : sx_Go(1) : sx_PutDouble("C_PLAFOND", 30) : sx_Commit() : sx_Close()   ' ACME's credit limit
+        mAlreadyAsked = False
+        AddItem(rec, "P0000001", "2")
+        AddItem(rec, "P0000001", "1")   ' 24.60 on the document before it: within the limit, no password
+        Assert.False(mAlreadyAsked)
+        Dim num As String = Field(rec, "F_NUMBER")
+        Assert.Equal(2, Lines(num))
+        Assert.Equal("D1", LineField(num, "A_DEPT"))
+        Assert.Equal("R1", LineField(num, "A_REGION"))
     End Sub
 
     <Fact>
