@@ -321,6 +321,37 @@ Public Class QuotationTests
         l.Dispose()
     End Sub
 
+    ''' <summary>The add-item screen's product list: a double-click on a column title loads nothing, a
+    ''' double-click on a row loads its product.</summary>
+    <Fact>
+    Public Sub AddItemProductListDoubleClickOnTitleAndOnRow()
+        Start()
+        Dim l = List()
+        NewQuotation(l, "OBRA 12")
+        Dim onTitle As String = Nothing, onRow As String = Nothing, want As String = Nothing
+        Act(l, l.miDetails, "00000001", Answer(Of PCFK24_AddItem)(Sub(f)
+                                                                    f.sProduct.Text = "P" : Ui.Raise(f, "btnFam_Click")
+                                                                    Dim g As DataGridView = f.Grid1
+                                                                    Cursor.Position = g.PointToScreen(New Drawing.Point(g.Width \ 2, g.ColumnHeadersHeight \ 2))
+                                                                    Ui.Raise(f, "Grid1_DoubleClick")
+                                                                    onTitle = f.sProduct.Text
+                                                                    Dim r = g.GetRowDisplayRectangle(1, False)
+                                                                    Cursor.Position = g.PointToScreen(New Drawing.Point(r.X + r.Width \ 2, r.Y + r.Height \ 2))
+                                                                    f.Grid1.ActiveRow = f.Grid1.Rows(1) : want = f.Grid1.Rows(1).Cells("Product").Text
+                                                                    Ui.Raise(f, "Grid1_DoubleClick")
+                                                                    onRow = f.sProduct.Text
+                                                                    Ui.Raise(f, "btnCancel_Click")
+                                                                End Sub),
+            Answer(Of PCFK23_ListItems)(Sub(i)
+                                           Ui.Raise(i, "btnAdd_Click")
+                                           Ui.Raise(i, "btnReturn_Click")
+                                       End Sub))
+        Assert.Equal("P", onTitle)
+        Assert.StartsWith("P000000", want)
+        Assert.Equal(want, onRow)
+        l.Dispose()
+    End Sub
+
     <Fact>
     Public Sub SpreadsheetExcelAndClientHistory()
         Dim l = QuotationWithTwoLines()
