@@ -410,6 +410,30 @@ Public Class QuotationTests
         l.Dispose()
     End Sub
 
+    ''' <summary>A follow-up modified keeps the contact date and hour it was added with.</summary>
+    <Fact>
+    Public Sub FollowUpModifiedKeepsItsDateAndHour()
+        Start()
+        Dim l = List()
+        NewQuotation(l, "OBRA 12")
+        Dim added As String = Nothing
+        Act(l, l.miFollowUp, "00000001",
+            Answer(Of PCFK41_Add_FollowUp)(Sub(a)
+                                              a.sObs.Text = mFunction
+                                              Ui.Raise(a, "btnSave_Click")
+                                          End Sub),
+            Answer(Of PCFK40_Lista_FollowUps)(Sub(f)
+                                                 Ui.Raise(f, "btnAdd_Click")
+                                                 added = Field(fPCFFLU, 1, "F_DATE") & Field(fPCFFLU, 1, "F_HOUR")
+                                                 Ui.Raise(f, "btnModify_Click")
+                                                 Ui.Raise(f, "btnReturn_Click")
+                                             End Sub))
+        Assert.Equal("Modify", Field(fPCFFLU, 1, "F_OBS"))
+        Assert.True(added.Length > 8)
+        Assert.Equal(added, Field(fPCFFLU, 1, "F_DATE") & Field(fPCFFLU, 1, "F_HOUR"))
+        l.Dispose()
+    End Sub
+
     <Fact>
     Public Sub ItemAndStatusReportsAndInvoiceFromQuotation()
         Dim l = QuotationWithTwoLines()
