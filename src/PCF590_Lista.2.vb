@@ -161,8 +161,8 @@ Partial Public Class PCF590_Lista
                 mCliCode = sx_GetString("CLIENT")
                 mCliName = sx_GetString("NAME")
                 mDate = xx_GetDateString("SCHED")
-                ' Balance is VALUE * RATE - RECVD. For example, 100 * 1.5 - 30 = 120.
-                mBalance = sx_GetDouble("VALUE") * sx_GetDouble("RATE") - sx_GetDouble("RECVD")
+                ' Balance is VALUE * RATE - RECVD * RATE. For example, 100 * 1.5 - 30 * 1.5 = 105.
+                mBalance = sx_GetDouble("VALUE") * sx_GetDouble("RATE") - sx_GetDouble("RECVD") * sx_GetDouble("RATE")
                 ' Positive when SCHED is in the past, zero today, negative for future dates.
                 mDiasAtraso = VB.DateDiff(VB.DateInterval.Day, CDate(mDate), VB.Today)
 
