@@ -536,6 +536,31 @@ Public Class ReceivableTests
         Assert.Equal(2, Count(mTempFolder & "T0000593"))
     End Sub
 
+    ''' <summary>An invoice at rate 2 (246.00) paid 100.00: the list and the item's view show what is
+    ''' left, (246 - 100) x 2, the amount received converted at the rate too.</summary>
+    <Fact>
+    Public Sub PartPaidInvoiceAtARateShowsItsBalanceAtThatRate()
+        NewDatabase()
+        Dim n1 = CStr(Field(fPCFFCT, 1, "F_NUMBER"))
+        XUSE(fPCFFCT, "RW") : sx_Go(1) : sx_PutDouble("F_CAMBIO", 2) : sx_Commit() : sx_Close()
+        Dim l = Receivables()
+        Pay(l, 100, 0, n1)
+        Assert.Equal(292.0, CDbl(l.Grid1.GetData(RowOf(l.Grid1, 3, n1), 13)), 2)
+        Dim outst As String = Nothing
+        l.Grid1.Row = RowOf(l.Grid1, 3, n1)
+        Using New Ui(Function(f)
+                         If TypeOf f IsNot PCF591_View_Item Then Return False
+                         outst = DirectCast(f, PCF591_View_Item).sOutstanding.Text
+                         f.Close()
+                         Return True
+                     End Function)
+            Ui.Raise(l, "cbDetails_Click")
+            Ui.Raise(l, "Grid1_DoubleClick")
+        End Using
+        l.Dispose()
+        Assert.Equal(292.0, CDbl(outst), 2)
+    End Sub
+
     ''' <summary>The visible control a click on the middle of c reaches (the topmost at each level of the form).</summary>
     Private Shared Function Hit(ByVal f As Form, ByVal c As Control) As Control
         Dim pt = c.PointToScreen(New Drawing.Point(c.Width \ 2, c.Height \ 2))
