@@ -496,4 +496,40 @@ Public Class OrderTests
         Dim o2 = NewOrder("C0002")
         Assert.Equal(0.0, CDbl(xCalcEncCli(o2)), 2)
     End Sub
+
+    ''' <summary>Credit check, warnings on, limit 100: the order counts once, so a new line (61.50 + 12.30)
+    ''' and a modified one (PCFL25_Modify, 73.80) ask nothing; refused (+ 49.20), Save stays enabled.</summary>
+    <Fact>
+    Public Sub OrderLineCreditCheck()
+        NewDatabase()
+        XUSE(fPCFCLI, "RW") : sx_SetOrder(sx_TagArea("PCFCLI1")) : sx_Seek("C0001") : sx_PutDouble("C_PLAFOND", 100) : sx_Commit() : sx_Close()
+        mWarnings = "S"
+        Dim o = NewOrder("C0001")
+        AddItem("P0000001", "5")
+        Dim asked = 0
+        Using New Ui(Function(x)
+                         If Not TypeOf x Is PCFSYS_Pede_Password Then Return False
+                         asked += 1 : Ui.Raise(x, "btnCancel_Click") : Return True
+                     End Function)
+            For Each q In {"1", "4"}
+                mAlreadyAsked = False
+                Dim f As New PCFL24
+                f.Show()
+                f.sProduct.Text = "P0000001"
+                GetType(PCFL24).GetMethod("sProduct_KeyDownEvent", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f,
+                    New Object() {f.sProduct, New AxPOWEREDITLib._DPowerEditEvents_KeyDownEvent(13)})
+                f.sQuant.Text = q
+                Ui.Raise(f, "btnSave_Click")
+                Assert.Equal(If(q = "1", 0, 1), asked)
+                If q = "4" Then Assert.True(f.btnSave.Enabled)
+                f.Dispose()
+            Next
+            mPointer1 = OrderRec(o) : mIclRec = Lines(o)(1) : mFunction = "Modify Item" : mAlreadyAsked = False
+            Dim m As New PCFL25_Modify
+            m.Show()
+            Ui.Raise(m, "btnSave_Click")
+            Assert.Equal(1, asked)
+            m.Dispose()
+        End Using
+    End Sub
 End Class
