@@ -232,6 +232,20 @@ Public Class ClientTests
         l.Dispose()
     End Sub
 
+    ''' <summary>Totals of one client count its cash sale ($) as the all-clients totals do: 100.00 without VAT.</summary>
+    <Fact>
+    Public Sub ClientSalesTotalsCountItsCashSales()
+        Dim l = Start()
+        Rec(fPCFFCT, "F_TYPE", "$", "F_NUMBER", "$0000001", "F_CLIENT", "C002", "F_NAME", "BETA SUPPLIES", "F_INV_DT", Today.AddDays(-2), "F_STATUS", "B",
+            "F_MOEDA", "GBP", "F_CAMBIO", 1.0, "F_TOTLIQ", 123.0, "F_IVA", 23.0)
+        OnRow(l, "C002", "View", Answer(Of PCFCLI_Ficha)(Sub(c) Return))
+        Dim sales As Double
+        Click(l, "Toolbar1_ToolClick", New Infragistics.Win.UltraWinToolbars.ToolClickEventArgs(l.Toolbar1.Tools("Totais"), Nothing),
+              Answer(Of PCFGRA_162_Totais_de_Sales)(Sub(g) sales = g.Chart1.Series("Sales").Points.Sum(Function(p) CDbl(p.YValues(0)))))
+        Assert.Equal(100.0, sales)
+        l.Dispose()
+    End Sub
+
     ''' <summary>Price analysis with "Number of entries" as the screen opens it (empty): counted as none,
     ''' no exception and the screen usable again; with 10 it lists the delivery note line once.</summary>
     <Fact>
