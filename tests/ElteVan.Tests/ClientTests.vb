@@ -390,6 +390,9 @@ Public Class ClientTests
         Assert.True(onRibbon)
         Assert.Equal(camps, ribbonCamps)
         Assert.Equal("VIS", Field(fPCFMKT, "PCFMKT1", "ACT00002", "K_TYPE_ACT"))   ' numbered on from the call ACT00001
+        XUSE(fPCFCNF, "SHARE") : sx_GoTop()
+        Dim lastAct = sx_GetString("R_ACTIVNUM") : sx_Close()
+        Assert.Equal("ACT00002", lastAct)   ' kept as the last number given, so the next one is ACT00003
         Assert.True(PrintedText().Contains("Price list"), PrintedText())
         Assert.Contains("Spring visits", PrintedText())
         Assert.StartsWith("1,1,", stats)

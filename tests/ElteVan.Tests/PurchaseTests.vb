@@ -252,7 +252,7 @@ Public Class PurchaseTests
         l.Show()
         ' order 1 of F001: 2 x 10 + 1 x 50 = 70 + 23% VAT
         Using New Ui(Answer(Of PCFF11_Nova_Encomenda)(Sub(h)
-                                                          h.cboSupplier.Text = "F001"
+                                                          h.cboSupplier.Text = "F001" : h.txtEncNum.Text = "REF7"
                                                           Ui.Raise(h, "btnOK_Click")
                                                       End Sub),
                      Answer(Of PCFF23_ListItems)(Sub(i)
@@ -268,6 +268,7 @@ Public Class PurchaseTests
         Assert.Equal("1", Field(fPCFENC, 1, "E_NUMBER"))
         Assert.Equal(2, Count(fPCFEIT))
         Assert.Equal(86.1, CDbl(Field(fPCFENC, 1, "#E_TOTAL")), 2)
+        Assert.Equal("REF7", Field(fPCFEIT, 2, "I_ENCNUM"))   ' the order's reference on its lines
         Assert.Equal("A", Field(fPCFENC, 1, "E_STATUS"))
 
         ' header: remarks; items: the first line to 5 units, the second deleted: 50 + VAT
