@@ -9,7 +9,7 @@ Partial Public Class PCFF80_Lista
     ''' </summary>
     Private Function xDecideWhatToDo()
 
-        If mGridActive = True Then
+        If mGridActive = True And Grid1.Row >= Grid1.Rows.Fixed Then
             ' The last grid column holds the header record number, which sx_Go uses below to reach
             ' the selected order.
             mPointer1 = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
