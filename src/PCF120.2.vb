@@ -332,21 +332,21 @@ Partial Public Class PCF120
             mDesconto = ""
 
             ' Zero discounts are left out and the others are joined with "+", so 10 and 5 give
-            ' "10.0+5.0", and 0 and 5 give "+5.0".
+            ' "10.0+5.0", and 0 and 5 give "5.0".
             If mDesc <> 0 Then
                 mDesconto = Trim(Format(mDesc, "#0.0"))
             End If
 
             If mDesc2 <> 0 Then
-                mDesconto = mDesconto & "+" & Trim(Format(mDesc2, "#0.0"))
+                mDesconto = mDesconto & IIf(mDesconto = "", "", "+") & Trim(Format(mDesc2, "#0.0"))
             End If
 
             If mDesc3 <> 0 Then
-                mDesconto = mDesconto & "+" & Trim(Format(mDesc3, "#0.0"))
+                mDesconto = mDesconto & IIf(mDesconto = "", "", "+") & Trim(Format(mDesc3, "#0.0"))
             End If
 
             If mDesc4 <> 0 Then
-                mDesconto = mDesconto & "+" & Trim(Format(mDesc4, "#0.0"))
+                mDesconto = mDesconto & IIf(mDesconto = "", "", "+") & Trim(Format(mDesc4, "#0.0"))
             End If
 
             ' The leading tab leaves column 0 empty. The record number must stay the last field,
@@ -485,8 +485,8 @@ Partial Public Class PCF120
         XUSE(fPCFFCT, "SHARE")
         sx_Go(mPointer1)
         sx_Skip(-1)
-        ' Only sx_Eof is checked when stepping back past the first record.
-        If sx_Eof() <> 0 Then
+        ' At beginning of file the current document and pointer stay unchanged.
+        If sx_Bof() <> 0 Then
             MsgBox("Beginning of File", MsgBoxStyle.Information)
             sx_Close()
             Exit Sub
