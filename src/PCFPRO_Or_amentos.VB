@@ -107,9 +107,9 @@ Public Class PCFPRO_Orçamentos
             Dim mIDESCT4 As Object = sx_GetDouble("I_DESCT4")
             Dim fDiscount As Object = ""
             If mIDESCT <> 0 Then fDiscount = Trim(Format(mIDESCT, "#0.0"))
-            If mIDESCT2 <> 0 Then fDiscount = fDiscount & "+" & Trim(Format(mIDESCT2, "#0.0"))
-            If mIDESCT3 <> 0 Then fDiscount = fDiscount & "+" & Trim(Format(mIDESCT3, "#0.0"))
-            If mIDESCT4 <> 0 Then fDiscount = fDiscount & "+" & Trim(Format(mIDESCT4, "#0.0"))
+            If mIDESCT2 <> 0 Then fDiscount = fDiscount & IIf(fDiscount = "", "", "+") & Trim(Format(mIDESCT2, "#0.0"))
+            If mIDESCT3 <> 0 Then fDiscount = fDiscount & IIf(fDiscount = "", "", "+") & Trim(Format(mIDESCT3, "#0.0"))
+            If mIDESCT4 <> 0 Then fDiscount = fDiscount & IIf(fDiscount = "", "", "+") & Trim(Format(mIDESCT4, "#0.0"))
             Dim dataRow2 As DataRow = dataTable2.NewRow()
             dataRow2("Quotation") = sx_GetString("I_ORCAM")
             dataRow2("Client") = sx_GetString("I_CLIENT")
