@@ -15,6 +15,8 @@ Imports System.Windows.Forms
 Partial Public Class PCF180_Lista
     Inherits System.Windows.Forms.Form
 
+    ' True once the scrollbar row has been taken from NumRows since it was last computed.
+    Private mScrollRowTaken As Boolean
 
     Private Sub PCF180_Lista_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -111,6 +113,7 @@ Partial Public Class PCF180_Lista
             Else
                 NumRows = Grid1.Height / mGridFactor
             End If
+            mScrollRowTaken = False
             Show_Data()
         End If
 
@@ -131,8 +134,9 @@ Partial Public Class PCF180_Lista
         ' Show_Data again.
         mFormLoaded = False
         ' A visible horizontal scrollbar covers the bottom row, so one less row is filled.
-        If Grid1.ScrollBarsVisible = ScrollBars.Horizontal Then
+        If Grid1.ScrollBarsVisible = ScrollBars.Horizontal AndAlso Not mScrollRowTaken Then
             NumRows = NumRows - 1
+            mScrollRowTaken = True
         End If
         ' Snaps the grid height to a whole number of rows.
         Grid1.Height = NumRows * mGridFactor
