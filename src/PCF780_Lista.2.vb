@@ -258,9 +258,6 @@ Partial Public Class PCF780_Lista
 
         Context780.Show(Me, New Point(300, 300))
 
-        ' With mPointer at 0, the next Show_Data picks its start position again.
-        mPointer = 0
-
         mLast = "780"
         mInvFilter = "All"
         m_next_prg = "PCF180"
