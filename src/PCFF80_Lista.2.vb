@@ -322,9 +322,6 @@ Partial Public Class PCFF80_Lista
         MsgBox("Sorry. This section is not implemented yet." & vbCrLf & _
                "Options available are show on the following menu", MsgBoxStyle.Exclamation, RobotNet.mSystemName)
         ContextF80.Show(Me, New Point(300, 300))
-        ' With the pointer cleared, the next call that does not set a new pointer starts again
-        ' from the default position for the ordering.
-        RobotNet.mPointer = 0
         RobotNet.mLast = "F80"
         RobotNet.mInvFilter = "All"
         '*** Definir qual o Proximo Programa a ser activado a partir deste
