@@ -99,7 +99,11 @@ Public Class PCF141_Copy_Doc
             m3 = m3.ToLower
             m4 = sx_GetString("C_PHONE4")
 
-            Call getExchangeRate()
+            Try
+                Call getExchangeRate()
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, mSystemName)
+            End Try
 
         End If
         sx_Close()
