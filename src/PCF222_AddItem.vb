@@ -635,7 +635,7 @@ Public Class PCF222_AddItem
         sx_PutString("A_MOEDA", mMoeda)
         sx_PutDouble("A_CAMBIO", mCambio)
         sx_PutString("A_TAXA", "C")
-        sx_PutInteger("A_ROUND", mDec)
+        sx_PutInteger("A_ROUND", mRound)
         sx_PutString("A_STATUS", "C")
         sx_PutString("A_LOC", sArm.EditText)
         sx_PutString("A_LINHA", sLinha.Text)
