@@ -212,12 +212,6 @@ Namespace CrystalDecisions.CrystalReports.Engine
         Friend Sub New()
             MyBase.New(Function(s) s.Field.Name)
         End Sub
-        ''' <summary>Nothing past the end (CRPrint reads SortFields(index of the main table) and drops it).</summary>
-        Default Public Overloads ReadOnly Property Item(ByVal index As Integer) As SortField
-            Get
-                Return If(index >= 0 AndAlso index < List.Count, List(index), Nothing)
-            End Get
-        End Property
     End Class
     Public Class Group
         Public Property ConditionField As FieldDefinition
