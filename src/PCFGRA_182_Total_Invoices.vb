@@ -278,10 +278,10 @@ Public Class PCFGRA_182_Total_Invoices
         ' The client and salesperson filters are added only when their box is non-empty. A record
         ' passes when its trimmed code equals the typed text.
         If sCliCode.Text <> "" Then
-            xExp = xExp & ".AND. TRIM(F_CLIENT) $ '" & Trim(sCliCode.Text) & "' .AND. '" & Trim(sCliCode.Text) & "' $ TRIM(F_CLIENT)"
+            xExp = xExp & ".AND. TRIM(F_CLIENT) == '" & Trim(sCliCode.Text) & "'"
         End If
         If sVendCode.Text <> "" Then
-            xExp = xExp & ".AND. TRIM(F_VEND) $ '" & Trim(sVendCode.Text) & "' .AND. '" & Trim(sVendCode.Text) & "' $ TRIM(F_VEND)"
+            xExp = xExp & ".AND. TRIM(F_VEND) == '" & Trim(sVendCode.Text) & "'"
         End If
         sx_Query(xExp)
         sx_SetOrder(sx_TagArea("PCFFCT3"))
