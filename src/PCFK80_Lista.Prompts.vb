@@ -281,8 +281,7 @@ Partial Public Class PCFK80_Lista
             If System.IO.File.Exists(ElteVan.RobotNet.mReport) = False Then
                 MsgBox("Report " & ElteVan.RobotNet.mReport & " does not exist", MsgBoxStyle.Critical)
             Else
-                Dim f_crystal = New CRPrint
-                Dim frm = f_crystal
+                Dim frm = New CRPrint()
                 ' ShowDialog blocks until the report window closes, and only then is this form
                 ' disposed.
                 frm.ShowDialog()

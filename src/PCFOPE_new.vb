@@ -398,13 +398,12 @@ Public Class PCFOPE_New
 
     Private Sub btnClearPic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClearPic.Click
         ' Clearing the picture also writes an empty O_PHOTO back to PCFOPP.
-        Dim vOldPhoto As String = sPhoto.Text
+        Dim vFile2 As String = sPhoto.Text
         sPhoto.Text = ""
         sPhoto.Refresh()
         Viewer1.Clear()
         Dim vAux
         Imaging1.CloseImage(vAux)
-        Dim vFile2 = vOldPhoto
         If vFile2 <> "" Then System.IO.File.Delete(vFile2)
 
         XUSE(RobotNet.fPCFOPP, "RW")
