@@ -296,7 +296,6 @@ Partial Public Class PCFMAP_150_Documentos_Cliente
         sx_Seek(w_key1)
         sx_SetSoftSeek(0)
         If sx_Eof() = -1 OrElse (Mid(sx_GetString("F_INV_DT"), 1, 1) <> Space(1) AndAlso xx_GetDateString("F_INV_DT") > CDate(sDateTo.Value)) Then
-            sx_SetSoftSeek(0)
             MsgBox("No documents found for the specified period.", vbInformation)
             sx_Close()
             lCancel = True

@@ -262,7 +262,6 @@ Public Class PCFMAP_153_Invoices
         sx_Seek(w_Date)
         sx_SetSoftSeek(0)
         If sx_Eof() = True OrElse xx_GetDateString("F_INV_DT") > CDate(sDateTo.Value) Then
-            sx_SetSoftSeek(0)
             MsgBox("No transactions for the selected dates", MsgBoxStyle.Information)
             sx_Close()
             lCancel = True

@@ -354,18 +354,17 @@ Public Class PCFMAP_190_Sales_Produto
         ' that exact date.
         sx_SetSoftSeek(True)
         sx_Seek(dat_mov)
+        sx_SetSoftSeek(False)
         ' Eof here means no record on or after the From date, and a first record past the To date
         ' means none in the range. lCancel is set so btnPrint_Click
         ' stops before opening the report.
         If sx_Eof() = -1 OrElse xx_GetDateString("A_DATE") > CDate(sDateTo.Value) Then
-            sx_SetSoftSeek(False)
             MsgBox("No transactions for the selected dates", vbOKOnly + vbInformation)
             sx_Close()
             btnPrint.Enabled = True
             lCancel = True
             Exit Function
         End If
-        sx_SetSoftSeek(False)
         lExtract.Visible = True
         lExtract.Refresh()
 
