@@ -17,15 +17,14 @@ Public Class Teste3
         ''' </summary>
         Public Sub TimerTask(ByVal Duration As Double)
             Dim Watch As System.Diagnostics.Stopwatch = System.Diagnostics.Stopwatch.StartNew()
-            Dim TimeNow As Double = 0
-            Dim LastTime As Double = TimeNow
-            Do Until Watch.Elapsed.TotalSeconds >= TimeNow + Duration
+            Dim LastTime As Double = 0
+            Do Until Watch.Elapsed.TotalSeconds >= Duration
                 If Watch.Elapsed.TotalSeconds - LastTime >= 0.1 Then
                     ' Advances in fixed 0.1 steps rather than to the current time, so after a
                     ' delay several updates fire back to back until it catches up.
                     LastTime = LastTime + 0.1
                     ' Reports elapsed seconds since the start, not the 0.1 tick count.
-                    RaiseEvent UpdateTime(Watch.Elapsed.TotalSeconds - TimeNow)
+                    RaiseEvent UpdateTime(Watch.Elapsed.TotalSeconds)
                 End If
             Loop
 
