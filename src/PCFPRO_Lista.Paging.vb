@@ -301,34 +301,13 @@ Partial Public Class PCFPRO_Lista
 
     Private Sub Page_Down()
         Me.Cursor = Cursors.WaitCursor
-        XUSE(fPCFPRO, "SHARE")
-        Select Case mSeqP
-            Case 1
-                sx_SetOrder(sx_TagArea("PCFPRO1"))
-            Case 2
-                sx_SetOrder(sx_TagArea("PCFPRO2"))
-            Case 3
-                sx_SetOrder(sx_TagArea("PCFPRO3"))
-            Case 4
-                sx_SetOrder(sx_TagArea("PCFPRO4"))
-        End Select
-
-        ' Applies the same filter Show_Data used, so the skip steps over the same set of records.
-        If Trim(Filter) <> "" Then
-            sx_Query(Filter)
-        End If
-
-        sx_Go(mPointerP1)
-        ' Moves on to the record after the last one the page read; at end of file the pointer is
-        ' left as it was and only a message is shown.
-        sx_Skip(xNumRows)
+        ' Moves on to the record after the last one the page read (Show_Data keeps it in
+        ' mNextP1); at end of file the pointer is left as it was and only a message is shown.
         If mNextP1 <> 0 Then
             mPointerP1 = mNextP1
-            sx_Close()
             Me.Cursor = Cursors.Default
             Call Show_Data()
         Else
-            sx_Close()
             Me.Cursor = Cursors.Default
             MsgBox(xLang("End of File", "End of file", "Fin del fichero", "Fin du fichier"), MsgBoxStyle.Exclamation, "RobotNet")
         End If
