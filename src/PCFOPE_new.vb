@@ -291,14 +291,14 @@ Public Class PCFOPE_New
     End Function
 
     ''' <summary>
-    ''' This only picks the TWAIN source; the image is acquired in btnSavePic_Click.
+    ''' This only picks the TWAIN source; the image is acquired in btnSavePic_Click, which the same click runs next.
     ''' </summary>
     Private Sub btnConnect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConnect.Click
         ' Select the TWAIN source
         Imaging1.TwainSelectSource()
     End Sub
 
-    Private Sub btnSavePic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSave.Click
+    Private Sub btnSavePic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnConnect.Click
         Dim idImage As Object
         Dim FileName As Object
 

@@ -135,8 +135,9 @@ Public Class StartTests
                     o.CheckedIndex = 1
                 Next
                 n.sAuth5.CheckedIndex = 2
-                Ui.Raise(n, "btnSave_Click")
+                n.btnSave.PerformClick()
             End Sub))
+        Assert.False(ClientTests.Said("TWAIN"))   ' Save saves the operator and scans nothing
         ClientTests.Click(p, "btnNewOper_Click", ClientTests.Answer(Of PCFOPE_New)(
             Sub(n)
                 n.sOper.Text = "LIM" : n.sName.Text = "Again"
