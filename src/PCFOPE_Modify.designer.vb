@@ -355,6 +355,7 @@ Partial Class PCFOPE_Modify
         '
         Me.sPassEnc.Location = New System.Drawing.Point(352, 344)
         Me.sPassEnc.Name = "sPassEnc"
+        Me.sPassEnc.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.sPassEnc.OcxState = CType(resources.GetObject("sPassEnc.OcxState"), System.Windows.Forms.AxHost.State)
         Me.sPassEnc.Size = New System.Drawing.Size(80, 22)
         Me.sPassEnc.TabIndex = 10
@@ -363,6 +364,7 @@ Partial Class PCFOPE_Modify
         '
         Me.sPass.Location = New System.Drawing.Point(304, 80)
         Me.sPass.Name = "sPass"
+        Me.sPass.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.sPass.OcxState = CType(resources.GetObject("sPass.OcxState"), System.Windows.Forms.AxHost.State)
         Me.sPass.Size = New System.Drawing.Size(88, 22)
         Me.sPass.TabIndex = 2

@@ -200,6 +200,7 @@ Public Class StartTests
         ClientTests.Click(a, "btnOpers_Click", ClientTests.Answer(Of PCFOPE_Modify)(
             Sub(m)
                 seen.Add(Trim(m.sOper.Text))
+                Assert.Equal("**", m.sPass.PasswordChar & m.sPassEnc.PasswordChar)   ' the operator's passwords show as asterisks
                 Ui.Raise(m, "btnNext_Click")
                 seen.Add(Trim(m.sOper.Text) & " " & m.sAuth5.CheckedIndex)
                 m.sAuth5.CheckedIndex = 0
