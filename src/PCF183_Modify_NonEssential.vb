@@ -205,6 +205,7 @@ Public Class PCF183_Modify_NonEssential
             mMsg = ""
             If Len(Trim(sNumber.Text)) <> 8 Then
                 MsgBox("Document Number must be 8 characters", 64)
+                Exit Sub
             End If
             If Len(Trim(sNotes.Text)) > 120 Then
                 MsgBox("Maximum lenght of the remarks on this screen is 120 characters", 64)
@@ -398,7 +399,7 @@ Public Class PCF183_Modify_NonEssential
             End If
         End If
 
-        ' The form is closed whether or not the save was confirmed.
+        ' The form is closed whether or not the save was confirmed, but stays open on a refused number.
         Me.Dispose()
     End Sub
     Function xLoadEndereços()

@@ -460,6 +460,14 @@ Public Class InvoiceTests
         Assert.Equal(num, Field(rec, "F_NUMBER"))
         Assert.Equal(79.95, CDbl(Field(rec, "#F_TOTLIQ")), 2)
         Assert.Equal(2, Lines(num))
+        ' a number not 8 characters long is refused: the form stays open and nothing is renumbered
+        Refresh(l)
+        ListDo(l, "Modify", num, Answer(Of PCF183_Modify_NonEssential)(Sub(m)
+                                                                           m.sNumber.Text = "F26" : Ui.Raise(m, "btnSave_Click")
+                                                                           Ui.Raise(m, "btnReturn_Click")
+                                                                       End Sub))
+        Assert.Equal(num, Field(rec, "F_NUMBER"))
+        Assert.Equal(2, Lines(num))
     End Sub
 
     <Fact>
