@@ -158,6 +158,7 @@ Public Class PCF183_Modify_NonEssential
 
         xGetNotes("F", mNumber)
         sNotes.Text = mNotesText
+        mOrigNotes = Trim(mNotesText)
 
         xTable2.Clear()
 
@@ -254,9 +255,10 @@ Public Class PCF183_Modify_NonEssential
             sx_Unlock(sx_RecNo)
             sx_Close()
 
-            ' Notes are saved under the old number and only when they differ from the stored text.
-            If mOrigNotes <> Trim(sNotes.Text) Then
-                xSaveNotes("F", mNumber, Trim(sNotes.Text))
+            ' Notes are saved under the new number, when they differ from the stored text or the
+            ' number changes, so that they follow a renumbered document.
+            If mOrigNotes <> Trim(sNotes.Text) Or mNumber <> X_NUM Then
+                xSaveNotes("F", X_NUM, Trim(sNotes.Text))
             End If
 
 

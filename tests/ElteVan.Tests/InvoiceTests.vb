@@ -470,6 +470,23 @@ Public Class InvoiceTests
         Assert.Equal(2, Lines(num))
     End Sub
 
+    ''' <summary>The document's notes on the same screen: cleared notes stay cleared, a new number takes them along.</summary>
+    <Fact>
+    Public Sub NonEssentialNotesAreClearedAndFollowANewNumber()
+        Dim l = Start()
+        Dim num As String = Field(AcmeInvoice(l), "F_NUMBER")
+        For Each n In {({"CALL FIRST", num}), ({"", num}), ({"CALL FIRST", "F2699998"})}
+            Refresh(l)
+            ListDo(l, "Modify", num, Answer(Of PCF183_Modify_NonEssential)(Sub(m)
+                                                                               m.sNotes.Text = n(0) : m.sNumber.Text = n(1)
+                                                                               Ui.Raise(m, "btnSave_Click")
+                                                                           End Sub))
+            num = n(1)
+            xGetNotes("F", num)
+            Assert.Equal(n(0), Trim(mNotesText))
+        Next
+    End Sub
+
     <Fact>
     Public Sub InvoiceFromAShippingDocumentTakesItsLinesAndMarksThemInvoiced()
         Dim l = Start()
