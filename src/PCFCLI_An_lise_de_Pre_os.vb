@@ -278,7 +278,7 @@ Public Class PCFCLI_Análise_de_Preços
             ' The outer loop takes the product of the current record. The inner loop then consumes
             ' every following record of that product, so a product appears once per contiguous run
             ' under the PCFMOV4 order.
-            Do While Apollo.ApolloAPI.sx_GetString("A_TYPE") = "2" And Apollo.ApolloAPI.sx_GetString("A_CLIENT") = mSelectedClient And Apollo.ApolloAPI.sx_Eof = 0 And Apollo.ApolloAPI.sx_GetString("A_STATUS") <> "D"
+            Do While Apollo.ApolloAPI.sx_GetString("A_TYPE") = "2" And Apollo.ApolloAPI.sx_GetString("A_CLIENT") = mSelectedClient And Apollo.ApolloAPI.sx_Eof = 0
                 mProduct = Apollo.ApolloAPI.sx_GetString("A_PRODUCT")
                 Label1.Text = "Processa produto " & mProduct
                 Label1.Refresh()
@@ -305,12 +305,12 @@ Public Class PCFCLI_Análise_de_Preços
 
                 Apollo.ApolloAPI.sx_Select(mMov1)
                 Do While Apollo.ApolloAPI.sx_GetString("A_TYPE") = "2" And Apollo.ApolloAPI.sx_GetString("A_CLIENT") = mSelectedClient And _
-                        Apollo.ApolloAPI.sx_GetString("A_PRODUCT") = mProduct And Apollo.ApolloAPI.sx_Eof = 0 And _
-                        Apollo.ApolloAPI.sx_GetString("A_STATUS") <> "D"
+                        Apollo.ApolloAPI.sx_GetString("A_PRODUCT") = mProduct And Apollo.ApolloAPI.sx_Eof = 0
                     mdate = RobotNetX.xx_GetDateString("A_DATE")
                     ' The date is checked again per record, on top of the query filter, using DTOS
-                    ' strings so that the comparison is chronological.
-                    If RobotNet.DTOS(mdate) >= RobotNet.DTOS(sDate.Text) Then
+                    ' strings so that the comparison is chronological. A cancelled line (status D)
+                    ' is passed over.
+                    If RobotNet.DTOS(mdate) >= RobotNet.DTOS(sDate.Text) And Apollo.ApolloAPI.sx_GetString("A_STATUS") <> "D" Then
                         mRef = Apollo.ApolloAPI.sx_GetString("A_DESC_1")
                         mNumber = Apollo.ApolloAPI.sx_GetString("A_NUMBER")
                         RobotNet.mQuant = Apollo.ApolloAPI.sx_GetDouble("A_QUANT")

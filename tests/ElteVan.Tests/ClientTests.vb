@@ -202,9 +202,12 @@ Public Class ClientTests
         OnRow(l, "C001", "Consulta", Answer(Of PCFCLI_Inquiry)(Sub(c) seen = Cells(c.Grid1)))
         Assert.Contains("P1", seen)
         ' price analysis from the generic info of the client (its client box and Compute inside the
-        ' screen): each delivery note line of P1, a second one added to the first
+        ' screen): each delivery note line of P1, a second one added to the first; a cancelled line
+        ' (status D) of P2, read first, is left out and the others still come
         Rec(fPCFMOV, "A_TYPE", "2", "A_NUMBER", "G0000002", "A_LINHA", "001", "A_CLIENT", "C001", "A_PRODUCT", "P1", "A_DESC_1", "CABLE",
             "A_DATE", Today, "A_DOC_TP", "G", "A_STATUS", "A", "A_MOEDA", "GBP", "A_CAMBIO", 1.0, "A_QUANT", 1.0, "A_UNIT", 42.0, "A_IVA", 23.0)
+        Rec(fPCFMOV, "A_TYPE", "2", "A_NUMBER", "G0000003", "A_LINHA", "001", "A_CLIENT", "C001", "A_PRODUCT", "P2", "A_DESC_1", "SWITCH",
+            "A_DATE", Today, "A_DOC_TP", "G", "A_STATUS", "D", "A_MOEDA", "GBP", "A_CAMBIO", 1.0, "A_QUANT", 1.0, "A_UNIT", 15.0, "A_IVA", 23.0)
         Dim onScreen As Boolean
         OnRow(l, "C001", "Generic", Answer(Of PCFCLI_Generic_Info)(Sub(g)
                                                                        Click(g, "btnPrecos_Click", Answer(Of PCFCLI_Análise_de_Preços)(Sub(p)
@@ -216,6 +219,7 @@ Public Class ClientTests
                                                                    End Sub))
         Assert.Contains("|G0000001|", seen)
         Assert.Contains("|G0000002|", seen)
+        Assert.DoesNotContain("|G0000003|", seen)
         Assert.True(onScreen)
         ' Totals of the client last chosen in the list: C002's monthly sales (its 500.00 without VAT), not all clients'
         Rec(fPCFFCT, "F_TYPE", "F", "F_NUMBER", "F0000002", "F_CLIENT", "C002", "F_NAME", "BETA SUPPLIES", "F_INV_DT", Today.AddDays(-2), "F_STATUS", "B",
