@@ -338,7 +338,7 @@ Module RobotNetX
                         mExtenso = "UM MILHÃO"
                     Else
                         If Len(Trim(mExtenso)) <> 0 Then
-                            mExtenso = mExtenso + " And " + mSETEU + " MILHÕES"
+                            mExtenso = mExtenso + " E " + mSETEU + " MILHÕES"
                         Else
                             mExtenso = mSETEU + " MILHÕES"
                         End If
@@ -347,7 +347,7 @@ Module RobotNetX
                 If mRet1 > 5 Then
                     If Len(Trim(mSEISU)) Then
                         If Len(Trim(mExtenso)) <> 0 Then
-                            mExtenso = mExtenso + " And "
+                            mExtenso = mExtenso + " E "
                         End If
                         mExtenso = mExtenso + mSEISU
                     End If
@@ -355,7 +355,7 @@ Module RobotNetX
                 If mRet1 > 4 Then
                     If Len(Trim(mCINCOU)) <> 0 Then
                         If Len(Trim(mExtenso)) <> 0 Then
-                            mExtenso = mExtenso + " And "
+                            mExtenso = mExtenso + " E "
                         End If
                         mExtenso = mExtenso + mCINCOU
                     End If
@@ -363,7 +363,7 @@ Module RobotNetX
                 If mRet1 > 3 Then
                     If Len(Trim(mQUATROU)) <> 0 Then
                         If Len(Trim(mExtenso)) <> 0 Then
-                            mExtenso = mExtenso + " And "
+                            mExtenso = mExtenso + " E "
                         End If
                         mExtenso = mExtenso + mQUATROU
                     End If
@@ -387,7 +387,7 @@ Module RobotNetX
                 If mRet1 > 1 Then
                     If Len(Trim(mDOISU)) Then
                         If Len(Trim(mExtenso)) <> 0 Then
-                            mExtenso = mExtenso + " And "
+                            mExtenso = mExtenso + " E "
                         End If
                         mExtenso = mExtenso + mDOISU
                     End If
@@ -395,7 +395,7 @@ Module RobotNetX
                 If mRet1 > 0 Then
                     If Len(Trim(mUMU)) Then
                         If Len(Trim(mExtenso)) <> 0 Then
-                            mExtenso = mExtenso + " And "
+                            mExtenso = mExtenso + " E "
                         End If
                         mExtenso = mExtenso + mUMU
                     End If
@@ -435,14 +435,14 @@ Module RobotNetX
         If mRet1 > 0 Then
             If Len(Trim(mUMU)) Then
                 If Len(Trim(mCENTVOU)) Then
-                    mCENTVOU = mCENTVOU + " And "
+                    mCENTVOU = mCENTVOU + " E "
                 End If
                 mCENTVOU = mCENTVOU + mUMU
             End If
         End If
         If Len(Trim(mCENTVOU)) Then
             mCENTVOU = mCENTVOU + " " + mCONU
-            mExtenso = mExtenso + " And " + mCENTVOU
+            mExtenso = mExtenso + " E " + mCENTVOU
         End If
         ' These replacements match upper-case words and are case-sensitive, so they must run
         ' before the ProperCase conversion. Their order matters: later patterns expect the output
@@ -475,7 +475,7 @@ Module RobotNetX
         ' Collapses the double spaces left by the " MIL " joins and the removed words.
         mExtenso = Replace(mExtenso, "  ", " ")
         mExtenso = StrConv(mExtenso, VbStrConv.ProperCase)
-        mExtenso = Replace(mExtenso, " And ", " And ")
+        mExtenso = Replace(mExtenso, " E ", " e ")
 
         toWords = mExtenso
     End Function

@@ -29,6 +29,13 @@ Public Class RobotNetTests
         Assert.Equal(23.0, CDbl(mIvaAmt))
     End Sub
 
+    ''' <summary>The amount in words of cheques and receipts: Portuguese words joined by "e", eleven as "Onze".</summary>
+    <Fact>
+    Public Sub AmountInWordsJoinsWithEAndSaysOnze()
+        Assert.Equal("Onze Euros e Onze Cêntimos", toWords(11.11))
+        Assert.Equal("Vinte e Um Mil Euros", toWords(21000))
+    End Sub
+
     <Fact>
     Public Sub NotesAreSavedAndReadBackByTypeAndKey()
         FirstStart().Dispose()
