@@ -167,8 +167,10 @@ Public Class PCFCNF
       System.IO.Directory.CreateDirectory(sFolder & "\")
     Next
     mPointer = 0
-    Dim sPath4 As String
-    Dim sPath6 As String
+    ' Paths 4 and 6 have no box on this screen: they keep what was read from PCFENG (less the "\"
+    ' added then).
+    Dim sPath4 As String = Trim(mPath4).TrimEnd("\"c)
+    Dim sPath6 As String = Trim(mPath6).TrimEnd("\"c)
     mPath1 = sPath1 & "\"
     mPath2 = sPath2 & "\"
     mPath3 = sPath3 & "\"

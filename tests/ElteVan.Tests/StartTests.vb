@@ -74,6 +74,9 @@ Public Class StartTests
             Assert.Equal("SAIR", mStatus)
             f.Dispose()
         End Using
+        ' folders 4 and 6, which the Locate screen does not show, are kept
+        sx_Use(fPCFDIR & ".DBF", "PCFENG", OPEN_EXCLUSIVE, SDEFOX)
+        sx_PutString("D_PATH4", "CORR") : sx_PutString("D_PATH6", "RECH") : sx_Commit() : sx_Close()
         ' Locate: the first database is found, kept in PCFENG, and its operator logs in
         Dim l As Login1
         Using New Ui(Locate(db))
@@ -84,6 +87,7 @@ Public Class StartTests
         Assert.Equal(Path.Combine(db, "db", "DATA") & "\", mPath1)
         sx_Use(fPCFDIR & ".DBF", "PCFENG", OPEN_READONLY, SDEFOX)
         Assert.Equal(Path.Combine(db, "db", "DATA"), Trim(sx_GetString("D_PATH1")))
+        Assert.Equal("CORR|RECH", Trim(sx_GetString("D_PATH4")) & "|" & Trim(sx_GetString("D_PATH6")))
         sx_Close()
         Using New Ui()
             LogIn(l, Oper, Pass)
