@@ -425,8 +425,9 @@ Partial Public Class pcf110
         sMethod.MaxVisible = sx_RecCount
         sx_GoTop()
         ' Rows are filled by index starting at 0, which matches the rows AddRow creates only if
-        ' the list starts empty.
+        ' the list starts empty, so it is emptied first.
         mLinha = 0
+        sMethod.Clear()
         While sx_Eof() = False
             sMethod.AddRow()
             sMethod.set_ItemText(mLinha, 0, sx_GetString("C_CODE"))
@@ -443,6 +444,7 @@ Partial Public Class pcf110
         sVend.MaxVisible = mReco
         sx_GoTop()
         mLinha = 0
+        sVend.Clear()
         While sx_Eof() = False
             sVend.AddRow()
             sVend.set_ItemText(mLinha, 0, sx_GetString("A_CODE"))
@@ -460,6 +462,7 @@ Partial Public Class pcf110
         Dim mArray(mReco) As String
         sx_GoTop()
         mLinha = 0
+        sMoeda.Clear()
         While sx_Eof() = False
             sMoeda.AddRow()
             sMoeda.set_ItemText(mLinha, 0, sx_GetString("C_MOEDA"))

@@ -10,6 +10,7 @@ Partial Public Class pcf110
         ' mLinha is the ItemText row index and ends as the number of rows added; each loader
         ' resets it to 0.
         mLinha = 0
+        sMotivo.Clear()
         Call sx_Seek("M")
         ' Stops at the first record outside table "M", so PCFTAB1 must keep all "M" rows together,
         ' starting where the seek lands.
@@ -31,6 +32,7 @@ Partial Public Class pcf110
         sDept.MaxVisible = sx_RecCount()
         Call sx_GoTop()
         mLinha = 0
+        sDept.Clear()
         Do While sx_Eof() = 0
             sDept.AddRow()
             sDept.ItemText(mLinha, 0) = sx_GetString("A_CODE")
@@ -47,6 +49,7 @@ Partial Public Class pcf110
         Call sx_SetOrder(sx_TagArea("PCFALT1"))
         Call sx_Seek(mCliCode)
         mLinha = 0
+        sLocal.Clear()
         ' Stops at the first record of another client, so PCFALT1 must keep each client's
         ' locations together, starting at the seek on mCliCode.
         Do While sx_GetString("A_CLIENT") = mCliCode And sx_Eof() = 0
@@ -67,6 +70,7 @@ Partial Public Class pcf110
         sRegion.MaxVisible = sx_RecCount()
         Call sx_GoTop()
         mLinha = 0
+        sRegion.Clear()
         Do While sx_Eof() = 0
             sRegion.AddRow()
             sRegion.ItemText(mLinha, 0) = sx_GetString("R_CODE")

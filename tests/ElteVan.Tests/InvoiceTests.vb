@@ -431,6 +431,26 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
+    Public Sub HeaderListsReloadedWhenTheirTableScreensCloseHoldEachRecordOnce()
+        Start()
+        XUSE(fPCFREG, "RW") : sx_AppendBlank() : sx_PutString("R_CODE", "R1") : sx_PutString("R_NAME", "NORTH") : sx_Commit() : sx_Close()
+        mDocTp = "F" : mStockTp = "N" : mPointer1 = 0 : mCliCode = "C0001"
+        Dim h As New pcf110
+        Dim close = ClientTests.Answer(Of Form)(Sub(d) d.Close())
+        Using New Ui(Function(x) x.Modal AndAlso close(x))
+            h.Show()
+            Dim lists = {h.sRegion, h.sDept, h.sMethod, h.sVend, h.sMotivo, h.sMoeda, h.sLocal}
+            Dim rows = lists.Select(Function(c) c.Items.Count).ToArray()
+            For Each b In {"btnRegion_Click", "btnDept_Click", "btnMethods_Click", "btnVend_Click", "btnReasons_Click_1", "btnCurr_Click", "btnLocais_Click"}
+                Ui.Raise(h, b)
+            Next
+            Assert.Equal(rows, lists.Select(Function(c) c.Items.Count).ToArray())
+            Assert.Equal(1, rows(0))
+        End Using
+        h.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub ModifiedItemChangesTheLineAndTheDocumentTotals()
         Dim l = Start()
         Dim rec = NewDoc("F", "C0001")
