@@ -248,7 +248,8 @@ Public Class PCFR90_Lista_Activities
                     ApolloAPI.sx_Commit()
                     ApolloAPI.sx_Unlock(ApolloAPI.sx_RecNo())
                     ' Pack removes deleted records for good, so record numbers can change; the
-                    ' pointer is reset to the first remaining record rather than kept.
+                    ' pointer is reset to the first remaining record rather than kept, and the page
+                    ' starts again from the top.
                     ApolloAPI.sx_Pack()
                     ApolloAPI.sx_GoTop()
                     If ApolloAPI.sx_Eof And ApolloAPI.sx_Bof Then       'leaving the file Empty
@@ -256,6 +257,7 @@ Public Class PCFR90_Lista_Activities
                     Else
                         mPointerA1 = ApolloAPI.sx_RecNo()
                     End If
+                    mPointerA0 = 0
                     ApolloAPI.sx_Close()
 
                     ' All lines belonging to the deleted list are removed from the detail file

@@ -482,6 +482,28 @@ Public Class ProductTests
     End Sub
 
     <Fact>
+    Public Sub DeletingABillLeavesTheOtherBillsListed()
+        NewDatabase()
+        NewProduct("K0000001", "KIT", "100", "40")
+        NewProduct("K0000002", "DOUBLE KIT", "200", "80")
+        NewProduct("A0000001", "PART A", "10", "4")
+        Dim l As New PCFR90_Lista_Activities
+        l.Show()
+        Using New Ui(NewBill("K0000002", "A0000001", "2")) : Ui.Raise(l, "miAdd_Click") : End Using
+        Using New Ui(NewBill("K0000001", "A0000001", "1")) : Ui.Raise(l, "miAdd_Click") : End Using
+        l.Dispose()
+        ' opened again: the list starts at K0000001, record 2; K0000002, record 1, is deleted
+        l = New PCFR90_Lista_Activities
+        l.Show()
+        Ui.Raise(l, "miDelete_Click")
+        l.Grid4.Row = 2
+        Using New Ui() : Ui.Raise(l, "Grid4_DoubleClick") : End Using
+        Assert.Equal(1, Count(fPCFEDP))
+        Assert.Contains(Lines(l.Grid4), Function(x) x.Contains("K0000001"))
+        l.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub BillOfMaterialsOfTheProductListOpensTheManufacturingList()
         NewDatabase()
         NewProduct("K0000001", "KIT", "100", "40")
