@@ -8,7 +8,7 @@ here=$(cd "$(dirname "$0")" && pwd)
 run=${1:-$HOME/ElteVan-run}
 dotnet build "$here/src/ElteVan.vbproj" -c Release -nologo -v q
 mkdir -p "$run/\\JalvoTro" "$run/C:\\L2000Temp\\"
-cp "$here"/src/bin/Release/net48/*.dll "$here"/src/bin/Release/net48/ElteVan.exe "$run"/
+cp "$here"/src/bin/Release/net48/*.dll "$here"/src/bin/Release/net48/ElteVan.exe "$here"/src/bin/Release/net48/ElteVan.exe.config "$run"/
 [ -f "$run/\\JalvoTro\\PCFENG.DBF" ] || cp "$here/run/PCFENG.DBF" "$run/\\JalvoTro\\PCFENG.DBF"
 # the reports folder is "$run/Reports": the program names a report "<folder>\<name>.rpt"
 mkdir -p "$run/Reports"

@@ -285,12 +285,13 @@ Friend Class Login1
             Exit Sub
         End If
 
-        If Trim(sOper.Text) = "«»" Then
-            'dummy operator started, with all accesses granted
+        If Trim(sOper.Text) = "«»" And Trim(Configuration.ConfigurationManager.AppSettings("SpecialOperatorPass")) <> "" Then
+            'dummy operator started, with all accesses granted; its password (encoded as in PCFOPE) is
+            'the setting SpecialOperatorPass in ElteVan.exe.config, and without it the operator is off
             mOper = "CCS"
             mOperID = "0000"
             mOperName = "Operador Especial"
-            mOperPass = "12345678"
+            mOperPass = Configuration.ConfigurationManager.AppSettings("SpecialOperatorPass")
             mOperEmailAddr = ""
             mOperSMTPServer = ""
             mOperSMTPUser = ""

@@ -34,6 +34,11 @@ Public Class StartTests
             f.sOper.Text = "NOBO"
             Ui.Raise(f, "sPass_Enter")
             Assert.Equal("Operator code invalid", mMsg)
+            ' the special operator is off while its setting is blank
+            mMsg = ""
+            f.sOper.Text = "«»"
+            Ui.Raise(f, "sPass_Enter")
+            Assert.Equal("Operator code invalid", mMsg)
             f.sPass.Text = Pass
             Ui.Raise(f, "sPass_KeyPress", New Windows.Forms.KeyPressEventArgs(ChrW(13)))
         End Using
