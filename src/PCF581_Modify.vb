@@ -263,9 +263,10 @@ Public Class PCF581_Modify
         XUSE(fPCFCUR, "RW")
         sx_SetOrder(sx_TagArea("PCFCUR2"))
         ' The ledger key is the payment type followed by the document number read at load time,
-        ' not the number being saved.
+        ' not the number being saved. A credit-note payment posts no entry of its own, so the entry
+        ' under its key is the credit note's and is left as it is.
         sx_Seek(mTipoCob & mPagNum)
-        If sx_Eof() = 0 Then
+        If sx_Eof() = 0 And mTipoCob <> "C" Then
             sx_Rlock(sx_RecNo())
 
             ' The ledger entry holds the amount plus the discount. For example, 100.00 received

@@ -35,10 +35,11 @@ Public Class ReceivableTests
 
     Private Shared mBank As String
 
-    ''' <summary>A new invoice for C0000001 as the invoices list makes it: PCF111 (client), pcf110
-    ''' (header), the lines screen PCF120 with one line added by PCF122, closed on leaving it.</summary>
-    Private Shared Function Invoice(ByVal qty As Integer) As String
-        mDocTp = "F" : mStockTp = "S" : mPointer1 = 0
+    ''' <summary>A new invoice (or document of type tp, a credit note crediting invoice inv) for
+    ''' C0000001 as the invoices list makes it: PCF111 (client), pcf110 (header), the lines screen
+    ''' PCF120 with one line added by PCF122, closed on leaving it.</summary>
+    Private Shared Function Invoice(ByVal qty As Integer, Optional ByVal tp As String = "F", Optional ByVal inv As String = "") As String
+        mDocTp = tp : mStockTp = "S" : mPointer1 = 0 : mInv = inv
         Using New Ui(AddressOf AddLine, AddressOf Supervisor)
             Dim h As New pcf110
             mCliCode = "C0000001" : mCliName = "ACME LDA"
@@ -49,7 +50,7 @@ Public Class ReceivableTests
         Return mNumber
     End Function
 
-    Private Shared mQty As Integer
+    Private Shared mQty As Integer, mInv As String
 
     ''' <summary>The credit limit check asks for a supervisor: the first operator.</summary>
     Private Shared Function Supervisor(ByVal f As Form) As Boolean
@@ -68,7 +69,7 @@ Public Class ReceivableTests
             a.sProduct.Text = "P0000001" : a.sQuant.Text = CStr(mQty)
             GetType(PCF122).GetMethod("sProduct_KeyDownEvent", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(a,
                 New Object() {a.sProduct, New AxPOWEREDITLib._DPowerEditEvents_KeyDownEvent(13)})
-            a.sQuant.Text = CStr(mQty)
+            a.sQuant.Text = CStr(mQty) : a.sInvoice.Text = mInv
             Ui.Raise(a, "btnSave_Click")
             a.Dispose()
             Catch ex As Exception
@@ -412,6 +413,42 @@ Public Class ReceivableTests
         r.Dispose()
         Assert.Equal("B", Field(fPCFFCT, 2, "F_STATUS"))
         Assert.Equal(1, Count(fPCFREC))
+    End Sub
+
+    ''' <summary>A credit note (123.00) pays 100.00 of the first invoice; the payment, modified and
+    ''' saved, leaves the credit note's own entry in the client's account as it was.</summary>
+    <Fact>
+    Public Sub ModifyingACreditNotePaymentKeepsTheCreditNotesAccountEntry()
+        NewDatabase()
+        Dim n1 = CStr(Field(fPCFFCT, 1, "F_NUMBER"))
+        Invoice(1, "C", n1)
+        Dim cn = CStr(Field(fPCFFCT, 3, "F_NUMBER"))
+        Dim l = Receivables()
+        l.Grid1.Row = RowOf(l.Grid1, 3, n1)
+        Using New Ui(AddressOf CloseReport, Function(f)
+                                               Dim c = TryCast(f, CALVALIX510_Cobrança)
+                                               If c Is Nothing Then Return False
+                                               c.sTipoCob.CheckedIndex = 4
+                                               c.sBank.EditText = "B1" : c.sCheque.Text = cn : c.sValor.Text = "100"
+                                               Reconcile(c, n1)
+                                               Ui.Raise(c, "btnFecha_Click")
+                                               Return True
+                                           End Function)
+            Ui.Raise(l, "cbPayment_Click")
+            Ui.Raise(l, "Grid1_DoubleClick")
+        End Using
+        l.Dispose()
+        Assert.Equal("C", Field(fPCFREC, 1, "R_TYPE"))
+        mPointer1 = 1
+        Dim m As New PCF581_Modify
+        m.Show()
+        m.sObs.Text = "CREDIT NOTE USED"
+        Ui.Raise(m, "btnSave_Click")
+        m.Dispose()
+        Assert.Equal("CREDIT NOTE USED", Field(fPCFREC, 1, "R_COMM_1"))
+        XUSE(fPCFCUR, "SHARE") : sx_SetOrder(sx_TagArea("PCFCUR2")) : sx_Seek("C" & cn)
+        Dim v = sx_GetDouble("C_VALUE") : sx_Close()
+        Assert.Equal(123.0, v, 2)
     End Sub
 
     ''' <summary>The list's menu Find a Receipt > Receipt: a number that doesn't exist is refused,
