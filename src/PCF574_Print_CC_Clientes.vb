@@ -1089,7 +1089,7 @@ Public Class PCF574_Print_CC_Clientes
 
                                 mDes = "N/Debito"
                                 sx_PutDouble("DEB", mValue)
-                                sx_PutDouble("BALANCO", mBalance - mValue)
+                                sx_PutDouble("BALANCO", mBalance + mValue)
                                 mBalance = mBalance + mValue
                             Case "X"
                                 mDes = "Ajustamento"

@@ -573,6 +573,28 @@ Public Class ReceivableTests
         Assert.Equal(2, Count(mTempFolder & "T0000593"))
     End Sub
 
+    ''' <summary>The client's current account print over a debit note and a credit note of 123.00
+    ''' each, after the invoices of 246.00 and 123.00: each row carries the balance after it.</summary>
+    <Fact>
+    Public Sub CurrentAccountPrintRunsTheBalanceOverDebitAndCreditNotes()
+        NewDatabase()
+        Invoice(1, "D")
+        Invoice(1, "C", CStr(Field(fPCFFCT, 1, "F_NUMBER")))
+        Using New Ui(AddressOf CloseReport)
+            mSubFunction = "Corrente"
+            Dim c As New PCF574_Print_CC_Clientes
+            c.Show()
+            c.sCliCode.Text = "C0000001"
+            Ui.Raise(c, "btnPrint_Click")
+            c.Dispose()
+        End Using
+        Dim rows As New List(Of String)
+        XUSE(mTempFolder & "T0000CCF", "SHARE") : sx_GoTop()
+        Do While sx_Eof() = 0 : rows.Add(Trim(sx_GetString("TIPO")) & " " & sx_GetDouble("BALANCO")) : sx_Skip(1) : Loop
+        sx_Close()
+        Assert.Equal({"B 0", "F 246", "F 369", "D 492", "C 369"}, rows)
+    End Sub
+
     ''' <summary>An invoice at rate 2 (246.00) paid 100.00: the list and the item's view show what is
     ''' left, (246 - 100) x 2, the amount received converted at the rate too.</summary>
     <Fact>
