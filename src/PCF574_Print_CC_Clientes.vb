@@ -1124,7 +1124,7 @@ Public Class PCF574_Print_CC_Clientes
                                 sx_PutDouble("BALANCO", mBalance - mValue)
                                 mBalance = mBalance - mValue
                             Case "C"
-                                mDes = "N/Debito"
+                                mDes = "N/Credito"
                                 sx_PutDouble("CRE", mValue)
                                 sx_PutDouble("BALANCO", mBalance - mValue)
                                 mBalance = mBalance - mValue

@@ -574,7 +574,8 @@ Public Class ReceivableTests
     End Sub
 
     ''' <summary>The client's current account print over a debit note and a credit note of 123.00
-    ''' each, after the invoices of 246.00 and 123.00: each row carries the balance after it.</summary>
+    ''' each, after the invoices of 246.00 and 123.00: each row is named by its type and carries
+    ''' the balance after it.</summary>
     <Fact>
     Public Sub CurrentAccountPrintRunsTheBalanceOverDebitAndCreditNotes()
         NewDatabase()
@@ -590,9 +591,9 @@ Public Class ReceivableTests
         End Using
         Dim rows As New List(Of String)
         XUSE(mTempFolder & "T0000CCF", "SHARE") : sx_GoTop()
-        Do While sx_Eof() = 0 : rows.Add(Trim(sx_GetString("TIPO")) & " " & sx_GetDouble("BALANCO")) : sx_Skip(1) : Loop
+        Do While sx_Eof() = 0 : rows.Add(Trim(sx_GetString("TIPO")) & " " & Trim(sx_GetString("DESCR")) & " " & sx_GetDouble("BALANCO")) : sx_Skip(1) : Loop
         sx_Close()
-        Assert.Equal({"B 0", "F 246", "F 369", "D 492", "C 369"}, rows)
+        Assert.Equal({"B Starting Balance 0", "F Invoice 246", "F Invoice 369", "D N/Debito 492", "C N/Credito 369"}, rows)
     End Sub
 
     ''' <summary>An invoice at rate 2 (246.00) paid 100.00: the list and the item's view show what is
