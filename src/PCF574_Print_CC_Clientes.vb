@@ -706,7 +706,11 @@ Public Class PCF574_Print_CC_Clientes
 
 
         sx_Select(mCliCur)
-        sx_GoTop()
+        If Len(Trim(sCliCode.Text)) > 0 Then
+            sx_Seek(Trim(sCliCode.Text))
+        Else
+            sx_GoTop()
+        End If
         Dim mRecord As Integer = 0
 
 

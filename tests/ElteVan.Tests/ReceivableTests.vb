@@ -36,13 +36,13 @@ Public Class ReceivableTests
     Private Shared mBank As String
 
     ''' <summary>A new invoice (or document of type tp, a credit note crediting invoice inv) for
-    ''' C0000001 as the invoices list makes it: PCF111 (client), pcf110 (header), the lines screen
-    ''' PCF120 with one line added by PCF122, closed on leaving it.</summary>
-    Private Shared Function Invoice(ByVal qty As Integer, Optional ByVal tp As String = "F", Optional ByVal inv As String = "") As String
+    ''' C0000001 (or client cli) as the invoices list makes it: PCF111 (client), pcf110 (header),
+    ''' the lines screen PCF120 with one line added by PCF122, closed on leaving it.</summary>
+    Private Shared Function Invoice(ByVal qty As Integer, Optional ByVal tp As String = "F", Optional ByVal inv As String = "", Optional ByVal cli As String = "C0000001") As String
         mDocTp = tp : mStockTp = "S" : mPointer1 = 0 : mInv = inv
         Using New Ui(AddressOf AddLine, AddressOf Supervisor)
             Dim h As New pcf110
-            mCliCode = "C0000001" : mCliName = "ACME LDA"
+            mCliCode = cli : mCliName = "ACME LDA"
             h.Show()
             mQty = qty
             Ui.Raise(h, "btnSave_Click")
@@ -594,6 +594,34 @@ Public Class ReceivableTests
         Do While sx_Eof() = 0 : rows.Add(Trim(sx_GetString("TIPO")) & " " & Trim(sx_GetString("DESCR")) & " " & sx_GetDouble("BALANCO")) : sx_Skip(1) : Loop
         sx_Close()
         Assert.Equal({"B Starting Balance 0", "F Invoice 246", "F Invoice 369", "D N/Debito 492", "C N/Credito 369"}, rows)
+    End Sub
+
+    ''' <summary>The balances list for one client, C0000002, whose account follows C0000001's: that
+    ''' client alone, with its invoice of 123.00.</summary>
+    <Fact>
+    Public Sub BalancesListForOneClientShowsThatClient()
+        NewDatabase()
+        Using New Ui()
+            Dim c As New PCFCLI_New
+            c.Show()
+            c.sCliCode.Text = "C0000002" : c.sCliNm.Text = "BETA LDA" : c.sSin.Text = "500000001"
+            Ui.Raise(c, "btnSave_Click")
+            c.Dispose()
+        End Using
+        Invoice(1, cli:="C0000002")
+        Using New Ui(AddressOf CloseReport)
+            mSubFunction = "Saldos"
+            Dim b As New PCF574_Print_CC_Clientes
+            b.Show()
+            b.sCliCode.Text = "C0000002"
+            Ui.Raise(b, "btnPrint_Click")
+            b.Dispose()
+            mSubFunction = "Corrente"
+        End Using
+        XUSE(mTempFolder & "T0000574", "SHARE") : sx_GoTop()
+        Dim row = Trim(sx_GetString("CLIENTE")) & " " & sx_GetDouble("VALOR") & " " & sx_RecCount()
+        sx_Close()
+        Assert.Equal("C0000002 123 1", row)
     End Sub
 
     ''' <summary>An invoice at rate 2 (246.00) paid 100.00: the list and the item's view show what is
