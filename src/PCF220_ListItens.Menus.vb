@@ -134,7 +134,9 @@ Partial Public Class PCF220_ListItens
         ' Answering No leaves the tables untouched.
         If MsgBox("Adiciona " & Trim(mProduct) & " " & Trim(mProdName) & " a " & mDocName & "?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             XUSE(fPCFPRO, "SHARE")
-            sx_Go(mRecNo)
+            ' Found by product code: for a dropped order line mRecNo is the order line's record.
+            sx_SetOrder(sx_TagArea("PCFPRO1"))
+            sx_Seek(mProduct)
             mWeight = sx_GetDouble("P_WEIGHT")
             mWeight2 = sx_GetDouble("P_WEIGHT2")
             mPMC = sx_GetDouble("P_PMC") * mCambio

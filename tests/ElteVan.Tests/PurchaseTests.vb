@@ -382,6 +382,52 @@ Public Class PurchaseTests
         DisposeAnswered()
     End Sub
 
+    <Fact>
+    Public Sub PendingOrderLineDroppedOnADocumentTakesItsProductsWeightAndCost()
+        NewCompany()
+        XUSE(fPCFPRO, "RW") : sx_Go(1) : sx_PutDouble("P_WEIGHT", 2.5) : sx_PutDouble("P_PMC", 10) : sx_Go(2) : sx_PutDouble("P_PMC", 50) : sx_Commit() : sx_Close()
+        ' order of F001, the second product first: the first product's line is order line record 2
+        Dim l As New PCFF80_Lista
+        l.Show()
+        Using New Ui(Answer(Of PCFF11_Nova_Encomenda)(Sub(h)
+                                                          h.cboSupplier.Text = "F001"
+                                                          Ui.Raise(h, "btnOK_Click")
+                                                      End Sub),
+                     Answer(Of PCFF23_ListItems)(Sub(i)
+                                                     Ui.Raise(i, "btnAdd_Click")
+                                                     Ui.Raise(i, "btnAdd_Click")
+                                                     Ui.Raise(i, "btnClose_Click")
+                                                 End Sub),
+                     Answer(Of PCFF24_AddItem)(Sub(a)
+                                                   If Count(fPCFEIT) = 0 Then AddOrderLine(a, P2, "1", "50") Else AddOrderLine(a, P1, "2", "10")
+                                               End Sub))
+            Ui.Raise(l, "miAdd_Click")
+        End Using
+        l.Dispose()
+        ' invoice FT1: the first product's pending line dragged from the orders grid onto the lines
+        Using New Ui(Answer(Of PCF211_Novo_Documento)(Sub(h)
+                                                          h.cboSupplier.Text = "F001" : h.txtNumber.Text = "FT1"
+                                                          Ui.Raise(h, "btnOK_Click")
+                                                      End Sub),
+                     Answer(Of PCF220_ListItens)(Sub(i)
+                                                     Dim r = i.Grid3.Rows(1)
+                                                     GetType(PCF220_ListItens).GetField("mRecNo", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(i, CDbl(r.Cells("Recno3").Text))
+                                                     GetType(PCF220_ListItens).GetField("mGridOrigem", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(i, "Grid3")
+                                                     Ui.Raise(i, "Grid1_DragDrop", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                                                     Ui.Raise(i, "btnReturn_Click")
+                                                 End Sub))
+            Dim f280 As New PCF280_Lista
+            f280.Show()
+            Ui.Raise(f280, "InvoiceToolStripMenuItem1_Click")
+            f280.Context280.Close()
+            f280.Dispose()
+        End Using
+        Assert.Equal(P1, Field(fPCFMOV, 1, "A_PRODUCT"))
+        Assert.Equal(2.5, CDbl(Field(fPCFMOV, 1, "#A_PESO")), 3)
+        Assert.Equal(10.0, CDbl(Field(fPCFMOV, 1, "#A_PMC")), 3)
+        DisposeAnswered()
+    End Sub
+
     ''' <summary>Purchase invoice num of F001 through the purchases list, one line of qty x unit (VAT 23%).</summary>
     Private Shared Sub Invoice(ByVal num As String, ByVal qty As String, ByVal unit As String, Optional ByVal handler As String = "InvoiceToolStripMenuItem1_Click")
         Using New Ui(Answer(Of PCF211_Novo_Documento)(Sub(h)
