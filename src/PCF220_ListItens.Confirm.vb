@@ -144,7 +144,7 @@ Partial Public Class PCF220_ListItens
             Hdr1.Text = mMoeda
         Else
             Hdr1.Text = mMoeda
-            Hdr2.Text = "Euros"
+            Hdr2.Text = "GBP"
             If mDec = 2 Then
                 ' Converted values are the document values multiplied by mCambio. For example,
                 ' unit 10 at rate 1.2 gives "12.00".

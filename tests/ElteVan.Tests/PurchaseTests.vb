@@ -405,6 +405,7 @@ Public Class PurchaseTests
         End Using
         l.Dispose()
         ' invoice FT1: the first product's pending line dragged from the orders grid onto the lines
+        Dim hdr As String = ""
         Using New Ui(Answer(Of PCF211_Novo_Documento)(Sub(h)
                                                           h.cboSupplier.Text = "F001" : h.txtNumber.Text = "FT1"
                                                           Ui.Raise(h, "btnOK_Click")
@@ -414,6 +415,9 @@ Public Class PurchaseTests
                                                      GetType(PCF220_ListItens).GetField("mRecNo", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(i, CDbl(r.Cells("Recno3").Text))
                                                      GetType(PCF220_ListItens).GetField("mGridOrigem", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(i, "Grid3")
                                                      Ui.Raise(i, "Grid1_DragDrop", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                                                     ' a euro document: its second column is the value in pounds, the base currency
+                                                     i.Grid1.Row = 1
+                                                     hdr = i.Hdr2.Text
                                                      Ui.Raise(i, "btnReturn_Click")
                                                  End Sub))
             Dim f280 As New PCF280_Lista
@@ -425,6 +429,7 @@ Public Class PurchaseTests
         Assert.Equal(P1, Field(fPCFMOV, 1, "A_PRODUCT"))
         Assert.Equal(2.5, CDbl(Field(fPCFMOV, 1, "#A_PESO")), 3)
         Assert.Equal(10.0, CDbl(Field(fPCFMOV, 1, "#A_PMC")), 3)
+        Assert.Equal("GBP", hdr)
         DisposeAnswered()
     End Sub
 
