@@ -905,7 +905,7 @@ Err_Renamed:
                 End If
 
                 If sx_GetString("F_TYPE") = "C" Then
-                    If Round(sx_GetDouble("F_RECVD"), mRound) <= Round(mTotLiq, mRound) Then
+                    If Round(sx_GetDouble("F_RECVD"), mRound) >= Round(mTotLiq, mRound) Then
                         sx_PutString("F_STATUS", "C")
                         sx_PutDateString("F_STAT_DT", Today.ToShortDateString)
                         'Actualizar Anotações

@@ -496,6 +496,20 @@ Public Class ReceivableTests
         v.Dispose()
     End Sub
 
+    ''' <summary>A credit note of 123.00 partly used: 23.00 of it and a cheque of 23.00 pay 46.00 of
+    ''' the first invoice; the credit note stays open with 23.00 received.</summary>
+    <Fact>
+    Public Sub CreditNotePartlyUsedStaysOpen()
+        NewDatabase()
+        XUSE(fPCFFCT, "RW") : sx_Go(2) : sx_PutString("F_TYPE", "C") : sx_Commit() : sx_Close()
+        Dim l = Receivables()
+        Pay(l, 23, 0, CStr(Field(fPCFFCT, 2, "F_NUMBER")), CStr(Field(fPCFFCT, 1, "F_NUMBER")))
+        l.Dispose()
+        Assert.Equal(46.0, CDbl(Field(fPCFFCT, 1, "#F_RECVD")), 2)
+        Assert.Equal(23.0, CDbl(Field(fPCFFCT, 2, "#F_RECVD")), 2)
+        Assert.Equal("B", Field(fPCFFCT, 2, "F_STATUS"))
+    End Sub
+
     ''' <summary>Job 4: balances to receive, the client's current account print (both screens
     ''' that print it), the prints of collections totals, forecast and post-dated cheques, the
     ''' payment request.</summary>
