@@ -705,13 +705,13 @@ Public Class PCFCLI_Current_Account
 
     Private Sub EliminaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EliminaToolStripMenuItem.Click
 
-        Dim w_recno
+        Dim w_recno = If(UltraGrid1.ActiveRow Is Nothing, 0, UltraGrid1.ActiveRow.Cells("Recno").Value)
         If w_recno > 0 Then
 
             RobotNetX.XUSE(RobotNet.fPCFCUR, "SHARE")
             Apollo.ApolloAPI.sx_Go(w_recno)
             ' Only adjustment types X and Y pass this check. Other entries stop here.
-            If Apollo.ApolloAPI.sx_GetString("C_TYPE") = "X" Or RobotNet.mType = Apollo.ApolloAPI.sx_GetString("C_TYPE") = "Y" Then
+            If Apollo.ApolloAPI.sx_GetString("C_TYPE") = "X" Or Apollo.ApolloAPI.sx_GetString("C_TYPE") = "Y" Then
                 Apollo.ApolloAPI.sx_Close()
             Else
                 Apollo.ApolloAPI.sx_Close()

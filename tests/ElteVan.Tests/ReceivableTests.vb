@@ -404,6 +404,17 @@ Public Class ReceivableTests
         Assert.Equal(0.0, CDbl(Field(fPCFFCT, 1, "#F_RECVD")), 2)
         XUSE(fPCFCUR, "SHARE") : sx_GoBottom()
         Assert.Equal("X", sx_GetString("C_TYPE")) : sx_Close()
+        ' that adjustment deleted from the client's account screen (its menu's Delete, yes)
+        Dim nCur = Count(fPCFCUR)
+        mPointerP2 = 1
+        Using New Ui()
+            Dim a As New PCFCLI_Current_Account
+            a.Show()
+            a.UltraGrid1.ActiveRow = a.UltraGrid1.Rows.First(Function(x) CStr(x.Cells("Type").Value) = "Adjustment")
+            Ui.Raise(a, "EliminaToolStripMenuItem_Click")
+            a.Dispose()
+        End Using
+        Assert.Equal(nCur - 1, Count(fPCFCUR))
         ' delete the second payment from the list
         Dim r As New PCF580_Lista
         r.Show()
