@@ -398,7 +398,7 @@ Public Class PCF140_Register_Payment
         sx_AppendBlank()
 
         sx_PutString("R_GRUPO", "C")
-        sx_PutString("R_TYPE", mType)
+        sx_PutString("R_TYPE", "R")
         sx_PutString("R_CLIENT", mCliCode)
         sx_PutString("R_DOCUM", mDocNum)
         sx_PutString("R_DOC_TP", mDocTp)

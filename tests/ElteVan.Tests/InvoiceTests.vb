@@ -216,6 +216,9 @@ Public Class InvoiceTests
                                                         Return True
                                                     End Function)
         Assert.Equal(0, CDbl(xBalance("C0001")), 2)
+        ' the receipts' line of the invoice is of a cheque or cash (R), as its receipt
+        XUSE(fPCFRPG, "SHARE") : sx_GoBottom()
+        Assert.Equal("R", sx_GetString("R_TYPE")) : sx_Close()
         ' on the current account the receipt (R) and the adjustment (Y) are credits against the invoice
         Dim saldo As String = Nothing
         Refresh(l)
