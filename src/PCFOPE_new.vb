@@ -176,6 +176,7 @@ Public Class PCFOPE_New
 
             sx_PutString("O_OPER", sOper.Text)
             sx_PutString("O_OPER_ID", vNewNum)
+            sOperId.Text = vNewNum
             w_password = ""
             ' The password is padded or cut to eight characters before xPass. The value stored is
             ' whatever xPass leaves in w_password, which is cleared before each call.
@@ -300,7 +301,7 @@ Public Class PCFOPE_New
 
     Private Sub btnSavePic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnConnect.Click
         Dim idImage As Object
-        Dim FileName As Object
+        Dim FileName As Object = RobotNet.mTempFolder & "Temp.jpg"
 
         ' The default source is opened only when no source is open yet.
         If Imaging1.TwainGetState() < TwainStatus.TWAIN_SOURCE_OPEN Then
@@ -335,8 +336,8 @@ Public Class PCFOPE_New
         Imaging1.TwainCloseSource()
         Me.Refresh()
 
-        Dim vPath
-        sPhoto.Text = vPath & "\IMG_" & Trim(RobotNet.mProduct) & ".jpg"
+        Dim vPath = RobotNet.mPath1 & "PIMAGES"
+        sPhoto.Text = vPath & "\OPE_" & Trim(sOperId.Text) & ".jpg"
         sPhoto.Refresh()
 
         Viewer1.ZoomMode = ViewerZoomMode.ZoomMode100
@@ -346,7 +347,7 @@ Public Class PCFOPE_New
     Private Sub btnSelectPic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelectPic.Click
         Dim FileName As Object
         Dim idImage As Object
-        Dim DestFileName As Object
+        Dim DestFileName As Object = RobotNet.mTempFolder & "Temp.jpg"
         ' Only existing .jpg files can be chosen.
         Dim PicDialog As New OpenFileDialog()
         With PicDialog
@@ -379,8 +380,9 @@ Public Class PCFOPE_New
     End Sub
 
     Private Sub btnSavePic_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSavePic.Click
-        Dim vFile
-        Dim vTarget
+        Dim vFile = RobotNet.mTempFolder & "Temp.jpg"
+        sPhoto.Text = RobotNet.mPath1 & "PIMAGES" & "\OPE_" & Trim(sOperId.Text) & ".jpg"
+        Dim vTarget = sPhoto.Text
 
         System.IO.File.Copy(vFile, vTarget, True)
 

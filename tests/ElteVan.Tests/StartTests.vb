@@ -132,8 +132,11 @@ Public Class StartTests
     End Sub
 
     ''' <summary>ADM, logged in with the operators right, opens PCFOPE_New from his profile and adds
-    ''' operator LIM: read-only everywhere, receipts denied; the same code again is refused.</summary>
+    ''' operator LIM: read-only everywhere, receipts denied, a picture chosen and saved as his photo;
+    ''' the same code again is refused.</summary>
     Private Shared Sub AddLimitedOperator()
+        Dim jpg = Path.Combine(Environment.CurrentDirectory, "face.jpg")
+        Using b As New Drawing.Bitmap(20, 20) : b.Save(jpg, Drawing.Imaging.ImageFormat.Jpeg) : End Using
         Dim p As New PCFOPE_Profile
         p.Show()
         Assert.True(p.btnNewOper.Visible AndAlso p.btnOpers.Visible)
@@ -144,8 +147,20 @@ Public Class StartTests
                     o.CheckedIndex = 1
                 Next
                 n.sAuth5.CheckedIndex = 2
+                Using New Ui(Function(d)
+                                 If Not d.GetType().Name.EndsWith("DialogForm") Then Return False
+                                 Ui.All(d).OfType(Of ComboBox)().First(Function(x) x.DropDownStyle = ComboBoxStyle.DropDown).Text = jpg
+                                 Ui.All(d).OfType(Of Button)().First(Function(x) x.Text.Replace("&", "") = "Open").PerformClick()
+                                 Return True
+                             End Function)
+                    Ui.Raise(n, "btnSelectPic_Click")
+                End Using
                 n.btnSave.PerformClick()
+                Ui.Raise(n, "btnSavePic_Click_1")   ' after the save, under the number it gave him
             End Sub))
+        Dim photo = ClientTests.Field(fPCFOPP, "PCFOPP", "LIM ", "O_PHOTO")
+        Assert.EndsWith("PIMAGES\OPE_0002.jpg", photo)
+        Assert.True(File.Exists(photo))
         Assert.False(ClientTests.Said("TWAIN"))   ' Save saves the operator and scans nothing
         ClientTests.Click(p, "btnNewOper_Click", ClientTests.Answer(Of PCFOPE_New)(
             Sub(n)
@@ -212,6 +227,7 @@ Public Class StartTests
                 Assert.Equal("**", m.sPass.PasswordChar & m.sPassEnc.PasswordChar)   ' the operator's passwords show as asterisks
                 Ui.Raise(m, "btnNext_Click")
                 seen.Add(Trim(m.sOper.Text) & " " & m.sAuth5.CheckedIndex)
+                Assert.NotNull(m.Viewer1.Image)   ' the photo given on PCFOPE_New
                 m.sAuth5.CheckedIndex = 0
                 Ui.Raise(m, "btnSave_Click")
             End Sub))
