@@ -369,8 +369,8 @@ Module RobotNetX
                     End If
                 End If
                 If mRet1 > 2 Then
-                    ' Exactly 100 becomes CEM rather than CENTO.
-                    If mNumero = 100 Then
+                    ' 100 (with or without cents) becomes CEM rather than CENTO.
+                    If Int(mNumero) = 100 Then
                         mTRESU = "CEM"
                     End If
                     ' " MIL " is appended whenever any text precedes the hundreds, so the
@@ -452,26 +452,28 @@ Module RobotNetX
         mExtenso = Replace(mExtenso, "DEZ E TRÊS", "TREZE")
         mExtenso = Replace(mExtenso, "DEZ E QUATRO", "QUATORZE")
         mExtenso = Replace(mExtenso, "DEZ E CINCO", "QUINZE")
-        mExtenso = Replace(mExtenso, "DEZ E SEIS", "DEZASEIS")
-        mExtenso = Replace(mExtenso, "DEZ E SETE", "DEZASETE")
+        mExtenso = Replace(mExtenso, "DEZ E SEIS", "DEZASSEIS")
+        mExtenso = Replace(mExtenso, "DEZ E SETE", "DEZASSETE")
         mExtenso = Replace(mExtenso, "DEZ E OITO", "DEZOITO")
         mExtenso = Replace(mExtenso, "DEZ E NOVE", "DEZANOVE")
         ' Text comparison, and only the first occurrence is replaced (start 1, count 1).
         mExtenso = Replace(mExtenso, "ONZE MILHÃO", "ONZE MILHÕES", 1, 1, CompareMethod.Text)
+        mExtenso = Replace(mExtenso, "MIL CENTO " + mCON, "MIL E CEM " + mCON)
         mExtenso = Replace(mExtenso, "MILHÕES MIL", "MILHÕES E")
         mExtenso = Replace(mExtenso, "MILHÃO MIL", "MILHÃO E")
         mExtenso = Replace(mExtenso, "UM MIL ", "MIL ")
         mExtenso = Replace(mExtenso, "UM MILHÕES ", "UM MILHÃO ")
+        mExtenso = Replace(mExtenso, " E UM MILHÃO ", " E UM MILHÕES ")
         mExtenso = Replace(mExtenso, "MILHÃO E", "MILHÃO ")
         mExtenso = Replace(mExtenso, "MILHÕES E", "MILHÕES ")
         mExtenso = Replace(mExtenso, "CENTO MIL", "CEM MIL")
-        mExtenso = Replace(mExtenso, "CENTO E MIL", "CEM E UM MIL")
+        mExtenso = Replace(mExtenso, "CENTO E MIL", "CENTO E UM MIL")
+        mExtenso = Replace(mExtenso, "ENTOS E MIL", "ENTOS E UM MIL")
         mExtenso = Replace(mExtenso, "DEZ E MIL", "ONZE MIL")
         mExtenso = Replace(mExtenso, "VINTE E MIL", "VINTE E UM MIL")
         mExtenso = Replace(mExtenso, "TRINTA E MIL", "TRINTA E UM MIL")
         mExtenso = Replace(mExtenso, "ENTA E MIL", "ENTA E UM MIL")
-        mExtenso = Replace(mExtenso, "DEZ E MILHÕES", "DEZ MILHÕES")
-        mExtenso = Replace(mExtenso, "MIL CENTO " + mCON, "MIL E CEM " + mCON)
+        mExtenso = Replace(mExtenso, " E  MILHÕES", " MILHÕES")
         ' Collapses the double spaces left by the " MIL " joins and the removed words.
         mExtenso = Replace(mExtenso, "  ", " ")
         mExtenso = StrConv(mExtenso, VbStrConv.ProperCase)

@@ -29,11 +29,18 @@ Public Class RobotNetTests
         Assert.Equal(23.0, CDbl(mIvaAmt))
     End Sub
 
-    ''' <summary>The amount in words of cheques and receipts: Portuguese words joined by "e", eleven as "Onze".</summary>
+    ''' <summary>The amount in words of cheques and receipts: Portuguese words joined by "e", eleven as "Onze", and cem, um mil and milhões where due.</summary>
     <Fact>
     Public Sub AmountInWordsJoinsWithEAndSaysOnze()
         Assert.Equal("Onze Euros e Onze Cêntimos", toWords(11.11))
         Assert.Equal("Vinte e Um Mil Euros", toWords(21000))
+        Assert.Equal("Cem Euros e Cinquenta Cêntimos", toWords(100.5))
+        Assert.Equal("Dezasseis Euros", toWords(16))
+        Assert.Equal("Cento e Um Mil Euros", toWords(101000))
+        Assert.Equal("Duzentos e Um Mil Euros", toWords(201000))
+        Assert.Equal("Um Milhão e Cem Euros", toWords(1000100))
+        Assert.Equal("Dez Milhões Cem Mil Euros", toWords(10100000))
+        Assert.Equal("Vinte e Um Milhões Cem Mil Euros", toWords(21100000))
     End Sub
 
     <Fact>
