@@ -247,6 +247,7 @@ Public Class PCF581_Modify
         sx_PutString("R_DOCUM", sPagNum.Text)
         sx_PutString("R_DESCR", sCheque.Text)
         sx_PutDateString("R_ENTRY_DT", sDateRec.Text)
+        If mTipoCob = "P" Then sx_PutDateString("R_VENC_DT", sDateDep.Text)
 
         ' Remarks are stored in three 30-character fields, so text past character 90 is not kept.
         ' For example, 75 characters are saved as 30, 30 and 15.

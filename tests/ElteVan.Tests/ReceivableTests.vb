@@ -375,7 +375,7 @@ Public Class ReceivableTests
         Dim n1 = CStr(Field(fPCFFCT, 1, "F_NUMBER")), n2 = CStr(Field(fPCFFCT, 2, "F_NUMBER"))
         Dim l = Receivables()
         Pay(l, 246, 0, n1)
-        Pay(l, 123, 0, n2)
+        Pay(l, 123, 1, n2)
         l.Dispose()
         Dim rec1 = CStr(Field(fPCFREC, 1, "R_RECNUM"))
         ' view and modify: the cheque stays a bank deposit
@@ -393,6 +393,14 @@ Public Class ReceivableTests
         m.Dispose()
         Assert.Equal("PAID AT THE COUNTER", Field(fPCFREC, 1, "R_COMM_1"))
         Assert.Equal("D", Field(fPCFREC, 1, "R_TRANSF"))
+        ' the second payment, a post-dated cheque: its deposit date moved
+        mPointer1 = 2
+        m = New PCF581_Modify
+        m.Show()
+        m.sDateDep.Text = "20/01/2027"
+        Ui.Raise(m, "btnSave_Click")
+        m.Dispose()
+        Assert.Equal("20270120", Field(fPCFREC, 2, "R_VENC_DT"))
         ' return note of the first payment: its invoice open again, debited to the account
         mNumber = rec1
         Using New Ui(AddressOf Undo)
