@@ -263,9 +263,9 @@ Public Class PCF581_Modify
 
         XUSE(fPCFCUR, "RW")
         sx_SetOrder(sx_TagArea("PCFCUR2"))
-        ' The ledger key is the payment type followed by the document number read at load time,
-        ' not the number being saved. A credit-note payment posts no entry of its own, so the entry
-        ' under its key is the credit note's and is left as it is.
+        ' The ledger key is the payment type followed by the document number read at load time or
+        ' at the last save, not the number being saved. A credit-note payment posts no entry of its
+        ' own, so the entry under its key is the credit note's and is left as it is.
         sx_Seek(mTipoCob & mPagNum)
         If sx_Eof() = 0 And mTipoCob <> "C" Then
             sx_Rlock(sx_RecNo())
@@ -278,6 +278,7 @@ Public Class PCF581_Modify
 
         End If
         sx_Close()
+        mPagNum = sPagNum.Text
 
         sx_CloseAll()
 

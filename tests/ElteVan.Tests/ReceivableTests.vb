@@ -378,7 +378,8 @@ Public Class ReceivableTests
         Pay(l, 123, 1, n2)
         l.Dispose()
         Dim rec1 = CStr(Field(fPCFREC, 1, "R_RECNUM"))
-        ' view and modify: the cheque stays a bank deposit
+        ' view and modify: the cheque stays a bank deposit; its number, corrected twice, goes to
+        ' its account entry each time
         mPointer1 = 1
         Dim v As New PCF592_View_Item_Recebido
         v.Show()
@@ -388,11 +389,16 @@ Public Class ReceivableTests
         Dim m As New PCF581_Modify
         m.Show()
         Assert.Equal("Bank Deposit", m.sTipoDeposito.CheckedItem.DisplayText)
-        m.sObs.Text = "PAID AT THE COUNTER"
+        m.sObs.Text = "PAID AT THE COUNTER" : m.sPagNum.Text = "CH8"
+        Ui.Raise(m, "btnSave_Click")
+        m.sPagNum.Text = "CH9"
         Ui.Raise(m, "btnSave_Click")
         m.Dispose()
         Assert.Equal("PAID AT THE COUNTER", Field(fPCFREC, 1, "R_COMM_1"))
         Assert.Equal("D", Field(fPCFREC, 1, "R_TRANSF"))
+        XUSE(fPCFCUR, "SHARE") : sx_SetOrder(sx_TagArea("PCFCUR2"))
+        Dim hit = sx_Seek("RCH9") : sx_Close()
+        Assert.True(hit)
         ' the second payment, a post-dated cheque: its deposit date moved
         mPointer1 = 2
         m = New PCF581_Modify
