@@ -407,8 +407,9 @@ Public Class PCF140_Register_Payment
         sx_PutDateString("R_DATE", sPayDt.Text)
         sx_PutDouble("R_AMOUNT", mTotLiq)
         sx_PutDouble("R_TOTLIQ", mTotLiq)
-        sx_PutString("R_MOEDA", mMoeda)
-        sx_PutDouble("R_CAMBIO", mCambio)
+        ' The invoice's own currency and rate, as the collection screen writes for the document paid.
+        sx_PutString("R_MOEDA", mCurrF)
+        sx_PutDouble("R_CAMBIO", mCambioF)
         sx_PutString("R_MOEDA_F", mCurrF)
         sx_PutDouble("R_CAMBIO_F", mCambioF)
 

@@ -208,6 +208,7 @@ Public Class InvoiceTests
         Dim l = Start()
         Dim rec = AcmeInvoice(l)
         Assert.Equal(79.95, CDbl(xBalance("C0001")), 2)
+        mMoeda = "EUR" : mCambio = 1.15     ' as the items screen of a euro document leaves them
         ListDo(l, "Payment", Field(rec, "F_NUMBER"), Function(x)
                                                         If TypeOf x IsNot PCF140_Register_Payment Then Return False
                                                         ' 4.95 of bank charges: the adjustment settles the rest
@@ -218,7 +219,10 @@ Public Class InvoiceTests
         Assert.Equal(0, CDbl(xBalance("C0001")), 2)
         ' the receipts' line of the invoice is of a cheque or cash (R), as its receipt
         XUSE(fPCFRPG, "SHARE") : sx_GoBottom()
-        Assert.Equal("R", sx_GetString("R_TYPE")) : sx_Close()
+        Assert.Equal("R", sx_GetString("R_TYPE"))
+        ' in the invoice's currency and rate (GBP at 1), not those left by another screen
+        Assert.Equal("GBP", Trim(sx_GetString("R_MOEDA"))) : Assert.Equal(1.0, sx_GetDouble("R_CAMBIO"), 3) : sx_Close()
+        mMoeda = "GBP" : mCambio = 1
         ' on the current account the receipt (R) and the adjustment (Y) are credits against the invoice
         Dim saldo As String = Nothing
         Refresh(l)
