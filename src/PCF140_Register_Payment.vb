@@ -451,14 +451,16 @@ Public Class PCF140_Register_Payment
         sx_AppendBlank()
         sx_Rlock(sx_RecNo)
 
+        ' Under the payment's number with the invoice paid as reference, as the collection screen
+        ' posts a receipt: modifying or deleting the payment finds its entry by R_TYPE + R_DOCUM.
         sx_PutString("C_CLIENT", mCliCode)
-        sx_PutString("C_DOCUM", mInvNum)                                                'Document No.
+        sx_PutString("C_DOCUM", sCheque.Text)                                           'Document No.
         sx_PutString("C_TYPE", "R")
         sx_PutDateString("C_ENTRY_DT", sPayDt.Text)
         sx_PutDouble("C_VALUE", sAmtRecvd.Text)                                        'Amount
         sx_PutString("C_MODO", "GBP")
         sx_PutDouble("C_CAMBIO", 1)
-        sx_PutString("C_REF", mInv)
+        sx_PutString("C_REF", mInvNum)
         sx_Commit()
 
         ' The adjustment entry of type "Y" (a credit, as the receipt) is posted only when mDiff is

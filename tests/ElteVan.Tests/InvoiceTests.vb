@@ -231,6 +231,18 @@ Public Class InvoiceTests
                                                                                            a.Close()
                                                                                        End Sub))
         Assert.Equal("0.00", saldo)
+        ' the receipt's entry is under the payment's number with the invoice as reference, so
+        ' deleting the payment (PCF583) takes it off the account with the payment
+        XUSE(fPCFREC, "SHARE") : sx_GoBottom() : mPointer1 = sx_RecNo()
+        Dim pay As String = sx_GetString("R_DOCUM") : sx_Close()
+        XUSE(fPCFCUR, "SHARE") : sx_SetOrder(sx_TagArea("PCFCUR2")) : sx_Seek("R" & pay)
+        Assert.Equal(Field(rec, "F_NUMBER"), Trim(sx_GetString("C_REF"))) : sx_Close()
+        Using New Ui()
+            Dim d As New PCF583_Delete_Received_Payment
+            d.Show()
+            Ui.Raise(d, "btnDelete_Click")
+        End Using
+        Assert.DoesNotContain(Posted(), Function(x) x.StartsWith("R "))
     End Sub
 
     ''' <summary>The client's current account entries (PCFCUR): type, document and value, in file order.</summary>
