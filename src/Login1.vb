@@ -285,13 +285,14 @@ Friend Class Login1
             Exit Sub
         End If
 
-        If Trim(sOper.Text) = "«»" And Trim(Configuration.ConfigurationManager.AppSettings("SpecialOperatorPass")) <> "" Then
+        Dim mSpecialPass As String = Configuration.ConfigurationManager.AppSettings("SpecialOperatorPass")
+        If Trim(sOper.Text) = "«»" And Trim(mSpecialPass) <> "" Then
             'dummy operator started, with all accesses granted; its password (encoded as in PCFOPE) is
             'the setting SpecialOperatorPass in ElteVan.exe.config, and without it the operator is off
             mOper = "CCS"
             mOperID = "0000"
             mOperName = "Operador Especial"
-            mOperPass = Configuration.ConfigurationManager.AppSettings("SpecialOperatorPass")
+            mOperPass = mSpecialPass
             mOperEmailAddr = ""
             mOperSMTPServer = ""
             mOperSMTPUser = ""
