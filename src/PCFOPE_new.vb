@@ -15,6 +15,15 @@ Imports PureComponents.NicePanel
 
 
 Public Class PCFOPE_New
+    ''' <summary>
+    ''' Operator photos live here as OPE_&lt;internal id&gt;.jpg.
+    ''' </summary>
+    Dim mImageDirectory As String = mPath1 + "PIMAGES"
+    ''' <summary>
+    ''' A captured or selected image is held in this temp file until btnSavePic copies it over the
+    ''' operator's photo.
+    ''' </summary>
+    Dim mScanFile As String = mTempFolder + "Temp.jpg"
 
     Private Sub PCFOPE_New_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Imaging1.SetLicenseNumber("YOUR-GDPICTURE-LICENSE-KEY")
@@ -301,7 +310,7 @@ Public Class PCFOPE_New
 
     Private Sub btnSavePic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnConnect.Click
         Dim idImage As Object
-        Dim FileName As Object = RobotNet.mTempFolder & "Temp.jpg"
+        Dim FileName As Object = mScanFile
 
         ' The default source is opened only when no source is open yet.
         If Imaging1.TwainGetState() < TwainStatus.TWAIN_SOURCE_OPEN Then
@@ -336,7 +345,7 @@ Public Class PCFOPE_New
         Imaging1.TwainCloseSource()
         Me.Refresh()
 
-        Dim vPath = RobotNet.mPath1 & "PIMAGES"
+        Dim vPath = mImageDirectory
         sPhoto.Text = vPath & "\OPE_" & Trim(sOperId.Text) & ".jpg"
         sPhoto.Refresh()
 
@@ -347,7 +356,7 @@ Public Class PCFOPE_New
     Private Sub btnSelectPic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelectPic.Click
         Dim FileName As Object
         Dim idImage As Object
-        Dim DestFileName As Object = RobotNet.mTempFolder & "Temp.jpg"
+        Dim DestFileName As Object = mScanFile
         ' Only existing .jpg files can be chosen.
         Dim PicDialog As New OpenFileDialog()
         With PicDialog
@@ -380,8 +389,8 @@ Public Class PCFOPE_New
     End Sub
 
     Private Sub btnSavePic_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSavePic.Click
-        Dim vFile = RobotNet.mTempFolder & "Temp.jpg"
-        sPhoto.Text = RobotNet.mPath1 & "PIMAGES" & "\OPE_" & Trim(sOperId.Text) & ".jpg"
+        Dim vFile = mScanFile
+        sPhoto.Text = mImageDirectory & "\OPE_" & Trim(sOperId.Text) & ".jpg"
         Dim vTarget = sPhoto.Text
 
         System.IO.File.Copy(vFile, vTarget, True)
