@@ -206,8 +206,11 @@ Public Class PCFOPE_Modify
 
         Else
             ' Zero marks that there is no PCFOPP row. xSaveOpe then skips the miscellaneous
-            ' fields.
+            ' fields, and the picture buttons the photo field; the photo file is still his own.
             mPointer2 = 0
+            sPhoto.Text = mImageDirectory + "\OPE_" + Trim(sOperId.Text) + ".jpg"
+            mImageFile = Trim(sPhoto.Text)
+            Viewer1.Clear()
         End If
 
         sx_Close()
@@ -406,13 +409,15 @@ Public Class PCFOPE_Modify
         Viewer1.Clear()
         Imaging1.CloseImage(nImageID)
         System.IO.File.Delete(mImageFile)
-        xUse(fPCFOPP, "RW")
-        sx_SetOrder(sx_TagArea("PCFOPP"))
-        sx_Go(mPointer2)
-        sx_Rlock(sx_RecNo)
-        sx_PutString("O_PHOTO", sPhoto.Text)
-        sx_Commit()
-        sx_Close()
+        If mPointer2 <> 0 Then
+            xUse(fPCFOPP, "RW")
+            sx_SetOrder(sx_TagArea("PCFOPP"))
+            sx_Go(mPointer2)
+            sx_Rlock(sx_RecNo)
+            sx_PutString("O_PHOTO", sPhoto.Text)
+            sx_Commit()
+            sx_Close()
+        End If
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -433,13 +438,15 @@ Public Class PCFOPE_Modify
         ' This overwrites any existing photo for the operator with the last captured or selected
         ' image.
         System.IO.File.Copy(mScanFile, mImageFile, True)
-        xUse(fPCFOPP, "RW")
-        sx_SetOrder(sx_TagArea("PCFOPP"))
-        sx_Go(mPointer2)
-        sx_Rlock(sx_RecNo)
-        sx_PutString("O_PHOTO", sPhoto.Text)
-        sx_Commit()
-        sx_Close()
+        If mPointer2 <> 0 Then
+            xUse(fPCFOPP, "RW")
+            sx_SetOrder(sx_TagArea("PCFOPP"))
+            sx_Go(mPointer2)
+            sx_Rlock(sx_RecNo)
+            sx_PutString("O_PHOTO", sPhoto.Text)
+            sx_Commit()
+            sx_Close()
+        End If
         MsgBox("Saved Operator picture", MsgBoxStyle.Exclamation, mSystemName)
 
     End Sub

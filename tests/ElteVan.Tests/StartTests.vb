@@ -240,6 +240,22 @@ Public Class StartTests
         Assert.Equal("RW", mTab5)
         Assert.NotNull(F580)
         CloseLists()
+        ' the operators' profile table gone: Login1 makes it again and ADM's list gives him a row, LIM has none;
+        ' the picture saved on LIM is his photo, not ADM's
+        File.Delete(fPCFOPP & ".DBF") : File.Delete(fPCFOPP & ".CDX")
+        Using New Ui()
+            LogIn(l, Oper, Pass)
+        End Using
+        CloseLists()
+        a = New PCFOPE_Profile
+        a.Show()
+        ClientTests.Click(a, "btnOpers_Click", ClientTests.Answer(Of PCFOPE_Modify)(
+            Sub(m)
+                Ui.Raise(m, "btnNext_Click")
+                Ui.Raise(m, "btnSavePic_Click_1")
+            End Sub))
+        a.Dispose()
+        Assert.False(File.Exists(mPath1 & "PIMAGES\OPE_0001.jpg"))
         l.Dispose()
     End Sub
 
