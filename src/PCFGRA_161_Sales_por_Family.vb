@@ -20,7 +20,7 @@ Public Class PCFGRA_161_Sales_por_Family
     Dim mLegendas As Boolean = True
     Dim mPal As String = "Azul"
     ''' <summary>
-    ''' The arrays hold up to 100 entries, 0 to 99. w_file has no extension; .DBF and .CDX are added
+    ''' The arrays start with 100 entries, 0 to 99. w_file has no extension; .DBF and .CDX are added
     ''' to it.
     ''' </summary>
     Dim xFam(99) As String, tFam(99) As String, xFam1(99) As String, xFam2(99) As String, xValor(99) As Double, xLucro(99) As Double, xTips(99) As String, w_file As String = RobotNet.mTempFolder & "T0000VFA"
@@ -221,8 +221,7 @@ Public Class PCFGRA_161_Sales_por_Family
         Chart1.ChartAreas("Default").AxisY.Minimum = xMin
         Chart1.ChartAreas("Default").AxisY.Maximum = xMax
         ' Trimming to mCount + 1 entries makes DataBindXY bind only the filled points.
-        ' xExtraiDados widens the arrays to 100 again, and xPrepValues writes into that size, so
-        ' one extraction holds at most 100 families.
+        ' xPrepValues has already sized the arrays so, for any number of families.
         ReDim Preserve xValor(mCount)
         ReDim Preserve xLucro(mCount)
         ReDim Preserve xFam(mCount)
@@ -334,8 +333,8 @@ Public Class PCFGRA_161_Sales_por_Family
         btnCalcula.Enabled = False
         btnCopy.Enabled = False
         sMapType.Enabled = False
-        ' xShowGraph trims these arrays, so they are widened back to 100 entries before new data
-        ' is read.
+        ' xShowGraph trims these arrays, so they are emptied back to 100 entries here; xPrepValues
+        ' sizes them to the families found before new data is read.
         ReDim xValor(99)
         ReDim xLucro(99)
         ReDim xFam(99)
@@ -522,6 +521,7 @@ Public Class PCFGRA_161_Sales_por_Family
     ''' </summary>
     Function xPrepValues()
         Dim x1 As Object = sx_Use(w_file, "Temp", OPEN_EXCLUSIVE, SDEFOX)
+        ReDim Preserve xFam(mCount), tFam(mCount), xFam1(mCount), xFam2(mCount), xValor(mCount), xLucro(mCount), xTips(mCount)
         If sMapType.CheckedIndex = 0 Then
             sx_SetOrder(sx_TagArea("TmpCdx2"))
         Else
