@@ -363,6 +363,7 @@ Public Class PCFGRA_161_Sales_por_Family
             sMapType.Enabled = True
             Exit Function
         End If
+        sx_SetSoftSeek(0)
         lExtract.Visible = True
         lExtract.Refresh()
 
