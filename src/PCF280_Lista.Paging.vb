@@ -164,8 +164,10 @@ Partial Public Class PCF280_Lista
             sx_Query(mQuery)
         End If
 
-        ' VScroll1_Scroll uses TotRec to turn a scroll position into a record count.
+        ' VScroll1_Scroll uses TotRec to turn a scroll position into a record count; with a type
+        ' filter it counts the records of that type, which the scroll walks.
         TotRec = sx_RecCount()
+        If mForFilter <> "All" Then TotRec = sx_Query(mQuery)
 
 
         Grid1.Rows.Count = 1
@@ -481,6 +483,22 @@ Show_Exit:
             Case 3
                 sx_SetOrder(sx_TagArea("PCFENT2"))
         End Select
+
+        Dim mQuery As Object
+
+        If mForFilter = "All" Then
+            mQuery = ""
+        ElseIf mForFilter = "Inv" Then
+            mQuery = "F_TYPE $ 'F'"
+        ElseIf mForFilter = "GR" Then
+            mQuery = "F_TYPE $ 'G'"
+        ElseIf mForFilter = "NC" Then
+            mQuery = "F_TYPE $ 'C'"
+        ElseIf mForFilter = "ND" Then
+            mQuery = "F_TYPE $ 'D'"
+        End If
+
+        sx_Query(mQuery)
 
         Dim mToolTip As Object
 

@@ -166,6 +166,16 @@ Public Class PurchaseTests
         End Using
         Assert.Equal("G", Field(fPCFENT, 2, "F_TYPE"))
         Assert.Equal(0.0, Payable("GR1"), 2)
+        ' the Shipping Documents node, then the scroll bar at its top and at its bottom: GR1 heads the page
+        Using New Ui()
+            Dim nodeClick = GetType(PCF280_Lista).GetMethod("eBar_NodeMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance)
+            nodeClick.Invoke(l, New Object() {EventArgs.Empty, New PureComponents.Navigator.Node With {.Text = "Shipping Documents"}})
+            For Each v In {0, 91}
+                Ui.Raise(l, "VScroll1_Scroll", New ScrollEventArgs(ScrollEventType.ThumbPosition, v))
+                Assert.Equal("GR1", Trim(l.Grid1.GetData(1, 5)))
+            Next
+            nodeClick.Invoke(l, New Object() {EventArgs.Empty, New PureComponents.Navigator.Node With {.Text = "All"}})
+        End Using
         Using New Ui(Answer(Of PCF240_Converte_Guia_em_Invoice)(Sub(c)
                                                                     c.txtNumber.Text = "FT2"
                                                                     Ui.Raise(c, "btnOK_Click")
