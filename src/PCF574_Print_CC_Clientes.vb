@@ -162,6 +162,9 @@ Public Class PCF574_Print_CC_Clientes
             RobotNet.mReport = RobotNet.mPath8 & "CR_PCFCCC.rpt"
 
         End If
+        If lCancel = True Then
+            Exit Sub
+        End If
 
         RobotNet.mSubRep = ""
         RobotNet.mPrtFilter = ""

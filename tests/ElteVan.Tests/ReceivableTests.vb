@@ -614,7 +614,7 @@ Public Class ReceivableTests
 
     ''' <summary>The client's current account print over a debit note and a credit note of 123.00
     ''' each, after the invoices of 246.00 and 123.00: each row is named by its type and carries
-    ''' the balance after it.</summary>
+    ''' the balance after it; Cancel during the fill opens no report.</summary>
     <Fact>
     Public Sub CurrentAccountPrintRunsTheBalanceOverDebitAndCreditNotes()
         NewDatabase()
@@ -633,6 +633,19 @@ Public Class ReceivableTests
         Do While sx_Eof() = 0 : rows.Add(Trim(sx_GetString("TIPO")) & " " & Trim(sx_GetString("DESCR")) & " " & sx_GetDouble("BALANCO")) : sx_Skip(1) : Loop
         sx_Close()
         Assert.Equal({"B Starting Balance 0", "F Invoice 246", "F Invoice 369", "D N/Debito 492", "C N/Credito 369"}, rows)
+        ' Cancel clicked while the account is read: no report opens on what was read so far
+        Dim viewer = False
+        Using New Ui(Function(f)
+                         viewer = viewer Or TypeOf f Is CRPrint
+                         Return CloseReport(f)
+                     End Function)
+            Dim x As New PCF574_Print_CC_Clientes
+            x.Show()
+            x.BeginInvoke(New Action(Sub() Ui.Raise(x, "btnCancel_Click")))
+            Ui.Raise(x, "btnPrint_Click")
+            Assert.Contains(Ui.Messages, Function(m) m.Contains("Interrupted by the Operator"))
+        End Using
+        Assert.False(viewer)
     End Sub
 
     ''' <summary>The balances list for one client, C0000002, whose account follows C0000001's: that
