@@ -259,7 +259,7 @@ Public Class PCFCLI_Current_Account
                 Case Is = 4 And RobotNet2.zType = "R"       'Receipts
                     w_apply = True
 
-                Case Is = 5 And RobotNet2.zType = "A"       'Adjustments
+                Case Is = 5 And (RobotNet2.zType = "X" Or RobotNet2.zType = "Y")       'Adjustments
                     w_apply = True
 
                 Case Is = 6 And RobotNet2.zType = "L"       'Delayed Adjustments

@@ -424,6 +424,8 @@ Public Class ReceivableTests
         Using New Ui()
             Dim a As New PCFCLI_Current_Account
             a.Show()
+            a.sTypes.CheckedIndex = 5 ' the Adjustments filter lists it alone
+            Assert.Equal({"Adjustment"}, a.UltraGrid1.Rows.Select(Function(x) CStr(x.Cells("Type").Value)))
             a.UltraGrid1.ActiveRow = a.UltraGrid1.Rows.First(Function(x) CStr(x.Cells("Type").Value) = "Adjustment")
             Ui.Raise(a, "EliminaToolStripMenuItem_Click")
             a.Dispose()
