@@ -340,8 +340,8 @@ Public Class PCF574_Print_CC_Clientes
 
     ''' <summary>
     ''' Statement from the invoice file PCFFCT, grouped by F_CLIENT. Documents dated on or before
-    ''' sDate1 are folded into one "Balance" row per client. Later documents become rows of their
-    ''' own. Payments that exceed a document by more than 5 are collected for a warning.
+    ''' sDate1 are folded into one "Balance" row per client. Later documents up to sDate2 become rows
+    ''' of their own. Payments that exceed a document by more than 5 are collected for a warning.
     ''' </summary>
     Function xExtraiDados1()
 
@@ -465,7 +465,7 @@ Public Class PCF574_Print_CC_Clientes
                         mBalInicial = mBalInicial + mTotLiq
                         mTota = mTota + mVal
 
-                    Else
+                    ElseIf mInvDt2 <= CDate(sDate2.Value) Then
 
 
                         ' The opening row is written once per client, just before that client's

@@ -538,8 +538,8 @@ Public Class ReceivableTests
     End Sub
 
     ''' <summary>Job 4: balances to receive, the client's current account print (both screens
-    ''' that print it), the prints of collections totals, forecast and post-dated cheques, the
-    ''' payment request.</summary>
+    ''' that print it), the statement of a past period, the prints of collections totals, forecast
+    ''' and post-dated cheques, the payment request.</summary>
     <Fact>
     Public Sub BalancesCurrentAccountPrintsAndPaymentRequest()
         NewDatabase()
@@ -568,6 +568,17 @@ Public Class ReceivableTests
         XUSE(mTempFolder & "T0000574", "SHARE") : sx_GoTop()
         Assert.Equal(269.0, sx_GetDouble("VALOR"), 2)
         sx_Close()
+        ' the statement of the ten days before today: today's invoices are not in it
+        Using New Ui(AddressOf CloseReport)
+            mSubFunction = "Extrato"
+            Dim x As New PCF574_Print_CC_Clientes
+            x.Show()
+            x.sDate1.Value = Today.AddDays(-10) : x.sDate2.Value = Today.AddDays(-1)
+            Ui.Raise(x, "btnPrint_Click")
+            x.Dispose()
+            mSubFunction = "Corrente"
+        End Using
+        Assert.Equal(0, Count(mTempFolder & "T0000574"))
         Assert.True(Count(mTempFolder & "T0000CCF") > 0)
         XUSE(mTempFolder & "T0000CCF", "SHARE") : sx_GoBottom()
         Assert.True(Trim(sx_GetString("DATA")) <> "")
