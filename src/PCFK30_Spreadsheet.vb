@@ -475,9 +475,10 @@ Public Class PCFK30_Spreadsheet
                 mFxCost = Round(mPriceU * mPerc, mDec)
             Else
                 ' In margin mode the price is set from cost so that cost/price = 1 - p, e.g.
-                ' cost 80 at 20 gives 80/0.80 = 100. With a percentage of 0 every unit price
-                ' becomes equal to its cost.
-                mFxCost = Round(mCost / mPerc2, mDec)
+                ' cost 80 at 20 gives 80/0.80 = 100. With no percentage pending (0), or at 100,
+                ' which no price gives, the unit price stays.
+                mFxCost = mPriceU
+                If mPercentagem <> 0 And mPerc2 <> 0 Then mFxCost = Round(mCost / mPerc2, mDec)
             End If
             FpSpread1.Sheets(0).Cells(i, 5).Value = mFxCost
 
@@ -524,7 +525,7 @@ Public Class PCFK30_Spreadsheet
         Lucro.Text = Format(mTotLucro, "###,###,##0.00")
         Margem.Text = Format(mMargem, "###0.00") & " %"
 
-        If mPercentagem <> 0 Then
+        If mPercentagem <> 0 And (sVaria.Checked = True Or mPerc2 <> 0) Then
             If sVaria.Checked = True Then
                 MsgBox("Prices Unitários ajustados em todos os produtos " & Trim(mPercentagem) & " %")
             Else

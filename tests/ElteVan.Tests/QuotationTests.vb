@@ -356,14 +356,25 @@ Public Class QuotationTests
     Public Sub SpreadsheetExcelAndClientHistory()
         Dim l = QuotationWithTwoLines()
         Dim mProd = ""
+        Dim units As New List(Of Object)
         Act(l, l.miAjusta, "00000001", Answer(Of PCFK30_Spreadsheet)(Sub(s)
                                                                       mProd = Trim(s.FpSpread1.Sheets(0).Cells(0, 1).Value)
                                                                       s.FpSpread1.Sheets(0).Cells(0, 4).Value = 5.0
                                                                       Ui.Raise(s, "btnSave_Click")
                                                                       Ui.Raise(s, "btnExport_Click")
+                                                                      ' margin mode (discounts cleared), then Recalc with no margin chosen
+                                                                      s.sMargem.Checked = True : s.sMargem.Checked = True
+                                                                      Ui.Raise(s, "btnRecalc_Click")
+                                                                      units.Add(s.FpSpread1.Sheets(0).Cells(0, 5).Value)
+                                                                      Ui.Raise(s, "Gauge1_PointerPositionChange", New Dundas.Gauges.WinControl.PointerPositionChangeArg(Nothing, 100))
+                                                                      Ui.Raise(s, "Gauge1_MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+                                                                      units.Add(s.FpSpread1.Sheets(0).Cells(0, 5).Value)
                                                                       Ui.Raise(s, "btnReturn_Click")
                                                                   End Sub))
         Assert.Equal("P0000001", mProd)
+        ' the unit price (sale 10, cost 6) stays: no margin pending, and none gives a 100% margin
+        Assert.Equal({10.0, 10.0}, units.Select(Function(v) CDbl(v)).ToArray())
+        Assert.DoesNotContain(Ui.Messages, Function(m) m.Contains("Margin ajustada"))
         Assert.Equal(5.0, CDbl(Field(fPCFITE, 1, "#I_QUANT")))
         Assert.True(File.Exists("c:\Orçamento.xls"))
         Dim totals As Object() = Nothing
