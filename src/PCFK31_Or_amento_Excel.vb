@@ -312,15 +312,15 @@ Public Class PCFK31_Orçamento_Excel
     Private Function ExcelExport()
         Dim sFile As String
 
-        ' The file name comes from the quote number. Any existing file is deleted before the
-        ' question, so answering No still removes it.
+        ' The file name comes from the quote number. An existing file is deleted only once the
+        ' answer is Yes, so answering No keeps it.
         sFile = "c:\" & RobotNet.mNumber & ".xls"
 
-        If File.Exists(sFile) Then
-            File.Delete(sFile)
-        End If
-
         If MessageBox.Show("Quer guardar o Orçamento em Excel?", "Exporta para Excel", MessageBoxButtons.YesNo) = DialogResult.Yes Then
+            If File.Exists(sFile) Then
+                File.Delete(sFile)
+            End If
+
             ' Save to Excel
             FpSpread1.SaveExcel(sFile)
             Dim oBkt As Object

@@ -381,6 +381,9 @@ Public Class QuotationTests
         Act(l, l.miExcelCabos, "00000001", Answer(Of PCFK31_Orçamento_Excel)(Sub(x)
                                                                               totals = {x.FpSpread1.Sheets(0).Cells(17, 4).Value, x.FpSpread1.Sheets(0).Cells(17, 10).Value}
                                                                               Ui.Raise(x, "btnExport_Click")
+                                                                              ' exported again, answered No: the file saved stays
+                                                                              Ui.NoTo = "em Excel?"
+                                                                              Ui.Raise(x, "btnExport_Click")
                                                                               Ui.Raise(x, "btnReturn_Click")
                                                                           End Sub))
         Assert.True(File.Exists("c:\00000001.xls"))

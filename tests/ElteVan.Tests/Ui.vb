@@ -10,6 +10,8 @@ Public Class Ui
     Implements IDisposable
 
     Public Shared ReadOnly Messages As New List(Of String)
+    ''' <summary>A message box whose text holds this is answered No (its last button); cleared at Dispose.</summary>
+    Public Shared NoTo As String
     Private ReadOnly mTimer As New Timer With {.Interval = 100}
     Private ReadOnly mAnswers As New List(Of Func(Of Form, Boolean))
     Private ReadOnly mAnswered As New HashSet(Of Form)
@@ -32,7 +34,8 @@ Public Class Ui
                 Messages.Add(String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & " " & GetType(Form).GetProperty("Text").GetValue(f) &
                              " " & f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)) ' Mono draws the text itself
                 ' Yes / OK: the first button of the box
-                Dim b = f.Controls.OfType(Of Button)().OrderBy(Function(x) x.Left).FirstOrDefault()
+                Dim bs = f.Controls.OfType(Of Button)().OrderBy(Function(x) x.Left)
+                Dim b = If(NoTo IsNot Nothing AndAlso Messages.Last().Contains(NoTo), bs.LastOrDefault(), bs.FirstOrDefault())
                 If b IsNot Nothing Then b.PerformClick() Else f.Close()
             ElseIf f.Visible AndAlso mAnswered.Add(f) Then
                 ' posted, so that a dialog the answer opens runs its own loop after this tick, and only from
@@ -88,5 +91,6 @@ Public Class Ui
     Public Sub Dispose() Implements IDisposable.Dispose
         mTimer.Stop()
         mTimer.Dispose()
+        NoTo = Nothing
     End Sub
 End Class
