@@ -316,6 +316,7 @@ Partial Public Class PCFPRO_Ficha_Produto
         ' Every salesperson row is visible at once, unlike sForn, which caps the list at 10.
         sVend.MaxVisible = nCount
 
+        sVend.Clear()
         sx_GoTop()
 
         Dim X As Object = 0
@@ -366,6 +367,8 @@ Partial Public Class PCFPRO_Ficha_Produto
 
         V = 0
 
+        ' The list is filled again at each opening, from row 0.
+        sForn.Clear()
         sx_GoTop()
 
         While sx_Eof() = 0

@@ -165,13 +165,17 @@ Public Class ProductTests
             Ui.Raise(l, "xiFindName_Click")
         End Using
         Assert.StartsWith("B0000001|GADGET", Lines(l.Grid2)(0))
-        ' the card: a new name and a second price saved
+        ' the card: a new name and a second price saved; its supplier list opened twice holds the supplier once
+        Put(fPCFFOR, "F_SUPPLIER", "F001", "F_NAME", "ALPHA PARTS")
         Dim card As New List(Of String)
+        Dim suppliers = ""
         Using New Ui()
             Open(l, "xiView_Click", "B0000001", Function(f)
                                                    If TypeOf f IsNot PCFPRO_Ficha_Produto Then Return False
                                                    Dim c = DirectCast(f, PCFPRO_Ficha_Produto)
                                                    card.Add(Trim(c.sProduct.Text) & " " & c.sIvaTp.Checked)
+                                                   Ui.Raise(c, "sForn_DropDown") : Ui.Raise(c, "sForn_DropDown")
+                                                   suppliers = String.Join(";", Enumerable.Range(0, c.sForn.Items.Count).Select(Function(i) Trim(c.sForn.ItemText(i, 0)) & " " & Trim(c.sForn.ItemText(i, 1))))
                                                    c.sName.Text = "GADGET XL" : c.sVen2E.Text = "28"
                                                    Ui.Raise(c, "btnSave_Click")
                                                    c.Dispose()
@@ -180,6 +184,7 @@ Public Class ProductTests
         End Using
         ' VAT not included on the price ("+", as a new product has it): shown and saved so
         Assert.Equal("B0000001 False", card.Single())
+        Assert.Equal("F001 ALPHA PARTS", suppliers)
         Assert.Equal("GADGET XL", Field(fPCFPRO, 2, "P_NAME"))
         Assert.Equal(28.0, CDbl(Field(fPCFPRO, 2, "#P_VEN2E")))
         Assert.Equal("+", Field(fPCFPRO, 2, "P_IVA_TP"))
