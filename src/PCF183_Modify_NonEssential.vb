@@ -6,18 +6,18 @@ Public Class PCF183_Modify_NonEssential
     Dim X_NUM As String
     Private Sub PCF183_Modify_NonEssential_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' Date is the primary key of the payment table, so DataTable rejects a second receipt row
-        ' with the same date.
-        Dim xCol1 = xTable2.Columns.Add("Date")
-        Dim x1(0) As DataColumn
-        x1(0) = xCol1
-        xTable2.PrimaryKey = x1
+        ' The record number is the primary key of the payment table: two receipts of the same
+        ' date are two rows.
+        xTable2.Columns.Add("Date")
         xTable2.Columns.Add("Receipt")
         xTable2.Columns.Add("Value")
         xTable2.Columns.Add("Moeda")
         xTable2.Columns.Add("Cambio")
         xTable2.Columns.Add("ValueGBP")
-        xTable2.Columns.Add("Recno")
+        Dim xCol1 = xTable2.Columns.Add("Recno")
+        Dim x1(0) As DataColumn
+        x1(0) = xCol1
+        xTable2.PrimaryKey = x1
 
 
         ' Only B and C are offered, which matches the statuses for which the combo is enabled.

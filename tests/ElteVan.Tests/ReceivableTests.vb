@@ -757,4 +757,21 @@ Public Class ReceivableTests
         l.Dispose()
     End Sub
 
+    ''' <summary>An invoice paid in two parts on the same day: the document's non-essential data
+    ''' screen (PCF183) opens and lists both receipts.</summary>
+    <Fact>
+    Public Sub TwoReceiptsOfOneDayAreListedOnTheDocumentsDataScreen()
+        NewDatabase()
+        Dim n1 = CStr(Field(fPCFFCT, 1, "F_NUMBER"))
+        Dim l = Receivables()
+        Pay(l, 100, 0, n1)
+        Pay(l, 146, 0, n1)
+        l.Dispose()
+        mPointer1 = 1
+        Dim m As New PCF183_Modify_NonEssential
+        m.Show()
+        Assert.Equal(2, m.Grid1.Rows.Count)
+        m.Dispose()
+    End Sub
+
 End Class
