@@ -228,6 +228,13 @@ xxx:
         mDept = Apollo.ApolloAPI.sx_GetString("F_DEPT")
         Apollo.ApolloAPI.sx_Close()
 
+        ' The client's type goes on the line, as an item added on the item screen writes it.
+        p7 = RobotNetX.XUSE(RobotNet.fPCFCLI, "SHARE")
+        Apollo.ApolloAPI.sx_SetOrder(Apollo.ApolloAPI.sx_TagArea("PCFCLI1"))
+        Apollo.ApolloAPI.sx_Seek(mCliCode)
+        If Apollo.ApolloAPI.sx_Eof() = 0 Then mCliType = Apollo.ApolloAPI.sx_GetString("C_TYPE")
+        Apollo.ApolloAPI.sx_Close()
+
         mLinha = Space(3)
         p7 = RobotNetX.XUSE(RobotNet.fPCFMOV, "SHARE")
         Apollo.ApolloAPI.sx_SetOrder(Apollo.ApolloAPI.sx_TagArea("PCFMOVB"))

@@ -447,6 +447,17 @@ Public Class InvoiceTests
         Assert.Equal(2, Lines(num))
         Assert.Equal("D1", LineField(num, "A_DEPT"))
         Assert.Equal("R1", LineField(num, "A_REGION"))
+        ' the switch dragged from the items screen's product list: its line takes the client's type
+        XUSE(fPCFCLI, "RW") : sx_Go(1) : sx_PutString("C_TYPE", "R") : sx_Commit() : sx_Close()
+        Refresh(l)
+        Items(l, num, Sub(p)
+                          p.Grid2.ActiveRow = p.Grid2.Rows.Cast(Of Object)().First(Function(r) Trim(r.Cells("Product").Text) = "P0000002")
+                          Ui.Raise(p, "Grid1_DragOver", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                          Ui.Raise(p, "Grid1_DragDrop", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                      End Sub)
+        Assert.Equal(3, Lines(num))
+        XUSE(fPCFMOV, "SHARE") : sx_SetOrder(sx_TagArea("PCFMOV2")) : sx_Seek("2" & num & "P0000002")
+        Assert.Equal("R", Trim(sx_GetString("A_TYPECLI"))) : sx_Close()
     End Sub
 
     <Fact>
