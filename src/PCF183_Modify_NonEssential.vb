@@ -116,7 +116,7 @@ Public Class PCF183_Modify_NonEssential
         ' difference between the two triggers renumbering.
         X_NUM = mNumber
 
-        sDate.Text = IIf(Trim(sx_GetString("F_DATE")) = "", xNodate, xx_GetDateString("F_DATE"))
+        sDate.Text = IIf(Trim(sx_GetString("F_INV_DT")) = "", xNodate, xx_GetDateString("F_INV_DT"))
         x1 = sDate.Text
         mStatus = sx_GetString("F_STATUS")
         sStatus.EditText = mStatus

@@ -501,10 +501,13 @@ Public Class InvoiceTests
         Dim l = Start()
         Dim rec = AcmeInvoice(l)
         Dim num As String = Field(rec, "F_NUMBER")
+        ' its header last saved on another day (F_DATE): the document date stays the invoice's own
+        XUSE(fPCFFCT, "RW") : sx_Go(rec) : sx_PutDateString("F_DATE", Today.AddDays(-3)) : sx_Commit() : sx_Close()
         ListDo(l, "Modify", num, Answer(Of PCF183_Modify_NonEssential)(Sub(m)
                                                                            m.sRef.Text = "PO-778" : m.sObs1.Text = "DELIVER AFTER 2PM"
                                                                            Ui.Raise(m, "btnSave_Click")
                                                                        End Sub))
+        Assert.Equal(Today.ToString("yyyyMMdd"), Field(rec, "F_INV_DT"))
         Assert.Equal("PO-778", Field(rec, "F_REF"))
         Assert.Equal("DELIVER AFTER 2PM", Field(rec, "F_COMM_1"))
         Assert.Equal(num, Field(rec, "F_NUMBER"))
