@@ -108,6 +108,9 @@ Public Class PCFMAP_194_Sales_Mensais
             Dim frmPrint As New CRPrint
             frmPrint = New CRPrint
             frmPrint.ShowDialog()
+        Else
+            lCancel = False
+            If Not Me.IsDisposed Then btnPrint.Enabled = True
         End If
 
     End Sub

@@ -94,6 +94,8 @@ Public Class PCFMAP_195_Sales_Salesperson_Familia
         xExtraiDados()
 
         If lCancel Then
+            lCancel = False
+            If Not Me.IsDisposed Then btnPrint.Enabled = True
             Exit Sub
         End If
 

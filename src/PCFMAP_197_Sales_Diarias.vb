@@ -50,7 +50,9 @@ Public Class PCFMAP_197_Sales_Diarias
         'call the printing form
         '
         If lCancel Then
-            'do nothing
+            ' nothing found (or interrupted): Print can run again, on other dates
+            lCancel = False
+            If Not IsDisposed Then btnPrint.Enabled = True
         Else
             mReport = mPath8 + "CR_PCF197.rpt"
             '
