@@ -257,6 +257,7 @@ Public Class PCFMAP_195_Sales_Salesperson_Familia
             lCancel = True
             Exit Function
         End If
+        sx_SetSoftSeek(0)
         lExtract.Visible = True
         lExtract.Refresh()
 
