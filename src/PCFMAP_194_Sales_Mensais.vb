@@ -264,6 +264,8 @@ Public Class PCFMAP_194_Sales_Mensais
         w_t1 = 0
         w_t2 = 0
         w_cash = False
+        ' The cash-sales code has no client record, so the seek above finds none: its pass runs alone.
+        If Mid(sCliCode.Text, 1, 8) = "99999999" Then w_cash = True : Call sx_GoTop()
 
         Do While sx_Eof() = 0
             Windows.Forms.Application.DoEvents()
