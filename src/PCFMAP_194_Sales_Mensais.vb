@@ -126,6 +126,8 @@ Public Class PCFMAP_194_Sales_Mensais
         Call sx_SetOrder(sx_TagArea("PCFCLI2"))
         Call sx_Seek(Mid(x & Space(35), 1, 35))
         mCliCode = sx_GetString("C_CLIENT")
+        ' The cash-sales entry of the names list has no client record: it stands for the code 99999999.
+        If x = "CAS SALES" Then mCliCode = "99999999"
         Call sx_Close()
         sCliCode.Text = mCliCode
         sCliCode.Refresh()
