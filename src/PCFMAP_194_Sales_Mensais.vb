@@ -324,6 +324,7 @@ nextc1:
             w_soma = "2" & w_cli & mAno3 & "0101"
             Call sx_SetSoftSeek(True)
             Call sx_Seek(w_soma)
+            Call sx_SetSoftSeek(False)
 
             ' Reading stops at the first movement that is not type "2" or belongs to another
             ' client.

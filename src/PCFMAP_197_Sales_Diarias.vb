@@ -201,6 +201,7 @@ Public Class PCFMAP_197_Sales_Diarias
             lCancel = True
             'return to private sub
         Else
+            sx_SetSoftSeek(0)
             lExtract.Visible = True
             lExtract.Refresh()
 
