@@ -154,8 +154,7 @@ Public Class PCFMAP_155_Unidades_por_Salesperson
 
     ''' <summary>
     ''' Scan invoices and credit notes in the date range and sum the selected families' units per
-    ''' salesperson into the temp table. Returns False when no invoice falls on or after the start
-    ''' date.
+    ''' salesperson into the temp table. Returns False when no invoice falls in the date range.
     ''' </summary>
     Function xExtraiDados()
         Dim w_DateFrom, w_DateTo As String
@@ -200,8 +199,9 @@ Public Class PCFMAP_155_Unidades_por_Salesperson
         End If
 
         sx_Seek(Format(sDateFrom.Value, "yyyyMMdd"))
-        ' EOF here means no invoice dated on or after the start date.
-        If sx_Eof() = -1 Then
+        ' EOF here means no invoice dated on or after the start date; a first invoice dated after the
+        ' end date means none in the period (the loop tests the date only from the second one).
+        If sx_Eof() = -1 OrElse CDate(xx_GetDateString("F_INV_DT")) > CDate(sDateTo.Value) Then
             sx_SetSoftSeek(0)
             MsgBox("No transactions for the selected dates")
             sx_Close()
