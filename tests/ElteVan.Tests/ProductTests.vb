@@ -605,12 +605,7 @@ Public Class ProductTests
         Open(l, "xiView_Click", "A0000001", Function(f)
                                                 Dim c = TryCast(f, PCFPRO_Ficha_Produto)
                                                 If c Is Nothing Then Return False
-                                                Using New Ui(Function(d)
-                                                                 If Not d.GetType().Name.EndsWith("DialogForm") Then Return False
-                                                                 Ui.All(d).OfType(Of ComboBox)().First(Function(x) x.DropDownStyle = ComboBoxStyle.DropDown).Text = jpg
-                                                                 Ui.All(d).OfType(Of Button)().First(Function(x) x.Text.Replace("&", "") = "Open").PerformClick()
-                                                                 Return True
-                                                             End Function)
+                                                Using New Ui(Ui.OpenFile(jpg))
                                                     Ui.Raise(c, "btnGetImage_Click")
                                                 End Using
                                                 Ui.Raise(c, "btnSavePic_Click")

@@ -147,12 +147,7 @@ Public Class StartTests
                     o.CheckedIndex = 1
                 Next
                 n.sAuth5.CheckedIndex = 2
-                Using New Ui(Function(d)
-                                 If Not d.GetType().Name.EndsWith("DialogForm") Then Return False
-                                 Ui.All(d).OfType(Of ComboBox)().First(Function(x) x.DropDownStyle = ComboBoxStyle.DropDown).Text = jpg
-                                 Ui.All(d).OfType(Of Button)().First(Function(x) x.Text.Replace("&", "") = "Open").PerformClick()
-                                 Return True
-                             End Function)
+                Using New Ui(Ui.OpenFile(jpg))
                     Ui.Raise(n, "btnSelectPic_Click")
                 End Using
                 n.btnSave.PerformClick()

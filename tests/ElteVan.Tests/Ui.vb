@@ -88,6 +88,16 @@ Public Class Ui
         target.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(target, New Object() {target, If(e, EventArgs.Empty)})
     End Sub
 
+    ''' <summary>An answer that opens the given file in Mono's file dialog.</summary>
+    Public Shared Function OpenFile(path As String) As Func(Of Form, Boolean)
+        Return Function(d)
+                   If Not d.GetType().Name.EndsWith("DialogForm") Then Return False
+                   All(d).OfType(Of ComboBox)().First(Function(x) x.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                   All(d).OfType(Of Button)().First(Function(x) x.Text.Replace("&", "") = "Open").PerformClick()
+                   Return True
+               End Function
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         mTimer.Stop()
         mTimer.Dispose()
