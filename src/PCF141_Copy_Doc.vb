@@ -63,8 +63,8 @@ Public Class PCF141_Copy_Doc
             Exit Sub
         End If
 
-        Call xCopyItems(mOldNumber, mNewNumber)
         Call xCreateHeader()
+        Call xCopyItems(mOldNumber, mNewNumber)
 
         MsgBox("New Invoice has been created. Please confirm and close that invoice.", MsgBoxStyle.Information, mSystemName)
         Me.Dispose()

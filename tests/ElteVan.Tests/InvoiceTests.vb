@@ -353,6 +353,7 @@ Public Class InvoiceTests
         Dim rec = AcmeInvoice(l)
         Dim num As String = Field(rec, "F_NUMBER")
         ' copy: a new open document of the same client with the same lines
+        mCambio = 1.5 ' the rate another screen left
         ListDo(l, "Copy", num, Function(x)
                                    If TypeOf x IsNot PCF141_Copy_Doc Then Return False
                                    DirectCast(x, PCF141_Copy_Doc).sNewNumber.Text = "F2699999"
@@ -364,6 +365,7 @@ Public Class InvoiceTests
         Assert.StartsWith("2 documents shown", Status(l))
         Dim copy = "F2699999"
         Assert.Equal(2, Lines(copy))
+        Assert.Equal(1.0, CDbl(Val(LineField(copy, "A_CAMBIO"))))
         ' cancel the original
         ListDo(l, "Anula", num, Function(x)
                                     If TypeOf x IsNot PCF113_Cancel_Document Then Return False
