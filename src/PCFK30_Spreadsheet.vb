@@ -27,6 +27,8 @@ Public Class PCFK30_Spreadsheet
     Dim mRow As Integer
     Dim mPercentagem As Double
     Dim mDetectChange As Boolean = False
+    ' VAT rate (I_IVA) of each item line, by sheet row, for the VAT totals of xRecalc.
+    Dim mTaxas As New ArrayList
 
     Private Sub PCFK30_Spreadsheet_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -124,6 +126,7 @@ Public Class PCFK30_Spreadsheet
             ' Calculation to load original values
             Dim mTipo = sx_GetDouble("I_IVA_TP")
             mTaxaIva = sx_GetDouble("I_IVA")
+            mTaxas.Add(mTaxaIva)
             Dim mDesct1 = sx_GetDouble("I_DESCT")
             Dim mDesct2 = sx_GetDouble("I_DESCT2")
             Dim mDesct3 = sx_GetDouble("I_DESCT3")
@@ -490,12 +493,15 @@ Public Class PCFK30_Spreadsheet
 
             mTotGross = mTotGross + Round((mQuant * mUnit), 2)
             mTotLiq = mTotLiq + Round((mQuant * mValue), 2)
+            mTotIva = mTotIva + Round(Round((mQuant * mValue), 2) * mTaxas(i) / 100, 2)
             mTotSale = mTotSale + FpSpread1.ActiveSheet.GetValue(i, 8)
             mTotCusto = mTotCusto + FpSpread1.ActiveSheet.GetValue(i, 9)
 
         Next
 
         mTotDesct = mTotGross - mTotLiq
+        mTotComIva = mTotLiq + mTotIva
+        mTotLucro = mTotLiq - mTotCusto
         ' Example: sale 1000 and cost 750 give (1 - 0.75)*100 = 25.
         mMargem = (1 - (mTotCusto / mTotSale)) * 100
         mMargem = Round(mMargem, 2)

@@ -357,6 +357,7 @@ Public Class QuotationTests
         Dim l = QuotationWithTwoLines()
         Dim mProd = ""
         Dim units As New List(Of Object)
+        Dim totals As Object() = Nothing
         Act(l, l.miAjusta, "00000001", Answer(Of PCFK30_Spreadsheet)(Sub(s)
                                                                       mProd = Trim(s.FpSpread1.Sheets(0).Cells(0, 1).Value)
                                                                       s.FpSpread1.Sheets(0).Cells(0, 4).Value = 5.0
@@ -366,6 +367,7 @@ Public Class QuotationTests
                                                                       s.sMargem.Checked = True : s.sMargem.Checked = True
                                                                       Ui.Raise(s, "btnRecalc_Click")
                                                                       units.Add(s.FpSpread1.Sheets(0).Cells(0, 5).Value)
+                                                                      totals = {s.Iva.Text, s.TotComIva.Text, s.Lucro.Text}
                                                                       Ui.Raise(s, "Gauge1_PointerPositionChange", New Dundas.Gauges.WinControl.PointerPositionChangeArg(Nothing, 100))
                                                                       Ui.Raise(s, "Gauge1_MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
                                                                       units.Add(s.FpSpread1.Sheets(0).Cells(0, 5).Value)
@@ -375,9 +377,10 @@ Public Class QuotationTests
         ' the unit price (sale 10, cost 6) stays: no margin pending, and none gives a 100% margin
         Assert.Equal({10.0, 10.0}, units.Select(Function(v) CDbl(v)).ToArray())
         Assert.DoesNotContain(Ui.Messages, Function(m) m.Contains("Margin ajustada"))
+        ' after the recalc (5 x 10 + 50, cost 5 x 6 + 30): VAT 23%, total with VAT, profit
+        Assert.Equal({"23.00", "123.00", "40.00"}, totals)
         Assert.Equal(5.0, CDbl(Field(fPCFITE, 1, "#I_QUANT")))
         Assert.True(File.Exists("c:\Orçamento.xls"))
-        Dim totals As Object() = Nothing
         Act(l, l.miExcelCabos, "00000001", Answer(Of PCFK31_Orçamento_Excel)(Sub(x)
                                                                               totals = {x.FpSpread1.Sheets(0).Cells(17, 4).Value, x.FpSpread1.Sheets(0).Cells(17, 10).Value}
                                                                               Ui.Raise(x, "btnExport_Click")
