@@ -157,6 +157,8 @@ Public Class PCF140_Register_Payment
         Dim mIncId21 As Object
         Dim mIncId23 As Object
         Dim mInv As Object
+        ' The rate of the payment currency into GBP: 1 for GBP, the invoice's rate for its own currency.
+        Dim PayCambio As Double = IIf(sPayMoeda.EditText = "GBP", 1, mInvCambio)
 
 
         ' With no difference the question is not asked. Answering No leaves every file untouched,
@@ -248,9 +250,9 @@ Public Class PCF140_Register_Payment
         End If
         sx_PutDateString("R_ENTRY_DT", sPayDt.Text)
         sx_PutString("R_NAME", NewPayDx)
-        ' The receipt is always stored in GBP at rate 1, whatever currency was chosen for payment.
-        sx_PutString("R_MODO", "GBP")
-        sx_PutDouble("R_CAMBIO", 1)
+        ' The receipt is stored in the currency chosen for payment, at that currency's rate.
+        sx_PutString("R_MODO", sPayMoeda.EditText)
+        sx_PutDouble("R_CAMBIO", PayCambio)
         sx_PutDouble("R_VALUE", sAmtRecvd.Text)
         sx_PutDouble("R_DESC", 0)
         sx_PutDouble("R_IVA", 0)
@@ -304,7 +306,7 @@ Public Class PCF140_Register_Payment
         End If
         sx_PutString("C_PAYEE", mCliCode)
         sx_PutString("C_DESCR", sCheque.Text)
-        sx_PutString("C_MODO", "GBP")
+        sx_PutString("C_MODO", sPayMoeda.EditText)
         sx_PutDouble("C_AMOUNT", sAmtRecvd.Text)
         sx_PutDateString("C_PAY_DT", sPayDt.Text)
         sx_PutString("C_COMM_1", Mid(sObs.Text, 1, 30))
@@ -458,8 +460,8 @@ Public Class PCF140_Register_Payment
         sx_PutString("C_TYPE", "R")
         sx_PutDateString("C_ENTRY_DT", sPayDt.Text)
         sx_PutDouble("C_VALUE", sAmtRecvd.Text)                                        'Amount
-        sx_PutString("C_MODO", "GBP")
-        sx_PutDouble("C_CAMBIO", 1)
+        sx_PutString("C_MODO", sPayMoeda.EditText)
+        sx_PutDouble("C_CAMBIO", PayCambio)
         sx_PutString("C_REF", mInvNum)
         sx_Commit()
 
@@ -474,8 +476,8 @@ Public Class PCF140_Register_Payment
             sx_PutString("C_TYPE", "Y")
             sx_PutDateString("C_ENTRY_DT", sPayDt.Text)
             sx_PutDouble("C_VALUE", mDiff)                                        'Amount
-            sx_PutString("C_MODO", "GBP")
-            sx_PutDouble("C_CAMBIO", 1)
+            sx_PutString("C_MODO", sPayMoeda.EditText)
+            sx_PutDouble("C_CAMBIO", PayCambio)
             sx_PutString("C_REF", mInv)
             sx_Commit()
         End If

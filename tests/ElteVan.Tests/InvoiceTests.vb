@@ -243,6 +243,25 @@ Public Class InvoiceTests
             Ui.Raise(d, "btnDelete_Click")
         End Using
         Assert.DoesNotContain(Posted(), Function(x) x.StartsWith("R "))
+        ' a cable invoiced to BETA in euros at 0.85, paid in euros: the receipt keeps the euros at
+        ' the invoice's rate, so the account is settled
+        Dim eur = NewDoc("F", "C0002")
+        XUSE(fPCFFCT, "RW") : sx_Go(eur) : sx_PutString("F_MOEDA", "EUR") : sx_PutDouble("F_CAMBIO", 0.85) : sx_Commit() : sx_Close()
+        AddItem(eur, "P0000001", "1")
+        Refresh(l)
+        ListDo(l, "View Items", Field(eur, "F_NUMBER"), Answer(Of PCF120)(Sub(x)
+                                                                              Ui.Raise(x, "btnSave_Click") : x.Dispose()
+                                                                          End Sub))
+        Refresh(l)
+        ListDo(l, "Payment", Field(eur, "F_NUMBER"), Answer(Of PCF140_Register_Payment)(Sub(x) Ui.Raise(x, "btnSave_Click")))
+        XUSE(fPCFREC, "SHARE") : sx_GoBottom()
+        Assert.Equal("EUR", Trim(sx_GetString("R_MODO"))) : Assert.Equal(0.85, sx_GetDouble("R_CAMBIO"), 3) : sx_Close()
+        Refresh(l)
+        ListDo(l, "Account", Field(eur, "F_NUMBER"), Answer(Of PCFCLI_Current_Account)(Sub(a)
+                                                                                           saldo = a.sSaldo.Text
+                                                                                           a.Close()
+                                                                                       End Sub))
+        Assert.Equal("0.00", saldo)
     End Sub
 
     ''' <summary>The client's current account entries (PCFCUR): type, document and value, in file order.</summary>
