@@ -255,6 +255,40 @@ Public Class PCF183_Modify_NonEssential
             sx_Unlock(sx_RecNo)
             sx_Close()
 
+            ' The notes, receipt lines and serial numbers kept under the old number move to the new
+            ' one, with the same re-seek of the old key as the movement lines below.
+            If mNumber <> X_NUM Then
+                XUSE(fPCFMEM, "RW")
+                sx_SetOrder(sx_TagArea("PCFMEM1"))
+                sx_Seek("F" & mNumber)
+                Do While sx_Eof() = 0
+                    sx_Rlock(sx_RecNo)
+                    sx_PutString("A_CHAVE", X_NUM)
+                    sx_Seek("F" & mNumber)
+                Loop
+                sx_Close()
+
+                XUSE(fPCFRPG, "RW")
+                sx_SetOrder(sx_TagArea("PCFRPG4"))
+                sx_Seek(mNumber)
+                Do While sx_Eof() = 0
+                    sx_Rlock(sx_RecNo)
+                    sx_PutString("R_DOCUM", X_NUM)
+                    sx_Seek(mNumber)
+                Loop
+                sx_Close()
+
+                XUSE(PCF123_Serial_Numbers.fPCFSER(), "RW")
+                sx_SetOrder(sx_TagArea("PCFSER2"))
+                sx_Seek("2" & mNumber)
+                Do While sx_Eof() = 0
+                    sx_Rlock(sx_RecNo)
+                    sx_PutString("S_NUMBER", X_NUM)
+                    sx_Seek("2" & mNumber)
+                Loop
+                sx_Close()
+            End If
+
             ' Notes are saved under the new number, when they differ from the stored text or the
             ' number changes, so that they follow a renumbered document.
             If mOrigNotes <> Trim(sNotes.Text) Or mNumber <> X_NUM Then
@@ -299,8 +333,8 @@ Public Class PCF183_Modify_NonEssential
                 sx_Close()
             End If
 
-            ' Renumbering starts here. mNumber keeps the old number and is the search key in every
-            ' related table, while X_NUM holds the number typed on screen.
+            ' Renumbering of the other tables starts here. mNumber keeps the old number and is the
+            ' search key in every related table, while X_NUM holds the number typed on screen.
             If mNumber <> X_NUM Then
                 XUSE(fPCFMOV, "RW")
                 sx_SetOrder(sx_TagArea("PCFMOV2"))

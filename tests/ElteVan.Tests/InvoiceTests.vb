@@ -544,11 +544,13 @@ Public Class InvoiceTests
         Assert.Equal(2, Lines(num))
     End Sub
 
-    ''' <summary>The document's notes on the same screen: cleared notes stay cleared, a new number takes them along.</summary>
+    ''' <summary>The document's notes on the same screen: cleared notes stay cleared, a new number takes them along
+    ''' (none stay under the old one), with the serial numbers of its lines.</summary>
     <Fact>
     Public Sub NonEssentialNotesAreClearedAndFollowANewNumber()
         Dim l = Start()
-        Dim num As String = Field(AcmeInvoice(l), "F_NUMBER")
+        Dim num As String = Field(AcmeInvoice(l), "F_NUMBER"), old As String = num
+        ClientTests.Rec(PCF123_Serial_Numbers.fPCFSER(), "S_SERIAL", "SN-1", "S_TYPE", "2", "S_NUMBER", num, "S_LINHA", "001")
         For Each n In {({"CALL FIRST", num}), ({"", num}), ({"CALL FIRST", "F2699998"})}
             Refresh(l)
             ListDo(l, "Modify", num, Answer(Of PCF183_Modify_NonEssential)(Sub(m)
@@ -559,6 +561,8 @@ Public Class InvoiceTests
             xGetNotes("F", num)
             Assert.Equal(n(0), Trim(mNotesText))
         Next
+        Assert.Null(ClientTests.Field(fPCFMEM, "PCFMEM1", "F" & old, "A_CHAVE"))
+        Assert.Equal("SN-1", ClientTests.Field(PCF123_Serial_Numbers.fPCFSER(), "PCFSER2", "2" & num, "S_SERIAL"))
     End Sub
 
     <Fact>

@@ -758,7 +758,7 @@ Public Class ReceivableTests
     End Sub
 
     ''' <summary>An invoice paid in two parts on the same day: the document's non-essential data
-    ''' screen (PCF183) opens and lists both receipts.</summary>
+    ''' screen (PCF183) opens and lists both receipts, also after the document is renumbered there.</summary>
     <Fact>
     Public Sub TwoReceiptsOfOneDayAreListedOnTheDocumentsDataScreen()
         NewDatabase()
@@ -769,6 +769,12 @@ Public Class ReceivableTests
         l.Dispose()
         mPointer1 = 1
         Dim m As New PCF183_Modify_NonEssential
+        m.Show()
+        Assert.Equal(2, m.Grid1.Rows.Count)
+        Using New Ui()
+            m.sNumber.Text = "F2699998" : Ui.Raise(m, "btnSave_Click")   ' renumbered; Save closes the screen
+        End Using
+        m = New PCF183_Modify_NonEssential
         m.Show()
         Assert.Equal(2, m.Grid1.Rows.Count)
         m.Dispose()
