@@ -390,6 +390,11 @@ Public Class PCFOPE_New
 
     Private Sub btnSavePic_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSavePic.Click
         Dim vFile = mScanFile
+        ' The photo is named by the internal id, which the operator gets when he is saved.
+        If Trim(sOperId.Text) = "" Then
+            MsgBox("Save the Operator before his picture", MsgBoxStyle.Exclamation, RobotNet.mSystemName)
+            Exit Sub
+        End If
         sPhoto.Text = mImageDirectory & "\OPE_" & Trim(sOperId.Text) & ".jpg"
         Dim vTarget = sPhoto.Text
 

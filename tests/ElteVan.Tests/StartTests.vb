@@ -150,6 +150,8 @@ Public Class StartTests
                 Using New Ui(Ui.OpenFile(jpg))
                     Ui.Raise(n, "btnSelectPic_Click")
                 End Using
+                Ui.Raise(n, "btnSavePic_Click_1")   ' before the save he has no number yet
+                Assert.False(File.Exists(mPath1 & "PIMAGES\OPE_.jpg"))
                 n.btnSave.PerformClick()
                 Ui.Raise(n, "btnSavePic_Click_1")   ' after the save, under the number it gave him
             End Sub))
