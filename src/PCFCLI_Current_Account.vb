@@ -542,9 +542,9 @@ Public Class PCFCLI_Current_Account
             w_document = Apollo.ApolloAPI.sx_GetString("C_DOCUM")
             w_moeda = Apollo.ApolloAPI.sx_GetString("C_MODO")
             RobotNet.mCambio = Apollo.ApolloAPI.sx_GetDouble("C_CAMBIO")
-            ' Amounts go to the report unconverted, without C_CAMBIO, so the printed balance
-            ' matches the screen only when every rate is 1.
-            w_Value = Apollo.ApolloAPI.sx_GetDouble("C_VALUE")
+            ' Amounts go to the report converted by C_CAMBIO, as the screen shows them, so the
+            ' printed debits, credits and balance match the screen's.
+            w_Value = Apollo.ApolloAPI.sx_GetDouble("C_VALUE") * RobotNet.mCambio
             w_ref = Apollo.ApolloAPI.sx_GetString("C_REF")
 
 

@@ -586,7 +586,9 @@ Public Class ReceivableTests
         Assert.Equal(1, PrintList(New PCF575_Print_Total_de_Cobranças, "T0000575"))
         Assert.True(PrintList(New PCF576_Print_Previsão_de_Cobranças, "T0000576") >= 1)
         Assert.Equal(1, PrintList(New PCF577_Lista_de_Predatados, "T0000577"))
-        ' the client's current account print from the account screen: the same report fields
+        ' the client's current account print from the account screen: the same report fields;
+        ' the first invoice's entry in euros at rate 2 is printed converted, as the screen shows it
+        XUSE(fPCFCUR, "RW") : sx_Go(1) : sx_PutString("C_MODO", "EUR") : sx_PutDouble("C_CAMBIO", 2) : sx_Commit() : sx_Close()
         l.Grid1.Row = RowOf(l.Grid1, 3, n2)
         Dim saldo As String = Nothing
         Using New Ui(AddressOf CloseReport, Function(f)
@@ -599,10 +601,10 @@ Public Class ReceivableTests
             Ui.Raise(l, "cbAccount_Click")
             Ui.Raise(l, "Grid1_DoubleClick")
         End Using
-        ' the account: the invoices posted at closing (246.00 and 123.00) less the post-dated cheque
-        Assert.Equal("269.00", saldo)
+        ' the account: the invoices posted at closing (246.00 x 2 and 123.00) less the post-dated cheque
+        Assert.Equal("515.00", saldo)
         XUSE(mTempFolder & "T0000CCF", "SHARE") : sx_GoBottom()
-        Assert.Equal(269.0, sx_GetDouble("BALANCO"), 2)
+        Assert.Equal(515.0, sx_GetDouble("BALANCO"), 2)
         Assert.True(Trim(sx_GetString("DATA")) <> "")
         sx_Close()
         ' payment request of the client's open documents
