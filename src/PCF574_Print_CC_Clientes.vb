@@ -1037,7 +1037,7 @@ Public Class PCF574_Print_CC_Clientes
                 Dim mDocum As String = sx_GetString("C_DOCUM")
                 mModo = sx_GetString("C_MODO")
                 mCambio = sx_GetDouble("C_CAMBIO")
-                Dim mValue As Double = sx_GetDouble("C_VALUE")
+                Dim mValue As Double = sx_GetDouble("C_VALUE") * mCambio
                 Dim mRef As String = sx_GetString("C_REF")
 
                 Dim mEntryDate As Object

@@ -607,6 +607,16 @@ Public Class ReceivableTests
         Assert.Equal(515.0, sx_GetDouble("BALANCO"), 2)
         Assert.True(Trim(sx_GetString("DATA")) <> "")
         sx_Close()
+        ' the same account from the current account print screen: the same converted balance
+        Using New Ui(AddressOf CloseReport)
+            Dim c2 As New PCF574_Print_CC_Clientes
+            c2.Show()
+            c2.sCliCode.Text = "C0000001"
+            Ui.Raise(c2, "btnPrint_Click")
+        End Using
+        XUSE(mTempFolder & "T0000CCF", "SHARE") : sx_GoBottom()
+        Assert.Equal(515.0, sx_GetDouble("BALANCO"), 2)
+        sx_Close()
         ' payment request of the client's open documents
         Dim nReq = 0
         l.Grid1.Row = RowOf(l.Grid1, 3, n2)
