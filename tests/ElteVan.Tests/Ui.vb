@@ -46,7 +46,7 @@ Public Class Ui
                 Dim idle As EventHandler = Nothing
                 idle = Sub()
                            RemoveHandler Application.Idle, idle
-                           If Not target.IsHandleCreated Then Return ' closed meanwhile
+                           If Not target.IsHandleCreated Then mAnswered.Remove(target) : Return ' closed meanwhile, or not shown yet: a later tick
                            target.BeginInvoke(New Action(Sub()
                                                              For Each a In mAnswers
                                                                  If a(target) Then Exit For
@@ -90,12 +90,23 @@ Public Class Ui
 
     ''' <summary>An answer that opens the given file in Mono's file dialog.</summary>
     Public Shared Function OpenFile(path As String) As Func(Of Form, Boolean)
-        Return Function(d)
+        Dim open As Func(Of Form, Boolean) = Nothing
+        open = Function(d)
                    If Not d.GetType().Name.EndsWith("DialogForm") Then Return False
                    All(d).OfType(Of ComboBox)().First(Function(x) x.DropDownStyle = ComboBoxStyle.DropDown).Text = path
                    All(d).OfType(Of Button)().First(Function(x) x.Text.Replace("&", "") = "Open").PerformClick()
+                   ' answered while Mono still fills the dialog, the name can be dropped: again until it closes
+                   If d.Visible Then
+                       Dim t As New Timer With {.Interval = 300}
+                       AddHandler t.Tick, Sub()
+                                              t.Dispose()
+                                              If Not d.IsDisposed AndAlso d.Visible Then open(d)
+                                          End Sub
+                       t.Start()
+                   End If
                    Return True
                End Function
+        Return open
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
