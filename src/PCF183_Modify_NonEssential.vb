@@ -256,37 +256,11 @@ Public Class PCF183_Modify_NonEssential
             sx_Close()
 
             ' The notes, receipt lines and serial numbers kept under the old number move to the new
-            ' one, with the same re-seek of the old key as the movement lines below.
+            ' one, as xPermNumber moves them.
             If mNumber <> X_NUM Then
-                XUSE(fPCFMEM, "RW")
-                sx_SetOrder(sx_TagArea("PCFMEM1"))
-                sx_Seek("F" & mNumber)
-                Do While sx_Eof() = 0
-                    sx_Rlock(sx_RecNo)
-                    sx_PutString("A_CHAVE", X_NUM)
-                    sx_Seek("F" & mNumber)
-                Loop
-                sx_Close()
-
-                XUSE(fPCFRPG, "RW")
-                sx_SetOrder(sx_TagArea("PCFRPG4"))
-                sx_Seek(mNumber)
-                Do While sx_Eof() = 0
-                    sx_Rlock(sx_RecNo)
-                    sx_PutString("R_DOCUM", X_NUM)
-                    sx_Seek(mNumber)
-                Loop
-                sx_Close()
-
-                XUSE(PCF123_Serial_Numbers.fPCFSER(), "RW")
-                sx_SetOrder(sx_TagArea("PCFSER2"))
-                sx_Seek("2" & mNumber)
-                Do While sx_Eof() = 0
-                    sx_Rlock(sx_RecNo)
-                    sx_PutString("S_NUMBER", X_NUM)
-                    sx_Seek("2" & mNumber)
-                Loop
-                sx_Close()
+                xRenumber(fPCFMEM, "PCFMEM1", "F" & mNumber, "A_CHAVE", X_NUM)
+                xRenumber(fPCFRPG, "PCFRPG4", mNumber, "R_DOCUM", X_NUM)
+                xRenumber(PCF123_Serial_Numbers.fPCFSER(), "PCFSER2", "2" & mNumber, "S_NUMBER", X_NUM)
             End If
 
             ' Notes are saved under the new number, when they differ from the stored text or the

@@ -468,7 +468,7 @@ Partial Module RobotNet
         xLog("UPDATE", "CLIENT DOCUMENT", xOld, xCli, "", "", "NUMBER: " & xOld & " -> " & xNew)
     End Sub
 
-    Private Sub xRenumber(ByVal xFile As String, ByVal xTag As String, ByVal xKey As String, ByVal xField As String, ByVal xNew As String)
+    Public Sub xRenumber(ByVal xFile As String, ByVal xTag As String, ByVal xKey As String, ByVal xField As String, ByVal xNew As String)
         XUSE(xFile, "RW")
         sx_SetOrder(sx_TagArea(xTag))
         Dim xLastRec As Integer = 0
