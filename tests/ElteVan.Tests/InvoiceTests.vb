@@ -224,13 +224,7 @@ Public Class InvoiceTests
         Assert.Equal("GBP", Trim(sx_GetString("R_MOEDA"))) : Assert.Equal(1.0, sx_GetDouble("R_CAMBIO"), 3) : sx_Close()
         mMoeda = "GBP" : mCambio = 1
         ' on the current account the receipt (R) and the adjustment (Y) are credits against the invoice
-        Dim saldo As String = Nothing
-        Refresh(l)
-        ListDo(l, "Account", Field(rec, "F_NUMBER"), Answer(Of PCFCLI_Current_Account)(Sub(a)
-                                                                                           saldo = a.sSaldo.Text
-                                                                                           a.Close()
-                                                                                       End Sub))
-        Assert.Equal("0.00", saldo)
+        Assert.Equal("0.00", Balance(l, Field(rec, "F_NUMBER")))
         ' the receipt's entry is under the payment's number with the invoice as reference, so
         ' deleting the payment (PCF583) takes it off the account with the payment
         XUSE(fPCFREC, "SHARE") : sx_GoBottom() : mPointer1 = sx_RecNo()
@@ -256,13 +250,19 @@ Public Class InvoiceTests
         ListDo(l, "Payment", Field(eur, "F_NUMBER"), Answer(Of PCF140_Register_Payment)(Sub(x) Ui.Raise(x, "btnSave_Click")))
         XUSE(fPCFREC, "SHARE") : sx_GoBottom()
         Assert.Equal("EUR", Trim(sx_GetString("R_MODO"))) : Assert.Equal(0.85, sx_GetDouble("R_CAMBIO"), 3) : sx_Close()
-        Refresh(l)
-        ListDo(l, "Account", Field(eur, "F_NUMBER"), Answer(Of PCFCLI_Current_Account)(Sub(a)
-                                                                                           saldo = a.sSaldo.Text
-                                                                                           a.Close()
-                                                                                       End Sub))
-        Assert.Equal("0.00", saldo)
+        Assert.Equal("0.00", Balance(l, Field(eur, "F_NUMBER")))
     End Sub
+
+    ''' <summary>The balance that the client's current account screen shows, opened from document num on the list.</summary>
+    Private Shared Function Balance(l As PCF180_Lista, num As String) As String
+        Dim saldo As String = Nothing
+        Refresh(l)
+        ListDo(l, "Account", num, Answer(Of PCFCLI_Current_Account)(Sub(a)
+                                                                         saldo = a.sSaldo.Text
+                                                                         a.Close()
+                                                                     End Sub))
+        Return saldo
+    End Function
 
     ''' <summary>The client's current account entries (PCFCUR): type, document and value, in file order.</summary>
     Private Shared Function Posted() As List(Of String)
@@ -297,13 +297,7 @@ Public Class InvoiceTests
         ListDo(l, "Close", Field(cr, "F_NUMBER"))
         Dim cnum As String = Field(cr, "F_NUMBER")
         Assert.Equal({"F " & num & " 79.95", "C " & cnum & " 12.30"}, Posted())
-        Dim saldo As String = Nothing
-        Refresh(l)
-        ListDo(l, "Account", num, Answer(Of PCFCLI_Current_Account)(Sub(a)
-                                                                         saldo = a.sSaldo.Text
-                                                                         a.Close()
-                                                                     End Sub))
-        Assert.Equal("67.65", saldo)
+        Assert.Equal("67.65", Balance(l, num))
         ' the invoice cancelled
         Refresh(l)
         ListDo(l, "Anula", num, Answer(Of PCF113_Cancel_Document)(Sub(c)
